@@ -1,0 +1,4 @@
+Partial Class cntSensors
+    Inherits System.Windows.Forms.UserControl
+
+End Class

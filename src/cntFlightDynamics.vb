@@ -1,0 +1,4 @@
+Partial Public Class cntFlightDynamics
+    Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class cntLimiters
+    Inherits System.Windows.Forms.UserControl
+
+End Class

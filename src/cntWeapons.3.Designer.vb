@@ -1,0 +1,4 @@
+Partial Class cntWeapons
+    Inherits System.Windows.Forms.UserControl
+
+End Class

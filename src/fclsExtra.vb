@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no logic; its size and title come from the designer file.
+''' </summary>
+Public Class fclsExtra
+
+End Class
