@@ -128,6 +128,8 @@ Partial Public Class cntAircraft
         ' The label is set first, so the fuel panel receives the rounded whole-pound text, not the
         ' raw control value.
         fclsMain.cntFuel.InternalFuel = lblInternalFuelVal.Text
+        ' The fuel panel's time to fill follows the new fuel load.
+        fclsMain.cntFuel.numRefuelRate_ValueChanged(Nothing, Nothing)
 
         ' Same conversion as for empty weight, e.g. 5000 lbs * 0.453592 = 2267.96, shown as 2268
         ' kg.

@@ -12,7 +12,7 @@ Partial Public Class cntEngine
 
 #Region "cntEngine"
 
-    Private Sub cntEngine_Load(sender As Object, e As EventArgs)
+    Private Sub cntEngine_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetToolTip()
     End Sub
 

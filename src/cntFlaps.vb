@@ -3,7 +3,6 @@ Option Explicit On
 Imports System.Drawing
 Imports System.Drawing.Color
 Imports System.Windows.Forms
-Imports System.Windows.Forms.ComboBox
 
 Public Class cntFlaps
 

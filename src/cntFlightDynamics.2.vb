@@ -3,7 +3,7 @@ Imports F4Utils
 Partial Public Class cntFlightDynamics
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub cntFlightDynamics_Load(sender As Object, e As System.EventArgs)
+    Private Sub cntFlightDynamics_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class cntFuel
     ''' that thread also parses and formats numbers with it. The CSng and Format calls in the
     ''' location handlers rely on it to read and write "." in the value labels.
     ''' </summary>
-    Private Sub cntFuel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cntFuel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Use a fixed culture so that all coordinates always use "." as decimal separator.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
         System.Threading.Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator = "."

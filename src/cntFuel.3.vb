@@ -134,7 +134,7 @@ Partial Public Class cntFuel
         lblRefuelAltitudeVal.Text = numRefuelAltitude.Value * 100
     End Sub
 
-    Private Sub numRefuelRate_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numRefuelRate.ValueChanged
+    Friend Sub numRefuelRate_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numRefuelRate.ValueChanged
         ' The label is set before the time-to-fill calculation because that calculation parses
         ' this label's text rather than reading numRefuelRate.Value.
         lblRefuelRateVal.Text = numRefuelRate.Value
@@ -358,7 +358,7 @@ Partial Public Class cntFuel
 
 #End Region
 
-    Private Function SecToMin(ByVal Seconds As Integer) As String
+    Public Function SecToMin(ByVal Seconds As Integer) As String
         Dim ts As System.TimeSpan = TimeSpan.FromSeconds(Seconds)
         Dim Minutes As Integer = ts.Minutes
         Dim remSeconds As Integer = ts.Seconds

@@ -83,9 +83,9 @@ Partial Public Class cntFuel
     Friend WithEvents btnBoomLocChange As Button
 
     ''' <summary>
-    ''' InternalFuel is a plain public field, not a property, so writing it raises no event and
-    ''' refreshes none of the controls above. It defaults to 0 until assigned. NumericUpDown.Value
-    ''' is Decimal, so moving a value between a num control and this Single needs an explicit
+    ''' InternalFuel is a plain public field, not a property, so writing it raises no event; the
+    ''' writer (cntAircraft) refreshes the time to fill itself. It defaults to 0 until assigned.
+    ''' NumericUpDown.Value is Decimal, so moving a value between a num control and this Single needs an explicit
     ''' conversion. Single keeps about seven significant digits, so 16777217 is stored as 16777216.
     ''' </summary>
     Public InternalFuel As Single

@@ -3,7 +3,7 @@ Partial Public Class cntGear
 
 #Region "Form Setup"
 
-    Private Sub cntGear_Load(sender As Object, e As EventArgs)
+    Private Sub cntGear_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting Interval does not enable the timer. With Interval at 100 the timer ticks every
         ' 100 ms once it is enabled.
         Me.Timer1.Interval = 100

@@ -141,7 +141,7 @@ Partial Public Class cntGear
         txtAnimWheelRadius4.Text = ""
         txtAnimWheelRadius5.Text = ""
         txtAnimWheelRadius6.Text = ""
-        txtAnimWheelRadius6.Text = ""
+        txtAnimWheelRadius7.Text = ""
         txtAnimWheelRadius8.Text = ""
         txtAnimGearInverted.Text = ""
 

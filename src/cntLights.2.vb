@@ -3,7 +3,7 @@ Partial Public Class cntLights
 
 #Region "Load control"
 
-    Private Sub cntLights_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cntLights_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
 #End Region

@@ -8,8 +8,8 @@ Partial Public Class cntLimiters
     ''' Copies each limiter's settings into one row of fclsMain.Limiters, rows 0 to 17 in the order
     ''' of the sections below. Column 0 holds the limiter type and columns 2 onward hold its values.
     ''' Column 1 is never written here, so whatever it holds is left as it was. A ticked limiter
-    ''' overwrites column 0 and its value columns. An unticked one stores "" in them, so "" in
-    ''' column 0 marks an unticked limiter.
+    ''' overwrites column 0 and its value columns. An unticked one keeps its type in column 0 and
+    ''' stores "" in its value columns.
     ''' </summary>
     Private Sub ApplyLimiters()
 
@@ -17,19 +17,18 @@ Partial Public Class cntLimiters
 
         If chbNegG.Checked Then
             ' The type is stored as the combo box index converted to text, so picking the third
-            ' item stores "2". With no item selected, SelectedIndex is -1 and "-1" is stored. That
-            ' is distinct from the "" written for an unticked limiter.
+            ' item stores "2". With no item selected, SelectedIndex is -1 and "-1" is stored.
             fclsMain.Limiters(0, 0) = CStr(cboLimType1.SelectedIndex)
             ' Text box contents are stored as typed, with no parsing, trimming or range check. An
-            ' empty box stores "", the same value an unticked limiter gets.
+            ' empty box stores "", the same value an unticked limiter's values get.
             fclsMain.Limiters(0, 2) = txtNegG_1.Text
             fclsMain.Limiters(0, 3) = txtNegG_2.Text
             fclsMain.Limiters(0, 4) = txtNegG_3.Text
             fclsMain.Limiters(0, 5) = txtNegG_4.Text
         Else
-            ' Negative G uses four values, so only columns 0 and 2 to 5 are blanked. Columns 6 and
+            ' Negative G uses four values, so only columns 2 to 5 are blanked. Columns 6 and
             ' 7 of this row are not touched in either branch.
-            fclsMain.Limiters(0, 0) = ""
+            fclsMain.Limiters(0, 0) = CStr(cboLimType1.SelectedIndex)
             fclsMain.Limiters(0, 2) = ""
             fclsMain.Limiters(0, 3) = ""
             fclsMain.Limiters(0, 4) = ""
@@ -49,7 +48,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(1, 6) = txtPosG_5.Text
             fclsMain.Limiters(1, 7) = txtPosG_6.Text
         Else
-            fclsMain.Limiters(1, 0) = ""
+            fclsMain.Limiters(1, 0) = CStr(cboLimType2.SelectedIndex)
             fclsMain.Limiters(1, 2) = ""
             fclsMain.Limiters(1, 3) = ""
             fclsMain.Limiters(1, 4) = ""
@@ -67,7 +66,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(2, 4) = txtRollRate_3.Text
             fclsMain.Limiters(2, 5) = txtRollRate_4.Text
         Else
-            fclsMain.Limiters(2, 0) = ""
+            fclsMain.Limiters(2, 0) = CStr(cboLimType3.SelectedIndex)
             fclsMain.Limiters(2, 2) = ""
             fclsMain.Limiters(2, 3) = ""
             fclsMain.Limiters(2, 4) = ""
@@ -83,7 +82,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(3, 4) = txtYawAlpha_3.Text
             fclsMain.Limiters(3, 5) = txtYawAlpha_4.Text
         Else
-            fclsMain.Limiters(3, 0) = ""
+            fclsMain.Limiters(3, 0) = CStr(cboLimType4.SelectedIndex)
             fclsMain.Limiters(3, 2) = ""
             fclsMain.Limiters(3, 3) = ""
             fclsMain.Limiters(3, 4) = ""
@@ -99,7 +98,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(4, 4) = txtYawRollRate_3.Text
             fclsMain.Limiters(4, 5) = txtYawRollRate_4.Text
         Else
-            fclsMain.Limiters(4, 0) = ""
+            fclsMain.Limiters(4, 0) = CStr(cboLimType5.SelectedIndex)
             fclsMain.Limiters(4, 2) = ""
             fclsMain.Limiters(4, 3) = ""
             fclsMain.Limiters(4, 4) = ""
@@ -115,7 +114,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(5, 4) = txtCat3Command_3.Text
             fclsMain.Limiters(5, 5) = txtCat3Command_4.Text
         Else
-            fclsMain.Limiters(5, 0) = ""
+            fclsMain.Limiters(5, 0) = CStr(cboLimType6.SelectedIndex)
             fclsMain.Limiters(5, 2) = ""
             fclsMain.Limiters(5, 3) = ""
             fclsMain.Limiters(5, 4) = ""
@@ -134,7 +133,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(6, 4) = ""
             fclsMain.Limiters(6, 5) = ""
         Else
-            fclsMain.Limiters(6, 0) = ""
+            fclsMain.Limiters(6, 0) = CStr(cboLimType7.SelectedIndex)
             fclsMain.Limiters(6, 2) = ""
             fclsMain.Limiters(6, 3) = ""
             fclsMain.Limiters(6, 4) = ""
@@ -152,7 +151,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(7, 4) = ""
             fclsMain.Limiters(7, 5) = ""
         Else
-            fclsMain.Limiters(7, 0) = ""
+            fclsMain.Limiters(7, 0) = CStr(cboLimType8.SelectedIndex)
             fclsMain.Limiters(7, 2) = ""
             fclsMain.Limiters(7, 3) = ""
             fclsMain.Limiters(7, 4) = ""
@@ -168,7 +167,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(8, 4) = txtCat3YawAlpha_3.Text
             fclsMain.Limiters(8, 5) = txtCat3YawAlpha_4.Text
         Else
-            fclsMain.Limiters(8, 0) = ""
+            fclsMain.Limiters(8, 0) = CStr(cboLimType9.SelectedIndex)
             fclsMain.Limiters(8, 2) = ""
             fclsMain.Limiters(8, 3) = ""
             fclsMain.Limiters(8, 4) = ""
@@ -184,7 +183,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(9, 4) = txtCat3YawRollRate_3.Text
             fclsMain.Limiters(9, 5) = txtCat3YawRollRate_4.Text
         Else
-            fclsMain.Limiters(9, 0) = ""
+            fclsMain.Limiters(9, 0) = CStr(cboLimType10.SelectedIndex)
             fclsMain.Limiters(9, 2) = ""
             fclsMain.Limiters(9, 3) = ""
             fclsMain.Limiters(9, 4) = ""
@@ -202,7 +201,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(10, 6) = txtPitchYawDamper_5.Text
             fclsMain.Limiters(10, 7) = txtPitchYawDamper_6.Text
         Else
-            fclsMain.Limiters(10, 0) = ""
+            fclsMain.Limiters(10, 0) = CStr(cboLimType11.SelectedIndex)
             fclsMain.Limiters(10, 2) = ""
             fclsMain.Limiters(10, 3) = ""
             fclsMain.Limiters(10, 4) = ""
@@ -222,7 +221,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(11, 6) = txtRollDamper_5.Text
             fclsMain.Limiters(11, 7) = txtRollDamper_6.Text
         Else
-            fclsMain.Limiters(11, 0) = ""
+            fclsMain.Limiters(11, 0) = CStr(cboLimType12.SelectedIndex)
             fclsMain.Limiters(11, 2) = ""
             fclsMain.Limiters(11, 3) = ""
             fclsMain.Limiters(11, 4) = ""
@@ -244,7 +243,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(12, 6) = ""
             fclsMain.Limiters(12, 7) = ""
         Else
-            fclsMain.Limiters(12, 0) = ""
+            fclsMain.Limiters(12, 0) = CStr(cboLimType13.SelectedIndex)
             fclsMain.Limiters(12, 2) = ""
             fclsMain.Limiters(12, 3) = ""
             fclsMain.Limiters(12, 4) = ""
@@ -264,7 +263,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(13, 6) = txtLowSpdOmega_5.Text
             fclsMain.Limiters(13, 7) = txtLowSpdOmega_6.Text
         Else
-            fclsMain.Limiters(13, 0) = ""
+            fclsMain.Limiters(13, 0) = CStr(cboLimType14.SelectedIndex)
             fclsMain.Limiters(13, 2) = ""
             fclsMain.Limiters(13, 3) = ""
             fclsMain.Limiters(13, 4) = ""
@@ -282,7 +281,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(14, 4) = txtStoresDrag_3.Text
             fclsMain.Limiters(14, 5) = txtStoresDrag_4.Text
         Else
-            fclsMain.Limiters(14, 0) = ""
+            fclsMain.Limiters(14, 0) = CStr(cboLimType15.SelectedIndex)
             fclsMain.Limiters(14, 2) = ""
             fclsMain.Limiters(14, 3) = ""
             fclsMain.Limiters(14, 4) = ""
@@ -300,7 +299,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(15, 4) = ""
             fclsMain.Limiters(15, 5) = ""
         Else
-            fclsMain.Limiters(15, 0) = ""
+            fclsMain.Limiters(15, 0) = CStr(cboLimType16.SelectedIndex)
             fclsMain.Limiters(15, 2) = ""
             fclsMain.Limiters(15, 3) = ""
             fclsMain.Limiters(15, 4) = ""
@@ -318,7 +317,7 @@ Partial Public Class cntLimiters
             fclsMain.Limiters(16, 4) = ""
             fclsMain.Limiters(16, 5) = ""
         Else
-            fclsMain.Limiters(16, 0) = ""
+            fclsMain.Limiters(16, 0) = CStr(cboLimType17.SelectedIndex)
             fclsMain.Limiters(16, 2) = ""
             fclsMain.Limiters(16, 3) = ""
             fclsMain.Limiters(16, 4) = ""
@@ -329,14 +328,14 @@ Partial Public Class cntLimiters
 
         'exceeds maximum aoa 
 
-        If chbCat3MaxG.Checked Then
+        If chbAoa.Checked Then
             fclsMain.Limiters(17, 0) = CStr(cboLimType18.SelectedIndex)
             fclsMain.Limiters(17, 2) = txtAOA_1.Text
             fclsMain.Limiters(17, 3) = ""
             fclsMain.Limiters(17, 4) = ""
             fclsMain.Limiters(17, 5) = ""
         Else
-            fclsMain.Limiters(17, 0) = ""
+            fclsMain.Limiters(17, 0) = CStr(cboLimType18.SelectedIndex)
             fclsMain.Limiters(17, 2) = ""
             fclsMain.Limiters(17, 3) = ""
             fclsMain.Limiters(17, 4) = ""

@@ -48,15 +48,14 @@ Public Class cntPropulsion
 
     Private Sub btnThrFineGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnThrFineGrid.Click
 
-        Dim blFineGrid
         ' The button caption holds the show/hide state, so changing either caption string here or
         ' in the designer breaks the toggle.
         If btnThrFineGrid.Text = "Show Fine Grid" Then
             btnThrFineGrid.Text = "Hide Fine Grid"
-            blFineGrid = True
+            fclsMain.blnThrFineGrid = True
         Else
             btnThrFineGrid.Text = "Show Fine Grid"
-            blFineGrid = False
+            fclsMain.blnThrFineGrid = False
         End If
         fclsMain.DrawThrustIdle(False)
         fclsMain.DrawThrustMil(False)
@@ -204,7 +203,7 @@ Public Class cntPropulsion
         End If
     End Sub
 
-    Private Sub dgvThrust1_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvThrust1_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvThrust1.CellValueChanged
 
         ' While fclsMain.Loading is set no redraw is done, so filling the table cell by cell does
         ' not redraw once per cell.
@@ -218,7 +217,7 @@ Public Class cntPropulsion
 
     End Sub
 
-    Private Sub dgvThrust2_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvThrust2_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvThrust2.CellValueChanged
 
         If fclsMain.Loading Then Exit Sub
         fclsMain.DrawThrustMil(False)
@@ -230,7 +229,7 @@ Public Class cntPropulsion
 
     End Sub
 
-    Private Sub dgvThrust3_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvThrust3_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvThrust3.CellValueChanged
 
         If fclsMain.Loading Then Exit Sub
         fclsMain.DrawThrustAb(False)

@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class cntSensors
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub cntSensors_Load(sender As Object, e As EventArgs)
+    Private Sub cntSensors_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SetToolTip()
 

@@ -5,7 +5,7 @@ Partial Public Class cntSound
 
 #Region "Form Events"
 
-    Private Sub cntSound_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cntSound_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
     End Sub
 

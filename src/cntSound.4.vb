@@ -352,7 +352,6 @@ Partial Class cntSound
 
         cboSndTouchDown.Text = fclsMain.GetSoundName(42)
         cboSndWheelBrakes.Text = fclsMain.GetSoundName(132)
-        ' cboSndDragChute has no paired text box here, so only its combo is reset.
         cboSndDragChute.Text = fclsMain.GetSoundName(218)
         cboSndLowSpeed.Text = fclsMain.GetSoundName(167)
         cboSndFlapStart.Text = fclsMain.GetSoundName(145)
@@ -422,6 +421,7 @@ Partial Class cntSound
         txtSndRadioBuzz.Text = ""
         txtSndTouchDown.Text = ""
         txtSndWheelBrakes.Text = ""
+        txtSndDragChute.Text = ""
         txtSndGearCloseStart.Text = ""
         txtSndGearCloseEnd.Text = ""
         txtSndGearOpenStart.Text = ""

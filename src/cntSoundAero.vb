@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class cntSoundAero
     Inherits System.Windows.Forms.UserControl
 
@@ -50,7 +51,7 @@ Partial Public Class cntSoundAero
     Friend WithEvents txtSndAero4 As System.Windows.Forms.TextBox
     Friend WithEvents ttpSoundAero As System.Windows.Forms.ToolTip
 
-    Private Sub cntSoundAero_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cntSoundAero_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -73,7 +74,7 @@ Partial Public Class cntSoundAero
         lblSndAero1SpeedChartVal.Text = numSndAero1SpeedChart.Value
     End Sub
 
-    Private Sub numSndAero1GChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub numSndAero1GChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSndAero1GChart.ValueChanged
         lblSndAero1GChartVal.Text = numSndAero1GChart.Value
     End Sub
 
@@ -85,7 +86,7 @@ Partial Public Class cntSoundAero
         lblSndAero2SpeedChartVal.Text = numSndAero2SpeedChart.Value
     End Sub
 
-    Private Sub numSndAero2GChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub numSndAero2GChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSndAero2GChart.ValueChanged
         lblSndAero2GChartVal.Text = numSndAero2GChart.Value
     End Sub
 
@@ -97,7 +98,7 @@ Partial Public Class cntSoundAero
         lblSndAero3SpeedChartVal.Text = numSndAero3SpeedChart.Value
     End Sub
 
-    Private Sub numSndAero3GChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub numSndAero3GChart_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSndAero3GChart.ValueChanged
         lblSndAero3GChartVal.Text = numSndAero3GChart.Value
     End Sub
 
@@ -231,6 +232,11 @@ Partial Public Class cntSoundAero
         dgvSndAero4AOAChart.Rows.Clear()
         dgvSndAero4SpeedChart.Rows.Clear()
         dgvSndAero4GChart.Rows.Clear()
+        ' Each chart keeps its points in row 0. Mono's grid holds no values in the row for new
+        ' entries, so row 0 is added as a row of its own.
+        For Each dgv As DataGridView In {dgvSndAero1AOAChart, dgvSndAero1SpeedChart, dgvSndAero1GChart, dgvSndAero2AOAChart, dgvSndAero2SpeedChart, dgvSndAero2GChart, dgvSndAero3AOAChart, dgvSndAero3SpeedChart, dgvSndAero3GChart, dgvSndAero4AOAChart, dgvSndAero4SpeedChart, dgvSndAero4GChart}
+            dgv.Rows.Add()
+        Next
 
         ' Each change raises TextChanged, which rebuilds the tooltips from the now empty fields,
         ' so no tip from the previous file is left behind.

@@ -128,6 +128,48 @@ Partial Public Class cntSoundEngExt
 
 #Region "User functions"
 
+    Private Sub SetToolTip()
+        ttpSoundExt.SetToolTip(txtSndExt, txtSndExt.Text)
+        ttpSoundExt.SetToolTip(txtSndExt2, txtSndExt2.Text)
+        ttpSoundExt.SetToolTip(txtSndExt3, txtSndExt3.Text)
+        ttpSoundExt.SetToolTip(txtSndAbExt, txtSndAbExt.Text)
+    End Sub
+
+    Public Sub PopulateSound()
+        Dim intCount As Integer
+
+        cboSndExt.Items.Clear()
+        cboSndExt2.Items.Clear()
+        cboSndExt3.Items.Clear()
+        cboSndAbExt.Items.Clear()
+
+        If fclsMain.blnSoundTable Then
+            cboSndExt.Items.Add("-1")
+            cboSndExt2.Items.Add("-1")
+            cboSndExt3.Items.Add("-1")
+            cboSndAbExt.Items.Add("-1")
+
+            For intCount = 0 To fclsMain.arrF4sndtbl.Length() - 1
+                cboSndExt.Items.Add(fclsMain.FirstWord(fclsMain.arrF4sndtbl(intCount)))
+                cboSndExt2.Items.Add(fclsMain.FirstWord(fclsMain.arrF4sndtbl(intCount)))
+                cboSndExt3.Items.Add(fclsMain.FirstWord(fclsMain.arrF4sndtbl(intCount)))
+                cboSndAbExt.Items.Add(fclsMain.FirstWord(fclsMain.arrF4sndtbl(intCount)))
+            Next
+
+            cboSndExt.Sorted = True
+            cboSndExt2.Sorted = True
+            cboSndExt3.Sorted = True
+            cboSndAbExt.Sorted = True
+        Else
+            For intCount = -1 To 400
+                cboSndExt.Items.Add(intCount)
+                cboSndExt2.Items.Add(intCount)
+                cboSndExt3.Items.Add(intCount)
+                cboSndAbExt.Items.Add(intCount)
+            Next
+        End If
+    End Sub
+
     Public Sub ClearSound()
 
         ' The numbers are the sound indexes passed to GetSoundName for the default entries.
@@ -152,6 +194,11 @@ Partial Public Class cntSoundEngExt
         Me.dgvSndExt2PitchChart.Rows.Clear()
         Me.dgvSndExt3Chart.Rows.Clear()
         Me.dgvSndExt3PitchChart.Rows.Clear()
+        ' Each chart keeps its points in row 0. Mono's grid holds no values in the row for new
+        ' entries, so row 0 is added as a row of its own.
+        For Each dgv As DataGridView In {Me.dgvSndAbExtChart, Me.dgvSndAbExtPitchChart, Me.dgvSndExtChart, Me.dgvSndExtPitchChart, Me.dgvSndExt2Chart, Me.dgvSndExt2PitchChart, Me.dgvSndExt3Chart, Me.dgvSndExt3PitchChart}
+            dgv.Rows.Add()
+        Next
         ' Clearing the text boxes raises their TextChanged handlers, which refresh the tooltips.
         Me.txtSndAbExt.Text = ""
         Me.txtSndExt.Text = ""

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class cntSoundEngExt
     Inherits System.Windows.Forms.UserControl
 

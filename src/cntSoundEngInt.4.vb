@@ -74,7 +74,7 @@ Partial Public Class cntSoundEngInt
 
         If numPitch = 0 Then
 
-            PitchCalc = 13
+            PitchCalc = 1
 
         Else
 
@@ -132,7 +132,7 @@ Partial Public Class cntSoundEngInt
 
         If numPitch = 0 Then
 
-            PitchCalc = 13
+            PitchCalc = 1
 
         Else
 
@@ -190,7 +190,7 @@ Partial Public Class cntSoundEngInt
 
         If numPitch = 0 Then
 
-            PitchCalc = 13
+            PitchCalc = 1
 
         Else
 
@@ -262,6 +262,11 @@ Partial Public Class cntSoundEngInt
         dgvSndAbIntPitchChart.Rows.Clear()
         dgvSndAbInt2Chart.Rows.Clear()
         dgvSndAbInt2PitchChart.Rows.Clear()
+        ' Each chart keeps its points in row 0. Mono's grid holds no values in the row for new
+        ' entries, so row 0 is added as a row of its own.
+        For Each dgv As DataGridView In {dgvSndIntChart, dgvSndIntPitchChart, dgvSndInt2Chart, dgvSndInt2PitchChart, dgvSndInt3Chart, dgvSndInt3PitchChart, dgvSndAbIntChart, dgvSndAbIntPitchChart, dgvSndAbInt2Chart, dgvSndAbInt2PitchChart}
+            dgv.Rows.Add()
+        Next
         txtSndAbInt.Text = ""
         txtSndAbInt2.Text = ""
         txtSndInt.Text = ""

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class cntSoundEngInt
     Inherits System.Windows.Forms.UserControl
 
@@ -45,7 +46,7 @@ Partial Public Class cntSoundEngInt
     ''' <summary>
     ''' The slider and the RPM value are both set to 70 so they start out in agreement.
     ''' </summary>
-    Private Sub cntSoundEngInt_Load(sender As Object, e As System.EventArgs)
+    Private Sub cntSoundEngInt_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         trbRpm.Value = 70
         RPM = 70
     End Sub

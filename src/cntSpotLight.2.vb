@@ -1,7 +1,7 @@
 Partial Public Class cntSpotLight
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub cntSpotLight_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cntSpotLight_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -386,9 +386,10 @@ Public Class cntVapor
     End Sub
 
     ''' <summary>
-    ''' Only the grid and the spinner are reset here. tblVapor keeps its entries.
+    ''' Empties the grid, the spinner and tblVapor.
     ''' </summary>
     Public Sub ClearVapor()
+        tblVapor = Nothing
         dgvVapor.Rows.Clear()
         numNrVapor.Value = 0
     End Sub

@@ -170,8 +170,8 @@ Public Class fclsAircraftData
             fd.ShowDialog()
         ElseIf btnSind1.Text = "Radar" Then
             If IsNumeric(txtSind1.Text) = True Then
-                ' The radar path also writes the index to fclsMain.SelIR.
-                fclsMain.SelIR = CInt(txtSind1.Text)
+                ' The radar editor reads its record from fclsMain.SelRad.
+                fclsMain.SelRad = CInt(txtSind1.Text)
             Else
                 txtSind1.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(0)
                 Exit Sub
@@ -214,7 +214,7 @@ Public Class fclsAircraftData
             fd.ShowDialog()
         ElseIf btnSind2.Text = "Radar" Then
             If IsNumeric(txtSind2.Text) = True Then
-                fclsMain.SelIR = CInt(txtSind2.Text)
+                fclsMain.SelRad = CInt(txtSind2.Text)
             Else
                 txtSind2.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(1)
                 Exit Sub
@@ -255,7 +255,7 @@ Public Class fclsAircraftData
             fd.ShowDialog()
         ElseIf btnSind3.Text = "Radar" Then
             If IsNumeric(txtSind3.Text) = True Then
-                fclsMain.SelIR = CInt(txtSind3.Text)
+                fclsMain.SelRad = CInt(txtSind3.Text)
             Else
                 txtSind3.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(2)
                 Exit Sub
@@ -296,7 +296,7 @@ Public Class fclsAircraftData
             fd.ShowDialog()
         ElseIf btnSind4.Text = "Radar" Then
             If IsNumeric(txtSind4.Text) = True Then
-                fclsMain.SelIR = CInt(txtSind4.Text)
+                fclsMain.SelRad = CInt(txtSind4.Text)
             Else
 
                 txtSind4.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(3)
@@ -338,7 +338,7 @@ Public Class fclsAircraftData
             fd.ShowDialog()
         ElseIf btnSind5.Text = "Radar" Then
             If IsNumeric(txtSind5.Text) = True Then
-                fclsMain.SelIR = CInt(txtSind5.Text)
+                fclsMain.SelRad = CInt(txtSind5.Text)
             Else
 
                 txtSind5.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(4)

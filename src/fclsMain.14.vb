@@ -167,7 +167,7 @@ Partial Public Class fclsMain
         Loop
 
         'DrawAxis
-        graphFlapCd.DrawLine(BlackPen, XMaxFlapCd, tempY2FlapCd, XScaleFlapCd, tempY2FlapCd)
+        graphFlapCd.DrawLine(BlackPen, XMaxFlapCd, CSng(tempY2FlapCd), XScaleFlapCd, CSng(tempY2FlapCd))
         'Draw X-scale
         '-30 to 90, increasing 5
         With graphFlapCd

@@ -392,7 +392,7 @@ Partial Public Class fclsMain
         For K = 0 To ThrustNrAlt - 1
             ' Each pass joins Mach point L to L + 1. With fewer than two Mach points, no curve is
             ' drawn for any altitude.
-            For L = 0 To ThrustNrMach - 2
+            For L As Integer = 0 To ThrustNrMach - 2
 
                 CurrentMach_1 = cntPropulsion.dgvThrust3.Rows(K).Cells(L + 2).Value
                 CurrentThrust_1 = Convert.ToDouble(CurrentMach_1)

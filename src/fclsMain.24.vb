@@ -529,6 +529,18 @@ Partial Public Class fclsMain
             NumCmt = NumCmt + 1
         End If
 
+        ' Gears 7 and 8 are written like gear 6, each value signed.
+        Dim Gear78 As Control(,) = {{cntGear.lblGear7LocationXVal, cntGear.lblGear7LocationYVal, cntGear.lblGear7LocationZVal, cntGear.lblGear7RngVal, cntGear.txtGear7Location}, _
+                                    {cntGear.lblGear8LocationXVal, cntGear.lblGear8LocationYVal, cntGear.lblGear8LocationZVal, cntGear.lblGear8RngVal, cntGear.txtGear8Location}}
+        For n As Integer = 0 To CInt(cntGear.numNrGear.Value) - 7
+            TxtFile(NumCmt) = MWord
+            For m As Integer = 0 To 3
+                TxtFile(NumCmt) &= If(CDbl(Gear78(n, m).Text) >= 0, "+", "") & Gear78(n, m).Text & If(m < 3, MWord1, "")
+            Next
+            If Not Gear78(n, 4).Text = "" Then TxtFile(NumCmt) &= " # " & Gear78(n, 4).Text
+            NumCmt = NumCmt + 1
+        Next
+
         'Airframe//Physical
         TxtFile(NumCmt) = "#-----------------------------------------------------"
         NumCmt = NumCmt + 1

@@ -580,8 +580,9 @@ Partial Public Class fclsMain
 
 #Region "FuelFlow"
 
-        'only create fuelflow if engine options are active
+        'only create fuelflow if engine options are active; the tables belong to "engopt fuelflow"
         If blnHasEngOpt = True Then
+            If engOptFuelFlow = True Then
 
             stPropulsion(intPropCounter) = "#-----------------------------------------------------"
             intPropCounter += 1
@@ -785,13 +786,14 @@ Partial Public Class fclsMain
 
                 stPropulsion(intPropCounter) = "#"
             Next
+            End If
 
 #End Region
 
 
 #Region "P2 P3 Breakpoints"
-            ' Steps past the '#' left by the last FUELFLOW3 pass, so it is kept, then adds a
-            ' second '#'. Everything below is still inside the engine-options block.
+            ' Steps past the '#' left by the last FUELFLOW3 (or thrust) pass, so it is kept, then
+            ' adds a second '#'. Everything below is still inside the engine-options block.
             intPropCounter += 1
             stPropulsion(intPropCounter) = "#"
             intPropCounter += 1
@@ -799,7 +801,7 @@ Partial Public Class fclsMain
 
             'engine options need to be active to create the below sections.
 
-            If engOptAdvThrust = True Then
+            If engOptAdvDynamics = True Then
 
                 'check if idle throttle is used
                 If dgvIdleThrMachBreakpoints.Rows.Count > 0 Then

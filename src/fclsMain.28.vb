@@ -63,7 +63,7 @@ Partial Public Class fclsMain
         ' Like typeEngine, engineSmokes is left out entirely when its box is unchecked.
         If cntEngine.chbSmokeType.Checked Then
             Line(Cnt) = "engineSmokes " & cntEngine.cboSmokeType.SelectedIndex
-            If cntEngine.txtEngineType.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtEngineType.Text
+            If cntEngine.txtSmokeType.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtSmokeType.Text
             Cnt += 1
         End If
 

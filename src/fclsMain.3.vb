@@ -5,7 +5,7 @@ Imports System.Text.RegularExpressions
 Partial Public Class fclsMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub fclsMain_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub fclsMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim oFmm As Process()
         Dim strCommand As String
@@ -31,6 +31,9 @@ Partial Public Class fclsMain
 
         btnSaveFile.Enabled = False
 
+        ProgramPath = Application.StartupPath
+        SetupFileName = Path.Combine(ProgramPath, "FlightModelManager.ini")
+
         Setup()
         Startup()
         cntLights.FillLightColor()
@@ -48,7 +51,7 @@ Partial Public Class fclsMain
 
     End Sub
 
-    Private Sub fclsMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub fclsMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         cntSound.StopSound()
         cntSoundEngExt.StopSound()
@@ -122,7 +125,7 @@ Partial Public Class fclsMain
         Try
             RegKey = objINI.INIRead(SetupFileName, "Main", "RegKey")
         Catch ex As Exception
-            strLastFile = ""
+            RegKey = ""
         End Try
 
         Me.Location = New Point(intX, intY)
@@ -174,14 +177,14 @@ Partial Public Class fclsMain
 
     End Sub
 
-    Private Sub fclsMain_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub fclsMain_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
         Dim files As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
 
         ' Only the first dropped file is opened.
         OpenFile(files(0))
     End Sub
 
-    Private Sub fclsMain_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub fclsMain_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
         ' Without a file drop the effect stays None, so the drop is refused.
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
@@ -720,7 +723,7 @@ Partial Public Class fclsMain
 
     End Sub
 
-    Private Sub dgvAdvAcUsing_DoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvAdvAcUsing_DoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvAdvAcUsing.DoubleClick
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
         Dim selRow As Integer = -1
         Dim selCol As Integer = -1
@@ -760,7 +763,7 @@ Partial Public Class fclsMain
 
     End Sub
 
-    Private Sub dgvWingCl_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvWingCl_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvWingCl.Click
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
         Dim selValue As Integer = -1
         Dim selCol As Integer = -1

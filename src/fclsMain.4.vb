@@ -9,7 +9,7 @@ Partial Public Class fclsMain
     ''' Column 1 is the "Graph" flag column, so a left click there toggles whether that Mach row is
     ''' drawn. Both Cd and CL/CD graphs are redrawn because drag feeds both.
     ''' </summary>
-    Private Sub dgvWingCd_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvWingCd_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvWingCd.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -70,7 +70,7 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Same toggle as the Cd grid, but only the side-force graph depends on this table.
     ''' </summary>
-    Private Sub dgvCyBeta_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvCyBeta_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvCyBeta.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -164,7 +164,7 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Column 1 toggles whether the row is graphed. Only the flap lift graph is redrawn.
     ''' </summary>
-    Private Sub dgvFlapCl_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvFlapCl_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvFlapCl.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -209,7 +209,7 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Column 1 toggles whether the row is graphed. Only the flap drag graph is redrawn.
     ''' </summary>
-    Private Sub dgvFlapCd_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvFlapCd_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvFlapCd.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -279,7 +279,7 @@ Partial Public Class fclsMain
     ''' Column 1 toggles whether the row is graphed. This grid drives the idle fuel-flow picture
     ''' only.
     ''' </summary>
-    Private Sub dgvFuelFlow1_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvFuelFlow1_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvFuelFlow1.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -325,7 +325,7 @@ Partial Public Class fclsMain
     ''' Column 1 toggles whether the row is graphed. This grid drives the military-power fuel-flow
     ''' picture only.
     ''' </summary>
-    Private Sub dgvFuelFlow2_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvFuelFlow2_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvFuelFlow2.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -371,7 +371,7 @@ Partial Public Class fclsMain
     ''' Column 1 toggles whether the row is graphed. This grid drives the afterburner fuel-flow
     ''' picture only.
     ''' </summary>
-    Private Sub dgvFuelFlow3_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvFuelFlow3_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvFuelFlow3.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -449,7 +449,7 @@ Partial Public Class fclsMain
     ''' <summary>
     ''' Column 1 toggles whether the row is graphed. Only the roll graph is redrawn.
     ''' </summary>
-    Private Sub dgvRoll_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvRoll_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvRoll.Click
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
@@ -519,8 +519,9 @@ Partial Public Class fclsMain
     End Sub
 
     ''' <summary>
-    ''' These option handlers run on Click, so changing Checked in code doesn't update the option
-    ''' flags.
+    ''' These option handlers run on Click, so changing Checked in code doesn't update the aero
+    ''' option flags or blnHasEngOpt. The three engine option flags follow their boxes on
+    ''' CheckedChanged.
     ''' </summary>
     Private Sub chbAdvancedTEF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbAdvancedTEF.Click
         CheckAdvOpt()

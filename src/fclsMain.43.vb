@@ -53,6 +53,7 @@ Partial Public Class fclsMain
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
+            FileWriter.Close()
             MessageBox.Show("CL table saved to: " & ProgramPath & "\CL.txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
@@ -84,6 +85,7 @@ Partial Public Class fclsMain
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
+            FileWriter.Close()
             MessageBox.Show("CD table saved to: " & ProgramPath & "\CD.txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
@@ -116,6 +118,7 @@ Partial Public Class fclsMain
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
+            FileWriter.Close()
             MessageBox.Show("FuelFlow1 table saved to: " & ProgramPath & "\FuelFlow1_Idle.txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
@@ -145,6 +148,7 @@ Partial Public Class fclsMain
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
+            FileWriter.Close()
             MessageBox.Show("FuelFlow2 table saved to: " & ProgramPath & "\FuelFlow2_Mil.txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
@@ -174,6 +178,7 @@ Partial Public Class fclsMain
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
+            FileWriter.Close()
             MessageBox.Show("FuelFlow3 table saved to: " & ProgramPath & "\FuelFlow3_AB.txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
@@ -207,6 +212,7 @@ Partial Public Class fclsMain
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
+            FileWriter.Close()
             MessageBox.Show("Roll table saved to: " & ProgramPath & "\Roll.txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
@@ -286,7 +292,8 @@ Partial Public Class fclsMain
             CurrentFile.Close()
 
         Else
-            MessageBox.Show("File does not exists! " & FileName, "Caution", MessageBoxButtons.OK)
+            ' A path that does not exist (e.g. a command line that names no file) opens nothing.
+            Exit Sub
         End If
 
         'Here are reading the advanced file
@@ -323,7 +330,8 @@ Partial Public Class fclsMain
             OpenAfm()
         End If
 
-        txtFilename.Text = FileName
+        ' The base file is the one saved over, even when the advanced file was selected.
+        txtFilename.Text = FileNameComplete
 
         'Get Title
         Dim TitleTxt As String = "title"

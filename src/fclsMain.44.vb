@@ -223,8 +223,8 @@ Partial Public Class fclsMain
 
         'MaxG
         linenr = NextLine(linenr + 1)
-        ' MaxG is set through Text rather than Value, also times ten. For example, 9 becomes "90".
-        cntAircraft.numMaxG.Text = CStr(GetValueFromLine(arrLines(linenr)) * 10)
+        ' MaxG is held times ten. For example, 9 becomes 90.
+        cntAircraft.numMaxG.Value = CDec(GetValueFromLine(arrLines(linenr)) * 10)
         cntAircraft.txtMaxG.Text = GetCommentFromLine(arrLines(linenr))
 
         'MaxRoll
@@ -284,8 +284,7 @@ Partial Public Class fclsMain
         Dim GearZ As Single
         Dim rngVal As Single
         Dim comment As String = ""
-        ' One line is read per gear. Only the first six gears are shown, but a line is still used
-        ' up for each further gear, so the values after them stay aligned.
+        ' One line is read per gear (3 to 8).
         For n As Integer = 0 To cntGear.numNrGear.Value - 1
             Dim strVal As String
             ' Each gear line holds X, Y, Z and a range value in that order, followed by an
@@ -341,6 +340,18 @@ Partial Public Class fclsMain
                 cntGear.lblGear6LocationZVal.Text = Format(GearZ, "#0.00")
                 cntGear.lblGear6RngVal.Text = Format(rngVal, "#0.00")
                 cntGear.txtGear6Location.Text = comment
+            ElseIf n = 6 Then
+                cntGear.lblGear7LocationXVal.Text = Format(GearX, "#0.00")
+                cntGear.lblGear7LocationYVal.Text = Format(GearY, "#0.00")
+                cntGear.lblGear7LocationZVal.Text = Format(GearZ, "#0.00")
+                cntGear.lblGear7RngVal.Text = Format(rngVal, "#0.00")
+                cntGear.txtGear7Location.Text = comment
+            ElseIf n = 7 Then
+                cntGear.lblGear8LocationXVal.Text = Format(GearX, "#0.00")
+                cntGear.lblGear8LocationYVal.Text = Format(GearY, "#0.00")
+                cntGear.lblGear8LocationZVal.Text = Format(GearZ, "#0.00")
+                cntGear.lblGear8RngVal.Text = Format(rngVal, "#0.00")
+                cntGear.txtGear8Location.Text = comment
             End If
 
             ' After the last gear, linenr already points at the CgPercent line. That is why the
@@ -435,7 +446,7 @@ Partial Public Class fclsMain
     End Function
 
     ''' <summary>
-    ''' Fills the aerodynamic options, the wing Cl/Cd/Cy tables and, when an AerOpt line exists, the
+    ''' Fills the aerodynamic options, the wing Cl/Cd/Cy tables and, with "aeropt AdvancedTEF", the
     ''' flap tables. It then draws the graphs. ReadAirframeData must run first because the search
     ''' starts at idxAirframe(1).
     ''' </summary>
@@ -514,8 +525,8 @@ Partial Public Class fclsMain
         'Read Advanced Flap tables
         Current = idxPropulsion(0)
 
-        ' Flap tables are read only when an "aeropt" line was found.
-        If blnHasAerOpt Then
+        ' Flap tables are read only with "aeropt AdvancedTEF", the option the writer writes them for.
+        If AerOptAdvancedTEF Then
             If ReadAdvFlap(Current) Then
                 'Read Mach breakpoints
                 lblFlapNrMach.Text = "Mach breakpts: " & CStr(FlapNrMach)

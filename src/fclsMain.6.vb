@@ -25,15 +25,16 @@ Partial Public Class fclsMain
             cntLimiters.txtNegG_1.Text = Limiters(0, 2)
             ' Numeric boxes hold G values in tenths, and the text box beside each shows the value
             ' back in units, so 2.5 becomes 25 here and "2.5" on the next line. NumericUpDown
-            ' throws if the scaled value falls outside its Minimum and Maximum, and CDbl throws on
-            ' text that is not a number. Negative-G values are copied without a range check.
-            cntLimiters.numNegG_2.Value = CDbl(Limiters(0, 3)) * 10
+            ' throws if the scaled value falls outside its Minimum and Maximum. Val reads an empty
+            ' value (a limiter unticked and applied) as 0. Negative-G values are copied without a
+            ' range check.
+            cntLimiters.numNegG_2.Value = Val(Limiters(0, 3)) * 10
             ' The format "#0.0" keeps one decimal and at least one leading digit, so 0.5 shows as
             ' "0.5" and 3 shows as "3.0". A value in tenths such as 25 divides back exactly to
             ' 2.5.
             cntLimiters.txtNegG_2.Text = Format(cntLimiters.numNegG_2.Value / 10, "#0.0")
             cntLimiters.txtNegG_3.Text = Limiters(0, 4)
-            cntLimiters.numNegG_4.Value = CDbl(Limiters(0, 5)) * 10
+            cntLimiters.numNegG_4.Value = Val(Limiters(0, 5)) * 10
             cntLimiters.txtNegG_4.Text = Format(cntLimiters.numNegG_4.Value / 10, "#0.0")
             ' The type combo is disabled in both branches of every block, so the type loaded here
             ' cannot be changed from this panel. Only the value boxes follow the active state.
@@ -69,48 +70,48 @@ Partial Public Class fclsMain
             ' Anything above 12 is clamped to 12, and anything below 0 is replaced with 9, not 0,
             ' as the message says. Values from 0 to 12 inclusive pass unchanged. The replacement
             ' is written back into Limiters, so the stored setting changes as well as the display.
-            If CDbl(Limiters(1, 3)) > 12 Then
+            If Val(Limiters(1, 3)) > 12 Then
                 ' There is one message box per out-of-range value, so a row with all three values
                 ' out of range shows three warnings in turn, and loading waits on each one.
                 MessageBox.Show("Limiter Pos G was larger than 12." & vbCrLf & _
                                 "Value set to 12.", "Warning", MessageBoxButtons.OK)
                 Limiters(1, 3) = 12
-            ElseIf CDbl(Limiters(1, 3)) < 0 Then
+            ElseIf Val(Limiters(1, 3)) < 0 Then
                 MessageBox.Show("Limiter Pos G was smaller than 0." & vbCrLf & _
                                 "Value set to 9.", "Warning", MessageBoxButtons.OK)
                 Limiters(1, 3) = 9
             End If
             ' Scaling happens after the check, so the largest value that can reach this numeric
             ' box is 12 × 10 = 120, and a negative entry arrives as 9 × 10 = 90.
-            cntLimiters.numPosG_2.Value = CDbl(Limiters(1, 3)) * 10
+            cntLimiters.numPosG_2.Value = Val(Limiters(1, 3)) * 10
             cntLimiters.txtPosG_2.Text = Format(cntLimiters.numPosG_2.Value / 10, "#0.0")
             cntLimiters.txtPosG_3.Text = Limiters(1, 4)
             ' The second positive-G value, in column 5, gets the same clamp and write-back as
             ' column 3.
-            If CDbl(Limiters(1, 5)) > 12 Then
+            If Val(Limiters(1, 5)) > 12 Then
                 MessageBox.Show("Limiter Pos G was larger than 12." & vbCrLf & _
                                 "Value set to 12.", "Warning", MessageBoxButtons.OK)
                 Limiters(1, 5) = 12
-            ElseIf CDbl(Limiters(1, 5)) < 0 Then
+            ElseIf Val(Limiters(1, 5)) < 0 Then
                 MessageBox.Show("Limiter Pos G was smaller than 0." & vbCrLf & _
                                 "Value set to 9.", "Warning", MessageBoxButtons.OK)
                 Limiters(1, 5) = 9
             End If
-            cntLimiters.numPosG_4.Value = CDbl(Limiters(1, 5)) * 10
+            cntLimiters.numPosG_4.Value = Val(Limiters(1, 5)) * 10
             cntLimiters.txtPosG_4.Text = Format(cntLimiters.numPosG_4.Value / 10, "#0.0")
             cntLimiters.txtPosG_5.Text = Limiters(1, 6)
             ' The third positive-G value, in column 7, gets the same clamp and write-back. This
             ' block is the only one that reads as far as column 7 with a range check.
-            If CDbl(Limiters(1, 7)) > 12 Then
+            If Val(Limiters(1, 7)) > 12 Then
                 MessageBox.Show("Limiter Pos G was larger than 12." & vbCrLf & _
                                 "Value set to 12.", "Warning", MessageBoxButtons.OK)
                 Limiters(1, 7) = 12
-            ElseIf CDbl(Limiters(1, 7)) < 0 Then
+            ElseIf Val(Limiters(1, 7)) < 0 Then
                 MessageBox.Show("Limiter Pos G was smaller than 0." & vbCrLf & _
                                 "Value set to 9.", "Warning", MessageBoxButtons.OK)
                 Limiters(1, 7) = 9
             End If
-            cntLimiters.numPosG_6.Value = CDbl(Limiters(1, 7)) * 10
+            cntLimiters.numPosG_6.Value = Val(Limiters(1, 7)) * 10
             cntLimiters.txtPosG_6.Text = Format(cntLimiters.numPosG_6.Value / 10, "#0.0")
             cntLimiters.cboLimType2.Enabled = False
             cntLimiters.txtPosG_1.Enabled = True
@@ -254,7 +255,7 @@ Partial Public Class fclsMain
             cntLimiters.cboLimType7.SelectedIndex = Limiters(6, 0)
             ' This is stored in tenths like the G values, so 15.5 becomes 155. It is subject to
             ' the numeric box's own limits.
-            cntLimiters.numCat3AOA.Value = CDbl(Limiters(6, 2)) * 10
+            cntLimiters.numCat3AOA.Value = Val(Limiters(6, 2)) * 10
             cntLimiters.cboLimType7.Enabled = False
             cntLimiters.txtCat3Aoa_1.Enabled = True
             limNum += 1
@@ -494,7 +495,7 @@ Partial Public Class fclsMain
             cntLimiters.chbCat3MaxG.Checked = True
             cntLimiters.cboLimType17.SelectedIndex = Limiters(16, 0)
             ' This uses the same tenths scaling, so 9 becomes 90 and shows as "9.0".
-            cntLimiters.numCat3MaxG.Value = CDbl(Limiters(16, 2)) * 10
+            cntLimiters.numCat3MaxG.Value = Val(Limiters(16, 2)) * 10
             cntLimiters.txtCat3MaxG_1.Text = Format(cntLimiters.numCat3MaxG.Value / 10, "#0.0")
             cntLimiters.cboLimType17.Enabled = False
             cntLimiters.txtCat3MaxG_1.Enabled = True
@@ -511,7 +512,7 @@ Partial Public Class fclsMain
             cntLimiters.chbAoa.Checked = True
             cntLimiters.cboLimType18.SelectedIndex = Limiters(17, 0)
             ' Angle of attack is held in tenths too, so 12.3 becomes 123 and displays as "12.3".
-            cntLimiters.numAoa.Value = CDbl(Limiters(17, 2)) * 10
+            cntLimiters.numAoa.Value = Val(Limiters(17, 2)) * 10
             cntLimiters.txtAOA_1.Text = Format(cntLimiters.numAoa.Value / 10, "#0.0")
             cntLimiters.cboLimType18.Enabled = False
             cntLimiters.txtAOA_1.Enabled = True

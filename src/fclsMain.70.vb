@@ -312,7 +312,7 @@ Partial Public Class fclsMain
                 lblAdvWingNrMach.Text = "Mach breakpts: " & AdvWingNrMach
                 lblAdvWingNrAlpha.Text = "Alpha breakpts: " & AdvWingNrAlpha
                 txtAdvWingClMultiplier.Text = AdvWingClMultiplier
-                txtAdvWingClMultiplier.Text = AdvWingCdMultiplier
+                txtAdvWingCdMultiplier.Text = AdvWingCdMultiplier
 
                 dgvAdvMachBreakpoints.Rows.Clear()
                 ' Breakpoint rows are numbered from 1.
@@ -336,7 +336,7 @@ Partial Public Class fclsMain
                 lblAdvWingNrMach.Text = "Mach breakpts: "
                 lblAdvWingNrAlpha.Text = "Alpha breakpts: "
                 txtAdvWingClMultiplier.Text = ""
-                txtAdvWingClMultiplier.Text = ""
+                txtAdvWingCdMultiplier.Text = ""
 
                 dgvAdvMachBreakpoints.Rows.Clear()
                 dgvAdvAlphaBreakpoints.Rows.Clear()

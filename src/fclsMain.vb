@@ -320,7 +320,7 @@ Partial Public Class fclsMain
     ''' The limiter values are kept as text, so unlike the Single tables they are not rounded when
     ''' read and written back. LimiterNr is a separate count and has to match the rows held here.
     ''' </summary>
-    Public Limiters(,) As String
+    Public Limiters(17, 8) As String
 #End Region
 
 #Region "Variable declarations for graphing"
@@ -331,59 +331,59 @@ Partial Public Class fclsMain
     ''' without calling Dispose holds its handle until finalization, and repeated redraws that make
     ''' new pens add to that.
     ''' </summary>
-    Private Pen_0 As Pen
-    Private Pen_1 As Pen
-    Private Pen_2 As Pen
-    Private Pen_3 As Pen
-    Private Pen_4 As Pen
-    Private Pen_5 As Pen
-    Private Pen_6 As Pen
-    Private Pen_7 As Pen
-    Private Pen_8 As Pen
-    Private Pen_9 As Pen
-    Private Pen_10 As Pen
-    Private Pen_11 As Pen
-    Private Pen_12 As Pen
-    Private Pen_13 As Pen
-    Private Pen_14 As Pen
-    Private Pen_15 As Pen
-    Private Pen_16 As Pen
-    Private Pen_17 As Pen
-    Private Pen_18 As Pen
-    Private Pen_19 As Pen
-    Private Pen_20 As Pen
-    Private Pen_21 As Pen
-    Private Pen_22 As Pen
-    Private Pen_23 As Pen
-    Private Pen_24 As Pen
-    Private Pen_25 As Pen
-    Private BlackPen As Pen
-    Private BlackPens As Pen
-    Private GrayPens As Pen
+    Private Pen_0 As New Pen(Color.Red, 2)
+    Private Pen_1 As New Pen(Color.Blue, 2)
+    Private Pen_2 As New Pen(Color.Green, 2)
+    Private Pen_3 As New Pen(Color.Orange, 2)
+    Private Pen_4 As New Pen(Color.Magenta, 2)
+    Private Pen_5 As New Pen(Color.DarkCyan, 2)
+    Private Pen_6 As New Pen(Color.Brown, 2)
+    Private Pen_7 As New Pen(Color.Purple, 2)
+    Private Pen_8 As New Pen(Color.Olive, 2)
+    Private Pen_9 As New Pen(Color.DeepPink, 2)
+    Private Pen_10 As New Pen(Color.Navy, 2)
+    Private Pen_11 As New Pen(Color.LimeGreen, 2)
+    Private Pen_12 As New Pen(Color.Chocolate, 2)
+    Private Pen_13 As New Pen(Color.DarkViolet, 2)
+    Private Pen_14 As New Pen(Color.Teal, 2)
+    Private Pen_15 As New Pen(Color.DarkGoldenrod, 2)
+    Private Pen_16 As New Pen(Color.Crimson, 2)
+    Private Pen_17 As New Pen(Color.DodgerBlue, 2)
+    Private Pen_18 As New Pen(Color.SeaGreen, 2)
+    Private Pen_19 As New Pen(Color.OrangeRed, 2)
+    Private Pen_20 As New Pen(Color.MediumPurple, 2)
+    Private Pen_21 As New Pen(Color.SaddleBrown, 2)
+    Private Pen_22 As New Pen(Color.DarkKhaki, 2)
+    Private Pen_23 As New Pen(Color.HotPink, 2)
+    Private Pen_24 As New Pen(Color.SteelBlue, 2)
+    Private Pen_25 As New Pen(Color.YellowGreen, 2)
+    Private BlackPen As New Pen(Color.Black)
+    Private BlackPens As New Pen(Color.Black) With {.DashStyle = Drawing2D.DashStyle.Dot}
+    Private GrayPens As New Pen(Color.Gray) With {.DashStyle = Drawing2D.DashStyle.Dot}
     ''' <summary>
     ''' Both fine-grid flags start as False.
     ''' </summary>
     Private blnCLFineGrid As Boolean
-    Private blnThrFineGrid As Boolean
+    Friend blnThrFineGrid As Boolean
 
     ''' <summary>
-    ''' Each graph object is Nothing until it is created, so calls on one before then throw
-    ''' NullReferenceException.
+    ''' Each graph window is created once with the form. Its Close button only hides it, so the
+    ''' same window is shown again on the next click.
     ''' </summary>
-    Public objGraphCL As fclsGraph
-    Public objGraphCd As fclsGraph
-    Public objGraphClCd As fclsGraph
-    Public objGraphCy As fclsGraph
-    Public objGraphLift As fclsGraph
-    Public objGraphFlapCL As fclsGraph
-    Public objGraphFlapCd As fclsGraph
-    Public objGraphThr1 As fclsGraph
-    Public objGraphThr2 As fclsGraph
-    Public objGraphThr3 As fclsGraph
-    Public objGraphFF1 As fclsGraph
-    Public objGraphFF2 As fclsGraph
-    Public objGraphFF3 As fclsGraph
-    Public objGraphRoll As fclsGraph
+    Public objGraphCL As New fclsGraph
+    Public objGraphCd As New fclsGraph
+    Public objGraphClCd As New fclsGraph
+    Public objGraphCy As New fclsGraph
+    Public objGraphLift As New fclsGraph
+    Public objGraphFlapCL As New fclsGraph
+    Public objGraphFlapCd As New fclsGraph
+    Public objGraphThr1 As New fclsGraph
+    Public objGraphThr2 As New fclsGraph
+    Public objGraphThr3 As New fclsGraph
+    Public objGraphFF1 As New fclsGraph
+    Public objGraphFF2 As New fclsGraph
+    Public objGraphFF3 As New fclsGraph
+    Public objGraphRoll As New fclsGraph
 #End Region
 
 #Region "Combobox declaration for adv aerodynamic"

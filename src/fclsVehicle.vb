@@ -31,6 +31,8 @@ Public Class fclsVehicle
         FillTextboxes()
         FillStats()
         FillDamage()
+        ' Rows for slots 5 to 15 carry rackIdx as an eighth value, kept in a hidden eighth column.
+        dgvHptWpn.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "colRackIdx", .Visible = False})
         FillHptWpn()
     End Sub
 
@@ -203,9 +205,9 @@ Public Class fclsVehicle
         Dim rackIdx As Integer
         Dim newName As Integer
 
-        ' Rows for slots 0 to 4 hold seven values, one per grid column. Rows for slots 5 to 15
-        ' hold eight, the last being rackIdx. For weapons in those later slots, the WCD/WLD column
-        ' shows "-" instead of the Weapon value.
+        ' Rows for slots 0 to 4 hold seven values, one per visible grid column. Rows for slots 5
+        ' to 15 hold eight, the last being rackIdx for the hidden column added in Load. For weapons
+        ' in those later slots, the WCD/WLD column shows "-" instead of the Weapon value.
         Dim h0(0 To 6) As String
         Dim h1(0 To 6) As String
         Dim h2(0 To 6) As String
@@ -842,8 +844,9 @@ Public Class fclsVehicle
     Private Sub btnFlags_Click(sender As Object, e As EventArgs) _
     Handles btnFlags.Click
 
-        ' Opened modally, and nothing about this vehicle is passed to it here.
+        ' Opened modally with this vehicle's Flags value.
         Dim frm As New fclsVehicleFlags
+        frm.Flags = fclsMain.VehicleDataEntries(SelVeh).Flags
         frm.StartPosition = FormStartPosition.CenterParent
         frm.ShowDialog()
     End Sub

@@ -1,0 +1,203 @@
+Imports System.Reflection
+
+''' <summary>
+''' The section tabs' own jobs on an open file: spin boxes and their value labels, the location,
+''' colour and vapor dialogs (shown with Show), the vapor delete, the gear step buttons, the fuel
+''' time to fill and the limiter table.
+''' </summary>
+Public Class SectionTests
+
+    Private Const SampleDir As String = "/work/shared/notes/samples"
+
+    ''' <summary>Opens a writable copy of sample.dat (and its _afm file) and returns its path.</summary>
+    Private Shared Function OpenSample(f As fclsMain) As String
+        Dim dir = TestApp.TempDir()
+        For Each name In {"sample.dat", "sample_afm.dat"}
+            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(SampleDir, name)))
+        Next
+        TestApp.CallPrivate(f, "OpenFile", Path.Combine(dir, "sample.dat"))
+        Return Path.Combine(dir, "sample.dat")
+    End Function
+
+    Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    <Fact>
+    Public Sub SpinBoxesShowTheirValuesInTheirLabels()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim cases = New List(Of Tuple(Of NumericUpDown, Decimal, Control, String)) From {
+                            Tuple.Create(f.cntAircraft.numMaxG, 85D, CType(f.cntAircraft.lblMaxGVal, Control), "8.5"),
+                            Tuple.Create(f.cntEngine.numNormSpoolRate, 50D, CType(f.cntEngine.lblNormSpoolRateVal, Control), "5.0"),
+                            Tuple.Create(f.cntEngine.numJfsRechargeTime, 90D, CType(f.cntEngine.lblJfsRechargeTimeInfo, Control), "sec(1:30 min)"),
+                            Tuple.Create(f.cntEngine.numEpuBurnTime, 605D, CType(f.cntEngine.lblEpuBurnTimeInfo, Control), "sec(10:05 min)"),
+                            Tuple.Create(f.cntNozzle.numNozzleMil, 90D, CType(f.cntNozzle.lblNozzleMilVal, Control), "0.90"),
+                            Tuple.Create(f.cntFlightDynamics.numRudderRate, 45D, CType(f.cntFlightDynamics.lblRudderRateVal, Control), "45"),
+                            Tuple.Create(f.cntFlaps.numTefStages, 5D, CType(f.cntFlaps.lblTefStagesVal, Control), "5"),
+                            Tuple.Create(f.cntGear.numNWSRateUp, 45D, CType(f.cntGear.lblNWSRateUpVal, Control), "4.5"),
+                            Tuple.Create(f.cntBrakes.numAirbrakeMaxAngle, 55D, CType(f.cntBrakes.lblairbrakeMaxAngleVal, Control), "55"),
+                            Tuple.Create(f.cntFuel.numRefuelSpeed, 320D, CType(f.cntFuel.lblRefuelSpeedVal, Control), "320"),
+                            Tuple.Create(f.cntCounter.numNFlare, 70D, CType(f.cntCounter.lblnFlareVal, Control), "70"),
+                            Tuple.Create(f.cntWeapons.numGunTrailID, 5D, CType(f.cntWeapons.lblGunTrailIDVal, Control), "5"),
+                            Tuple.Create(f.cntSensors.numTFR_Corner, 400D, CType(f.cntSensors.lblTFR_CornerVal, Control), "400"),
+                            Tuple.Create(f.cntAi.numOptClimbSpeed, 320D, CType(f.cntAi.lblOptClimbSpeedVal, Control), "320"),
+                            Tuple.Create(f.cntView.numTopGunCamera1_Fov, 700D, CType(f.cntView.lblTopGunCamera1Val_Fov, Control), "70.0"),
+                            Tuple.Create(f.cntLights.numLight1Radius, 12D, CType(f.cntLights.lblLight1RadiusVal, Control), "12"),
+                            Tuple.Create(f.cntLimiters.numCat3AOA, 160D, CType(f.cntLimiters.txtCat3Aoa_1, Control), "16.0")}
+                        For Each c In cases
+                            c.Item1.Value = c.Item2
+                            Assert.True(c.Item3.Text = c.Item4, c.Item3.Name & " shows " & c.Item3.Text)
+                        Next
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FuelTimeToFillFollowsTheFuelAndTheRate()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        ' 7000 lbs internal fuel at 50 lbs/s.
+                        Assert.Equal("140 sec (2:20 min)", f.cntFuel.lblTimeToFillVal.Text)
+                        f.cntFuel.numRefuelRate.Value = 70
+                        Assert.Equal("100 sec (1:40 min)", f.cntFuel.lblTimeToFillVal.Text)
+                        f.cntAircraft.numInternalFuel.Value = 8400
+                        Assert.Equal("120 sec (2:00 min)", f.cntFuel.lblTimeToFillVal.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LocationDialogReturnsTheMovedPosition()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        ' Seeded as the gear 1 button seeds it, from the tab's labels (15, 0, 6, 70).
+                        Using d As New fclsLocation
+                            d.ScreenLabel = "Gear 1"
+                            d.strType = "gear"
+                            d.LocX = f.cntGear.lblGear1LocationXVal.Text
+                            d.LocY = f.cntGear.lblGear1LocationYVal.Text
+                            d.LocZ = f.cntGear.lblGear1LocationZVal.Text
+                            d.Rng = f.cntGear.lblGear1RngVal.Text
+                            d.Show()
+                            Assert.Equal("Location Gear 1", d.Text)
+                            d.trbY.Value = 250
+                            d.btnFlipFwdAft.PerformClick()
+                            d.trbRange.Value = 6500
+                            d.btnApply.PerformClick()
+                            Assert.Equal({-15.0F, 2.5F, 6.0F, 65.0F}, {d.LocX, d.LocY, d.LocZ, d.Rng})
+                        End Using
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ColourDialogReturnsTheChosenColour()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim rgb = f.cntLights.lblLight1Color2Val.Text.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                        Using d As New fclsSetColor
+                            d.R = CSng(rgb(0)) : d.G = CSng(rgb(1)) : d.B = CSng(rgb(2))
+                            d.Show()
+                            Assert.Equal({50, 50, 50}, {d.trbR.Value, d.trbG.Value, d.trbB.Value})
+                            Assert.False(d.trbA.Visible)
+                            d.trbR.Value = 100
+                            d.trbB.Value = 0
+                            d.btnApply.PerformClick()
+                            Assert.Equal({1.0F, 0.5F, 0.0F}, {d.R, d.G, d.B})
+                            Assert.Equal(Drawing.Color.FromArgb(255, 255, 128, 0), d.lblColorVal.BackColor)
+                        End Using
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VaporEditorReturnsTheEditAndDeleteRemovesAChain()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim v = f.cntVapor
+                        Using d As New fclsVapor
+                            d.Nr = 1 : d.Maximum = v.dgvVapor.RowCount
+                            d.StartX = -5 : d.StartY = -10 : d.EndX = -8 : d.EndY = -14 : d.Init = 1 : d.Growth = 0.5 : d.RandPos = 0.1
+                            d.T1 = 0.2 : d.A1 = 0.8 : d.Level = 1 : d.Psid = 50
+                            d.Show()
+                            d.btnStartFlipLeftRight.PerformClick()
+                            d.numPsid.Value = 60
+                            d.trbA1.Value = 500
+                            d.btnApply.PerformClick()
+                            Assert.Equal({-5.0F, 10.0F, -14.0F, 0.2F, 0.5F, 60.0F}, {d.StartX, d.StartY, d.EndY, d.T1, d.A1, d.Psid})
+                        End Using
+
+                        ' Delete (after the dialog's Yes) removes chain 1; the other moves up.
+                        TestApp.CallPrivate(v, "DeleteVapor", 1)
+                        Assert.Equal(1, v.dgvVapor.RowCount)
+                        Assert.Equal("+151", v.dgvVapor(19, 0).Value)
+                        ' Delete All empties the table, so a chain added next is the only one.
+                        Raise(v.btnDeleteAll, "OnClick", EventArgs.Empty)
+                        Assert.Equal(0, v.dgvVapor.RowCount)
+                        v.numNrVapor.Value = 1
+                        Raise(v.numNrVapor, "OnClick", EventArgs.Empty)
+                        Assert.Equal(1, v.dgvVapor.RowCount)
+                        Assert.Equal("+0.00", v.dgvVapor(19, 0).Value)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GearButtonMovesAllGearsWhileHeld()
+        Dim z0 As Single = 0
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        z0 = CSng(f.cntGear.lblGear1LocationZVal.Text)
+                        Raise(f.cntGear.btnGearAllUp, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                    End Sub)
+        TestApp.Pump(600)
+        TestApp.Run(Sub()
+                        Dim g = TestApp.Main.cntGear
+                        Raise(g.btnGearAllUp, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                        Dim z1 = CSng(g.lblGear1LocationZVal.Text)
+                        Assert.True(z1 < z0, "gear 1 Z stayed at " & z1)
+                        ' All gears move by the same steps.
+                        Assert.Equal(z1, CSng(g.lblGear2LocationZVal.Text))
+                        Assert.Equal(z1, CSng(g.lblGear3LocationZVal.Text))
+                    End Sub)
+        TestApp.Pump(300)
+        TestApp.Run(Sub() Assert.Equal(TestApp.Main.cntGear.lblGear2LocationZVal.Text, TestApp.Main.cntGear.lblGear1LocationZVal.Text))
+    End Sub
+
+    <Fact>
+    Public Sub LimiterTickedAndAppliedIsWritten()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim l = f.cntLimiters
+                        l.chbYawAlpha.Checked = True
+                        Assert.Equal("8", l.txtLimiters.Text)
+                        For Each t In {l.txtYawAlpha_1, l.txtYawAlpha_2, l.txtYawAlpha_3, l.txtYawAlpha_4}
+                            t.Text = "1.5"
+                        Next
+                        Raise(l.btnApply, "OnClick", EventArgs.Empty)
+                        Dim text = CStr(TestApp.CallPrivate(f, "CreateLimiters"))
+                        Assert.Contains("1.5     1.5     1.5     1.5", text)
+                        ' The other limiters keep their values, the AOA limiter too.
+                        Assert.Contains("17     25.0", text)
+                        Assert.Contains("-3.0     300     -1.0", text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LimiterUntickedAppliedAndTickedAgainShowsEmptyValues()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim l = f.cntLimiters
+                        l.chbNegG.Checked = False
+                        Raise(l.btnApply, "OnClick", EventArgs.Empty)
+                        l.chbNegG.Checked = True
+                        Assert.Equal({"", "0.0"}, {l.txtNegG_1.Text, l.txtNegG_2.Text})
+                        Assert.Equal("7", l.txtLimiters.Text)
+                    End Sub)
+    End Sub
+
+End Class

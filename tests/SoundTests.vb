@@ -1,0 +1,231 @@
+Imports Un4seen.Bass
+
+''' <summary>The four sound tabs: lists, reading and writing the sound sections, previews.</summary>
+Public Class SoundTests
+
+    Private Shared ReadOnly Sample As String = "/work/shared/notes/samples/sample.dat"
+
+    ''' <summary>Writes a silent 8 kHz mono 8-bit WAV file of the given length into dir.</summary>
+    Private Shared Function WriteWav(dir As String, name As String, seconds As Double) As String
+        Dim n = CInt(8000 * seconds)
+        Using w As New BinaryWriter(File.Create(Path.Combine(dir, name)))
+            w.Write(Text.Encoding.ASCII.GetBytes("RIFF")) : w.Write(36 + n) : w.Write(Text.Encoding.ASCII.GetBytes("WAVEfmt "))
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+            w.Write(Text.Encoding.ASCII.GetBytes("data")) : w.Write(n) : w.Write(New Byte(n - 1) {})
+        End Using
+        Return name
+    End Function
+
+    Private Shared Function Playing(handle As Integer) As Boolean
+        Return Bass.BASS_ChannelIsActive(handle) <> BASSActive.BASS_ACTIVE_STOPPED
+    End Function
+
+    ''' <summary>Runs a preview test with sounddir pointing at dir (and the cntSound previews enabled), then restores both.</summary>
+    Private Shared Sub WithSoundDir(dir As String, body As Action)
+        Dim oldDir = TestApp.Main.sounddir, oldTable = TestApp.Main.blnSoundTable, oldList = TestApp.Main.arrF4sndtbl
+        Try
+            TestApp.Main.sounddir = dir & Path.DirectorySeparatorChar
+            If Not oldTable Then TestApp.Main.arrF4sndtbl = {} : TestApp.Main.blnSoundTable = True
+            body()
+        Finally
+            TestApp.CallPrivate(TestApp.Main, "StopAllSounds")
+            TestApp.Main.sounddir = oldDir : TestApp.Main.blnSoundTable = oldTable : TestApp.Main.arrF4sndtbl = oldList
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StartFillsEverySoundList()
+        TestApp.Run(Sub()
+                        Dim m = TestApp.Main
+                        Dim lists As ComboBox() = {m.cntSound.cboSndGunStart, m.cntSoundEngExt.cboSndExt, m.cntSoundEngExt.cboSndAbExt, m.cntSoundEngInt.cboSndInt, m.cntSoundAero.cboSndAero4}
+                        For Each cbo In lists
+                            If m.blnSoundTable Then
+                                For Each line In m.arrF4sndtbl
+                                    Assert.Contains(m.FirstWord(line), cbo.Items.Cast(Of Object).Select(Function(o) CStr(o)))
+                                Next
+                            Else
+                                Assert.Contains(CObj(400), cbo.Items.Cast(Of Object))
+                            End If
+                        Next
+                        Assert.Equal(If(m.blnSoundTable, m.arrF4sndtbl.Length + 1, 402), m.cntSoundEngExt.cboSndExt3.Items.Count)
+                        ' Showing its tab loads the internal engine tab, which starts its RPM slider at 70.
+                        m.tabModelType.SelectedTab = m.tabOldFm
+                        m.tabMain.SelectedTab = m.tabSoundEngInt
+                        Application.DoEvents()
+                        Assert.Equal(70, m.cntSoundEngInt.trbRpm.Value)
+                    End Sub)
+    End Sub
+
+    ''' <summary>sample.dat with a pitch chart, a speed chart and a G chart added to its sound sections.</summary>
+    Private Shared Function SampleWithCharts() As String
+        Dim lines = File.ReadAllLines(Sample).ToList()
+        lines.Insert(lines.FindIndex(Function(l) l.StartsWith("sndExtChart ")) + 1, "sndExtPitchChart 2 0 0.8 100 1.2")
+        Dim i = lines.FindIndex(Function(l) l.StartsWith("sndAero1AOAChart ")) + 1
+        lines.InsertRange(i, {"sndAero1SpeedChart 2 100 0.2 500 1.0", "sndAero1GChart 3 1 0.1 5 0.5 9 1.0"})
+        Dim f = Path.Combine(TestApp.TempDir(), "charts.dat")
+        File.WriteAllLines(f, lines)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub OpeningAFileSelectsTheSoundsAndFillsTheCharts()
+        Dim f = SampleWithCharts()
+        TestApp.Run(Sub()
+                        Dim m = TestApp.Main
+                        TestApp.CallPrivate(m, "OpenFile", f)
+                        Assert.Equal(m.GetSoundName(25), m.cntSound.cboSndGunStart.Text)
+                        Assert.Equal("gun start", m.cntSound.txtSndGunStart.Text)
+                        Assert.Equal(m.GetSoundName(35), m.cntSoundEngExt.cboSndExt.Text)
+                        Assert.Equal(m.GetSoundName(36), m.cntSoundEngInt.cboSndInt.Text)
+                        Assert.Equal(m.GetSoundName(60), m.cntSoundAero.cboSndAero1.Text)
+                        Assert.Equal(3D, m.cntSoundEngExt.numSndExtChart.Value)
+                        Assert.Equal(0.8, CDbl(m.cntSoundEngExt.dgvSndExtChart.Item(3, 0).Value))
+                        Assert.Equal(1.2, CDbl(m.cntSoundEngExt.dgvSndExtPitchChart.Item(3, 0).Value))
+                        Assert.Equal(1.0, CDbl(m.cntSoundEngInt.dgvSndIntChart.Item(3, 0).Value))
+                        Assert.Equal(20.0, CDbl(m.cntSoundAero.dgvSndAero1AOAChart.Item(2, 0).Value))
+                        Assert.Equal(500.0, CDbl(m.cntSoundAero.dgvSndAero1SpeedChart.Item(2, 0).Value))
+                        Assert.Equal("3", m.cntSoundAero.lblSndAero1GChartVal.Text)
+                        Assert.Equal(9.0, CDbl(m.cntSoundAero.dgvSndAero1GChart.Item(4, 0).Value))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedSoundSectionsReopenAsTheSameSoundsAndCharts()
+        Dim f = SampleWithCharts()
+        TestApp.Run(Sub()
+                        Dim m = TestApp.Main
+                        Dim sections = Function() CStr(TestApp.CallPrivate(m, "CreateSound")) & CStr(TestApp.CallPrivate(m, "CreateSoundEngine")) & CStr(TestApp.CallPrivate(m, "CreateSoundAero"))
+                        TestApp.CallPrivate(m, "OpenFile", f)
+                        Dim saved = sections()
+                        Assert.Contains("sndGunStart 25 #gun start", saved)
+                        Assert.Contains("sndAero1GChart 3 ", saved)
+                        ' The file again, its sound sections replaced by the written ones.
+                        Dim lines = File.ReadAllLines(f).ToList()
+                        Dim first = lines.IndexOf("# Sounds") - 1, after = lines.IndexOf("# AI behaviour") - 1
+                        lines.RemoveRange(first, after - first)
+                        lines.Insert(first, saved)
+                        Dim again = Path.Combine(Path.GetDirectoryName(f), "again.dat")
+                        File.WriteAllLines(again, lines)
+                        TestApp.CallPrivate(m, "OpenFile", again)
+                        Assert.Equal(saved, sections())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GetSoundNrGivesTheIdOfANameAndPassesNumbers()
+        TestApp.Run(Sub()
+                        Dim m = TestApp.Main
+                        Dim oldTable = m.blnSoundTable, oldList = m.arrF4sndtbl
+                        Try
+                            m.arrF4sndtbl = {"a.wav 1", "b.wav", vbTab & "c.wav x", "b.wav"}
+                            m.blnSoundTable = True
+                            Assert.Equal("2", m.GetSoundNr(m.GetSoundName(2)))
+                            Assert.Equal("1", m.GetSoundNr("b.wav"))
+                            Assert.Equal("3", m.GetSoundNr("3"))
+                            Assert.Equal("-1", m.GetSoundNr("-1"))
+                            Assert.Equal("-1", m.GetSoundNr(Nothing))
+                        Finally
+                            m.blnSoundTable = oldTable : m.arrF4sndtbl = oldList
+                        End Try
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OneShotPreviewPlaysAndFlipsBackWhenTheSoundEnds()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "short.wav", 0.3)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim c = TestApp.Main.cntSound
+                                                 c.cboSndGunStart.Text = name
+                                                 TestApp.CallPrivate(c, "btnSndGunStart_Click", c.btnSndGunStart, EventArgs.Empty)
+                                                 Assert.True(Playing(c.stream))
+                                                 Threading.Thread.Sleep(500)
+                                                 Assert.False(Playing(c.stream))
+                                                 ' The next click starts it again instead of stopping it.
+                                                 TestApp.CallPrivate(c, "btnSndGunStart_Click", c.btnSndGunStart, EventArgs.Empty)
+                                                 Assert.True(Playing(c.stream))
+                                             End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub EngineLoopPlaysUntilPressedAgainAndRpmChangesThePitch()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "loop.wav", 0.2)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim c = TestApp.Main.cntSoundEngExt
+                                                 c.NormalSpool = 0 : c.LightupSpool = 0 : c.FlameoutSpool = 0 : c.JsfSpoolUp = 0
+                                                 c.cboSndExt.Text = name
+                                                 c.numSndExtPitchChart.Value = 2
+                                                 c.dgvSndExtPitchChart.Item(0, 0).Value = 0 : c.dgvSndExtPitchChart.Item(1, 0).Value = 0.5
+                                                 c.dgvSndExtPitchChart.Item(2, 0).Value = 1 : c.dgvSndExtPitchChart.Item(3, 0).Value = 1.5
+                                                 c.trbRpm.Value = 10
+                                                 TestApp.CallPrivate(c, "btnSndExt_Click", c.btnSndExt, EventArgs.Empty)
+                                                 Assert.True(Playing(c.stream))
+                                                 Assert.Equal(8000.0F, c.OrigFreq)
+                                                 c.trbRpm.Value = 100
+                                                 ' The spool thread moves the RPM to the slider and retunes the playing loop.
+                                                 Dim stopAt = DateTime.Now.AddMilliseconds(1500)
+                                                 While DateTime.Now < stopAt
+                                                     Application.DoEvents()
+                                                     Threading.Thread.Sleep(20)
+                                                 End While
+                                                 Assert.True(Playing(c.stream))
+                                                 Assert.Equal("Pitch: 1.5", c.lblPitchValue.Text)
+                                                 Dim freq As Single
+                                                 Bass.BASS_ChannelGetAttribute(c.stream, BASSAttribute.BASS_ATTRIB_FREQ, freq)
+                                                 Assert.Equal(12000.0F, freq)
+                                                 TestApp.CallPrivate(c, "btnSndExt_Click", c.btnSndExt, EventArgs.Empty)
+                                                 Assert.False(Playing(c.stream))
+                                             End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub EnginePreviewWithoutPitchPointsPlaysAtTheFilesOwnPitch()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "loop.wav", 0.2)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim c = TestApp.Main.cntSoundEngInt
+                                                 c.cboSndInt3.Text = name
+                                                 c.numSndInt3PitchChart.Value = 0
+                                                 TestApp.CallPrivate(c, "btnSndInt3_Click", c.btnSndInt3, EventArgs.Empty)
+                                                 Assert.Equal("Pitch: 1", c.lblPitchValue.Text)
+                                                 Dim freq As Single
+                                                 Bass.BASS_ChannelGetAttribute(c.stream, BASSAttribute.BASS_ATTRIB_FREQ, freq)
+                                                 Assert.Equal(8000.0F, freq)
+                                             End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub PreviewOfAMissingFileDoesNotPlay()
+        Dim dir = TestApp.TempDir()
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim c = TestApp.Main.cntSound
+                                                 c.cboSndEject.Text = "missing.wav"
+                                                 TestApp.CallPrivate(c, "btnSndEject_Click", c.btnSndEject, EventArgs.Empty)
+                                                 Assert.Equal(0, c.stream)
+                                                 Dim i = TestApp.Main.cntSoundEngInt
+                                                 i.cboSndInt.Text = "missing.wav"
+                                                 TestApp.CallPrivate(i, "btnSndInt_Click", i.btnSndInt, EventArgs.Empty)
+                                                 Assert.Equal(0, i.stream)
+                                             End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTabStopsThePreviews()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "long.wav", 5)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim m = TestApp.Main
+                                                 m.cntSound.cboSndTouchDown.Text = name
+                                                 TestApp.CallPrivate(m.cntSound, "btnSndTouchDown_Click", m.cntSound.btnSndTouchDown, EventArgs.Empty)
+                                                 m.cntSoundEngInt.cboSndInt2.Text = name
+                                                 TestApp.CallPrivate(m.cntSoundEngInt, "btnSndInt2_Click", m.cntSoundEngInt.btnSndInt2, EventArgs.Empty)
+                                                 Assert.True(Playing(m.cntSound.stream))
+                                                 Assert.True(Playing(m.cntSoundEngInt.stream))
+                                                 m.tabMain.SelectedIndex = If(m.tabMain.SelectedIndex = 0, 1, 0)
+                                                 Assert.False(Playing(m.cntSound.stream))
+                                                 Assert.False(Playing(m.cntSoundEngInt.stream))
+                                             End Sub))
+    End Sub
+
+End Class
