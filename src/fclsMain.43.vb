@@ -292,7 +292,7 @@ Partial Public Class fclsMain
             CurrentFile.Close()
 
         Else
-            ' A path that does not exist (e.g. a command line that names no file) opens nothing.
+            MessageBox.Show("File does not exists! " & FileName, "Caution", MessageBoxButtons.OK)
             Exit Sub
         End If
 

@@ -9,7 +9,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class GraphTests
 
-    Private Const SampleDir As String = "/work/shared/notes/samples"
 
     ''' <summary>
     ''' Opens a copy of sample.dat (and its _afm file) and runs body with the copy's folder. ProgramPath is
@@ -20,7 +19,7 @@ Public Class GraphTests
                         Dim f = TestApp.Main
                         Dim keep = f.ProgramPath
                         Dim dir = TestApp.TempDir()
-                        For Each s In Directory.GetFiles(SampleDir)
+                        For Each s In Directory.GetFiles(TestApp.SampleDir())
                             File.WriteAllBytes(Path.Combine(dir, Path.GetFileName(s)), File.ReadAllBytes(s))
                         Next
                         f.ProgramPath = Directory.CreateDirectory(Path.Combine(dir, "out")).FullName
@@ -44,24 +43,6 @@ Public Class GraphTests
         Dim r = g.GetCellDisplayRectangle(col, row, False)
         Raise(g, onEvent, New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
     End Sub
-
-    ''' <summary>Runs action while a timer clicks away the message box it ends with; True if one was shown.</summary>
-    Private Shared Function ClosingMessageBox(action As Action) As Boolean
-        Dim closed = False
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each frm In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If frm.Modal AndAlso frm IsNot TestApp.Main Then frm.Close() : closed = True
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-        Return closed
-    End Function
 
     Private Shared Function CountPixels(img As Image, test As Func(Of Integer, Boolean)) As Integer
         Dim n = 0
@@ -207,7 +188,7 @@ Public Class GraphTests
         WithSample(Sub(f, dir)
                        f.txtTitle.Text = "RoundTrip"
                        Dim before = Cells(grids(f))
-                       Assert.True(ClosingMessageBox(Sub() Raise(exportButton(f), "OnClick", EventArgs.Empty)))
+                       Assert.True(TestApp.ModalsShown(Sub() Raise(exportButton(f), "OnClick", EventArgs.Empty)) > 0)
                        Dim exported = Path.Combine(f.ProgramPath, "RoundTrip" & suffix)
                        Assert.True(File.Exists(exported))
                        TestApp.CallPrivate(f, import, Path.Combine(dir, other))
@@ -243,7 +224,7 @@ Public Class GraphTests
                                     Tuple.Create(f.btnSaveFFAB, "FuelFlow3_AB.txt", f.dgvFuelFlow3), Tuple.Create(f.btnSaveRoll, "Roll.txt", f.dgvRoll)}
                        ' Each button is clicked twice: the second save must be able to replace the first file.
                        For Each s In saves.Concat(saves)
-                           Assert.True(ClosingMessageBox(Sub() Raise(s.Item1, "OnClick", EventArgs.Empty)))
+                           Assert.True(TestApp.ModalsShown(Sub() Raise(s.Item1, "OnClick", EventArgs.Empty)) > 0)
                            Dim text = File.ReadAllText(Path.Combine(f.ProgramPath, s.Item2))
                            Assert.Contains(" " & CStr(s.Item3(2, 0).Value), text)
                        Next

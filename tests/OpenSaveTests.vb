@@ -7,45 +7,24 @@ Imports System.Reflection
 ''' </summary>
 Public Class OpenSaveTests
 
-    Private Const SampleDir As String = "/work/shared/notes/samples"
-
     ''' <summary>Copies sample.dat and sample_afm.dat (writable) into a fresh folder and returns it.</summary>
     Private Shared Function CopySamples() As String
         Dim dir = TestApp.TempDir()
         For Each name In {"sample.dat", "sample_afm.dat"}
-            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(SampleDir, name)))
+            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.SampleDir(), name)))
         Next
         Return dir
     End Function
 
-    ''' <summary>Runs action while a timer closes each modal window it shows; returns their count.</summary>
-    Private Shared Function ModalsShown(action As Action) As Integer
-        Dim n = 0
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                   n += 1
-                                   w.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-        Return n
-    End Function
-
     ''' <summary>Opens a file as Browse and the command line do, and checks that no warning came up.</summary>
     Private Shared Sub Open(f As fclsMain, dat As String)
-        Assert.Equal(0, ModalsShown(Sub() TestApp.CallPrivate(f, "OpenFile", dat)))
+        Assert.Equal(0, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "OpenFile", dat)))
     End Sub
 
     ''' <summary>Saves over the open dat (its only message is "File saved to") and opens it again.</summary>
     Private Shared Sub SaveAndReopen(f As fclsMain)
         Dim target = f.txtFilename.Text
-        Assert.Equal(1, ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", True)))
+        Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", True)))
         Assert.Contains("Flight Model Manager ver:", File.ReadAllText(target))
         Open(f, target)
     End Sub
@@ -106,7 +85,7 @@ Public Class OpenSaveTests
                         Next
                         If dropped Then
                             Dim e As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {dat}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-                            Assert.Equal(0, ModalsShown(Sub() TestApp.CallPrivate(f, "fclsMain_DragDrop", f, e)))
+                            Assert.Equal(0, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "fclsMain_DragDrop", f, e)))
                         Else
                             Open(f, dat)
                         End If
@@ -289,7 +268,7 @@ Public Class OpenSaveTests
                         f.ProgramPath = TestApp.TempDir()
                         Try
                             Open(f, dat)
-                            Assert.Equal(1, ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", False)))
+                            Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", False)))
                             Assert.Contains("someFutureKey 42", File.ReadAllText(Path.Combine(f.ProgramPath, "sample.dat")))
                             Assert.Equal(original, File.ReadAllText(dat))
                         Finally
@@ -341,12 +320,12 @@ Public Class OpenSaveTests
     End Sub
 
     <Fact>
-    Public Sub APathThatDoesNotExistOpensNothing()
+    Public Sub APathThatDoesNotExistWarnsAndOpensNothing()
         Dim dat = Path.Combine(CopySamples(), "sample.dat")
         TestApp.Run(Sub()
                         Dim f = TestApp.Main
                         Open(f, dat)
-                        Open(f, Path.Combine(TestApp.TempDir(), "missing.dat"))
+                        Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "OpenFile", Path.Combine(TestApp.TempDir(), "missing.dat"))))
                         Assert.Equal(dat, f.txtFilename.Text)
                     End Sub)
     End Sub

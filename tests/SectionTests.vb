@@ -7,13 +7,11 @@ Imports System.Reflection
 ''' </summary>
 Public Class SectionTests
 
-    Private Const SampleDir As String = "/work/shared/notes/samples"
-
     ''' <summary>Opens a writable copy of sample.dat (and its _afm file) and returns its path.</summary>
     Private Shared Function OpenSample(f As fclsMain) As String
         Dim dir = TestApp.TempDir()
         For Each name In {"sample.dat", "sample_afm.dat"}
-            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(SampleDir, name)))
+            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.SampleDir(), name)))
         Next
         TestApp.CallPrivate(f, "OpenFile", Path.Combine(dir, "sample.dat"))
         Return Path.Combine(dir, "sample.dat")

@@ -27,7 +27,7 @@ Public Module TestApp
         Dim done As New ManualResetEvent(False)
         Ctx.Post(Sub()
                      Try
-                         If Not Main.Visible Then Main.Show()
+                         If Not Main.Visible Then ModalsShown(AddressOf Main.Show) ' the test host's own arguments are no file: its Caution box is closed
                          action()
                      Catch ex As Exception
                          failure = ex
@@ -55,6 +55,25 @@ Public Module TestApp
         End While
     End Sub
 
+    ''' <summary>Runs action on the UI thread while a timer closes each modal window it shows; returns their count.</summary>
+    Public Function ModalsShown(action As Action) As Integer
+        Dim n = 0
+        Dim t As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                   n += 1
+                                   w.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+        Return n
+    End Function
+
     ''' <summary>Calls a method of an object (Private included) by name.</summary>
     Public Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
         Dim m = target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.FlattenHierarchy, Nothing, args.Select(Function(a) a.GetType()).ToArray(), Nothing)
@@ -64,6 +83,15 @@ Public Module TestApp
         Catch ex As Reflection.TargetInvocationException
             Throw ex.InnerException
         End Try
+    End Function
+
+    ''' <summary>The sample aircraft and table files (tests/samples).</summary>
+    Public Function SampleDir() As String
+        Return Path.Combine(SourceDir(), "samples")
+    End Function
+
+    Private Function SourceDir(<Runtime.CompilerServices.CallerFilePath> Optional here As String = "") As String
+        Return Path.GetDirectoryName(here)
     End Function
 
     ''' <summary>A folder of its own for one test's files.</summary>
