@@ -433,7 +433,9 @@ Public Class cntPropulsion
         Next
 
         ' Refilling resets every AB row's Graph flag to 1.
+        fclsMain.Loading = True
         FillThrust3()
+        fclsMain.Loading = False
 
         ' While loading, the AB grid is refilled but the graph is not redrawn.
         If fclsMain.Loading Then Exit Sub

@@ -287,4 +287,16 @@ Public Class GraphTests
                        Next
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MilToAbCopiesTheMilTableAndRedrawsTheAbChart()
+        WithSample(Sub(f, dir)
+                       Dim p = f.cntPropulsion
+                       Dim shown = p.picAb.BackgroundImage
+                       Assert.NotEqual(Cells(p.dgvThrust2), Cells(p.dgvThrust3))
+                       Raise(p.btnMilToAb, "OnClick", EventArgs.Empty)
+                       Assert.Equal(Cells(p.dgvThrust2), Cells(p.dgvThrust3))
+                       Assert.NotSame(shown, p.picAb.BackgroundImage)
+                   End Sub)
+    End Sub
 End Class
