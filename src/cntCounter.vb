@@ -141,7 +141,7 @@ Public Class cntCounter
 
 
     ''' <summary>
-    ''' Position notes are stored only when focus leaves the box. The box is refilled from the
+    ''' Notes are stored only when focus leaves the box. The box is refilled from the
     ''' stored note on the next reload.
     ''' </summary>
     Private Sub txtChaffPos_Leave(sender As Object, e As EventArgs) Handles txtChaffPos.Leave
@@ -150,6 +150,22 @@ Public Class cntCounter
 
     Private Sub txtFlarePos_Leave(sender As Object, e As EventArgs) Handles txtFlarePos.Leave
         arrFlares(numFlareDisp.Value).PosComm = txtFlarePos.Text
+    End Sub
+
+    Private Sub txtChaffVec_Leave(sender As Object, e As EventArgs) Handles txtChaffVec.Leave
+        arrChaffs(numChaffDisp.Value).VecComm = txtChaffVec.Text
+    End Sub
+
+    Private Sub txtFlareVec_Leave(sender As Object, e As EventArgs) Handles txtFlareVec.Leave
+        arrFlares(numFlareDisp.Value).VecComm = txtFlareVec.Text
+    End Sub
+
+    Private Sub txtChaffCount_Leave(sender As Object, e As EventArgs) Handles txtChaffCount.Leave
+        arrChaffs(numChaffDisp.Value).CountComm = txtChaffCount.Text
+    End Sub
+
+    Private Sub txtFlareCount_Leave(sender As Object, e As EventArgs) Handles txtFlareCount.Leave
+        arrFlares(numFlareDisp.Value).CountComm = txtFlareCount.Text
     End Sub
 
     Public Sub SetNumOfDisp()

@@ -360,11 +360,9 @@ Partial Public Class cntFuel
 
     Public Function SecToMin(ByVal Seconds As Integer) As String
         Dim ts As System.TimeSpan = TimeSpan.FromSeconds(Seconds)
-        Dim Minutes As Integer = ts.Minutes
+        Dim Minutes As Integer = Int(ts.TotalMinutes)
         Dim remSeconds As Integer = ts.Seconds
 
-        ' ts.Minutes and ts.Seconds are the parts within the hour, so whole hours are not shown.
-        ' 240 gives "4:00 min", and 3725 gives "2:05 min".
         SecToMin = CStr(Minutes) & ":" & Format(remSeconds, "00") & " min"
     End Function
 

@@ -145,7 +145,7 @@ Partial Public Class fclsMain
         ' This flag comes from the nozzle panel, so building the flaps section reads cntNozzle as
         ' well as cntFlaps.
         If cntNozzle.chbFlap2Nozzle.Checked Then TempStr(i) = "flap2Nozzle 1" Else TempStr(i) = "flap2Nozzle 0"
-        If cntFlaps.txtFlapVcasRange.Text <> "" Then TempStr(i) &= " #" & cntFlaps.txtFlapVcasRange.Text
+        If cntNozzle.txtFlap2Nozzle.Text <> "" Then TempStr(i) &= " #" & cntNozzle.txtFlap2Nozzle.Text
         i += 1
 
         TempStr(i) = "#-----------------------------------------------------" : i += 1

@@ -255,7 +255,7 @@ Partial Public Class fclsMain
                         ElseIf CDbl(tmp_value) >= 0 And CDbl(tmp_value) <= 10000 Then
                             cntAi.numMinTakeoffRunwayLength.Value = CDec(Math.Round(CDbl(tmp_value) / 100, 0))
                         Else
-                            cntAi.numMinTakeoffRunwayLength.Value = CDec(100 * 100)
+                            cntAi.numMinTakeoffRunwayLength.Value = CDec(100)
                         End If
 
                         cntAi.txtMinTakeoffRunwayLength.Text = tmp_idcom

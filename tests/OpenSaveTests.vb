@@ -96,7 +96,7 @@ Public Class OpenSaveTests
                             {f.tabInfo, "FMM Sample Jet"}, {f.cntAircraft, "F16C/D style"}, {f.dgvWingCl, "-0.65"},
                             {f.dgvFlapCl, "0.25"}, {f.cntPropulsion, "1200"}, {f.dgvFuelFlow1, "900"},
                             {f.dgvIdleThr, "0.65"}, {f.dgvRoll, "240"}, {f.cntEngine, "engine type"},
-                            {f.cntNozzle, "complex nozzle"}, {f.cntLimiters, "-3.0"}, {f.cntVapor, "+151"},
+                            {f.cntNozzle, "complex nozzle"}, {f.cntLimiters, "-3.0"}, {f.cntVapor, "+51"},
                             {f.cntFlightDynamics, "critical AOA"}, {f.cntFlaps, "FT TEF"}, {f.cntGear, "nose gear"},
                             {f.cntBrakes, "hook tip"}, {f.cntFuel, "receptacle"}, {f.cntWeapons, "gun"},
                             {f.cntSound, "gun start"}, {f.cntSoundEngExt, "external engine"}, {f.cntSoundEngInt, "0.6"},

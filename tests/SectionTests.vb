@@ -2,20 +2,29 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The section tabs' own jobs on an open file: spin boxes and their value labels, the location,
-''' colour and vapor dialogs (shown with Show), the vapor delete, the gear step buttons, the fuel
-''' time to fill and the limiter table.
+''' colour and vapor dialogs (shown with Show, and the sample's vapor chains by double-click), the
+''' vapor delete, the gear step buttons, the fuel time to fill, the limiter table, notes that a save
+''' and reopen keep, and an out-of-range AI value.
 ''' </summary>
 Public Class SectionTests
 
-    ''' <summary>Opens a writable copy of sample.dat (and its _afm file) and returns its path.</summary>
-    Private Shared Function OpenSample(f As fclsMain) As String
+    ''' <summary>Opens a writable copy of sample.dat (and its _afm file), with one text replaced if given, and returns its path.</summary>
+    Private Shared Function OpenSample(f As fclsMain, Optional find As String = Nothing, Optional replacement As String = Nothing) As String
         Dim dir = TestApp.TempDir()
         For Each name In {"sample.dat", "sample_afm.dat"}
             File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.SampleDir(), name)))
         Next
+        If find IsNot Nothing Then File.WriteAllText(Path.Combine(dir, "sample.dat"), File.ReadAllText(Path.Combine(dir, "sample.dat")).Replace(find, replacement))
         TestApp.CallPrivate(f, "OpenFile", Path.Combine(dir, "sample.dat"))
         Return Path.Combine(dir, "sample.dat")
     End Function
+
+    ''' <summary>Saves over the open file (its only message is "File saved to") and opens it again.</summary>
+    Private Shared Sub SaveAndReopen(f As fclsMain)
+        Dim dat = f.txtFilename.Text
+        Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", True)))
+        TestApp.CallPrivate(f, "OpenFile", dat)
+    End Sub
 
     Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
         GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
@@ -62,6 +71,46 @@ Public Class SectionTests
                         Assert.Equal("100 sec (1:40 min)", f.cntFuel.lblTimeToFillVal.Text)
                         f.cntAircraft.numInternalFuel.Value = 8400
                         Assert.Equal("120 sec (2:00 min)", f.cntFuel.lblTimeToFillVal.Text)
+                        f.cntFuel.numRefuelRate.Value = 1
+                        Assert.Equal("8400 sec (140:00 min)", f.cntFuel.lblTimeToFillVal.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Flap2NozzleNoteReopensInItsOwnBox()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        f.cntFlaps.txtFlapVcasRange.Text = "range note"
+                        f.cntNozzle.txtFlap2Nozzle.Text = "nozzle note"
+                        SaveAndReopen(f)
+                        Assert.Equal({"range note", "nozzle note"}, {f.cntFlaps.txtFlapVcasRange.Text, f.cntNozzle.txtFlap2Nozzle.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CounterVectorAndCountNotesAreSaved()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim c = f.cntCounter
+                        Dim boxes = {c.txtChaffVec, c.txtChaffCount, c.txtFlareVec, c.txtFlareCount}
+                        For Each t In boxes
+                            t.Text = t.Name & " note"
+                            Raise(t, "OnLeave", EventArgs.Empty)
+                        Next
+                        SaveAndReopen(f)
+                        Assert.Equal(boxes.Select(Function(t) t.Name & " note"), boxes.Select(Function(t) t.Text))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RunwayLengthAboveTheRangeReadsAsTheTopValue()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        Assert.Equal(0, TestApp.ModalsShown(Sub() OpenSample(f, "followRate 10", "minTakeoffRunwayLength 20000" & vbLf & "followRate 12")))
+                        Assert.Equal(100D, f.cntAi.numMinTakeoffRunwayLength.Value)
+                        Assert.Equal(12D, f.cntAi.numFollowRate.Value)
                     End Sub)
     End Sub
 
@@ -130,7 +179,7 @@ Public Class SectionTests
                         ' Delete (after the dialog's Yes) removes chain 1; the other moves up.
                         TestApp.CallPrivate(v, "DeleteVapor", 1)
                         Assert.Equal(1, v.dgvVapor.RowCount)
-                        Assert.Equal("+151", v.dgvVapor(19, 0).Value)
+                        Assert.Equal("+51", v.dgvVapor(19, 0).Value)
                         ' Delete All empties the table, so a chain added next is the only one.
                         Raise(v.btnDeleteAll, "OnClick", EventArgs.Empty)
                         Assert.Equal(0, v.dgvVapor.RowCount)
@@ -138,6 +187,20 @@ Public Class SectionTests
                         Raise(v.numNrVapor, "OnClick", EventArgs.Empty)
                         Assert.Equal(1, v.dgvVapor.RowCount)
                         Assert.Equal("+0.00", v.dgvVapor(19, 0).Value)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryVaporChainOfTheSampleOpensInItsDialog()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f)
+                        Dim g = f.cntVapor.dgvVapor
+                        For r = 0 To g.RowCount - 1
+                            ' A double-click opens the current row's chain; the timer closes the dialog.
+                            g.CurrentCell = g(1, r)
+                            Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f.cntVapor, "dgvVapor_DoubleClick", g, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
+                        Next
                     End Sub)
     End Sub
 
