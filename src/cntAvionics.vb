@@ -120,6 +120,7 @@ Public Class cntAvionics
         chbAvionicsHudOldBAIType.Checked = False
         chbAvionicsCursorEnableAsToggle.Checked = False
         chbAvionicsMaverickHandoffCapeable.Checked = True
+        chbAvionicsAlternativeColorMFDBoot.Checked = False
         ' Index 0 is "Default" in each of these lists as filled in the designer, so reordering
         ' their items changes what a reset selects. A list left with no items would make this
         ' assignment throw ArgumentOutOfRangeException.
@@ -160,6 +161,7 @@ Public Class cntAvionics
         txtAvionicsHudOldBAIType.Text = ""
         txtAvionicsCursorEnableAsToggle.Text = ""
         txtAvionicsMaverickHandoffCapeable.Text = ""
+        txtAvionicsAlternativeColorMFDBoot.Text = ""
         txtAvionicsActivateMFDBoot.Text = ""
         txtAvionicsRWRType.Text = ""
         txtAvionicsHudLadderTapeType.Text = ""

@@ -291,6 +291,9 @@ Partial Public Class cntFuel
         numRefuelRate.Value = 50
         numAIBoomDistance.Value = 50
         numDecelDistance.Value = 10
+        numDesiredClosureFactor.Value = 0
+        numLongLeg.Value = 0
+        numShortLeg.Value = 0
         txtRefuelLocation.Text = ""
         txtRefuelSpeed.Text = ""
         txtRefuelAltitude.Text = ""

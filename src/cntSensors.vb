@@ -317,8 +317,9 @@ Partial Public Class cntSensors
     End Sub
 
     ''' <summary>
-    ''' Resets the check boxes, power-switch selections and text boxes. The spinners and the value
-    ''' and position labels keep whatever they last showed.
+    ''' Resets the check boxes, power-switch selections, spinners, position labels and text boxes.
+    ''' The value labels follow the spinners through their ValueChanged handlers, and only when a
+    ''' value actually changes.
     ''' </summary>
     Public Sub ClearSensors()
 
@@ -333,6 +334,43 @@ Partial Public Class cntSensors
         chbHas_HTS.Checked = False
         chbHas_OnboardHTS.Checked = False
         cboHTS_PodPowerSwitch.SelectedIndex = 0
+
+        ' 200 is the corner speed's minimum; every other spinner starts at 0.
+        numPID_K.Value = 0
+        numPID_KI.Value = 0
+        numPID_KD.Value = 0
+        numTFR_LimitMX.Value = 0
+        numTFR_Corner.Value = 200
+        numTFR_Gain.Value = 0
+        numEVA_Gain.Value = 0
+        numTFR_MaxRoll.Value = 0
+        numTFR_SoftG.Value = 0
+        numTFR_MedG.Value = 0
+        numTFR_HardG.Value = 0
+        numTFR_Clearance.Value = 0
+        numSlowPercent.Value = 0
+        numTFR_lookAhead.Value = 0
+        numEVA1_SoftFactor.Value = 0
+        numEVA2_SoftFactor.Value = 0
+        numEVA1_MedFactor.Value = 0
+        numEVA2_MedFactor.Value = 0
+        numEVA1_HardFactor.Value = 0
+        numEVA2_HardFactor.Value = 0
+        numTFR_GammaCorrMult.Value = 0
+        numTGP_PodWeight.Value = 0
+        numTGP_PodDrag.Value = 0
+        numHTS_PodWeight.Value = 0
+        numHTS_PodDrag.Value = 0
+        ' The designer's placeholder text, which reads back as 0.
+        lblTGP_PodPosValX.Text = "-000.00"
+        lblTGP_PodPosValY.Text = "-000.00"
+        lblTGP_PodPosValZ.Text = "-000.00"
+        lblHTS_PodPosValX.Text = "-000.00"
+        lblHTS_PodPosValY.Text = "-000.00"
+        lblHTS_PodPosValZ.Text = "-000.00"
+        lblLantirnCameraValX.Text = "-000.00"
+        lblLantirnCameraValY.Text = "-000.00"
+        lblLantirnCameraValZ.Text = "-000.00"
 
         ' The text boxes are set to empty strings rather than a default value, so nothing here
         ' supplies a number for an empty field.

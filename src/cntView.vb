@@ -181,8 +181,8 @@ Public Class cntView
 
 
     ''' <summary>
-    ''' Resets the amount spinners, locations, rotations and descriptions of all four cameras. The
-    ''' FOV spinners keep their values.
+    ''' Resets the amount spinners, locations, rotations, FOV spinners and descriptions of all four
+    ''' cameras.
     ''' </summary>
     Public Sub ClearCamera()
         ' Nothing becomes Decimal zero, which is the spinners' minimum. When the value actually
@@ -191,6 +191,11 @@ Public Class cntView
         numTopGunCamera2.Value = Nothing
         numTopGunCamera3.Value = Nothing
         numTopGunCamera4.Value = Nothing
+        ' 90 is the designer's FOV, shown as 9.0.
+        numTopGunCamera1_Fov.Value = 90
+        numTopGunCamera2_Fov.Value = 90
+        numTopGunCamera3_Fov.Value = 90
+        numTopGunCamera4_Fov.Value = 90
 
         ' Written as "0.00" so the text matches what Format gives after a dialog and parses again
         ' with CSng.

@@ -152,7 +152,7 @@ Partial Public Class cntWeapons
     'Clear UI routines
     '==============================================================
     Public Sub ClearHardpoints()
-        ' Empties all sixteen hardpoint group boxes; no other control is touched.
+        ' Empties all sixteen hardpoint group boxes and their group lists.
         txtHardpointGrp1.Text = ""
         txtHardpointGrp2.Text = ""
         txtHardpointGrp3.Text = ""
@@ -169,6 +169,22 @@ Partial Public Class cntWeapons
         txtHardpointGrp14.Text = ""
         txtHardpointGrp15.Text = ""
         txtHardpointGrp16.Text = ""
+        cboHardpoint1Grp.Text = ""
+        cboHardpoint2Grp.Text = ""
+        cboHardpoint3Grp.Text = ""
+        cboHardpoint4Grp.Text = ""
+        cboHardpoint5Grp.Text = ""
+        cboHardpoint6Grp.Text = ""
+        cboHardpoint7Grp.Text = ""
+        cboHardpoint8Grp.Text = ""
+        cboHardpoint9Grp.Text = ""
+        cboHardpoint10Grp.Text = ""
+        cboHardpoint11Grp.Text = ""
+        cboHardpoint12Grp.Text = ""
+        cboHardpoint13Grp.Text = ""
+        cboHardpoint14Grp.Text = ""
+        cboHardpoint15Grp.Text = ""
+        cboHardpoint16Grp.Text = ""
     End Sub
     Public Sub ClearWeapons()
         ' Same release altitudes as btnWpnDefault, but numMaxRippleCount is left as it is here.
@@ -197,7 +213,7 @@ Partial Public Class cntWeapons
         txtA2GCameraAlt.Text = ""
         txtA2GClusterAlt.Text = ""
         txtA2GDumbHDAlt.Text = ""
-        txtA2GDumbHDAlt.Text = ""
+        txtA2GGunRocketAlt.Text = ""
         txtA2GDumbLDAlt.Text = ""
         txtA2GGBUAlt.Text = ""
         txtA2GHarmAlt.Text = ""

@@ -296,6 +296,8 @@ Partial Public Class fclsMain
             Exit Sub
         End If
 
+        ' Without a companion the Adv FM tab stays as ClearAdvFm leaves it.
+        ClearAdvFm()
         'Here are reading the advanced file
         If IO.File.Exists(strAdvanced) Then
             'Open file in order to read avd data

@@ -42,6 +42,32 @@ Partial Public Class fclsMain
         cntWeapons.ClearHardpoints() : cntWeapons.ClearWeapons() : cntWeapons.ClearGun()
     End Sub
 
+    ''' <summary>
+    ''' Resets the Adv FM tab and its tables to what a fresh start shows. OpenFile runs it before
+    ''' the _afm companion is read, since ClearAdditional only runs after that.
+    ''' </summary>
+    Private Sub ClearAdvFm()
+        AdvWingNrMach = 0 : AdvWingNrAlpha = 0 : AdvWingNrBeta = 0 : AdvWingClMultiplier = 0 : AdvWingCdMultiplier = 0
+        AdvWingMach = Nothing : AdvWingAlpha = Nothing : AdvWingBeta = Nothing : AdvWingCl = Nothing : AdvWingCd = Nothing
+
+        cboFM.SelectedIndex = -1
+        txtEmptyAcCgX.Text = "" : txtEmptyAcCgY.Text = "" : txtEmptyAcCgZ.Text = ""
+        txtDesignedCgX.Text = "" : txtDesignedCgY.Text = "" : txtDesignedCgZ.Text = ""
+        txtLodCenterX.Text = "" : txtLodCenterY.Text = "" : txtLodCenterZ.Text = ""
+        txtMeanChord.Text = "" : txtWingSpan.Text = "" : txtAdvRefArea.Text = ""
+        txtIxxInertia.Text = "" : txtIyyInertia.Text = "" : txtIzzInertia.Text = "" : txtIxzInertia.Text = ""
+        numFuelTanks.Value = 0 : dgvFuelTanks.Rows.Clear() : lblTotalFuelVal.Text = ""
+        numAdvGear.Value = 0 : dgvAdvGear.Rows.Clear() : dgvAdvGearFunctions.Rows.Clear()
+        numNosewheelBrakepoints.Value = 0 : txtNoseWheelBrakepointComment.Text = ""
+
+        lblAdvWingNrMach.Text = "Mach breakpts: " : lblAdvWingNrAlpha.Text = "Alpha breakpts:"
+        txtAdvWingClMultiplier.Text = "" : txtAdvWingCdMultiplier.Text = ""
+        dgvAdvMachBreakpoints.Rows.Clear() : dgvAdvAlphaBreakpoints.Rows.Clear()
+        ' The Cl and Cd grids have no columns until a table is read.
+        dgvAdvWingCl.ColumnCount = 0 : dgvAdvWingCd.ColumnCount = 0
+        picAdvCl.BackgroundImage = Nothing : picAdvCd.BackgroundImage = Nothing : picAdvClCd.BackgroundImage = Nothing
+    End Sub
+
     Public Function SecToMin(ByVal Seconds As Integer) As String
         Return cntFuel.SecToMin(Seconds)
     End Function

@@ -320,6 +320,64 @@ Public Class OpenSaveTests
     End Sub
 
     <Fact>
+    Public Sub ASecondFileShowsNoneOfTheFirstFilesValuesNorItsAdvFm()
+        Dim dir = CopySamples()
+        ' Keyword lines whose fields the Clear routines must reset, with the first file's values and
+        ' notes; the second file is the same without them and has no _afm companion.
+        Dim spins = {"PID_K", "PID_KI", "PID_KD", "TFR_LimitMX", "TFR_Corner", "TFR_Gain", "EVA_Gain", "TFR_MaxRoll", "TFR_SoftG",
+                     "TFR_MedG", "TFR_HardG", "TFR_Clearance", "SlowPercent", "TFR_lookAhead", "EVA1_SoftFactor", "EVA2_SoftFactor",
+                     "EVA1_MedFactor", "EVA2_MedFactor", "EVA1_HardFactor", "EVA2_HardFactor", "TFR_GammaCorrMult",
+                     "TGP_PodWeight", "TGP_PodDrag", "HTS_PodWeight", "HTS_PodDrag"}
+        Dim places = From p In {"TGP_PodPos", "HTS_PodPos", "LantirnCamera"}, a In {"X", "Y", "Z"} Select p & "Val" & a
+        Dim added = spins.Select(Function(k) k & " " & If(k = "TFR_Corner", "300", If(k = "TFR_Gain", "0.2", "2")) & " #first").ToList()
+        added.AddRange(places.Select(Function(p) p.Replace("Val", "") & " 7.25"))
+        For i = 1 To 16 : added.Add("hardpoint" & i & "Grp " & (i + 20)) : Next
+        For i = 1 To 4 : added.Add("topGunCamera" & i & " 1 0 0 0 0 0 0 45 #first") : Next
+        added.AddRange({"desiredClosureFactor 0.8 #first", "longLeg 30 #first", "shortLeg 20 #first",
+                        "avionicsAlternativeColorMFDBoot 1 #first", "a2gGunRocketAlt 2500 #first"})
+        Dim keys = added.Select(Function(l) l.Split(" "c)(0).ToLower()).ToList()
+        Dim plain = File.ReadAllLines(Path.Combine(dir, "sample.dat")).Where(Function(l) Not keys.Contains(l.Split(" "c, ControlChars.Tab)(0).ToLower())).ToList()
+        File.WriteAllLines(Path.Combine(dir, "second.dat"), plain)
+        plain.InsertRange(plain.IndexOf("END OF DATA"), added)
+        File.WriteAllLines(Path.Combine(dir, "first.dat"), plain)
+        File.Copy(Path.Combine(dir, "sample_afm.dat"), Path.Combine(dir, "first_afm.dat"))
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        Dim find = Function(c As Control, n As String) c.Controls.Find(n, True).Single()
+                        Open(f, Path.Combine(dir, "first.dat"))
+                        Assert.Equal("23", f.cntWeapons.cboHardpoint3Grp.Text)
+                        Assert.Equal("1", f.txtAdvWingClMultiplier.Text)
+                        Open(f, Path.Combine(dir, "second.dat"))
+                        For i = 1 To 16
+                            Assert.Equal("", find(f.cntWeapons, "cboHardpoint" & i & "Grp").Text)
+                        Next
+                        Assert.Equal("", f.cntWeapons.txtA2GGunRocketAlt.Text)
+                        For Each k In spins
+                            Assert.True(CType(find(f.cntSensors, "num" & k), NumericUpDown).Value = If(k = "TFR_Corner", 200D, 0D), k)
+                        Next
+                        For Each p In places
+                            Assert.Equal("-000.00", find(f.cntSensors, "lbl" & p).Text)
+                        Next
+                        Assert.Equal({0D, 0D, 0D}, {f.cntFuel.numDesiredClosureFactor.Value, f.cntFuel.numLongLeg.Value, f.cntFuel.numShortLeg.Value})
+                        Assert.False(f.cntAvionics.chbAvionicsAlternativeColorMFDBoot.Checked)
+                        Assert.Equal("", f.cntAvionics.txtAvionicsAlternativeColorMFDBoot.Text)
+                        For i = 1 To 4
+                            Assert.Equal(90D, CType(find(f.cntView, "numTopGunCamera" & i & "_Fov"), NumericUpDown).Value)
+                        Next
+                        ' The Adv FM tab as at start.
+                        Assert.Equal(-1, f.cboFM.SelectedIndex)
+                        Assert.Equal("", f.txtMeanChord.Text)
+                        Assert.Equal(0, f.dgvAdvGear.RowCount)
+                        Assert.Equal("", f.txtAdvWingClMultiplier.Text)
+                        Assert.Equal(0, f.dgvAdvWingCl.RowCount)
+                        SaveAndReopen(f)
+                        Dim saved = File.ReadAllText(Path.Combine(dir, "second.dat"))
+                        Assert.DoesNotContain("first", saved)
+                        Assert.DoesNotContain("7.25", saved)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub APathThatDoesNotExistWarnsAndOpensNothing()
         Dim dat = Path.Combine(CopySamples(), "sample.dat")
         TestApp.Run(Sub()
