@@ -406,10 +406,10 @@ Partial Public Class cntSoundEngExt
             End If
         Next
         RPM = RPM / 100
-        ' Below the first breakpoint the function returns the first breakpoint entry and skips
+        ' Below the first breakpoint the function returns the first point's pitch and skips
         ' interpolation.
         If RPM < NewValue(0, 0) Then
-            GetPitch = NewValue(0, 0)
+            GetPitch = NewValue(0, 1)
             Exit Function
         End If
         If RPM >= NewValue(0, 0) And RPM <= NewValue(1, 0) Then
@@ -612,12 +612,19 @@ Partial Public Class cntSoundEngExt
         End If
     End Sub
 
+    Private Sub SetLabel(ByVal Lbl As Label, ByVal Text As String)
+        ' The spool thread's label text is set on the UI thread. A label with no window yet (the
+        ' designer's first slider value already starts a thread) has none to post to, nor to paint.
+        If Lbl.IsHandleCreated Then
+            Lbl.BeginInvoke(New Action(Sub() Lbl.Text = Text))
+        Else
+            Lbl.Text = Text
+        End If
+    End Sub
+
     Private Sub ThreadTask()
         Dim Diff As Single
         Diff = 1
-        ' The labels below are written directly from this worker thread, and this shared setting
-        ' stops WinForms from rejecting those cross-thread calls for every control in the process.
-        Control.CheckForIllegalCrossThreadCalls = False
         ' Moves RPM toward CommRpm in steps of 0.1. It stops once the gap measured on the last
         ' pass is below 0.05.
         Do Until Diff < 0.05
@@ -642,7 +649,7 @@ Partial Public Class cntSoundEngExt
                     Sleep = NormalSpool
                 End If
             End If
-            lblRpmVal.Text = Format(RPM, "#0.0") & "%"
+            SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
             Dim NewVolume, NewPitch As Single
             ' numVol and numPitch are the chart counts captured when playback started. Zero means
             ' there is no chart, so the stream keeps its current setting and the label is left
@@ -651,14 +658,14 @@ Partial Public Class cntSoundEngExt
                 NewVolume = 1
             Else
                 NewVolume = GetVolume(RPM)
-                lblVolumeVal.Text = "Volume: " & Math.Round((NewVolume * 100), 0) & "%"
+                SetLabel(lblVolumeVal, "Volume: " & Math.Round((NewVolume * 100), 0) & "%")
                 setVolume(NewVolume)
             End If
             If numPitch = 0 Then
                 NewPitch = 1
             Else
                 NewPitch = GetPitch(RPM)
-                lblPitchValue.Text = "Pitch: " & Math.Round(NewPitch, 2)
+                SetLabel(lblPitchValue, "Pitch: " & Math.Round(NewPitch, 2))
                 SetFreq(NewPitch)
             End If
             ' The spool fields are scaled by 10 to give the milliseconds per 0.1 step. For
@@ -670,20 +677,20 @@ Partial Public Class cntSoundEngExt
         ' The 0.1 steps can leave RPM just off the target, so it is snapped to CommRpm and volume
         ' and pitch are recomputed once more to match it exactly.
         RPM = CommRpm
-        lblRpmVal.Text = Format(RPM, "#0.0") & "%"
+        SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
         Dim NewVolume2, NewPitch2 As Single
         If numVol = 0 Then
             NewVolume2 = 1
         Else
             NewVolume2 = GetVolume(RPM)
-            lblVolumeVal.Text = "Volume: " & Math.Round((NewVolume2 * 100), 0) & "%"
+            SetLabel(lblVolumeVal, "Volume: " & Math.Round((NewVolume2 * 100), 0) & "%")
             setVolume(NewVolume2)
         End If
         If numPitch = 0 Then
             NewPitch2 = 1
         Else
             NewPitch2 = GetPitch(RPM)
-            lblPitchValue.Text = "Pitch: " & Math.Round(NewPitch2, 2)
+            SetLabel(lblPitchValue, "Pitch: " & Math.Round(NewPitch2, 2))
             SetFreq(NewPitch2)
         End If
     End Sub

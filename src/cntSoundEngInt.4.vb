@@ -604,7 +604,7 @@ Partial Public Class cntSoundEngInt
 
         If RPM < Chart(0, 0) Then
 
-            GetPitch = Chart(0, 0)
+            GetPitch = Chart(0, 1)
             Exit Function
 
         ElseIf RPM >= Chart(0, 0) And RPM <= Chart(1, 0) Then
@@ -821,10 +821,25 @@ Partial Public Class cntSoundEngInt
         End If
     End Sub
 
-    Private Sub ThreadTask()
+    ''' <summary>
+    ''' Sets a label from the spool thread on the UI thread. A label with no window yet (the
+    ''' designer's first slider value already starts a thread) has none to post to, nor to paint.
+    ''' </summary>
+    Private Sub SetLabel(ByVal Lbl As Label, ByVal Text As String)
 
-        'this makes sure separate thread will change the labels, otherwise throws error
-        CheckForIllegalCrossThreadCalls = False
+        If Lbl.IsHandleCreated Then
+
+            Lbl.BeginInvoke(New Action(Sub() Lbl.Text = Text))
+
+        Else
+
+            Lbl.Text = Text
+
+        End If
+
+    End Sub
+
+    Private Sub ThreadTask()
 
         Dim RpmDiff As Single
         Dim VolumeSlope As Single
@@ -875,7 +890,7 @@ Partial Public Class cntSoundEngInt
 
             End If
 
-            lblRpmVal.Text = Format(RPM, "#0.0") & "%"
+            SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
 
             ' numVol and numPitch come from the last button click, so the thread follows the
             ' charts of the sound last started.
@@ -886,7 +901,7 @@ Partial Public Class cntSoundEngInt
             Else
 
                 VolumeSlope = GetVolume(RPM)
-                lblVolumeVal.Text = "Volume: " & Math.Round(VolumeSlope * 100, 0) & "%"
+                SetLabel(lblVolumeVal, "Volume: " & Math.Round(VolumeSlope * 100, 0) & "%")
                 setVolume(VolumeSlope)
 
             End If
@@ -898,7 +913,7 @@ Partial Public Class cntSoundEngInt
             Else
 
                 PitchCalc = GetPitch(RPM)
-                lblPitchValue.Text = "Pitch: " & Math.Round(PitchCalc, 2)
+                SetLabel(lblPitchValue, "Pitch: " & Math.Round(PitchCalc, 2))
                 SetFreq(PitchCalc)
 
             End If
@@ -917,7 +932,7 @@ Partial Public Class cntSoundEngInt
         RPM = CommRpm
         ' The loop stops close to the target but not on it, so RPM is snapped to CommRpm before
         ' this last update.
-        lblRpmVal.Text = Format(RPM, "#0.0") & "%"
+        SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
 
         If numVol = 0 Then
 
@@ -926,7 +941,7 @@ Partial Public Class cntSoundEngInt
         Else
 
             VolumeSlope = GetVolume(RPM)
-            lblVolumeVal.Text = "Volume: " & Math.Round(VolumeSlope * 100, 0) & "%"
+            SetLabel(lblVolumeVal, "Volume: " & Math.Round(VolumeSlope * 100, 0) & "%")
             setVolume(VolumeSlope)
 
         End If
@@ -938,7 +953,7 @@ Partial Public Class cntSoundEngInt
         Else
 
             PitchCalc = GetPitch(RPM)
-            lblPitchValue.Text = "Pitch: " & Math.Round(PitchCalc, 2)
+            SetLabel(lblPitchValue, "Pitch: " & Math.Round(PitchCalc, 2))
             SetFreq(PitchCalc)
 
         End If

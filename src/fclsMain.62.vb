@@ -751,7 +751,7 @@ Partial Public Class fclsMain
                         Else
                             cntSound.cboSndJFSLoopInt.Text = strTwo
                         End If
-                        cntSound.txtSndJFSStartInt.Text = strComment
+                        cntSound.txtSndJFSLoopInt.Text = strComment
                     End If
                     arrCheck(I) = 1
                     'Sektion SndJFSEndInt

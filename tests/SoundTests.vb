@@ -67,6 +67,33 @@ Public Class SoundTests
         Return f
     End Function
 
+    ''' <summary>The sound sections as the program writes them.</summary>
+    Private Shared Function SoundSections(m As fclsMain) As String
+        Return CStr(TestApp.CallPrivate(m, "CreateSound")) & CStr(TestApp.CallPrivate(m, "CreateSoundEngine")) & CStr(TestApp.CallPrivate(m, "CreateSoundAero"))
+    End Function
+
+    ''' <summary>Writes f again, its sound sections replaced by the ones written now, and opens it; returns those sections.</summary>
+    Private Shared Function SaveSoundsAndReopen(m As fclsMain, f As String) As String
+        Dim saved = SoundSections(m)
+        Dim lines = File.ReadAllLines(f).ToList()
+        Dim first = lines.IndexOf("# Sounds") - 1, after = lines.IndexOf("# AI behaviour") - 1
+        lines.RemoveRange(first, after - first)
+        lines.Insert(first, saved)
+        Dim again = Path.Combine(Path.GetDirectoryName(f), "again.dat")
+        File.WriteAllLines(again, lines)
+        TestApp.CallPrivate(m, "OpenFile", again)
+        Return saved
+    End Function
+
+    ''' <summary>Handles the UI thread's messages until done() holds, for at most 5 s (inside TestApp.Run).</summary>
+    Private Shared Sub PumpUntil(done As Func(Of Boolean))
+        Dim stopAt = DateTime.Now.AddSeconds(5)
+        While Not done() AndAlso DateTime.Now < stopAt
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
     <Fact>
     Public Sub OpeningAFileSelectsTheSoundsAndFillsTheCharts()
         Dim f = SampleWithCharts()
@@ -94,20 +121,24 @@ Public Class SoundTests
         Dim f = SampleWithCharts()
         TestApp.Run(Sub()
                         Dim m = TestApp.Main
-                        Dim sections = Function() CStr(TestApp.CallPrivate(m, "CreateSound")) & CStr(TestApp.CallPrivate(m, "CreateSoundEngine")) & CStr(TestApp.CallPrivate(m, "CreateSoundAero"))
                         TestApp.CallPrivate(m, "OpenFile", f)
-                        Dim saved = sections()
+                        Dim saved = SaveSoundsAndReopen(m, f)
                         Assert.Contains("sndGunStart 25 #gun start", saved)
                         Assert.Contains("sndAero1GChart 3 ", saved)
-                        ' The file again, its sound sections replaced by the written ones.
-                        Dim lines = File.ReadAllLines(f).ToList()
-                        Dim first = lines.IndexOf("# Sounds") - 1, after = lines.IndexOf("# AI behaviour") - 1
-                        lines.RemoveRange(first, after - first)
-                        lines.Insert(first, saved)
-                        Dim again = Path.Combine(Path.GetDirectoryName(f), "again.dat")
-                        File.WriteAllLines(again, lines)
-                        TestApp.CallPrivate(m, "OpenFile", again)
-                        Assert.Equal(saved, sections())
+                        Assert.Equal(saved, SoundSections(m))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JfsLoopNoteReopensInItsOwnBox()
+        Dim f = SampleWithCharts()
+        TestApp.Run(Sub()
+                        Dim c = TestApp.Main.cntSound
+                        TestApp.CallPrivate(TestApp.Main, "OpenFile", f)
+                        c.txtSndJFSLoopInt.Text = "jfs loop"
+                        SaveSoundsAndReopen(TestApp.Main, f)
+                        Assert.Equal("jfs loop", c.txtSndJFSLoopInt.Text)
+                        Assert.Equal("", c.txtSndJFSStartInt.Text)
                     End Sub)
     End Sub
 
@@ -176,6 +207,66 @@ Public Class SoundTests
                                                  Assert.Equal(12000.0F, freq)
                                                  TestApp.CallPrivate(c, "btnSndExt_Click", c.btnSndExt, EventArgs.Empty)
                                                  Assert.False(Playing(c.stream))
+                                             End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub RpmSliderLabelsFollowOnTheUiThreadDuringALoopingPreview()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "loop.wav", 0.2)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim ext = TestApp.Main.cntSoundEngExt, int = TestApp.Main.cntSoundEngInt
+                                                 ext.NormalSpool = 0 : ext.LightupSpool = 0 : ext.FlameoutSpool = 0 : ext.JsfSpoolUp = 0
+                                                 int.NormalSpool = 0 : int.LightupSpool = 0 : int.FlameoutSpool = 0 : int.JsfSpoolUp = 0
+                                                 ext.cboSndExt.Text = name : int.cboSndInt.Text = name
+                                                 ' Both tabs shown, as a user moves their sliders (a tab change stops the previews).
+                                                 TestApp.Main.tabModelType.SelectedTab = TestApp.Main.tabOldFm
+                                                 TestApp.Main.tabMain.SelectedTab = TestApp.Main.tabSoundEngExt : TestApp.Main.tabMain.SelectedTab = TestApp.Main.tabSoundEngInt
+                                                 Application.DoEvents()
+                                                 TestApp.CallPrivate(ext, "btnSndExt_Click", ext.btnSndExt, EventArgs.Empty)
+                                                 TestApp.CallPrivate(int, "btnSndInt_Click", int.btnSndInt, EventArgs.Empty)
+                                                 ' The spool threads may not set a label themselves: each change must come on this thread.
+                                                 Dim ui = Threading.Thread.CurrentThread, offUi = 0
+                                                 Dim count As EventHandler = Sub() If Threading.Thread.CurrentThread IsNot ui Then Threading.Interlocked.Increment(offUi)
+                                                 Dim labels = {ext.lblRpmVal, ext.lblVolumeVal, ext.lblPitchValue, int.lblRpmVal, int.lblVolumeVal, int.lblPitchValue}
+                                                 For Each l In labels : AddHandler l.TextChanged, count : Next
+                                                 For Each rpm In {100, 20, 70}
+                                                     ext.trbRpm.Value = rpm : int.trbRpm.Value = rpm
+                                                     PumpUntil(Function() ext.lblRpmVal.Text = rpm & ".0%" AndAlso int.lblRpmVal.Text = rpm & ".0%")
+                                                     Assert.Equal(rpm & ".0%", ext.lblRpmVal.Text)
+                                                     Assert.Equal(rpm & ".0%", int.lblRpmVal.Text)
+                                                 Next
+                                                 For Each l In labels : RemoveHandler l.TextChanged, count : Next
+                                                 Assert.Equal(0, offUi)
+                                             End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub BelowTheFirstPitchPointThePreviewPlaysAtThatPointsPitch()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "loop.wav", 0.2)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim ext = TestApp.Main.cntSoundEngExt, int = TestApp.Main.cntSoundEngInt
+                                                 ext.NormalSpool = 0 : ext.LightupSpool = 0 : ext.FlameoutSpool = 0 : ext.JsfSpoolUp = 0
+                                                 int.NormalSpool = 0 : int.LightupSpool = 0 : int.FlameoutSpool = 0 : int.JsfSpoolUp = 0
+                                                 ext.cboSndExt.Text = name : int.cboSndInt.Text = name
+                                                 ext.numSndExtPitchChart.Value = 2 : int.numSndIntPitchChart.Value = 2
+                                                 Dim chart = {0.5, 0.9, 1.0, 1.3}
+                                                 For i = 0 To 3
+                                                     ext.dgvSndExtPitchChart.Item(i, 0).Value = chart(i) : int.dgvSndIntPitchChart.Item(i, 0).Value = chart(i)
+                                                 Next
+                                                 ext.trbRpm.Value = 30 : int.trbRpm.Value = 30
+                                                 PumpUntil(Function() ext.lblRpmVal.Text = "30.0%" AndAlso int.lblRpmVal.Text = "30.0%")
+                                                 TestApp.CallPrivate(ext, "btnSndExt_Click", ext.btnSndExt, EventArgs.Empty)
+                                                 TestApp.CallPrivate(int, "btnSndInt_Click", int.btnSndInt, EventArgs.Empty)
+                                                 Dim extFreq, intFreq As Single
+                                                 Bass.BASS_ChannelGetAttribute(ext.stream, BASSAttribute.BASS_ATTRIB_FREQ, extFreq)
+                                                 Bass.BASS_ChannelGetAttribute(int.stream, BASSAttribute.BASS_ATTRIB_FREQ, intFreq)
+                                                 Assert.Equal("Pitch: 0.9", ext.lblPitchValue.Text)
+                                                 Assert.Equal("Pitch: 0.9", int.lblPitchValue.Text)
+                                                 Assert.Equal(7200.0F, extFreq)
+                                                 Assert.Equal(7200.0F, intFreq)
+                                                 int.trbRpm.Value = 70 ' where the tab starts
                                              End Sub))
     End Sub
 
