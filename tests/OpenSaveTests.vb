@@ -22,7 +22,7 @@ Public Class OpenSaveTests
     End Sub
 
     ''' <summary>Saves over the open dat (its only message is "File saved to") and opens it again.</summary>
-    Private Shared Sub SaveAndReopen(f As fclsMain)
+    Friend Shared Sub SaveAndReopen(f As fclsMain)
         Dim target = f.txtFilename.Text
         Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", True)))
         Assert.Contains("Flight Model Manager ver:", File.ReadAllText(target))

@@ -19,13 +19,6 @@ Public Class SectionTests
         Return Path.Combine(dir, "sample.dat")
     End Function
 
-    ''' <summary>Saves over the open file (its only message is "File saved to") and opens it again.</summary>
-    Private Shared Sub SaveAndReopen(f As fclsMain)
-        Dim dat = f.txtFilename.Text
-        Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", True)))
-        TestApp.CallPrivate(f, "OpenFile", dat)
-    End Sub
-
     Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
         GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
     End Sub
@@ -83,7 +76,7 @@ Public Class SectionTests
                         OpenSample(f)
                         f.cntFlaps.txtFlapVcasRange.Text = "range note"
                         f.cntNozzle.txtFlap2Nozzle.Text = "nozzle note"
-                        SaveAndReopen(f)
+                        OpenSaveTests.SaveAndReopen(f)
                         Assert.Equal({"range note", "nozzle note"}, {f.cntFlaps.txtFlapVcasRange.Text, f.cntNozzle.txtFlap2Nozzle.Text})
                     End Sub)
     End Sub
@@ -99,7 +92,7 @@ Public Class SectionTests
                             t.Text = t.Name & " note"
                             Raise(t, "OnLeave", EventArgs.Empty)
                         Next
-                        SaveAndReopen(f)
+                        OpenSaveTests.SaveAndReopen(f)
                         Assert.Equal(boxes.Select(Function(t) t.Name & " note"), boxes.Select(Function(t) t.Text))
                     End Sub)
     End Sub
