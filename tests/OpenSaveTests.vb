@@ -8,7 +8,7 @@ Imports System.Reflection
 Public Class OpenSaveTests
 
     ''' <summary>Copies sample.dat and sample_afm.dat (writable) into a fresh folder and returns it.</summary>
-    Private Shared Function CopySamples() As String
+    Friend Shared Function CopySamples() As String
         Dim dir = TestApp.TempDir()
         For Each name In {"sample.dat", "sample_afm.dat"}
             File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.SampleDir(), name)))

@@ -10,10 +10,7 @@ Public Class SectionTests
 
     ''' <summary>Opens a writable copy of sample.dat (and its _afm file), with one text replaced if given, and returns its path.</summary>
     Private Shared Function OpenSample(f As fclsMain, Optional find As String = Nothing, Optional replacement As String = Nothing) As String
-        Dim dir = TestApp.TempDir()
-        For Each name In {"sample.dat", "sample_afm.dat"}
-            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.SampleDir(), name)))
-        Next
+        Dim dir = OpenSaveTests.CopySamples()
         If find IsNot Nothing Then File.WriteAllText(Path.Combine(dir, "sample.dat"), File.ReadAllText(Path.Combine(dir, "sample.dat")).Replace(find, replacement))
         TestApp.CallPrivate(f, "OpenFile", Path.Combine(dir, "sample.dat"))
         Return Path.Combine(dir, "sample.dat")
