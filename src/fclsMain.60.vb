@@ -277,9 +277,7 @@ Partial Public Class fclsMain
                         Else
                             cntSensors.chbHas_OnboardTGP.Checked = False
                         End If
-                        ' This writes into the same comment box as has_tgp, so whichever of the
-                        ' two lines comes later in the file leaves its comment there.
-                        cntSensors.txtHas_TGP.Text = strComment
+                        cntSensors.txtHas_OnboardTGP.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "tgp_podweight"
@@ -352,7 +350,7 @@ Partial Public Class fclsMain
                         Else
                             cntSensors.chbHas_OnboardHTS.Checked = False
                         End If
-                        cntSensors.txtHas_HTS.Text = strComment
+                        cntSensors.txtHas_OnboardHTS.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "hts_podweight"

@@ -79,6 +79,17 @@ Public Class SectionTests
     End Sub
 
     <Fact>
+    Public Sub OnboardTgpAndHtsNotesReopenInTheirOwnBoxes()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        OpenSample(f, "has_TGP 1" & vbLf, "has_TGP 1 #pod tgp" & vbLf & "has_OnboardTGP 1 #onboard tgp" & vbLf & "has_HTS 1 #pod hts" & vbLf & "has_OnboardHTS 1 #onboard hts" & vbLf)
+                        OpenSaveTests.SaveAndReopen(f)
+                        Dim s = f.cntSensors
+                        Assert.Equal({"pod tgp", "onboard tgp", "pod hts", "onboard hts"}, {s.txtHas_TGP.Text, s.txtHas_OnboardTGP.Text, s.txtHas_HTS.Text, s.txtHas_OnboardHTS.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CounterVectorAndCountNotesAreSaved()
         TestApp.Run(Sub()
                         Dim f = TestApp.Main
