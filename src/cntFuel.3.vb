@@ -294,6 +294,11 @@ Partial Public Class cntFuel
         numDesiredClosureFactor.Value = 0
         numLongLeg.Value = 0
         numShortLeg.Value = 0
+        numIL78Factor.Value = 100
+        chbIL78Factor.Checked = False
+        chbReceiverRefuelServiceType.Checked = False
+        ' -1, no selection, as the designer leaves this combo box.
+        cboReceiverRefuelServiceType.SelectedIndex = -1
         txtRefuelLocation.Text = ""
         txtRefuelSpeed.Text = ""
         txtRefuelAltitude.Text = ""
@@ -303,7 +308,7 @@ Partial Public Class cntFuel
         txtDesiredClosureFactor.Text = ""
         txtLongLeg.Text = ""
         txtShortLeg.Text = ""
-        txtTankerRefuelServiceType.Text = ""
+        txtReceiverRefuelServiceType.Text = ""
         txtIL78Factor.Text = ""
     End Sub
 
@@ -326,6 +331,7 @@ Partial Public Class cntFuel
         ' ArgumentOutOfRangeException.
         cboTankerRefuelServiceType.SelectedIndex = 0
         numnBooms.Value = 0
+        numBoomStoredAngle.Value = 0
         lblBoomRFPosXVal.Text = "0.00"
         lblBoomRFPosYVal.Text = "0.00"
         lblBoomRFPosZVal.Text = "0.00"

@@ -325,6 +325,8 @@ Partial Public Class cntSensors
 
         ' Unchecking raises CheckedChanged only for boxes that were checked, so any handlers on
         ' these boxes run during the reset.
+        chbHas_TFR.Checked = False
+
         chbHas_TGP.Checked = False
         chbHas_OnboardTGP.Checked = False
         ' Index 0 requires the combo to hold at least one item; on an empty list this assignment

@@ -334,9 +334,11 @@ Public Class OpenSaveTests
         For i = 1 To 16 : added.Add("hardpoint" & i & "Grp " & (i + 20)) : Next
         For i = 1 To 4 : added.Add("topGunCamera" & i & " 1 0 0 0 0 0 0 45 #first") : Next
         added.AddRange({"desiredClosureFactor 0.8 #first", "longLeg 30 #first", "shortLeg 20 #first",
-                        "avionicsAlternativeColorMFDBoot 1 #first", "a2gGunRocketAlt 2500 #first"})
+                        "avionicsAlternativeColorMFDBoot 1 #first", "a2gGunRocketAlt 2500 #first",
+                        "BoomStoredAngle 7", "has_TFR 1", "IL78Factor 2", "receiverRefuelServiceType 1 #first"})
         Dim keys = added.Select(Function(l) l.Split(" "c)(0).ToLower()).ToList()
         Dim plain = File.ReadAllLines(Path.Combine(dir, "sample.dat")).Where(Function(l) Not keys.Contains(l.Split(" "c, ControlChars.Tab)(0).ToLower())).ToList()
+        plain.Insert(plain.IndexOf("END OF DATA"), "nBooms 1") ' both files are tankers
         File.WriteAllLines(Path.Combine(dir, "second.dat"), plain)
         plain.InsertRange(plain.IndexOf("END OF DATA"), added)
         File.WriteAllLines(Path.Combine(dir, "first.dat"), plain)
@@ -374,6 +376,9 @@ Public Class OpenSaveTests
                         Dim saved = File.ReadAllText(Path.Combine(dir, "second.dat"))
                         Assert.DoesNotContain("first", saved)
                         Assert.DoesNotContain("7.25", saved)
+                        ' As the second file opened alone saves them.
+                        Assert.Contains("Has_TFR 0" & vbCrLf, saved) : Assert.Contains("BoomStoredAngle 0" & vbCrLf, saved)
+                        Assert.DoesNotContain("IL78Factor", saved) : Assert.DoesNotContain("receiverRefuelServiceType", saved)
                     End Sub)
     End Sub
 
