@@ -6,6 +6,15 @@ Partial Public Class fclsMain
 	''' cntPropulsion.picMil. When SavePic is True, it also writes the chart as a JPEG.
 	''' </summary>
 	Sub DrawThrustMil(ByVal SavePic As Boolean)
+		DrawThrust(SavePic, Thrust2, cntPropulsion.dgvThrust2, "Thrust Mil Power", cntPropulsion.picMil, "_Thrust1_Mil.jpg")
+	End Sub
+
+	''' <summary>
+	''' Draws one thrust table (Thr, curves chosen by the Graph column of Dgv) into a new bitmap
+	''' titled Title and shows it in Pic. When SavePic is True, it also writes the chart as a JPEG
+	''' named after the aircraft and FileEnd.
+	''' </summary>
+	Private Sub DrawThrust(ByVal SavePic As Boolean, ByVal Thr As Single(,), ByVal Dgv As DataGridView, ByVal Title As String, ByVal Pic As PictureBox, ByVal FileEnd As String)
 		Dim VDiv As Double
 		Dim ChDiv As Integer
 		Dim Vstep As Double
@@ -47,12 +56,12 @@ Partial Public Class fclsMain
 		XDivisions = 0
 		YDivisions = 0
 
-		MaxThrust = Thrust2(0, 0)
+		MaxThrust = Thr(0, 0)
 		Dim m As Integer
 		For m = 0 To ThrustMach.Length
 			Dim s As Integer
 			For s = 0 To ThrustAlt.Length
-				MaxTh = Thrust2(s, m) 'Get the Max of the Thrust, Rows for Altitude, Columns for Mach
+				MaxTh = Thr(s, m) 'Get the Max of the Thrust, Rows for Altitude, Columns for Mach
 				If MaxTh > MaxThrust Then MaxThrust = MaxTh
 			Next s
 		Next m
@@ -376,9 +385,9 @@ Partial Public Class fclsMain
 				Dim Mach1, Mach2 As Double
 				Dim TXC1, TXC2, TYC1, TYC2 As Double
 
-				s_Start = cntPropulsion.dgvThrust2.Rows(w).Cells(Th + 2).Value
+				s_Start = Dgv.Rows(w).Cells(Th + 2).Value
 				Th1 = Convert.ToDouble(s_Start)
-				s2 = cntPropulsion.dgvThrust2.Rows(w).Cells(Th + 3).Value
+				s2 = Dgv.Rows(w).Cells(Th + 3).Value
 				Th2 = Convert.ToDouble(s2)
 				Mach1 = ThrustMach(Th)
 				Mach2 = ThrustMach(Th + 1)
@@ -398,57 +407,57 @@ Partial Public Class fclsMain
 				' row is drawn only when its column 1 holds 1.
 				Select Case w
 					Case 0
-						If cntPropulsion.dgvThrust2.Item(1, 0).Value = 1 Then GrT.DrawLine(Pen_0, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 0).Value = 1 Then GrT.DrawLine(Pen_0, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 1
-						If cntPropulsion.dgvThrust2.Item(1, 1).Value = 1 Then GrT.DrawLine(Pen_1, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 1).Value = 1 Then GrT.DrawLine(Pen_1, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 2
-						If cntPropulsion.dgvThrust2.Item(1, 2).Value = 1 Then GrT.DrawLine(Pen_2, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 2).Value = 1 Then GrT.DrawLine(Pen_2, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 3
-						If cntPropulsion.dgvThrust2.Item(1, 3).Value = 1 Then GrT.DrawLine(Pen_3, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 3).Value = 1 Then GrT.DrawLine(Pen_3, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 4
-						If cntPropulsion.dgvThrust2.Item(1, 4).Value = 1 Then GrT.DrawLine(Pen_4, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 4).Value = 1 Then GrT.DrawLine(Pen_4, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 5
-						If cntPropulsion.dgvThrust2.Item(1, 5).Value = 1 Then GrT.DrawLine(Pen_5, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 5).Value = 1 Then GrT.DrawLine(Pen_5, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 6
-						If cntPropulsion.dgvThrust2.Item(1, 6).Value = 1 Then GrT.DrawLine(Pen_6, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 6).Value = 1 Then GrT.DrawLine(Pen_6, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 7
-						If cntPropulsion.dgvThrust2.Item(1, 7).Value = 1 Then GrT.DrawLine(Pen_7, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 7).Value = 1 Then GrT.DrawLine(Pen_7, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 8
-						If cntPropulsion.dgvThrust2.Item(1, 8).Value = 1 Then GrT.DrawLine(Pen_8, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 8).Value = 1 Then GrT.DrawLine(Pen_8, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 9
-						If cntPropulsion.dgvThrust2.Item(1, 9).Value = 1 Then GrT.DrawLine(Pen_9, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 9).Value = 1 Then GrT.DrawLine(Pen_9, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 10
-						If cntPropulsion.dgvThrust2.Item(1, 10).Value = 1 Then GrT.DrawLine(Pen_10, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 10).Value = 1 Then GrT.DrawLine(Pen_10, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 11
-						If cntPropulsion.dgvThrust2.Item(1, 11).Value = 1 Then GrT.DrawLine(Pen_11, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 11).Value = 1 Then GrT.DrawLine(Pen_11, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 12
-						If cntPropulsion.dgvThrust2.Item(1, 12).Value = 1 Then GrT.DrawLine(Pen_12, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 12).Value = 1 Then GrT.DrawLine(Pen_12, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 13
-						If cntPropulsion.dgvThrust2.Item(1, 13).Value = 1 Then GrT.DrawLine(Pen_13, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 13).Value = 1 Then GrT.DrawLine(Pen_13, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 14
-						If cntPropulsion.dgvThrust2.Item(1, 14).Value = 1 Then GrT.DrawLine(Pen_14, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 14).Value = 1 Then GrT.DrawLine(Pen_14, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 15
-						If cntPropulsion.dgvThrust2.Item(1, 15).Value = 1 Then GrT.DrawLine(Pen_15, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 15).Value = 1 Then GrT.DrawLine(Pen_15, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 16
-						If cntPropulsion.dgvThrust2.Item(1, 16).Value = 1 Then GrT.DrawLine(Pen_16, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 16).Value = 1 Then GrT.DrawLine(Pen_16, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 17
-						If cntPropulsion.dgvThrust2.Item(1, 17).Value = 1 Then GrT.DrawLine(Pen_17, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 17).Value = 1 Then GrT.DrawLine(Pen_17, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 18
-						If cntPropulsion.dgvThrust2.Item(1, 18).Value = 1 Then GrT.DrawLine(Pen_18, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 18).Value = 1 Then GrT.DrawLine(Pen_18, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 19
-						If cntPropulsion.dgvThrust2.Item(1, 19).Value = 1 Then GrT.DrawLine(Pen_19, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 19).Value = 1 Then GrT.DrawLine(Pen_19, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 20
-						If cntPropulsion.dgvThrust2.Item(1, 20).Value = 1 Then GrT.DrawLine(Pen_20, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 20).Value = 1 Then GrT.DrawLine(Pen_20, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 21
-						If cntPropulsion.dgvThrust2.Item(1, 21).Value = 1 Then GrT.DrawLine(Pen_21, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 21).Value = 1 Then GrT.DrawLine(Pen_21, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 22
-						If cntPropulsion.dgvThrust2.Item(1, 22).Value = 1 Then GrT.DrawLine(Pen_22, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 22).Value = 1 Then GrT.DrawLine(Pen_22, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 23
-						If cntPropulsion.dgvThrust2.Item(1, 23).Value = 1 Then GrT.DrawLine(Pen_23, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 23).Value = 1 Then GrT.DrawLine(Pen_23, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 24
-						If cntPropulsion.dgvThrust2.Item(1, 24).Value = 1 Then GrT.DrawLine(Pen_24, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 24).Value = 1 Then GrT.DrawLine(Pen_24, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 					Case 25
-						If cntPropulsion.dgvThrust2.Item(1, 25).Value = 1 Then GrT.DrawLine(Pen_25, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
+						If Dgv.Item(1, 25).Value = 1 Then GrT.DrawLine(Pen_25, ChC_XStart, ChLY, ChC_XEnd, ChLYend)
 				End Select
 			Next Th
 		Next w
@@ -468,7 +477,7 @@ Partial Public Class fclsMain
 		TXOff = FStX - FntV.Size * L / 2
 		GrT.DrawString(StrNum, FntV, Brushes.Black, TXOff, GridDist - 50)
 
-		AlStr = "Thrust Mil Power"
+		AlStr = Title
 		L = AlStr.Length
 		' A fixed 80 px offset is used here instead of the text length, so changing this title
 		' does not recentre it.
@@ -586,12 +595,12 @@ Partial Public Class fclsMain
 
 		' The chart is put on the panel before the save, so it stays shown even if the save
 		' throws.
-		cntPropulsion.picMil.BackgroundImage = BmpT
+		Pic.BackgroundImage = BmpT
 
 		If SavePic Then
 			' The file is written under ProgramPath with the title as its name. Characters not
 			' allowed in file names make Save throw.
-			Dim FL As String = ProgramPath & "\" & StrNum & "_Thrust1_Mil.jpg"
+			Dim FL As String = ProgramPath & "\" & StrNum & FileEnd
 			BmpT.Save(FL, Imaging.ImageFormat.Jpeg)
 		End If
 	End Sub

@@ -4,20 +4,26 @@ Partial Public Class fclsMain
 #Region "Save Small Files"
 
     Private Sub ExportRoll()
+        ExportText(CreateRollData(), "Roll")
+    End Sub
+
+    ''' <summary>
+    ''' Writes ExportString to ProgramPath\&lt;title&gt;_&lt;Name&gt;.txt and reports either the saved
+    ''' path or the exception message.
+    ''' </summary>
+    Private Sub ExportText(ByVal ExportString As String, ByVal Name As String)
         Dim FileWriter As System.IO.StreamWriter
-        Dim ExportString As String = ""
-        ExportString = CreateRollData()
 
         Try
 
             ' The file name comes from the title box and is written to ProgramPath.
             ' File.CreateText replaces any file of the same name.
-            FileWriter = System.IO.File.CreateText(ProgramPath & "\" & txtTitle.Text & "_Roll.txt")
+            FileWriter = System.IO.File.CreateText(ProgramPath & "\" & txtTitle.Text & "_" & Name & ".txt")
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
             FileWriter.Close()
-            MessageBox.Show("Roll data saved to: " & ProgramPath & "\" & txtTitle.Text & "_Roll.txt")
+            MessageBox.Show(Name & " data saved to: " & ProgramPath & "\" & txtTitle.Text & "_" & Name & ".txt")
         Catch e As Exception
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
