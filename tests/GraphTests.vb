@@ -18,7 +18,7 @@ Public Class GraphTests
         TestApp.Run(Sub()
                         Dim f = TestApp.Main
                         Dim keep = f.ProgramPath
-                        Dim dir = TestApp.TempDir()
+                        Dim dir = OpenSaveTests.CopySamples()
                         For Each s In Directory.GetFiles(TestApp.SampleDir())
                             File.WriteAllBytes(Path.Combine(dir, Path.GetFileName(s)), File.ReadAllBytes(s))
                         Next

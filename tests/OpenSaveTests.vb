@@ -7,11 +7,11 @@ Imports System.Reflection
 ''' </summary>
 Public Class OpenSaveTests
 
-    ''' <summary>Copies sample.dat and sample_afm.dat (writable) into a fresh folder and returns it.</summary>
+    ''' <summary>Copies the sample aircraft, sample.dat and sample_afm.dat (writable), into a fresh folder and returns it.</summary>
     Friend Shared Function CopySamples() As String
         Dim dir = TestApp.TempDir()
         For Each name In {"sample.dat", "sample_afm.dat"}
-            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.SampleDir(), name)))
+            File.WriteAllBytes(Path.Combine(dir, name), File.ReadAllBytes(Path.Combine(TestApp.AircraftDir(), name)))
         Next
         Return dir
     End Function

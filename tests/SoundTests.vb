@@ -3,7 +3,7 @@ Imports Un4seen.Bass
 ''' <summary>The four sound tabs: lists, reading and writing the sound sections, previews.</summary>
 Public Class SoundTests
 
-    Private Shared ReadOnly Sample As String = Path.Combine(TestApp.SampleDir(), "sample.dat")
+    Private Shared ReadOnly Sample As String = Path.Combine(TestApp.AircraftDir(), "sample.dat")
 
     ''' <summary>Writes a silent 8 kHz mono 8-bit WAV file of the given length into dir.</summary>
     Private Shared Function WriteWav(dir As String, name As String, seconds As Double) As String

@@ -85,9 +85,14 @@ Public Module TestApp
         End Try
     End Function
 
-    ''' <summary>The sample aircraft and table files (tests/samples).</summary>
+    ''' <summary>The sample table files (tests/samples).</summary>
     Public Function SampleDir() As String
         Return Path.Combine(SourceDir(), "samples")
+    End Function
+
+    ''' <summary>The stand-in installation's aircraft folder, with sample.dat and sample_afm.dat.</summary>
+    Public Function AircraftDir() As String
+        Return Path.Combine(SourceDir(), "..", "stubs", "falcon", "Data", "Sim", "ACDATA")
     End Function
 
     Private Function SourceDir(<Runtime.CompilerServices.CallerFilePath> Optional here As String = "") As String
