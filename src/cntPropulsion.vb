@@ -432,10 +432,12 @@ Public Class cntPropulsion
             Next
         Next
 
-        ' Refilling resets every AB row's Graph flag to 1.
+        ' Refilling resets every AB row's Graph flag to 1. Loading is set while it refills, as the
+        ' other refills do, and then set back to what it was.
+        Dim blnLoading As Boolean = fclsMain.Loading
         fclsMain.Loading = True
         FillThrust3()
-        fclsMain.Loading = False
+        fclsMain.Loading = blnLoading
 
         ' While loading, the AB grid is refilled but the graph is not redrawn.
         If fclsMain.Loading Then Exit Sub
