@@ -55,6 +55,7 @@ Partial Public Class cntAircraft
             lblWingTipLocationYVal.Text = Format(fclsWingTipLoc.LocY, "#0.00")
             lblWingTipLocationZVal.Text = Format(fclsWingTipLoc.LocZ, "#0.00")
         End If
+        fclsWingTipLoc.Dispose()
     End Sub
 
     Private Sub btnPilotEyeLocChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPilotEyeLocChange.Click
@@ -71,6 +72,7 @@ Partial Public Class cntAircraft
             lblPilotEyePosYVal.Text = Format(fclsPilotEyeLoc.LocY, "#0.00")
             lblPilotEyePosZVal.Text = Format(fclsPilotEyeLoc.LocZ, "#0.00")
         End If
+        fclsPilotEyeLoc.Dispose()
     End Sub
 
     Private Sub btnView3D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView3D.Click
@@ -80,6 +82,7 @@ Partial Public Class cntAircraft
 
         ' A current row in dgvAcUsing is required here; CurrentRow is Nothing when no row is
         ' selected.
+        If dgvAcUsing.CurrentRow Is Nothing Then Exit Sub
         currentMouseOverRow = dgvAcUsing.CurrentRow.Index
         ' Moves the current cell to column 0 of the same row, so the value read next comes from
         ' the first column whichever cell the user clicked.
