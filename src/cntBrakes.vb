@@ -141,6 +141,7 @@ Public Class cntBrakes
             lblHookVal_Y.Text = Format(frmLocation.LocY, "#0.00")
             lblHookVal_Z.Text = Format(frmLocation.LocZ, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
