@@ -57,6 +57,7 @@ Public Class cntFlaps
     Private Sub numTefStages_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numTefStages.ValueChanged
         ' The label is set before Flapsettings because Flapsettings reads the stage count from it.
         lblTefStagesVal.Text = numTefStages.Value
+        FullFlapSpeed()
         Flapsettings()
     End Sub
 
@@ -176,10 +177,10 @@ Public Class cntFlaps
         'calculate the full flap speed
         '  Full Flap Speed = Max Vcas-((Flap range/Nr Stages)*(Nr Stages+1))
         If numTefStages.Value = 0 Then Exit Sub
-        ' Assigning the Decimal quotient to an Integer rounds it, so 130 over 3 stages gives 43
-        ' and the full flap speed is 370 - 43 * 4 = 198.
-        Dim iStageRange As Integer = numFlapVcasRange.Value / numTefStages.Value
-        lblFullFlapSpeedVal.Text = numMaxFlapVcas.Value - (iStageRange * (numTefStages.Value + 1))
+        ' The stage range keeps its fraction and only the result is rounded, as in the grid rows,
+        ' so 130 over 3 stages gives 370 - 173.33 = 196.67, shown as 197.
+        Dim iStageRange As Decimal = numFlapVcasRange.Value / numTefStages.Value
+        lblFullFlapSpeedVal.Text = Math.Round(numMaxFlapVcas.Value - (iStageRange * (numTefStages.Value + 1)))
     End Sub
     Private Sub Flapsettings()
         Dim i As Integer
