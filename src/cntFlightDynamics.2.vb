@@ -282,7 +282,7 @@ Partial Public Class cntFlightDynamics
     ''' holds text that is not a number, for example an empty caption.
     ''' </summary>
     Private Sub btnHingeLocChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHingeLocChange.Click
-        Dim frmLoc As New fclsLocation
+        Using frmLoc As New fclsLocation
         With frmLoc
             .ScreenLabel = "Wing Hinge"
             .LocX = CSng(Me.lblSwingWingHingeXVal.Text)
@@ -299,6 +299,7 @@ Partial Public Class cntFlightDynamics
                 Me.lblSwingWingHingeZVal.Text = CStr(.LocZ)
             End If
         End With
+        End Using
 
     End Sub
 
