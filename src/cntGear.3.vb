@@ -27,6 +27,7 @@ Partial Public Class cntGear
             lblGear1LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear1RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -46,6 +47,7 @@ Partial Public Class cntGear
             lblGear2LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear2RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -65,6 +67,7 @@ Partial Public Class cntGear
             lblGear3LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear3RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -84,6 +87,7 @@ Partial Public Class cntGear
             lblGear4LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear4RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -103,6 +107,7 @@ Partial Public Class cntGear
             lblGear5LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear5RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -122,6 +127,7 @@ Partial Public Class cntGear
             lblGear6LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear6RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -141,6 +147,7 @@ Partial Public Class cntGear
             lblGear7LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear7RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
@@ -160,6 +167,7 @@ Partial Public Class cntGear
             lblGear8LocationZVal.Text = Format(frmLocation.LocZ, "#0.00")
             lblGear8RngVal.Text = Format(frmLocation.Rng, "#0.00")
         End If
+        frmLocation.Dispose()
     End Sub
 
     ''' <summary>
