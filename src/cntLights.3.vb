@@ -94,6 +94,7 @@ Partial Public Class cntLights
             Color1_G = mColor.G
             Color1_B = mColor.B
         End If
+        mColor.Dispose()
 
         ' Built from the fields, not from the dialog, so OK and Cancel share one path.
         Dim ColorText As String = fclsMain.LightColorString(Color1_R, Color1_G, Color1_B)
@@ -131,6 +132,7 @@ Partial Public Class cntLights
             Color2_G = mColor.G
             Color2_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color2_R, Color2_G, Color2_B)
@@ -165,6 +167,7 @@ Partial Public Class cntLights
             Color3_G = mColor.G
             Color3_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color3_R, Color3_G, Color3_B)
@@ -199,6 +202,7 @@ Partial Public Class cntLights
             Color4_G = mColor.G
             Color4_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color4_R, Color4_G, Color4_B)
@@ -233,6 +237,7 @@ Partial Public Class cntLights
             Color5_G = mColor.G
             Color5_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color5_R, Color5_G, Color5_B)
@@ -267,6 +272,7 @@ Partial Public Class cntLights
             Color6_G = mColor.G
             Color6_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color6_R, Color6_G, Color6_B)
@@ -301,6 +307,7 @@ Partial Public Class cntLights
             Color7_G = mColor.G
             Color7_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color7_R, Color7_G, Color7_B)
@@ -335,6 +342,7 @@ Partial Public Class cntLights
             Color8_G = mColor.G
             Color8_B = mColor.B
         End If
+        mColor.Dispose()
 
         Dim ColorText As String = fclsMain.LightColorString(Color8_R, Color8_G, Color8_B)
 
@@ -368,6 +376,7 @@ Partial Public Class cntLights
             Color9_G = mColor.G
             Color9_B = mColor.B
         End If
+        mColor.Dispose()
 
         Dim ColorText As String = fclsMain.LightColorString(Color9_R, Color9_G, Color9_B)
 
@@ -400,6 +409,7 @@ Partial Public Class cntLights
             Color10_G = mColor.G
             Color10_B = mColor.B
         End If
+        mColor.Dispose()
 
 
         Dim ColorText As String = fclsMain.LightColorString(Color10_R, Color10_G, Color10_B)
@@ -433,6 +443,7 @@ Partial Public Class cntLights
             Color11_G = mColor.G
             Color11_B = mColor.B
         End If
+        mColor.Dispose()
 
         Dim ColorText As String = fclsMain.LightColorString(Color11_R, Color11_G, Color11_B)
 
@@ -465,6 +476,7 @@ Partial Public Class cntLights
             Color12_G = mColor.G
             Color12_B = mColor.B
         End If
+        mColor.Dispose()
 
         Dim ColorText As String = fclsMain.LightColorString(Color12_R, Color12_G, Color12_B)
 
@@ -497,6 +509,7 @@ Partial Public Class cntLights
             lblLight1PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight1PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
 
 
     End Sub
@@ -516,6 +529,7 @@ Partial Public Class cntLights
             lblLight2PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight2PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -533,6 +547,7 @@ Partial Public Class cntLights
             lblLight3PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight3PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -550,6 +565,7 @@ Partial Public Class cntLights
             lblLight4PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight4PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -567,6 +583,7 @@ Partial Public Class cntLights
             lblLight5PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight5PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -584,6 +601,7 @@ Partial Public Class cntLights
             lblLight6PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight6PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -601,6 +619,7 @@ Partial Public Class cntLights
             lblLight7PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight7PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -618,6 +637,7 @@ Partial Public Class cntLights
             lblLight8PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight8PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -635,6 +655,7 @@ Partial Public Class cntLights
             lblLight9PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight9PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -652,6 +673,7 @@ Partial Public Class cntLights
             lblLight10PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight10PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -669,6 +691,7 @@ Partial Public Class cntLights
             lblLight11PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight11PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -686,6 +709,7 @@ Partial Public Class cntLights
             lblLight12PositionVal_Y.Text = Format(mLoc.LocY, "#0.00")
             lblLight12PositionVal_Z.Text = Format(mLoc.LocZ, "#0.00")
         End If
+        mLoc.Dispose()
     End Sub
 #End Region
 
