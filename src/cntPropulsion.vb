@@ -20,13 +20,14 @@ Public Class cntPropulsion
 
         ' The suggested file is the title plus "_Thrust.txt" in the program folder; a title of F16
         ' gives ProgramPath\F16_Thrust.txt.
-        strFileName = fclsMain.ProgramPath & "\" & fclsMain.txtTitle.Text & "_Thrust.txt"
+        strFileName = fclsMain.ProgramPath & "\" & String.Join("_", fclsMain.txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Thrust.txt"
         ofd.FileName = strFileName
 
         ' Cancelling the dialog imports nothing.
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
             fclsMain.ImportThrust(ofd.FileName)
         End If
+        ofd.Dispose()
     End Sub
 
     Private Sub btnSavePicIdle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePicIdle.Click
@@ -60,6 +61,18 @@ Public Class cntPropulsion
         fclsMain.DrawThrustIdle(False)
         fclsMain.DrawThrustMil(False)
         fclsMain.DrawThrustAb(False)
+        If fclsMain.objGraphThr1.Visible Then
+            fclsMain.objGraphThr1.BackgroundImage = picIdle.BackgroundImage
+            fclsMain.objGraphThr1.Refresh()
+        End If
+        If fclsMain.objGraphThr2.Visible Then
+            fclsMain.objGraphThr2.BackgroundImage = picMil.BackgroundImage
+            fclsMain.objGraphThr2.Refresh()
+        End If
+        If fclsMain.objGraphThr3.Visible Then
+            fclsMain.objGraphThr3.BackgroundImage = picAb.BackgroundImage
+            fclsMain.objGraphThr3.Refresh()
+        End If
 
     End Sub
     Private Sub picIdle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picIdle.Click
@@ -107,7 +120,7 @@ Public Class cntPropulsion
 
                 ' Column 1 is the Graph column. A click flips it between 1 and 0, and any value
                 ' other than 1 becomes 1.
-                If bpAlpha = 1 Then
+                If bpAlpha = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvThrust1.CurrentCell = dgvThrust1.Item(1, bpAlt)
                     mach = dgvThrust1.CurrentCell.Value
                     If mach = 1 Then 'toggle checkbox
@@ -144,7 +157,7 @@ Public Class cntPropulsion
                 bpAlpha = dgvThrust2.CurrentCell.ColumnIndex
                 bpAlt = dgvThrust2.CurrentCell.RowIndex
 
-                If bpAlpha = 1 Then
+                If bpAlpha = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvThrust2.CurrentCell = dgvThrust2.Item(1, bpAlt)
                     mach = dgvThrust2.CurrentCell.Value
                     If mach = 1 Then 'toggle checkbox
@@ -181,7 +194,7 @@ Public Class cntPropulsion
                 bpAt = dgvThrust3.CurrentCell.ColumnIndex
                 bpAlt = dgvThrust3.CurrentCell.RowIndex
 
-                If bpAt = 1 Then
+                If bpAt = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvThrust3.CurrentCell = dgvThrust3.Item(1, bpAlt)
                     mach = dgvThrust3.CurrentCell.Value
                     If mach = 1 Then 'toggle checkbox
