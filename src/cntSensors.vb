@@ -273,6 +273,7 @@ Partial Public Class cntSensors
             lblTGP_PodPosValY.Text = Format(lfrmLocation.LocY, "#0.00")
             lblTGP_PodPosValZ.Text = Format(lfrmLocation.LocZ, "#0.00")
         End If
+        lfrmLocation.Dispose()
 
     End Sub
 
@@ -293,6 +294,7 @@ Partial Public Class cntSensors
             lblHTS_PodPosValY.Text = Format(lfrmLocation.LocY, "#0.00")
             lblHTS_PodPosValZ.Text = Format(lfrmLocation.LocZ, "#0.00")
         End If
+        lfrmLocation.Dispose()
 
     End Sub
 
@@ -313,6 +315,7 @@ Partial Public Class cntSensors
             lblLantirnCameraValY.Text = Format(lfrmLocation.LocY, "#0.00")
             lblLantirnCameraValZ.Text = Format(lfrmLocation.LocZ, "#0.00")
         End If
+        lfrmLocation.Dispose()
 
     End Sub
 
