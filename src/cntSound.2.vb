@@ -201,8 +201,59 @@ Partial Public Class cntSound
             cboSndJFSendInt.Sorted = True
         Else
             ' Without a table the choices are plain sound numbers. 0 To 400 is inclusive, giving
-            ' 401 boxed Integer items per list, for example index 37 holds 37, while Sorted is
-            ' left False.
+            ' 401 boxed Integer items per list, for example index 37 holds 37, so Sorted is
+            ' set False first.
+            cboSndSpdBrakeStart.Sorted = False
+            cboSndSpdBrakeLoop.Sorted = False
+            cboSndSpdBrakeEnd.Sorted = False
+            cboSndSpdBrakeWind.Sorted = False
+            cboSndOverSpeed1.Sorted = False
+            cboSndOverSpeed2.Sorted = False
+            cboSndGunStart.Sorted = False
+            cboSndGunLoop.Sorted = False
+            cboSndGunEnd.Sorted = False
+            cboSndBBPullup.Sorted = False
+            cboSndBBBingo.Sorted = False
+            cboSndBBWarning.Sorted = False
+            cboSndBBCaution.Sorted = False
+            cboSndBBBeeps.Sorted = False
+            cboSndBBChaffFlareLow.Sorted = False
+            cboSndBBFlare.Sorted = False
+            cboSndBBChaffFlare.Sorted = False
+            cboSndBBChaffFlareOut.Sorted = False
+            cboSndBBAltitude.Sorted = False
+            cboSndBBLock.Sorted = False
+            cboSndTouchDown.Sorted = False
+            cboSndWheelBrakes.Sorted = False
+            cboSndDragChute.Sorted = False
+            cboSndLowSpeed.Sorted = False
+            cboSndFlapStart.Sorted = False
+            cboSndFlapLoop.Sorted = False
+            cboSndFlapEnd.Sorted = False
+            cboSndHookStart.Sorted = False
+            cboSndHookLoop.Sorted = False
+            cboSndHookEnd.Sorted = False
+            cboSndGearCloseStart.Sorted = False
+            cboSndGearCloseEnd.Sorted = False
+            cboSndGearOpenStart.Sorted = False
+            cboSndGearOpenEnd.Sorted = False
+            cboSndGearLoop.Sorted = False
+            cboSndCanopyOpenStart.Sorted = False
+            cboSndCanopyOpenLoop.Sorted = False
+            cboSndCanopyOpenEnd.Sorted = False
+            cboSndCanopyCloseStart.Sorted = False
+            cboSndCanopyCloseLoop.Sorted = False
+            cboSndCanopyCloseEnd.Sorted = False
+            cboSndWind.Sorted = False
+            cboSndEject.Sorted = False
+            cboSndBattery.Sorted = False
+            cboSndRadioBuzz.Sorted = False
+            cboSndJFSStart.Sorted = False
+            cboSndJFSLoop.Sorted = False
+            cboSndJFSEnd.Sorted = False
+            cboSndJFSStartInt.Sorted = False
+            cboSndJFSLoopInt.Sorted = False
+            cboSndJFSendInt.Sorted = False
             For y = 0 To 400
                 cboSndSpdBrakeStart.Items.Add(y)
                 cboSndSpdBrakeLoop.Items.Add(y)
