@@ -31,6 +31,7 @@ Partial Public Class cntSpotLight
             Color1_G = clr.G
             Color1_B = clr.B
         End If
+        clr.Dispose()
 
         ' Runs after both OK and Cancel, so on Cancel it works from the unchanged Color1 values.
         SetSpotColor1()
@@ -59,6 +60,7 @@ Partial Public Class cntSpotLight
             Color2_G = clr.G
             Color2_B = clr.B
         End If
+        clr.Dispose()
 
         ' Runs after both OK and Cancel.
         SetSpotColor2()
@@ -88,6 +90,7 @@ Partial Public Class cntSpotLight
             Color3_G = clr.G
             Color3_B = clr.B
         End If
+        clr.Dispose()
 
         ' Runs after both OK and Cancel.
         SetSpotColor3()
@@ -117,6 +120,7 @@ Partial Public Class cntSpotLight
             Color4_G = clr.G
             Color4_B = clr.B
         End If
+        clr.Dispose()
 
         ' Runs after both OK and Cancel.
         SetSpotColor4()
@@ -146,6 +150,7 @@ Partial Public Class cntSpotLight
             lblSpotLight1PositionVal_Y.Text = Format(clr.LocY, "#0.00")
             lblSpotLight1PositionVal_Z.Text = Format(clr.LocZ, "#0.00")
         End If
+        clr.Dispose()
 
     End Sub
 
@@ -166,6 +171,7 @@ Partial Public Class cntSpotLight
             lblSpotLight2PositionVal_Y.Text = Format(clr.LocY, "#0.00")
             lblSpotLight2PositionVal_Z.Text = Format(clr.LocZ, "#0.00")
         End If
+        clr.Dispose()
 
     End Sub
 
@@ -186,6 +192,7 @@ Partial Public Class cntSpotLight
             lblSpotLight3PositionVal_Y.Text = Format(clr.LocY, "#0.00")
             lblSpotLight3PositionVal_Z.Text = Format(clr.LocZ, "#0.00")
         End If
+        clr.Dispose()
 
     End Sub
 
