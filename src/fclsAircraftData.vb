@@ -142,6 +142,12 @@ Public Class fclsAircraftData
     End Function
 
 
+    Private Function IsIndex(text As String) As Boolean
+        If Not IsNumeric(text) Then Return False
+        Dim v As Double = Math.Round(CDbl(text))
+        Return v >= Integer.MinValue AndAlso v <= Integer.MaxValue
+    End Function
+
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
@@ -154,9 +160,9 @@ Public Class fclsAircraftData
 
         If btnSind1.Text = "IRST" Then
             ' IsNumeric also accepts decimals and large values. CInt rounds decimals to the
-            ' nearest even integer, so 2.5 becomes 2, and throws OverflowException beyond the
-            ' Integer range.
-            If IsNumeric(txtSind1.Text) = True Then
+            ' nearest even integer, so 2.5 becomes 2; values outside the Integer range after
+            ' rounding are treated like non-numeric text.
+            If IsIndex(txtSind1.Text) Then
                 fclsMain.SelIR = CInt(txtSind1.Text)
             Else
                 txtSind1.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(0)
@@ -168,8 +174,9 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind1.Text = "Radar" Then
-            If IsNumeric(txtSind1.Text) = True Then
+            If IsIndex(txtSind1.Text) Then
                 ' The radar editor reads its record from fclsMain.SelRad.
                 fclsMain.SelRad = CInt(txtSind1.Text)
             Else
@@ -180,9 +187,10 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind1.Text = "VSD" Then
             ' VSD and RWR only store the index in SelIR; no editor is opened for them.
-            If IsNumeric(txtSind1.Text) = True Then
+            If IsIndex(txtSind1.Text) Then
                 fclsMain.SelIR = CInt(txtSind1.Text)
             Else
                 txtSind1.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(0)
@@ -190,7 +198,7 @@ Public Class fclsAircraftData
             End If
 
         ElseIf btnSind1.Text = "RWR" Then
-            If IsNumeric(txtSind1.Text) = True Then
+            If IsIndex(txtSind1.Text) Then
                 fclsMain.SelIR = CInt(txtSind1.Text)
             Else
                 txtSind1.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(0)
@@ -202,7 +210,7 @@ Public Class fclsAircraftData
 
     Private Sub btnSind2_Click(sender As Object, e As EventArgs) Handles btnSind2.Click
         If btnSind2.Text = "IRST" Then
-            If IsNumeric(txtSind2.Text) = True Then
+            If IsIndex(txtSind2.Text) Then
                 fclsMain.SelIR = CInt(txtSind2.Text)
             Else
                 txtSind2.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(1)
@@ -212,8 +220,9 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind2.Text = "Radar" Then
-            If IsNumeric(txtSind2.Text) = True Then
+            If IsIndex(txtSind2.Text) Then
                 fclsMain.SelRad = CInt(txtSind2.Text)
             Else
                 txtSind2.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(1)
@@ -223,15 +232,16 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind2.Text = "VSD" Then
-            If IsNumeric(txtSind2.Text) = True Then
+            If IsIndex(txtSind2.Text) Then
                 fclsMain.SelIR = CInt(txtSind2.Text)
             Else
                 txtSind2.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(1)
                 Exit Sub
             End If
         ElseIf btnSind2.Text = "RWR" Then
-            If IsNumeric(txtSind2.Text) = True Then
+            If IsIndex(txtSind2.Text) Then
                 fclsMain.SelIR = CInt(txtSind2.Text)
             Else
                 txtSind2.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(1)
@@ -243,7 +253,7 @@ Public Class fclsAircraftData
 
     Private Sub btnSind3_Click(sender As Object, e As EventArgs) Handles btnSind3.Click
         If btnSind3.Text = "IRST" Then
-            If IsNumeric(txtSind3.Text) = True Then
+            If IsIndex(txtSind3.Text) Then
                 fclsMain.SelIR = CInt(txtSind3.Text)
             Else
                 txtSind3.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(2)
@@ -253,8 +263,9 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind3.Text = "Radar" Then
-            If IsNumeric(txtSind3.Text) = True Then
+            If IsIndex(txtSind3.Text) Then
                 fclsMain.SelRad = CInt(txtSind3.Text)
             Else
                 txtSind3.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(2)
@@ -264,8 +275,9 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind3.Text = "VSD" Then
-            If IsNumeric(txtSind3.Text) = True Then
+            If IsIndex(txtSind3.Text) Then
                 fclsMain.SelIR = CInt(txtSind3.Text)
             Else
                 txtSind3.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(2)
@@ -273,7 +285,7 @@ Public Class fclsAircraftData
             End If
 
         ElseIf btnSind3.Text = "RWR" Then
-            If IsNumeric(txtSind3.Text) = True Then
+            If IsIndex(txtSind3.Text) Then
                 fclsMain.SelIR = CInt(txtSind3.Text)
             Else
                 txtSind3.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(2)
@@ -285,7 +297,7 @@ Public Class fclsAircraftData
 
     Private Sub btnSind4_Click(sender As Object, e As EventArgs) Handles btnSind4.Click
         If btnSind4.Text = "IRST" Then
-            If IsNumeric(txtSind4.Text) = True Then
+            If IsIndex(txtSind4.Text) Then
                 fclsMain.SelIR = CInt(txtSind4.Text)
             Else
                 txtSind4.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(3)
@@ -294,8 +306,9 @@ Public Class fclsAircraftData
             Dim fd As FlightModelManager.fclsIRData = New FlightModelManager.fclsIRData()  'neuen Dialog instanzieren
             fd.StartPosition = FormStartPosition.CenterParent
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind4.Text = "Radar" Then
-            If IsNumeric(txtSind4.Text) = True Then
+            If IsIndex(txtSind4.Text) Then
                 fclsMain.SelRad = CInt(txtSind4.Text)
             Else
 
@@ -306,15 +319,16 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind4.Text = "VSD" Then
-            If IsNumeric(txtSind4.Text) = True Then
+            If IsIndex(txtSind4.Text) Then
                 fclsMain.SelIR = CInt(txtSind4.Text)
             Else
                 txtSind4.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(3)
                 Exit Sub
             End If
         ElseIf btnSind4.Text = "RWR" Then
-            If IsNumeric(txtSind4.Text) = True Then
+            If IsIndex(txtSind4.Text) Then
                 fclsMain.SelIR = CInt(txtSind4.Text)
             Else
                 txtSind4.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(3)
@@ -326,7 +340,7 @@ Public Class fclsAircraftData
 
     Private Sub btnSind5_Click(sender As Object, e As EventArgs) Handles btnSind5.Click
         If btnSind5.Text = "IRST" Then
-            If IsNumeric(txtSind5.Text) = True Then
+            If IsIndex(txtSind5.Text) Then
                 fclsMain.SelIR = CInt(txtSind5.Text)
             Else
                 txtSind5.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(4)
@@ -336,8 +350,9 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind5.Text = "Radar" Then
-            If IsNumeric(txtSind5.Text) = True Then
+            If IsIndex(txtSind5.Text) Then
                 fclsMain.SelRad = CInt(txtSind5.Text)
             Else
 
@@ -348,8 +363,9 @@ Public Class fclsAircraftData
             fd.StartPosition = FormStartPosition.CenterParent
 
             fd.ShowDialog()
+            fd.Dispose()
         ElseIf btnSind5.Text = "VSD" Then
-            If IsNumeric(txtSind5.Text) = True Then
+            If IsIndex(txtSind5.Text) Then
                 fclsMain.SelIR = CInt(txtSind5.Text)
             Else
                 txtSind5.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(4)
@@ -357,7 +373,7 @@ Public Class fclsAircraftData
             End If
 
         ElseIf btnSind5.Text = "RWR" Then
-            If IsNumeric(txtSind5.Text) = True Then
+            If IsIndex(txtSind5.Text) Then
                 fclsMain.SelIR = CInt(txtSind5.Text)
             Else
                 txtSind5.Text = fclsMain.SimACDefEntries(fclsMain.SelAcft).sensorIdx(4)
