@@ -61,6 +61,7 @@ End Sub
             trbRange.Value = Rng * 100
         ElseIf strType = "rotation" Then
             Me.Text = "Rotation " + ScreenLabel
+            btnXs.Visible = False
             btnSmall.Visible = False
             btnMedium.Visible = False
             btnLarge.Visible = False
@@ -75,6 +76,7 @@ End Sub
             Me.Height = 420
         ElseIf strType = "lookat" Then
             Me.Text = "Look At " + ScreenLabel
+            btnXs.Visible = False
             btnSmall.Visible = False
             btnMedium.Visible = False
             btnLarge.Visible = False
