@@ -141,7 +141,7 @@ Partial Public Class fclsMain
                 MajorGridCounter = 0
             Else
                 If blnCLFineGrid = True Then
-                    Gr.DrawLine(BlackPens, X0Line, YGridLines(GridLineCounter), X0, YGridLines(GridLineCounter))
+                    Gr.DrawLine(GrayPens, X0Line, YGridLines(GridLineCounter), X0, YGridLines(GridLineCounter))
                 End If
             End If
             MajorGridCounter = MajorGridCounter + 1
@@ -162,27 +162,27 @@ Partial Public Class fclsMain
         Gr.DrawString("0.6", FontStyleMedium, Brushes.Black, XMajorGrid(6) - 5, Y0 + 5)
         Gr.DrawString("0.7", FontStyleMedium, Brushes.Black, XMajorGrid(7) - 5, Y0 + 5)
         Gr.DrawString("0.8", FontStyleMedium, Brushes.Black, XMajorGrid(8) - 5, Y0 + 5)
-        Gr.DrawString("1.0", FontStyleMedium, Brushes.Black, XMajorGrid(9) - 5, Y0 + 5)
-        Gr.DrawString("1.1", FontStyleMedium, Brushes.Black, XMajorGrid(10) - 5, Y0 + 5)
-        Gr.DrawString("1.2", FontStyleMedium, Brushes.Black, XMajorGrid(11) - 5, Y0 + 5)
-        Gr.DrawString("1.3", FontStyleMedium, Brushes.Black, XMajorGrid(12) - 5, Y0 + 5)
-        Gr.DrawString("1.4", FontStyleMedium, Brushes.Black, XMajorGrid(13) - 5, Y0 + 5)
-        Gr.DrawString("1.5", FontStyleMedium, Brushes.Black, XMajorGrid(14) - 5, Y0 + 5)
-        Gr.DrawString("1.6", FontStyleMedium, Brushes.Black, XMajorGrid(15) - 5, Y0 + 5)
-        Gr.DrawString("1.7", FontStyleMedium, Brushes.Black, XMajorGrid(16) - 5, Y0 + 5)
-        Gr.DrawString("1.8", FontStyleMedium, Brushes.Black, XMajorGrid(17) - 5, Y0 + 5)
-        Gr.DrawString("1.9", FontStyleMedium, Brushes.Black, XMajorGrid(18) - 5, Y0 + 5)
-        Gr.DrawString("2.0", FontStyleMedium, Brushes.Black, XMajorGrid(19) - 5, Y0 + 5)
-        Gr.DrawString("2.1", FontStyleMedium, Brushes.Black, XMajorGrid(20) - 5, Y0 + 5)
-        Gr.DrawString("2.2", FontStyleMedium, Brushes.Black, XMajorGrid(21) - 5, Y0 + 5)
-        Gr.DrawString("2.3", FontStyleMedium, Brushes.Black, XMajorGrid(22) - 5, Y0 + 5)
-        Gr.DrawString("2.4", FontStyleMedium, Brushes.Black, XMajorGrid(23) - 5, Y0 + 5)
-        Gr.DrawString("2.5", FontStyleMedium, Brushes.Black, XMajorGrid(24) - 5, Y0 + 5)
-        Gr.DrawString("2.6", FontStyleMedium, Brushes.Black, XMajorGrid(25) - 5, Y0 + 5)
-        Gr.DrawString("2.7", FontStyleMedium, Brushes.Black, XMajorGrid(26) - 5, Y0 + 5)
-        Gr.DrawString("2.8", FontStyleMedium, Brushes.Black, XMajorGrid(27) - 5, Y0 + 5)
-        Gr.DrawString("2.9", FontStyleMedium, Brushes.Black, XMajorGrid(28) - 5, Y0 + 5)
-        Gr.DrawString("3.0", FontStyleMedium, Brushes.Black, XMajorGrid(29) - 5, Y0 + 5)
+        Gr.DrawString("0.9", FontStyleMedium, Brushes.Black, XMajorGrid(9) - 5, Y0 + 5)
+        Gr.DrawString("1.0", FontStyleMedium, Brushes.Black, XMajorGrid(10) - 5, Y0 + 5)
+        Gr.DrawString("1.1", FontStyleMedium, Brushes.Black, XMajorGrid(11) - 5, Y0 + 5)
+        Gr.DrawString("1.2", FontStyleMedium, Brushes.Black, XMajorGrid(12) - 5, Y0 + 5)
+        Gr.DrawString("1.3", FontStyleMedium, Brushes.Black, XMajorGrid(13) - 5, Y0 + 5)
+        Gr.DrawString("1.4", FontStyleMedium, Brushes.Black, XMajorGrid(14) - 5, Y0 + 5)
+        Gr.DrawString("1.5", FontStyleMedium, Brushes.Black, XMajorGrid(15) - 5, Y0 + 5)
+        Gr.DrawString("1.6", FontStyleMedium, Brushes.Black, XMajorGrid(16) - 5, Y0 + 5)
+        Gr.DrawString("1.7", FontStyleMedium, Brushes.Black, XMajorGrid(17) - 5, Y0 + 5)
+        Gr.DrawString("1.8", FontStyleMedium, Brushes.Black, XMajorGrid(18) - 5, Y0 + 5)
+        Gr.DrawString("1.9", FontStyleMedium, Brushes.Black, XMajorGrid(19) - 5, Y0 + 5)
+        Gr.DrawString("2.0", FontStyleMedium, Brushes.Black, XMajorGrid(20) - 5, Y0 + 5)
+        Gr.DrawString("2.1", FontStyleMedium, Brushes.Black, XMajorGrid(21) - 5, Y0 + 5)
+        Gr.DrawString("2.2", FontStyleMedium, Brushes.Black, XMajorGrid(22) - 5, Y0 + 5)
+        Gr.DrawString("2.3", FontStyleMedium, Brushes.Black, XMajorGrid(23) - 5, Y0 + 5)
+        Gr.DrawString("2.4", FontStyleMedium, Brushes.Black, XMajorGrid(24) - 5, Y0 + 5)
+        Gr.DrawString("2.5", FontStyleMedium, Brushes.Black, XMajorGrid(25) - 5, Y0 + 5)
+        Gr.DrawString("2.6", FontStyleMedium, Brushes.Black, XMajorGrid(26) - 5, Y0 + 5)
+        Gr.DrawString("2.7", FontStyleMedium, Brushes.Black, XMajorGrid(27) - 5, Y0 + 5)
+        Gr.DrawString("2.8", FontStyleMedium, Brushes.Black, XMajorGrid(28) - 5, Y0 + 5)
+        Gr.DrawString("2.9", FontStyleMedium, Brushes.Black, XMajorGrid(29) - 5, Y0 + 5)
 
 
         ' The bottom edge carries -1.6, and each 30 px major step adds 0.2. Index 22 (y = 60) is
@@ -216,10 +216,10 @@ Partial Public Class fclsMain
         'loop to draw results
         Dim XScale, YScale As Double
 
-        ' The 690 px height spans CL -1.6 to 3.0, which is 150 px per unit. The 725 px width spans
-        ' CD 0 to 3, which is about 241.7 px per unit.
+        ' The 690 px height spans CL -1.6 to 3.0, which is 150 px per unit. Each 25 px major
+        ' step is 0.1 CD, so the 725 px width spans CD 0 to 2.9, which is 250 px per unit.
         YScale = 4.6 / (Y0 - Y0Line)
-        XScale = 3 / (X0 - X0Line)
+        XScale = 0.1 / (XMajorGrid(1) - XMajorGrid(0))
 
         ' The grid counters are reused as row index (Mach) and column index (alpha). Rows 0 to
         ' WingNrMach - 1 must exist in both tables.
@@ -238,7 +238,7 @@ Partial Public Class fclsMain
                 X1 = Cd
                 X2 = CdNext
                 ' Adding 1.6 maps CL = -1.6 onto the bottom axis. Lines from values outside -1.6
-                ' to 3.0, or CD above 3, run past the grid.
+                ' to 3.0, or CD above 2.9, run past the grid.
                 Y1 = Cl + 1.6 '>>>> offset to center plot
                 Y2 = ClNext + 1.6 '>>>> offset to center plot
 
@@ -433,15 +433,24 @@ Partial Public Class fclsMain
 
         Next i
 
+        Gr.Dispose()
+        FontStyleMediumReg.Dispose()
+        FontStyleMedium.Dispose()
+        FontStyleMediumBold.Dispose()
+        FontStyleLargeBold.Dispose()
+        FontStyleLargeBoldPrint.Dispose()
+
         'put image in picturebox and save image
+        Dim OldImage As Image = picClCd.BackgroundImage
         picClCd.BackgroundImage = bmp
+        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphClCd.BackgroundImage Then OldImage.Dispose()
 
         If SavePic = True Then
             Dim FileName As String
 
             ' The file name is the truncated label plus "_CLvsCD.jpg", placed directly in
             ' ProgramPath.
-            FileName = ProgramPath + "\" + FileNamePurged + "_CLvsCD.jpg"
+            FileName = ProgramPath + "\" + String.Join("_", FileNamePurged.Split(IO.Path.GetInvalidFileNameChars())) + "_CLvsCD.jpg"
             bmp.Save(FileName, Imaging.ImageFormat.Jpeg)
         End If
 
