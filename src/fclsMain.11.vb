@@ -114,7 +114,7 @@ Partial Public Class fclsMain
             Else
                 If blnCLFineGrid Then
                     'set a grey line
-                    gfx.DrawLine(BlackPens, CyMinAOARange, AOALoc(i), CxMaxAOARange, AOALoc(i))
+                    gfx.DrawLine(GrayPens, CyMinAOARange, AOALoc(i), CxMaxAOARange, AOALoc(i))
                 End If
             End If
             iSteps += 1
@@ -436,12 +436,21 @@ Partial Public Class fclsMain
 
         Next
 
+        gfx.Dispose()
+        fntCourier8.Dispose()
+        fntCourier10.Dispose()
+        fntCourier10B.Dispose()
+        fntCourier14.Dispose()
+        fntCourier14B.Dispose()
+
         ' The picture box shows this bitmap, and it is also what gets saved below.
+        Dim oldImage As Image = picCy.BackgroundImage
         picCy.BackgroundImage = bmp
+        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphCy.BackgroundImage Then oldImage.Dispose()
         If SavePic = True Then
             ' The file name comes from the cut title s, so two aircraft whose names match in their
             ' first 20 characters write to the same file.
-            Dim filename As String = ProgramPath & "\" & s & "_CYvsAOA" & ".jpg"
+            Dim filename As String = ProgramPath & "\" & String.Join("_", s.Split(IO.Path.GetInvalidFileNameChars())) & "_CYvsAOA" & ".jpg"
             bmp.Save(filename, Drawing.Imaging.ImageFormat.Jpeg)
         End If
 
