@@ -109,7 +109,7 @@ Partial Public Class fclsMain
                 ipt = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(BlackPens, zeroX, yPos(i), maxX, yPos(i))
+                    g.DrawLine(GrayPens, zeroX, yPos(i), maxX, yPos(i))
                 End If
             End If
             ipt = ipt + 1
@@ -409,10 +409,19 @@ Partial Public Class fclsMain
             End Select
         Next
 
+        g.Dispose()
+        ac.Dispose()
+        ah.Dispose()
+        ah2.Dispose()
+        aht.Dispose()
+        aht2.Dispose()
+
+        Dim oldImage As Image = picLift.BackgroundImage
         picLift.BackgroundImage = bmpLift
+        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphLift.BackgroundImage Then oldImage.Dispose()
         ' The file goes to ProgramPath and is named from the truncated aircraft text. Characters
-        ' not allowed in file names make Save throw.
-        If SavePic Then bmpLift.Save(ProgramPath & "\" & s & "_Lift.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        ' not allowed in file names are replaced with underscores.
+        If SavePic Then bmpLift.Save(ProgramPath & "\" & String.Join("_", s.Split(IO.Path.GetInvalidFileNameChars())) & "_Lift.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
     End Sub
 
 End Class
