@@ -146,7 +146,7 @@ Partial Public Class fclsMain
                 orig = 0
             Else
                 If blnCLFineGrid = True Then
-                    g.DrawLine(BlackPens, Xmin, RecTALGraph(j), Xmax, RecTALGraph(j))
+                    g.DrawLine(GrayPens, Xmin, RecTALGraph(j), Xmax, RecTALGraph(j))
                 End If
             End If
             orig = orig + 1
@@ -478,12 +478,20 @@ Partial Public Class fclsMain
             End Select
 
         Next
+        g.Dispose()
+        fntValues.Dispose()
+        fntAttitude.Dispose()
+        fntCLTitle.Dispose()
+        fntLegends.Dispose()
+        fntModelTitle.Dispose()
         ' The chart is shown in both modes. Saving only adds the file.
+        Dim oldImage As Image = picFlapCl.BackgroundImage
         picFlapCl.BackgroundImage = p
+        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFlapCL.BackgroundImage Then oldImage.Dispose()
         If SavePic = True Then
-            ' The shortened aircraft name becomes part of the path, so characters that are not
-            ' allowed in file names make Save fail.
-            FileN = (ProgramPath & "\" & FileN & "_Flap_CLvsAOA" & ".jpg")
+            ' The shortened aircraft name becomes part of the path, with "_" for characters that
+            ' are not allowed in file names.
+            FileN = (ProgramPath & "\" & String.Join("_", FileN.Split(IO.Path.GetInvalidFileNameChars())) & "_Flap_CLvsAOA" & ".jpg")
             p.Save(FileN, Imaging.ImageFormat.Jpeg)
         End If
     End Sub
