@@ -73,11 +73,11 @@ Partial Public Class fclsMain
         ' These three ranges must match the Y-label branch and the DataNormalMax branch below. A
         ' threshold changed in one place alone shifts the labels against the curves.
         If YMaxValue <= 1 Then
-            Pos_N_Ygrid = 46
+            Pos_N_Ygrid = 51
         ElseIf YMaxValue > 1 And YMaxValue <= 2 Then
-            Pos_N_Ygrid = 96
+            Pos_N_Ygrid = 101
         Else
-            Pos_N_Ygrid = 141
+            Pos_N_Ygrid = 146
         End If
         ' ReDim sets an upper bound, so each array is one element longer than the rows filled. The
         ' last element stays 0.
@@ -113,7 +113,7 @@ Partial Public Class fclsMain
         YMidDotFlapCd = YGridY(I - 1)
 
         ' The bound is 121 / 5 + 2 = 26.2, which becomes 26 and covers the 25 vertical majors.
-        ' With 141 rows the Y array gets a bound of 30, which covers the 28 majors and Y labels.
+        ' With 146 rows the Y array gets a bound of 31, which covers the 29 majors and Y labels.
         ReDim XGridFlapCd(Pos_N_Xgrid / 5 + 2)
         ReDim YGridFlapCd(Pos_N_Ygrid / 5 + 2)
 
@@ -158,7 +158,7 @@ Partial Public Class fclsMain
                 x = 0
             Else
                 If blnCLFineGrid = True Then
-                    graphFlapCd.DrawLine(BlackPens, XMaxFlapCd, YGridY(I), XScaleFlapCd, YGridY(I))
+                    graphFlapCd.DrawLine(GrayPens, XMaxFlapCd, YGridY(I), XScaleFlapCd, YGridY(I))
                 Else
                 End If
             End If
@@ -214,7 +214,8 @@ Partial Public Class fclsMain
                 .DrawString("0.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(5) - 5)
                 .DrawString("0.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(6) - 5)
                 .DrawString("0.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(7) - 5)
-                .DrawString("1.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(8) - 5)
+                .DrawString("0.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(8) - 5)
+                .DrawString("1.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(9) - 5)
             End With
         ElseIf YMaxValue > 1 And YMaxValue <= 2 Then
             With graphFlapCd
@@ -227,17 +228,18 @@ Partial Public Class fclsMain
                 .DrawString("0.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(5) - 5)
                 .DrawString("0.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(6) - 5)
                 .DrawString("0.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(7) - 5)
-                .DrawString("1.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(8) - 5)
-                .DrawString("1.1", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(9) - 5)
-                .DrawString("1.2", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(10) - 5)
-                .DrawString("1.3", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(11) - 5)
-                .DrawString("1.4", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(12) - 5)
-                .DrawString("1.5", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(13) - 5)
-                .DrawString("1.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(14) - 5)
-                .DrawString("1.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(15) - 5)
-                .DrawString("1.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(16) - 5)
-                .DrawString("1.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(17) - 5)
-                .DrawString("2.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(18) - 5)
+                .DrawString("0.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(8) - 5)
+                .DrawString("1.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(9) - 5)
+                .DrawString("1.1", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(10) - 5)
+                .DrawString("1.2", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(11) - 5)
+                .DrawString("1.3", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(12) - 5)
+                .DrawString("1.4", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(13) - 5)
+                .DrawString("1.5", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(14) - 5)
+                .DrawString("1.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(15) - 5)
+                .DrawString("1.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(16) - 5)
+                .DrawString("1.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(17) - 5)
+                .DrawString("1.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(18) - 5)
+                .DrawString("2.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(19) - 5)
             End With
         Else
             With graphFlapCd
@@ -250,32 +252,33 @@ Partial Public Class fclsMain
                 .DrawString("0.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(5) - 5)
                 .DrawString("0.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(6) - 5)
                 .DrawString("0.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(7) - 5)
-                .DrawString("1.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(8) - 5)
-                .DrawString("1.1", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(9) - 5)
-                .DrawString("1.2", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(10) - 5)
-                .DrawString("1.3", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(11) - 5)
-                .DrawString("1.4", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(12) - 5)
-                .DrawString("1.5", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(13) - 5)
-                .DrawString("1.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(14) - 5)
-                .DrawString("1.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(15) - 5)
-                .DrawString("1.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(16) - 5)
-                .DrawString("1.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(17) - 5)
-                .DrawString("2.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(18) - 5)
-                .DrawString("2.1", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(19) - 5)
-                .DrawString("2.2", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(20) - 5)
-                .DrawString("2.3", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(21) - 5)
-                .DrawString("2.4", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(22) - 5)
-                .DrawString("2.5", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(23) - 5)
-                .DrawString("2.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(24) - 5)
-                .DrawString("2.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(25) - 5)
-                .DrawString("2.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(26) - 5)
-                .DrawString("2.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(27) - 5)
+                .DrawString("0.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(8) - 5)
+                .DrawString("1.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(9) - 5)
+                .DrawString("1.1", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(10) - 5)
+                .DrawString("1.2", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(11) - 5)
+                .DrawString("1.3", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(12) - 5)
+                .DrawString("1.4", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(13) - 5)
+                .DrawString("1.5", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(14) - 5)
+                .DrawString("1.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(15) - 5)
+                .DrawString("1.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(16) - 5)
+                .DrawString("1.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(17) - 5)
+                .DrawString("1.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(18) - 5)
+                .DrawString("2.0", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(19) - 5)
+                .DrawString("2.1", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(20) - 5)
+                .DrawString("2.2", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(21) - 5)
+                .DrawString("2.3", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(22) - 5)
+                .DrawString("2.4", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(23) - 5)
+                .DrawString("2.5", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(24) - 5)
+                .DrawString("2.6", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(25) - 5)
+                .DrawString("2.7", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(26) - 5)
+                .DrawString("2.8", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(27) - 5)
+                .DrawString("2.9", legendFont, Brushes.Black, XMaxFlapCd - 25, YGridFlapCd(28) - 5)
             End With
 
         End If
 
-        ' Sets the CD per pixel. With 46 rows the plot is 750 - 435 = 315 px tall, so
-        ' DataNormalMax = 1 / 315 and a CD of 1.0 lands on the top row.
+        ' Sets the CD per pixel. With 51 rows the plot is 750 - 400 = 350 px tall, so
+        ' DataNormalMax = 1 / 350 and a CD of 1.0 lands on the top row.
         If YMaxValue <= 1 Then
             DataNormalMax = 1 / (YScaleFlapCd - YMidDotFlapCd)
         ElseIf YMaxValue > 1 And YMaxValue <= 2 Then
@@ -465,8 +468,8 @@ Partial Public Class fclsMain
         TempRevType = strDataRev.Length
         StartPU = ImageWidth - axisFont.Size * TempRevType / 2
         graphFlapCd.DrawString(strDataRev, axisFont, Brushes.Black, StartPU, YScaleFlapCd + 18)
-        ' Places the Y-axis label halfway up the plot. With 46 rows that is 750 - 20 - 315 / 2 =
-        ' 572 px.
+        ' Places the Y-axis label halfway up the plot. With 51 rows that is 750 - 20 - 350 / 2 =
+        ' 555 px.
         graphFlapCd.DrawString("CD", axisFont, Brushes.Black, XMaxFlapCd - 60, YScaleFlapCd - 20 - (YScaleFlapCd - YMidDotFlapCd) / 2)
 
         'Display Mach
@@ -575,7 +578,15 @@ Partial Public Class fclsMain
         Next k1
 
         'Call everything together
+        Dim oldImage As Image = picFlapCd.BackgroundImage
         picFlapCd.BackgroundImage = Bitmap
+        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFlapCd.BackgroundImage Then oldImage.Dispose()
+        graphFlapCd.Dispose()
+        labelFontPic.Dispose()
+        legendFont.Dispose()
+        titleFont.Dispose()
+        axisFont.Dispose()
+        axisFont2.Dispose()
 
 
         'If you want to save the picture
@@ -585,7 +596,7 @@ Partial Public Class fclsMain
         ' screen.
         If SavePic = True Then
 
-            strPicFile = ProgramPath & "\" & StringtoWriteOnPic & "_Flap_CDvsAOA.jpg"
+            strPicFile = ProgramPath & "\" & String.Join("_", StringtoWriteOnPic.Split(IO.Path.GetInvalidFileNameChars())) & "_Flap_CDvsAOA.jpg"
             Bitmap.Save(strPicFile, Imaging.ImageFormat.Jpeg)
 
         End If
