@@ -84,14 +84,14 @@ Partial Public Class fclsMain
         End If
 
         ' The same pattern holds for thrust: 101 lines give 20 majors for 20000, 151 give 30 for
-        ' 30000, and 301 give 60 for 60000. The 40000 and 50000 bands share 251 lines; their pixel
-        ' spacing differs through GridYHeight.
+        ' 30000, and 301 give 60 for 60000. The 40000 band uses 201 lines and the 50000 band 251;
+        ' their pixel spacing differs through GridYHeight.
         If ThrustMaxValue <= 20000 Then
             NrGridHor = 101
         ElseIf ThrustMaxValue > 20000 And ThrustMaxValue <= 30000 Then
             NrGridHor = 151
         ElseIf ThrustMaxValue > 30000 And ThrustMaxValue <= 40000 Then
-            NrGridHor = 251
+            NrGridHor = 201
         ElseIf ThrustMaxValue > 40000 And ThrustMaxValue <= 50000 Then
             NrGridHor = 251
         ElseIf ThrustMaxValue > 50000 Then
@@ -184,7 +184,7 @@ Partial Public Class fclsMain
                 counter = 0
             ElseIf blnThrFineGrid = True Then
                 If ThrustMaxValue < 40000 Then
-                    g.DrawLine(BlackPens, BorderSpace_Left, GridHor(j), BorderSpace_Right, GridHor(j))
+                    g.DrawLine(GrayPens, BorderSpace_Left, GridHor(j), BorderSpace_Right, GridHor(j))
 
                 End If
 
@@ -669,16 +669,25 @@ Partial Public Class fclsMain
 
         Next
 
+        g.Dispose()
+        PicFont.Dispose()
+        StrFont.Dispose()
+        AircraftFont.Dispose()
+        TitleFont.Dispose()
+        InfoFont.Dispose()
+
         ' Each call replaces the image shown in the panel.
+        Dim OldPic As Image = cntPropulsion.picAb.BackgroundImage
         cntPropulsion.picAb.BackgroundImage = ThrustPic
+        If OldPic IsNot Nothing AndAlso OldPic IsNot objGraphThr3.BackgroundImage Then OldPic.Dispose()
 
         If SavePic Then
 
             Dim FileName As String
 
-            ' The same aircraft name always maps to the same file name. A name holding characters
-            ' not allowed in a path makes the save throw.
-            FileName = ProgramPath & "\" & PlaneName & "_Thrust2_AB" & ".jpg" 'This is the name of the image to be stored
+            ' The same aircraft name always maps to the same file name. Characters not allowed in a
+            ' file name become "_".
+            FileName = ProgramPath & "\" & String.Join("_", PlaneName.Split(IO.Path.GetInvalidFileNameChars())) & "_Thrust2_AB" & ".jpg" 'This is the name of the image to be stored
             ThrustPic.Save(FileName, Imaging.ImageFormat.Jpeg)
 
         End If
