@@ -65,7 +65,15 @@ Partial Public Class fclsMain
 
         ' With no rows a blank white image is shown without axes, and the save request is ignored.
         If dgvFuelFlow1.Rows.Count = 0 Then
+            MyGraphics.Dispose()
+            Afont8.Dispose()
+            Afont10.Dispose()
+            Afont12.Dispose()
+            Afont16.Dispose()
+            Afont20.Dispose()
+            Dim blankOldImage As Image = picFF_Idle.BackgroundImage
             picFF_Idle.BackgroundImage = myBitMap
+            If blankOldImage IsNot Nothing AndAlso blankOldImage IsNot objGraphFF1.BackgroundImage Then blankOldImage.Dispose()
             Exit Sub
         End If
 
@@ -139,7 +147,7 @@ Partial Public Class fclsMain
                 k = k + 1
                 j = 0
             Else
-                If blnCLFineGrid = True Then MyGraphics.DrawLine(BlackPens, PicXmin, yArray(i), PicYmin, yArray(i))
+                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, PicXmin, yArray(i), PicYmin, yArray(i))
             End If
             j = j + 1
             i = i + 1
@@ -406,13 +414,22 @@ Partial Public Class fclsMain
             End Select
         Next i
 
+        MyGraphics.Dispose()
+        Afont8.Dispose()
+        Afont10.Dispose()
+        Afont12.Dispose()
+        Afont16.Dispose()
+        Afont20.Dispose()
+
         ' The bitmap is shown before saving, so a failed save still leaves the chart on screen.
+        Dim oldImage As Image = picFF_Idle.BackgroundImage
         picFF_Idle.BackgroundImage = myBitMap
+        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFF1.BackgroundImage Then oldImage.Dispose()
 
         If SavePic = True Then
             ' The file goes to ProgramPath under the first 20 characters of the aircraft name, so
             ' aircraft that share those characters write the same file.
-            Dim strFile = ProgramPath & "\" & stringForCharMeasurement & "_Idle_FFvsMach.jpg"
+            Dim strFile = ProgramPath & "\" & String.Join("_", stringForCharMeasurement.Split(IO.Path.GetInvalidFileNameChars())) & "_Idle_FFvsMach.jpg"
             myBitMap.Save(strFile, Imaging.ImageFormat.Jpeg)
         End If
 
