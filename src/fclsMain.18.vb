@@ -65,7 +65,8 @@ Partial Public Class fclsMain
         ' With no rows, the picture gets the blank white bitmap and nothing is saved, even when
         ' SavePic is True.
         If dgvFuelFlow2.Rows.Count = 0 Then
-            picFF_Mil.BackgroundImage = bmp
+            G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : Font10.Dispose() : Font14.Dispose()
+            SetFF_MilImage(bmp)
             Exit Sub
         End If
 
@@ -155,7 +156,7 @@ Partial Public Class fclsMain
                 Y_Grad = 0
             Else
                 If blnCLFineGrid = True Then
-                    G.DrawLine(BlackPens, Xa, YpixAlt(I), Xe, YpixAlt(I))
+                    G.DrawLine(GrayPens, Xa, YpixAlt(I), Xe, YpixAlt(I))
                 End If
             End If
             Y_Grad = Y_Grad + 1
@@ -527,15 +528,22 @@ Partial Public Class fclsMain
         Next
 
 
-        picFF_Mil.BackgroundImage = bmp
+        G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : Font10.Dispose() : Font14.Dispose()
+        SetFF_MilImage(bmp)
 
         If SavePic = True Then
             Dim Save As String
-            ' The file is written as ProgramPath\<name>_Mil_FFvsMach.jpg. A name containing
-            ' characters not allowed in file names makes Save throw.
-            Save = ProgramPath & "\" & Strings & "_Mil_FFvsMach.jpg"
+            ' The file is written as ProgramPath\<name>_Mil_FFvsMach.jpg, with "_" for characters
+            ' not allowed in file names.
+            Save = ProgramPath & "\" & String.Join("_", Strings.Split(IO.Path.GetInvalidFileNameChars())) & "_Mil_FFvsMach.jpg"
             bmp.Save(Save, Imaging.ImageFormat.Jpeg)
 
         End If
+    End Sub
+
+    Private Sub SetFF_MilImage(ByVal img As Image)
+        Dim old As Image = picFF_Mil.BackgroundImage
+        picFF_Mil.BackgroundImage = img
+        If old IsNot Nothing AndAlso old IsNot objGraphFF2.BackgroundImage Then old.Dispose()
     End Sub
 End Class
