@@ -79,7 +79,15 @@ Partial Public Class fclsMain
         If dgvFuelFlow3.Rows.Count = 0 Then
             ' An empty table shows a plain white image with no grid. The method returns before the
             ' save, so no file is written even when SavePic is True.
+            Dim blankOldImage As Image = picFF_AB.BackgroundImage
             picFF_AB.BackgroundImage = BSSketch
+            If blankOldImage IsNot Nothing AndAlso blankOldImage IsNot objGraphFF3.BackgroundImage Then blankOldImage.Dispose()
+            CLSketchGraph.Dispose()
+            readFont10.Dispose()
+            readFont12.Dispose()
+            readFont13b.Dispose()
+            readFont18.Dispose()
+            readFont18b.Dispose()
             Exit Sub
         End If
 
@@ -183,7 +191,7 @@ Partial Public Class fclsMain
             Else
                 If blnCLFineGrid Then
                     'Drawing grey grid
-                    CLSketchGraph.DrawLine(BlackPens, intStartX, aryZY1(intTickCtX), X2, aryZY1(intTickCtX))
+                    CLSketchGraph.DrawLine(GrayPens, intStartX, aryZY1(intTickCtX), X2, aryZY1(intTickCtX))
                 End If
             End If
             intCtX = intCtX + 1
@@ -563,7 +571,9 @@ Partial Public Class fclsMain
         Next intCtY
 
         ' This is set before the save so the screen shows the same image that is written.
+        Dim oldImage As Image = picFF_AB.BackgroundImage
         picFF_AB.BackgroundImage = BSSketch
+        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFF3.BackgroundImage Then oldImage.Dispose()
 
         'Saving picture
         '************
@@ -571,10 +581,17 @@ Partial Public Class fclsMain
             Dim savePath As String
             ' The file goes to ProgramPath\<name>_AB_FFvsMach.jpg, and a file of the same name is
             ' replaced.
-            savePath = ProgramPath & "\" & FMLabel & "_AB_FFvsMach.jpg"
+            savePath = ProgramPath & "\" & String.Join("_", FMLabel.Split(IO.Path.GetInvalidFileNameChars())) & "_AB_FFvsMach.jpg"
 
             BSSketch.Save(savePath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
+
+        CLSketchGraph.Dispose()
+        readFont10.Dispose()
+        readFont12.Dispose()
+        readFont13b.Dispose()
+        readFont18.Dispose()
+        readFont18b.Dispose()
 #End Region
     End Sub
 
