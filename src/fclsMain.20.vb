@@ -169,7 +169,7 @@ Partial Public Class fclsMain
                 i = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(BlackPens, xT, yTicks(k), xUp, yTicks(k))
+                    g.DrawLine(GrayPens, xT, yTicks(k), xUp, yTicks(k))
                 End If
             End If
             i = i + 1
@@ -490,12 +490,21 @@ Partial Public Class fclsMain
             End Select
         Next
 
+        g.Dispose()
+        Font.Dispose()
+        FontBig.Dispose()
+        FontBigBold.Dispose()
+        FontTL.Dispose()
+        FontTLBold.Dispose()
+
         ' The bitmap stays in use as the picture box background, so the same image is both shown
         ' and saved.
+        Dim OldPicture As Image = Me.picRoll.BackgroundImage
         Me.picRoll.BackgroundImage = Picture
+        If OldPicture IsNot Nothing AndAlso OldPicture IsNot objGraphRoll.BackgroundImage Then OldPicture.Dispose()
 
         If SavePic = True Then
-            _Path = Me.ProgramPath & "\" & Aircraft & "_RollvsAOA.jpg"
+            _Path = Me.ProgramPath & "\" & String.Join("_", Aircraft.Split(IO.Path.GetInvalidFileNameChars())) & "_RollvsAOA.jpg"
             Picture.Save(_Path, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
     End Sub
