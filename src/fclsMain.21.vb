@@ -155,7 +155,7 @@ Partial Public Class fclsMain
                 intsx = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(BlackPens, PicLeft, CoorY(cnt), PicRight, CoorY(cnt))
+                    g.DrawLine(GrayPens, PicLeft, CoorY(cnt), PicRight, CoorY(cnt))
                 End If
             End If
             intsx = intsx + 1
@@ -504,12 +504,21 @@ Partial Public Class fclsMain
 
         Next
 
+        g.Dispose()
+        Font4.Dispose()
+        Font7.Dispose()
+        Font8.Dispose()
+        Font9.Dispose()
+        Font10.Dispose()
+
         'Display Cl vs Alpha
+        Dim OldImage As Image = picAdvCl.BackgroundImage
         picAdvCl.BackgroundImage = bmp
+        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphCL.BackgroundImage Then OldImage.Dispose()
         ' The same bitmap shown on the form is written as "<name>_AFM_CLvsAOA.jpg" in ProgramPath.
         If SavePic = True Then
             Dim KL As String
-            KL = ProgramPath & "\" & AircraftName & "_AFM_CLvsAOA.jpg"
+            KL = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CLvsAOA.jpg"
             bmp.Save(KL, Imaging.ImageFormat.Jpeg)
         End If
 
