@@ -192,9 +192,7 @@ Partial Public Class fclsMain
                 CrCntr = CrCntr + 1
                 gridcounter = 0
             ElseIf blnCLFineGrid = True Then
-                ' Minor horizontal lines use BlackPens and minor vertical lines use GrayPens, and
-                ' both appear only when blnCLFineGrid is True.
-                G.DrawLine(BlackPens, GridXMin, ArrayY(counter), GridXMax, ArrayY(counter))
+                G.DrawLine(GrayPens, GridXMin, ArrayY(counter), GridXMax, ArrayY(counter))
             End If
             gridcounter = gridcounter + 1
             counter = counter + 1
@@ -548,13 +546,22 @@ Partial Public Class fclsMain
 
         Next msgCount
 
+        G.Dispose()
+        fntLegenda.Dispose()
+        tmpFont1.Dispose()
+        tmpFont.Dispose()
+        tmpFont2.Dispose()
+        tmpFont3.Dispose()
+
         ' The picture box keeps this bitmap as its background, and the same bitmap is the one
         ' saved below.
+        Dim OldImage As Image = picAdvCd.BackgroundImage
         picAdvCd.BackgroundImage = BitMapOutage
+        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphCd.BackgroundImage Then OldImage.Dispose()
 
         If SavePic = True Then
             ' The file goes into ProgramPath with the truncated aircraft name and a fixed suffix.
-            Percorso = ProgramPath & "\" & AcName & "_AFM_CDvsAOA.jpg"
+            Percorso = ProgramPath & "\" & String.Join("_", AcName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CDvsAOA.jpg"
             BitMapOutage.Save(Percorso, Imaging.ImageFormat.Jpeg)
         End If
 
