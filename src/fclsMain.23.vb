@@ -101,8 +101,7 @@ Partial Public Class fclsMain
                 CntYPos1 = CntYPos1 + 1
                 Mul = 0
             Else
-                ' Minor lines are drawn only when blnCLFineGrid is set. Here they use GrayPens,
-                ' while the CL loop uses BlackPens.
+                ' Minor lines are drawn only when blnCLFineGrid is set.
                 If blnCLFineGrid Then
                     SomeGraphics.DrawLine(GrayPens, XPos(CntCD), YPosUpper, XPos(CntCD), YPosLower)
                 End If
@@ -129,7 +128,7 @@ Partial Public Class fclsMain
                 Mul = 0
             Else
                 If blnCLFineGrid = True Then
-                    SomeGraphics.DrawLine(BlackPens, XPosLeftMin, YPos(CntCD), XPosRight, YPos(CntCD))
+                    SomeGraphics.DrawLine(GrayPens, XPosLeftMin, YPos(CntCD), XPosRight, YPos(CntCD))
                 End If
             End If
             Mul = Mul + 1
@@ -440,13 +439,21 @@ Partial Public Class fclsMain
                     SomeGraphics.DrawLine(Pen_25, x1, y1 + 2, x2, y2 + 2)
             End Select
         Next
+        SomeGraphics.Dispose()
+        Fontz2r.Dispose()
+        Fontz0.Dispose()
+        Fontz1.Dispose()
+        Fontz2.Dispose()
+        Fontz3.Dispose()
         ' The picture box is updated before the file is saved, so the chart still shows on screen
         ' if the save throws.
+        Dim OldImage As Image = picAdvClCd.BackgroundImage
         picAdvClCd.BackgroundImage = PicTemp
+        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphClCd.BackgroundImage Then OldImage.Dispose()
         If SavePic = True Then
             Dim FileName As String
             ' The file goes next to ProgramPath and is named after the shortened aircraft name.
-            FileName = ProgramPath & "\" & FilePoly & "_AFM_CLvsCD.jpg"
+            FileName = ProgramPath & "\" & String.Join("_", FilePoly.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CLvsCD.jpg"
             PicTemp.Save(FileName, ImageFormat.Jpeg)
         End If
     End Sub
