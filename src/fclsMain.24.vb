@@ -17,7 +17,7 @@ Partial Public Class fclsMain
         Dim NrCmt As Integer
         Dim i, j As Integer
         Dim TxtName As String
-        Dim oWrite As StreamWriter
+        Dim oWrite As StreamWriter = Nothing
         Dim cmtLine As String
 
 
@@ -53,7 +53,7 @@ Partial Public Class fclsMain
         For i = 0 To Me.txtFirstComment.Lines.Count - 1
             If NrCmt = 100 Then Exit For
             cmtLine = Trim(txtFirstComment.Lines(i))
-            If NrCmt >= Me.txtFirstComment.Lines.Count - 2 Then
+            If Trim(String.Join("", Me.txtFirstComment.Lines, i, Me.txtFirstComment.Lines.Count - i)) = "" Then
                 If Not cmtLine = "" Then
                     TxtLine(NrCmt) = "#" & cmtLine
                     NrCmt += 1
@@ -70,62 +70,62 @@ Partial Public Class fclsMain
             txtAllCmt = txtAllCmt & TxtLine(j) & vbNewLine
         Next
 
-        'Inserts Airframe
-        txtAll = txtAllCmt
-        txtAirframe = CreateAirframe()
-        If txtAirframe = "" Then
-            Cursor = Cursors.Arrow
-            Exit Sub
-        End If
-        txtAll = txtAll & txtAirframe
-        txtAll = txtAll & CreateAero()
-        txtAll = txtAll & CreatePropulsion()
-        txtAll = txtAll & CreateRollData()
-        txtAll = txtAll & CreateLimiters()
-        txtAll = txtAll & CreateVapor()
-        txtAll = txtAll & CreateAdditional()
-
-        'Insert Additionals
-        txtAll = txtAll & CreateAircraft()
-        txtAll = txtAll & CreateEngine()
-        txtAll = txtAll & CreateVtol()
-        txtAll = txtAll & CreateIntake()
-        txtAll = txtAll & CreateFlightDynamics()
-        txtAll = txtAll & CreateControls()
-        txtAll = txtAll & CreateFlaps()
-        txtAll = txtAll & CreateBrakes()
-        txtAll = txtAll & CreateGear()
-        txtAll = txtAll & CreateHook()
-        txtAll = txtAll & CreateWing()
-        txtAll = txtAll & CreateCanopy()
-        txtAll = txtAll & CreateFuel()
-        txtAll = txtAll & CreateAvionics()
-        txtAll = txtAll & CreateLocations()
-        txtAll = txtAll & CreateCounterMeasure()
-        txtAll = txtAll & CreateHardpoints()
-        txtAll = txtAll & CreateSound()
-        txtAll = txtAll & CreateSoundEngine()
-        txtAll = txtAll & CreateSoundAero()
-        txtAll = txtAll & CreateAiBehaviour()
-        txtAll = txtAll & CreateSensor()
-        txtAll = txtAll & CreateWeapons()
-        txtAll = txtAll & CreateCamera()
-        txtAll = txtAll & CreateLights()
-        txtAll = txtAll & CreateSpotLights()
-        txtAll = txtAll & CreateNotIncudedAdditionals()
-
-        txtAll = txtAll & "#" & vbNewLine
-        txtAll = txtAll & "# End of Additional" & vbNewLine
-        txtAll = txtAll & "#" & vbNewLine
-
-        txtAll = txtAll & "END OF DATA"
-
-        If Overwrite Then
-            TxtName = txtFilename.Text
-        Else
-            TxtName = ProgramPath & "\" & Path.GetFileName(txtFilename.Text)
-        End If
         Try
+            'Inserts Airframe
+            txtAll = txtAllCmt
+            txtAirframe = CreateAirframe()
+            If txtAirframe = "" Then
+                Cursor = Cursors.Arrow
+                Exit Sub
+            End If
+            txtAll = txtAll & txtAirframe
+            txtAll = txtAll & CreateAero()
+            txtAll = txtAll & CreatePropulsion()
+            txtAll = txtAll & CreateRollData()
+            txtAll = txtAll & CreateLimiters()
+            txtAll = txtAll & CreateVapor()
+            txtAll = txtAll & CreateAdditional()
+
+            'Insert Additionals
+            txtAll = txtAll & CreateAircraft()
+            txtAll = txtAll & CreateEngine()
+            txtAll = txtAll & CreateVtol()
+            txtAll = txtAll & CreateIntake()
+            txtAll = txtAll & CreateFlightDynamics()
+            txtAll = txtAll & CreateControls()
+            txtAll = txtAll & CreateFlaps()
+            txtAll = txtAll & CreateBrakes()
+            txtAll = txtAll & CreateGear()
+            txtAll = txtAll & CreateHook()
+            txtAll = txtAll & CreateWing()
+            txtAll = txtAll & CreateCanopy()
+            txtAll = txtAll & CreateFuel()
+            txtAll = txtAll & CreateAvionics()
+            txtAll = txtAll & CreateLocations()
+            txtAll = txtAll & CreateCounterMeasure()
+            txtAll = txtAll & CreateHardpoints()
+            txtAll = txtAll & CreateSound()
+            txtAll = txtAll & CreateSoundEngine()
+            txtAll = txtAll & CreateSoundAero()
+            txtAll = txtAll & CreateAiBehaviour()
+            txtAll = txtAll & CreateSensor()
+            txtAll = txtAll & CreateWeapons()
+            txtAll = txtAll & CreateCamera()
+            txtAll = txtAll & CreateLights()
+            txtAll = txtAll & CreateSpotLights()
+            txtAll = txtAll & CreateNotIncudedAdditionals()
+
+            txtAll = txtAll & "#" & vbNewLine
+            txtAll = txtAll & "# End of Additional" & vbNewLine
+            txtAll = txtAll & "#" & vbNewLine
+
+            txtAll = txtAll & "END OF DATA"
+
+            If Overwrite Then
+                TxtName = txtFilename.Text
+            Else
+                TxtName = ProgramPath & "\" & Path.GetFileName(txtFilename.Text)
+            End If
             oWrite = File.CreateText(TxtName)
             oWrite.Write(txtAll)
             oWrite.Flush()
@@ -138,6 +138,8 @@ Partial Public Class fclsMain
             & vbNewLine & "Please verify that the filename is correct, and that " _
             & "you have write permissions for the desired directory." _
             & vbNewLine & vbNewLine & "Exception: " & ex.Message)
+        Finally
+            If oWrite IsNot Nothing Then oWrite.Close()
         End Try
         Cursor = Cursors.Arrow
 
@@ -400,13 +402,13 @@ Partial Public Class fclsMain
             GearRngVal3 = cntGear.lblGear3RngVal.Text
         End If
         tmpTxt3 = Me.cntGear.txtGear3Location.Text
-        tmpInt = GearLocationVal.Length - GearLocation2.Length
+        tmpInt = GearLocationVal.Length - GearLocation3.Length
         MWord = getSpaces(MLen, tmpInt)
-        tmpInt = PosStr.Length - PosStr2.Length
+        tmpInt = PosStr.Length - PosStr3.Length
         MWord1 = getSpaces(MLen, tmpInt)
-        tmpInt = CGStr.Length - CGStr2.Length
+        tmpInt = CGStr.Length - CGStr3.Length
         MWord2 = getSpaces(MLen, tmpInt)
-        tmpInt = GearRngVal.Length - GearRngVal2.Length
+        tmpInt = GearRngVal.Length - GearRngVal3.Length
         MWord3 = getSpaces(MLen, tmpInt)
 
         TxtFile(NumCmt) = MWord & GearLocation3 & MWord1 & PosStr3 & MWord2 & CGStr3 & MWord3 & GearRngVal3
@@ -437,13 +439,13 @@ Partial Public Class fclsMain
                 GearRngVal4 = cntGear.lblGear4RngVal.Text
             End If
             tmpTxt4 = Me.cntGear.txtGear4Location.Text
-            tmpInt = GearLocationVal.Length - GearLocation2.Length
+            tmpInt = GearLocationVal.Length - GearLocation4.Length
             MWord = getSpaces(MLen, tmpInt)
-            tmpInt = PosStr.Length - PosStr2.Length
+            tmpInt = PosStr.Length - PosStr4.Length
             MWord1 = getSpaces(MLen, tmpInt)
-            tmpInt = CGStr.Length - CGStr2.Length
+            tmpInt = CGStr.Length - CGStr4.Length
             MWord2 = getSpaces(MLen, tmpInt)
-            tmpInt = GearRngVal.Length - GearRngVal2.Length
+            tmpInt = GearRngVal.Length - GearRngVal4.Length
             MWord4 = getSpaces(MLen, tmpInt)
 
             TxtFile(NumCmt) = MWord & GearLocation4 & MWord1 & PosStr4 & MWord2 & CGStr4 & MWord4 & GearRngVal4
@@ -475,13 +477,13 @@ Partial Public Class fclsMain
                 GearRngVal5 = cntGear.lblGear5RngVal.Text
             End If
             tmpTxt5 = Me.cntGear.txtGear5Location.Text
-            tmpInt = GearLocationVal.Length - GearLocation2.Length
+            tmpInt = GearLocationVal.Length - GearLocation5.Length
             MWord = getSpaces(MLen, tmpInt)
-            tmpInt = PosStr.Length - PosStr2.Length
+            tmpInt = PosStr.Length - PosStr5.Length
             MWord1 = getSpaces(MLen, tmpInt)
-            tmpInt = CGStr.Length - CGStr2.Length
+            tmpInt = CGStr.Length - CGStr5.Length
             MWord2 = getSpaces(MLen, tmpInt)
-            tmpInt = GearRngVal.Length - GearRngVal2.Length
+            tmpInt = GearRngVal.Length - GearRngVal5.Length
             MWord5 = getSpaces(MLen, tmpInt)
 
             TxtFile(NumCmt) = MWord & GearLocation5 & MWord1 & PosStr5 & MWord2 & CGStr5 & MWord5 & GearRngVal5
@@ -513,13 +515,13 @@ Partial Public Class fclsMain
                 GearRngVal6 = cntGear.lblGear6RngVal.Text
             End If
             tmpTxt6 = Me.cntGear.txtGear6Location.Text
-            tmpInt = GearLocationVal.Length - GearLocation2.Length
+            tmpInt = GearLocationVal.Length - GearLocation6.Length
             MWord = getSpaces(MLen, tmpInt)
-            tmpInt = PosStr.Length - PosStr2.Length
+            tmpInt = PosStr.Length - PosStr6.Length
             MWord1 = getSpaces(MLen, tmpInt)
-            tmpInt = CGStr.Length - CGStr2.Length
+            tmpInt = CGStr.Length - CGStr6.Length
             MWord2 = getSpaces(MLen, tmpInt)
-            tmpInt = GearRngVal.Length - GearRngVal2.Length
+            tmpInt = GearRngVal.Length - GearRngVal6.Length
             MWord6 = getSpaces(MLen, tmpInt)
 
             TxtFile(NumCmt) = MWord & GearLocation6 & MWord1 & PosStr6 & MWord2 & CGStr6 & MWord6 & GearRngVal6
@@ -532,10 +534,12 @@ Partial Public Class fclsMain
         ' Gears 7 and 8 are written like gear 6, each value signed.
         Dim Gear78 As Control(,) = {{cntGear.lblGear7LocationXVal, cntGear.lblGear7LocationYVal, cntGear.lblGear7LocationZVal, cntGear.lblGear7RngVal, cntGear.txtGear7Location}, _
                                     {cntGear.lblGear8LocationXVal, cntGear.lblGear8LocationYVal, cntGear.lblGear8LocationZVal, cntGear.lblGear8RngVal, cntGear.txtGear8Location}}
+        Dim Gear1Cols() As String = {GearLocationVal, PosStr, CGStr, GearRngVal}
         For n As Integer = 0 To CInt(cntGear.numNrGear.Value) - 7
-            TxtFile(NumCmt) = MWord
+            TxtFile(NumCmt) = ""
             For m As Integer = 0 To 3
-                TxtFile(NumCmt) &= If(CDbl(Gear78(n, m).Text) >= 0, "+", "") & Gear78(n, m).Text & If(m < 3, MWord1, "")
+                tmpStr = If(CDbl(Gear78(n, m).Text) >= 0, "+", "") & Gear78(n, m).Text
+                TxtFile(NumCmt) &= getSpaces(MLen, Gear1Cols(m).Length - tmpStr.Length) & tmpStr
             Next
             If Not Gear78(n, 4).Text = "" Then TxtFile(NumCmt) &= " # " & Gear78(n, 4).Text
             NumCmt = NumCmt + 1
