@@ -1174,9 +1174,9 @@ Partial Public Class fclsMain
                     strAct = ""
                     For x = 0 To dgvRateAltBreakpoints.Rows.Count - 1
                         strAct = strAct + "   " & dgvRateAltBreakpoints.Rows(x).Cells(2).Value
-                        ' This list breaks only after indices 9 and 18. The second row holds nine
-                        ' values, and every value from index 19 onward shares the third row.
-                        If (x = 9 Or x = 18) Then
+                        ' Same ten-per-row layout as the altitude list above, so both lists stay
+                        ' aligned.
+                        If (x = 9 Or x = 19 Or x = 29 Or x = 39 Or x = 49) Then
                             stPropulsion(intPropCounter) = strAct
                             intPropCounter += 1
                             strAct = ""
