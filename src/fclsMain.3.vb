@@ -5,6 +5,8 @@ Imports System.Text.RegularExpressions
 Partial Public Class fclsMain
     Inherits System.Windows.Forms.Form
 
+    Private blnLoadAborted As Boolean = False
+
     Private Sub fclsMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim oFmm As Process()
@@ -16,7 +18,9 @@ Partial Public Class fclsMain
         ' already running and this one would be the third.
         If oFmm.Count > 2 Then
             MessageBox.Show("2 executablesof Flight Model Manager are already running", "Caution", MessageBoxButtons.OK)
+            blnLoadAborted = True
             Me.Close()
+            Exit Sub
         End If
 
         Me.Text = "Flight Model Manager. ver:" & Application.ProductVersion & " created by: Lorvalia"
@@ -56,6 +60,10 @@ Partial Public Class fclsMain
         cntSound.StopSound()
         cntSoundEngExt.StopSound()
         cntSoundEngInt.StopSound()
+
+        If blnLoadAborted Then
+            Return
+        End If
 
         Dim objINI As New clsIni
 
@@ -465,11 +473,12 @@ Partial Public Class fclsMain
 
         ' The dialog proposes <program directory>\<title>_Aero.txt. Nothing is imported unless OK
         ' is pressed.
-        strTemp = ProgramPath & "\" & txtTitle.Text & "_Aero.txt"
+        strTemp = ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Aero.txt"
         oFile.FileName = strTemp
         If oFile.ShowDialog = DialogResult.OK Then
             ImportAero(oFile.FileName)
         End If
+        oFile.Dispose()
 
     End Sub
 
@@ -479,11 +488,12 @@ Partial Public Class fclsMain
         Dim strTemp As String
 
         ' The dialog proposes <program directory>\<title>_Roll.txt.
-        strTemp = ProgramPath & "\" & txtTitle.Text & "_Roll.txt"
+        strTemp = ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Roll.txt"
         oFile.FileName = strTemp
         If oFile.ShowDialog = DialogResult.OK Then
             ImportRoll(oFile.FileName)
         End If
+        oFile.Dispose()
 
     End Sub
 
@@ -521,6 +531,22 @@ Partial Public Class fclsMain
         DrawCd(False)
         DrawCLCD(False)
         DrawCy(False)
+        If objGraphCL.Visible Then
+            objGraphCL.BackgroundImage = picCl.BackgroundImage
+            objGraphCL.Refresh()
+        End If
+        If objGraphCd.Visible Then
+            objGraphCd.BackgroundImage = picCd.BackgroundImage
+            objGraphCd.Refresh()
+        End If
+        If objGraphClCd.Visible Then
+            objGraphClCd.BackgroundImage = picClCd.BackgroundImage
+            objGraphClCd.Refresh()
+        End If
+        If objGraphCy.Visible Then
+            objGraphCy.BackgroundImage = picCy.BackgroundImage
+            objGraphCy.Refresh()
+        End If
 
     End Sub
 
@@ -780,7 +806,7 @@ Partial Public Class fclsMain
                 selRow = dgvWingCl.CurrentCell.RowIndex
                 ' Only column 1 toggles. A value of 1 becomes 0, any other number becomes 1, and a
                 ' value that does not convert to Integer throws and is left unchanged.
-                If selCol = 1 Then
+                If selCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvWingCl.CurrentCell = dgvWingCl.Item(1, selRow)
                     selValue = dgvWingCl.CurrentCell.Value
                     If selValue = 1 Then
