@@ -33,7 +33,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvWingCd.CurrentCell.ColumnIndex
                 intZeile = dgvWingCd.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvWingCd.CurrentCell = dgvWingCd(1, intZeile)
                     ' An empty flag converts to 0, so the first click on it sets it to 1. Any
                     ' value other than 1 also becomes 1.
@@ -90,7 +90,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvCyBeta.CurrentCell.ColumnIndex
                 intZeile = dgvCyBeta.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvCyBeta.CurrentCell = dgvCyBeta(1, intZeile)
                     intLinks = dgvCyBeta.CurrentCell.Value
                     If intLinks = 1 Then
@@ -184,7 +184,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvFlapCl.CurrentCell.ColumnIndex
                 intZeile = dgvFlapCl.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvFlapCl.CurrentCell = dgvFlapCl(1, intZeile)
                     intLinks = dgvFlapCl.CurrentCell.Value
                     If intLinks = 1 Then
@@ -229,7 +229,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvFlapCd.CurrentCell.ColumnIndex
                 intZeile = dgvFlapCd.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvFlapCd.CurrentCell = dgvFlapCd(1, intZeile)
                     intLinks = dgvFlapCd.CurrentCell.Value
                     If intLinks = 1 Then
@@ -299,7 +299,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvFuelFlow1.CurrentCell.ColumnIndex
                 intZeile = dgvFuelFlow1.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvFuelFlow1.CurrentCell = dgvFuelFlow1(1, intZeile)
                     intLinks = dgvFuelFlow1.CurrentCell.Value
                     If intLinks = 1 Then
@@ -345,7 +345,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvFuelFlow2.CurrentCell.ColumnIndex
                 intZeile = dgvFuelFlow2.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvFuelFlow2.CurrentCell = dgvFuelFlow2(1, intZeile)
                     intLinks = dgvFuelFlow2.CurrentCell.Value
                     If intLinks = 1 Then
@@ -391,7 +391,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvFuelFlow3.CurrentCell.ColumnIndex
                 intZeile = dgvFuelFlow3.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvFuelFlow3.CurrentCell = dgvFuelFlow3(1, intZeile)
                     intLinks = dgvFuelFlow3.CurrentCell.Value
                     If intLinks = 1 Then
@@ -469,7 +469,7 @@ Partial Public Class fclsMain
 
                 intSpalte = dgvRoll.CurrentCell.ColumnIndex
                 intZeile = dgvRoll.CurrentCell.RowIndex
-                If intSpalte = 1 Then
+                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
                     dgvRoll.CurrentCell = dgvRoll(1, intZeile)
                     intLinks = dgvRoll.CurrentCell.Value
                     If intLinks = 1 Then
@@ -508,12 +508,12 @@ Partial Public Class fclsMain
     ''' restart it.
     ''' </summary>
     Private Sub chbBMS432_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbBMS432.CheckedChanged
-        If Loading = True Then Exit Sub
+        If Loading = True OrElse chbBMS432.Checked = False Then Exit Sub
         BmsVersion = 432
         Startup()
     End Sub
     Private Sub chbBMS433_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbBMS433.CheckedChanged
-        If Loading = True Then Exit Sub
+        If Loading = True OrElse chbBMS433.Checked = False Then Exit Sub
         BmsVersion = 433
         Startup()
     End Sub
