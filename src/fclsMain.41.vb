@@ -214,24 +214,24 @@ Partial Public Class fclsMain
     ''' or the exception message.
     ''' </summary>
     Private Sub ExportAero()
-        Dim writer As StreamWriter
+        Dim writer As StreamWriter = Nothing
         Dim addtext As String = ""
 
-        ' The text is built before the Try, so an exception raised while building it does not
-        ' reach the file-error message below.
-        addtext = CreateExportAero()
-
+        ' The text is built inside the Try, so an exception raised while building it is
+        ' reported by the message below.
         Try
+            addtext = CreateExportAero()
             ' CreateText replaces any existing file of the same name. A backslash is added here,
-            ' so ProgramPath is expected without a trailing one. A title containing characters not
-            ' allowed in file names ends up in the Catch.
-            writer = File.CreateText(ProgramPath & "\" & txtTitle.Text & "_Aero.txt")
+            ' so ProgramPath is expected without a trailing one. Characters of the title not
+            ' allowed in file names become "_", as in the chart pictures' names.
+            writer = File.CreateText(ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Aero.txt")
             writer.Write(addtext)
             writer.Flush()
             writer.Close()
-            MessageBox.Show("Aero data saved to: " & ProgramPath & "\" & txtTitle.Text & "_Aero.txt")
+            MessageBox.Show("Aero data saved to: " & ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Aero.txt")
 
         Catch ex As Exception
+            If writer IsNot Nothing Then writer.Dispose()
             MsgBox("File could not be created or written to." & ControlChars.NewLine & "Please verify that the filename is correct, and that you have write permissions for the desired directory." & ControlChars.NewLine & ControlChars.NewLine & "Exception: " & ex.Message)
         End Try
     End Sub
