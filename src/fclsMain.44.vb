@@ -178,7 +178,7 @@ Partial Public Class fclsMain
         ' Negative weights become 0, and weights of 600000 or more are held at 600000.
         If dblTotWeight < 0 Then
             cntAircraft.numEmptyWeight.Value = 0
-        ElseIf dblTotWeight > 0 And dblTotWeight < 600000 Then
+        ElseIf dblTotWeight >= 0 And dblTotWeight < 600000 Then
             cntAircraft.numEmptyWeight.Value = CDec(dblTotWeight)
         Else
             cntAircraft.numEmptyWeight.Value = 600000
@@ -237,7 +237,7 @@ Partial Public Class fclsMain
         Dim dblSpeed As Double = GetValueFromLine(arrLines(linenr))
         If dblSpeed < 0 Then
             cntAircraft.numMinVcas.Value = 0
-        ElseIf dblSpeed > 0 And dblSpeed < cntAircraft.numMinVcas.Maximum Then
+        ElseIf dblSpeed >= 0 And dblSpeed < cntAircraft.numMinVcas.Maximum Then
             cntAircraft.numMinVcas.Value = CDec(dblSpeed)
         Else
             MessageBox.Show("MinVcas was larger than " & cntAircraft.numMinVcas.Maximum & "CAS, value has been set to 300CAS")
@@ -250,7 +250,7 @@ Partial Public Class fclsMain
         dblSpeed = GetValueFromLine(arrLines(linenr))
         If dblSpeed < 0 Then
             cntAircraft.numMaxVcas.Value = 0
-        ElseIf dblSpeed > 0 And dblSpeed < cntAircraft.numMaxVcas.Maximum Then
+        ElseIf dblSpeed >= 0 And dblSpeed < cntAircraft.numMaxVcas.Maximum Then
             cntAircraft.numMaxVcas.Value = CDec(dblSpeed)
         Else
             MessageBox.Show("MaxVcas was larger than " & cntAircraft.numMaxVcas.Maximum & "CAS, value has been set to 300CAS")
