@@ -366,7 +366,7 @@ beginEngOpt:
         'Number of entries (left top "thrustalpha")
         Dim buf As Integer = GetValueFromLine(arrLines(Current))
 
-        If buf > 5 Then
+        If buf > 0 Then
             ThrustNrAlpha = buf
             'dimension array thrust alpha
             ReDim Preserve ThrustAlpha(ThrustNrAlpha - 1)
