@@ -241,7 +241,6 @@ Partial Public Class fclsMain
         'labels of limiters
         For j = 0 To LimiterNr - 1
             Current = NextLine(Current + 1)
-            idxLimiters(0) = Current
 
             tmp = arrLines(Current)
             tmp = Replace(tmp, vbTab, " ")
