@@ -58,6 +58,7 @@ Partial Public Class fclsMain
             ' values, up to eight.
             If v_strVar = "#" Then
                 v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+                v_strLine = ""
             End If
 
             'Position Y
@@ -68,6 +69,7 @@ Partial Public Class fclsMain
             v_strVar = Mid(v_strLine, 1, 1)
             If v_strVar = "#" Then
                 v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+                v_strLine = ""
             End If
 
             'Position Z
@@ -141,8 +143,7 @@ Partial Public Class fclsMain
                     ' Recognised keys are marked even when the value is not numeric, but then the
                     ' controls keep their current values.
                     If IsNumeric(v_X) Then
-                        ' Only the exact text "1" ticks the box, so a numeric "1.0" unticks it.
-                        If v_X = "1" Then
+                        If CDbl(v_X) = 1 Then
                             cntAircraft.chbIsComplex.Checked = True
                         Else
                             cntAircraft.chbIsComplex.Checked = False
