@@ -164,11 +164,12 @@ Partial Public Class fclsMain
 
             ' A blank Y and Z become "0", so a location line with only an X value still converts
             ' to Single. Converting an empty string would throw.
-            If wd2 = "" Then
+            If wd2 = "" OrElse Mid(wd2, 1, 1) = "#" Then
                 wd2 = 0
+                wd3 = 0
             End If
 
-            If wd3 = "" Then
+            If wd3 = "" OrElse Mid(wd3, 1, 1) = "#" Then
                 wd3 = 0
             End If
 
@@ -470,9 +471,7 @@ Partial Public Class fclsMain
                 Case "deepstallenginestall"
 
                     If IsNumeric(wd1) Then
-                        ' This compares text, so only "1" ticks the box. "1.0" or "01" pass
-                        ' IsNumeric but untick it.
-                        If wd1 = "1" Then
+                        If CDbl(wd1) = 1 Then
                             cntEngine.chbDeepStallEngineStall.Checked = True
                         Else
                             cntEngine.chbDeepStallEngineStall.Checked = False
@@ -512,8 +511,7 @@ Partial Public Class fclsMain
                 Case "lgidle"
 
                     If IsNumeric(wd1) Then
-                        ' As with deep stall, only the exact text "1" ticks the box.
-                        If wd1 = "1" Then
+                        If CDbl(wd1) = 1 Then
                             cntEngine.chbLGIdle.Checked = True
                         Else
                             cntEngine.chbLGIdle.Checked = False
