@@ -61,9 +61,9 @@ Partial Public Class fclsMain
                 '* ComplexNozzle
                 Case "complexnozzle"
                     If IsNumeric(strValue) Then
-                        ' Only the exact text "1" checks the box, so "1.0" leaves it unchecked.
-                        ' isvtol compares numerically instead.
-                        If strValue = "1" Then
+                        ' This is a numeric compare, so "1", "1.0" and "01" all check the box.
+                        ' isvtol compares the same way.
+                        If CDbl(strValue) = 1 Then
                             cntNozzle.chbComplexnozzle.Checked = True
                         Else
                             cntNozzle.chbComplexnozzle.Checked = False
