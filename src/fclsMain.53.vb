@@ -223,9 +223,7 @@ Partial Public Class fclsMain
                     arrCheck(intCount) = CStr(1)
                 Case "elevatorroll"
                     If IsNumeric(strFirst) = True Then
-                        ' This is a string comparison, so only the exact text "1" ticks the box;
-                        ' "1.0" or "01" leaves it cleared.
-                        If strFirst = "1" Then
+                        If CDbl(strFirst) = 1 Then
                             cntFlightDynamics.chbElevatorRoll.Checked = True
                         Else
                             cntFlightDynamics.chbElevatorRoll.Checked = False
@@ -342,7 +340,7 @@ Partial Public Class fclsMain
                 ' This key has no comment box, so any text after "#" on the line is not kept.
                 Case "hasswingwing"
                     If IsNumeric(strFirst) = True Then
-                        If strFirst = "1" Then
+                        If CDbl(strFirst) = 1 Then
                             cntFlightDynamics.chbSwingWing.Checked = True
                         Else
                             cntFlightDynamics.chbSwingWing.Checked = False
@@ -364,8 +362,8 @@ Partial Public Class fclsMain
                         Dim sngZ As Single
 
                         sngX = CSng(strFirst)
-                        sngY = CSng(strSecond)
-                        sngZ = CSng(strThird)
+                        sngY = If(IsNumeric(strSecond), CSng(strSecond), 0)
+                        sngZ = If(IsNumeric(strSecond) AndAlso IsNumeric(strThird), CSng(strThird), 0)
 
                         ' A negative Y is mirrored to positive, and the user is told once for this
                         ' line. For example, -1.5 is shown as 1.50.
