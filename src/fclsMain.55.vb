@@ -107,10 +107,10 @@ Partial Public Class fclsMain
                 Comment = Microsoft.VisualBasic.Mid(Line, 2, Line.Length)
             End If
 
-            ' Hook tip location needs three numbers, so missing Y or Z read as 0 instead of
-            ' failing in CSng.
-            If Val2 = "" Then Val2 = 0
-            If Val3 = "" Then Val3 = 0
+            ' Hook tip location needs three numbers, so missing Y or Z, or a '#' comment in their
+            ' place, read as 0 instead of failing in CSng.
+            If Val2 = "" Or Microsoft.VisualBasic.Mid(Val2, 1, 1) = "#" Then Val2 = 0 : Val3 = 0
+            If Val3 = "" Or Microsoft.VisualBasic.Mid(Val3, 1, 1) = "#" Then Val3 = 0
 
             ' Keys match in any letter case.
             FirstItem = LCase(FirstItem)
@@ -147,6 +147,9 @@ Partial Public Class fclsMain
                         If Selection < 0 Or Selection > 2 Then
                             MessageBox.Show("Airbrake Out Rate Factor was not a good value, reverted to default.", "Warning", System.Windows.Forms.MessageBoxButtons.OK)
                             cntBrakes.numAirbrakeOutRateFactor.Value = 20
+                        ElseIf Selection = 0 Then
+                            ' A factor of 0 never moves the airbrake: the longest time the control holds.
+                            cntBrakes.numAirbrakeOutRateFactor.Value = cntBrakes.numAirbrakeOutRateFactor.Maximum
                         Else
                             ' The stored value is derived from the max angle control, so an
                             ' airbrakemaxangle line earlier in the file changes the result.
@@ -168,6 +171,9 @@ Partial Public Class fclsMain
                         If Selection < 0 Or Selection > 2 Then
                             MessageBox.Show("Airbrake In Rate Factor was not a good value, reverted to default.", "Warning", System.Windows.Forms.MessageBoxButtons.OK)
                             cntBrakes.numAirbrakeInRateFactor.Value = 50
+                        ElseIf Selection = 0 Then
+                            ' A factor of 0 never moves the airbrake: the longest time the control holds.
+                            cntBrakes.numAirbrakeInRateFactor.Value = cntBrakes.numAirbrakeInRateFactor.Maximum
                         Else
                             ' Same conversion as the out rate. Example: max angle 60 and factor
                             ' 0.2 give 60 / 12 = 5.0, stored as 50.
