@@ -386,7 +386,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsEGIUpgrade.Checked = False
                         End If
-                        cntAvionics.txtAvionicsHudLadderTapeType.Text = sDivider
+                        cntAvionics.txtAvionicsEGIUpgrade.Text = sDivider
                     End If
                     arrCheck(i) = 1
                 Case "avionicsdigitalflcs"
