@@ -90,10 +90,11 @@ Partial Public Class fclsMain
             ' A missing Y or Z becomes "0", because the 0 is converted to String. A pos or vec
             ' line with only an X value therefore stores zeros for the other two. X1 gets no
             ' default: an empty X1 fails IsNumeric and the line loads nothing.
-            If Y1 = "" Then
+            If Y1 = "" Or Mid(Y1, 1, 1) = "#" Then
                 Y1 = 0
+                Z1 = ""
             End If
-            If Z1 = "" Then
+            If Z1 = "" Or Mid(Z1, 1, 1) = "#" Then
                 Z1 = 0
             End If
             ' Keywords match regardless of case, so "nChaff" and "NCHAFF" both reach the "nchaff"
@@ -158,9 +159,9 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
                 Case "flaredispensers"
                     If IsNumeric(X1) Then
-                        ' Unlike the chaff and flare amounts, no range is applied here before the
-                        ' value is set.
-                        cntCounter.numFlareDispensers.Value = CDec(X1)
+                        ' Unlike the chaff and flare amounts, the value is held to the number
+                        ' box's own limits without a warning.
+                        cntCounter.numFlareDispensers.Value = Math.Min(Math.Max(CDec(X1), cntCounter.numFlareDispensers.Minimum), cntCounter.numFlareDispensers.Maximum)
                         cntCounter.txtFlareDispensers.Text = tempComm
                     End If
                     arrCheck(i) = 1
@@ -417,8 +418,8 @@ Partial Public Class fclsMain
 
                 Case "chaffdispensers"
                     If IsNumeric(X1) Then
-                        ' No range is applied here, the same as for the flare dispensers.
-                        cntCounter.numChaffDispensers.Value = CDec(X1)
+                        ' Held to the number box's limits, the same as for the flare dispensers.
+                        cntCounter.numChaffDispensers.Value = Math.Min(Math.Max(CDec(X1), cntCounter.numChaffDispensers.Minimum), cntCounter.numChaffDispensers.Maximum)
                         cntCounter.txtChaffDispensers.Text = tempComm
                     End If
                     arrCheck(i) = 1
