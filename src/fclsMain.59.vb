@@ -107,10 +107,10 @@ Partial Public Class fclsMain
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
-            ' Missing second and third values become "0", so a gun location with only an X still
-            ' gives Y and Z as 0 rather than failing in CSng.
-            If strValue = "" Then strValue = 0
-            If strValue2 = "" Then strValue2 = 0
+            ' Missing second and third values, or ones where a '#' comment starts, become "0", so
+            ' a gun location with only an X still gives Y and Z as 0 rather than failing in CSng.
+            If strValue = "" OrElse Mid(strValue, 1, 1) = "#" Then strValue = 0 : strValue2 = 0
+            If strValue2 = "" OrElse Mid(strValue2, 1, 1) = "#" Then strValue2 = 0
 
             ' Titles are matched in lower case, so the file's casing does not matter, while
             ' strCode keeps its case for the hardpoint groups.
