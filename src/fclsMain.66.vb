@@ -77,12 +77,14 @@ Partial Public Class fclsMain
             sLine = CutFirstWord(sLine)
             ' After each token is cut, a remainder that begins with "#" is kept, without the "#",
             ' as the note. Mid with a length past the end returns just the rest, and on an empty
-            ' remainder it returns an empty string, so short lines need no extra check. A later
-            ' match overwrites an earlier one. For example, a remainder of "# nose" sets s to "
+            ' remainder it returns an empty string, so short lines need no extra check. A note
+            ' found after the first or second value ends the line, so no value is read from it.
+            ' For example, a remainder of "# nose" sets s to "
             ' nose", which is trimmed to "nose" below.
             sPart1 = Mid(sLine, 1, 1)
             If sPart1 = "#" Then
                 s = Mid(sLine, 2, sLine.Length)
+                sLine = ""
             End If
 
             Val2 = FirstWord(sLine)
@@ -90,6 +92,7 @@ Partial Public Class fclsMain
             sPart1 = Mid(sLine, 1, 1)
             If sPart1 = "#" Then
                 s = Mid(sLine, 2, sLine.Length)
+                sLine = ""
             End If
             Val3 = FirstWord(sLine)
             sLine = CutFirstWord(sLine)
