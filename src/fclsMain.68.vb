@@ -7,17 +7,20 @@ Partial Public Class fclsMain
 
         If System.IO.File.Exists(FileName) = True Then
             Me.Cursor = Cursors.WaitCursor
-            ' Paths without "_Aero" return at once. Nothing is read, and neither the form nor the
-            ' cursor is reset.
-            If InStr(FileName, "_Aero") = 0 Then GoTo ImportOnly
+            ' Paths without "_Aero" return at once. Nothing is read and the form is not reset;
+            ' only the cursor is restored.
+            If InStr(FileName, "_Aero") = 0 Then
+                Me.Cursor = Cursors.Arrow
+                GoTo ImportOnly
+            End If
             Me.Cursor = Cursors.Arrow
             If arrImpAero IsNot Nothing Then
                 Array.Clear(arrImpAero, 0, arrImpAero.Length)
             End If
 
-            ' This FileStream constructor asks for read/write access. A read-only file, or one
-            ' held open for writing elsewhere, throws here, outside the Try.
-            File = New System.IO.FileStream(FileName, System.IO.FileMode.Open)
+            ' The file is opened for reading only and shares write access, so a read-only file, or
+            ' one held open for writing elsewhere, can still be read.
+            File = New System.IO.FileStream(FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
             fReader = New System.IO.StreamReader(File)
             Line = 0
             ' Resize to zero also creates the array when it is Nothing. It then grows by one
@@ -40,6 +43,7 @@ Partial Public Class fclsMain
 
         Else 'file doesn't exist
             MessageBox.Show("File does not exists! " & FileName, "Caution", MessageBoxButtons.OK)
+            Exit Sub
         End If
 
         ' Parsing runs even after a read error, on whatever lines were stored before the failure.
@@ -270,15 +274,18 @@ ImportOnly:
 
         If System.IO.File.Exists(FileName) = True Then
             Me.Cursor = Cursors.WaitCursor
-            ' Paths without "_Roll" return at once, leaving the roll grids and cursor as they
-            ' were.
-            If InStr(FileName, "_Roll") = 0 Then GoTo ImportOnly
+            ' Paths without "_Roll" return at once, leaving the roll grids as they were and
+            ' restoring the cursor.
+            If InStr(FileName, "_Roll") = 0 Then
+                Me.Cursor = Cursors.Arrow
+                GoTo ImportOnly
+            End If
             Me.Cursor = Cursors.Arrow
             If arrImpRoll IsNot Nothing Then
                 Array.Clear(arrImpRoll, 0, arrImpRoll.Length)
             End If
 
-            File = New System.IO.FileStream(FileName, System.IO.FileMode.Open)
+            File = New System.IO.FileStream(FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
             fReader = New System.IO.StreamReader(File)
             Line = 0
             Array.Resize(arrImpRoll, 0)
@@ -298,6 +305,7 @@ ImportOnly:
 
         Else 'file doesn't exist
             MessageBox.Show("File does not exists! " & FileName, "Caution", MessageBoxButtons.OK)
+            Exit Sub
         End If
 
         ' Loading stays True for the whole roll update, including the branch that clears the
