@@ -19,7 +19,7 @@ Partial Public Class fclsMain
                 If arrImpThrust IsNot Nothing Then
                     Array.Clear(arrImpThrust, 0, arrImpThrust.Length)
                 End If
-                Dim fs As IO.FileStream = New IO.FileStream(FileName, IO.FileMode.Open)
+                Dim fs As IO.FileStream = New IO.FileStream(FileName, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                 Dim sr As IO.StreamReader = New IO.StreamReader(fs)
 
                 Dim Cnt As Integer = 0
@@ -54,6 +54,7 @@ Partial Public Class fclsMain
             End If
         Else
             MessageBox.Show("File does not exists! " & FileName, "Caution", MessageBoxButtons.OK)
+            Exit Sub
         End If
 
         ' Loading stays True while the options, grids and charts are filled, and is set back to
@@ -383,9 +384,9 @@ DoOpt:
         Dim tempInteger As Integer = CInt(GetValueFromLine(arrImpThrust(Current)))
 
 
-        ' Only a count above 5 is taken as an Alpha breakpoint count. Any smaller value means the
-        ' table is absent, and the line is left for the next reader.
-        If tempInteger > 5 Then
+        ' A count above 0 is taken as an Alpha breakpoint count. Otherwise the table is absent,
+        ' and the line is left for the next reader.
+        If tempInteger > 0 Then
             ThrustNrAlpha = tempInteger
             ReDim Preserve ThrustAlpha(ThrustNrAlpha - 1)
             Current = NextImpThrustLine(Current + 1)
