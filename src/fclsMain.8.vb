@@ -105,7 +105,7 @@ Partial Public Class fclsMain
                 MapIndex = MapIndex + 1
                 MachMin = 0
             Else
-                If blnCLFineGrid Then gr.DrawLine(BlackPens, XOffsetMach, Machs(i), XOffsetCoord, Machs(i))
+                If blnCLFineGrid Then gr.DrawLine(GrayPens, XOffsetMach, Machs(i), XOffsetCoord, Machs(i))
             End If
             MachMin = MachMin + 1
             i = i + 1
@@ -370,12 +370,20 @@ Partial Public Class fclsMain
                     gr.DrawLine(Pen_25, XCoord0, YCoord0 + 2, XCoord1, YCoord1 + 2)
             End Select
         Next
+        gr.Dispose()
+        FontCopyright.Dispose()
+        FontValues.Dispose()
+        FontAlpha.Dispose()
+        FontTitle.Dispose()
+        FontMach.Dispose()
         ' picCl keeps showing this bitmap after the method returns, so it must not be disposed
         ' here.
+        Dim OldClImage As Image = picCl.BackgroundImage
         picCl.BackgroundImage = ClBitmap
+        If OldClImage IsNot Nothing AndAlso OldClImage IsNot objGraphCL.BackgroundImage Then OldClImage.Dispose()
         If SavePic Then
             ' The file goes into ProgramPath, named after the cut aircraft name, in JPEG format.
-            FlightModelPath = ProgramPath & "\" & FlightModel & "_CLvsAOA.jpg"
+            FlightModelPath = ProgramPath & "\" & String.Join("_", FlightModel.Split(IO.Path.GetInvalidFileNameChars())) & "_CLvsAOA.jpg"
             ClBitmap.Save(FlightModelPath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
     End Sub
