@@ -92,13 +92,13 @@ Partial Public Class fclsMain
 
         'Determine the scaling of Y
         If ScaleY <= 1 Then
-            ' MaX_Mach is the number of horizontal grid positions. 46 gives 45 steps of 7 px, so
-            ' the plot is 315 px tall; larger drag ranges get a taller grid.
-            MaX_Mach = 46
+            ' MaX_Mach is the number of horizontal grid positions. 51 gives 50 steps of 7 px, so
+            ' the plot is 350 px tall; larger drag ranges get a taller grid.
+            MaX_Mach = 51
         ElseIf ScaleY > 1 And ScaleY <= 2 Then
-            MaX_Mach = 96
+            MaX_Mach = 101
         Else
-            MaX_Mach = 141
+            MaX_Mach = 146
         End If
 
         ' ReDim sizes are upper bounds, so ScaleXm has 122 slots and NewX has MaX_Mach + 1 slots.
@@ -133,8 +133,8 @@ Partial Public Class fclsMain
             LineC = LineC - 4 * ScaleX
             LineA = LineA + 1
         End While
-        ' center is the topmost horizontal grid line and the top of the plot. With MaX_Mach = 46
-        ' it is 750 - 45 * 7 = 435.
+        ' center is the topmost horizontal grid line and the top of the plot. With MaX_Mach = 51
+        ' it is 750 - 50 * 7 = 400.
         center = NewX(LineA - 1)
 
         'Labels
@@ -178,7 +178,7 @@ Partial Public Class fclsMain
                 C1 = 0
             Else
                 If blnCLFineGrid = True Then
-                    creator.DrawLine(BlackPens, MiX, NewX(LineA), MaX, NewX(LineA))
+                    creator.DrawLine(GrayPens, MiX, NewX(LineA), MaX, NewX(LineA))
                 End If
             End If
 
@@ -230,7 +230,8 @@ Partial Public Class fclsMain
             creator.DrawString("0.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(5) - 5))
             creator.DrawString("0.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(6) - 5))
             creator.DrawString("0.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(7) - 5))
-            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
+            creator.DrawString("0.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
+            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
         ElseIf ScaleY > 1 And ScaleY <= 2 Then
             creator.DrawString("0.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(MaY - 5))
             creator.DrawString("0.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(0) - 5))
@@ -241,17 +242,18 @@ Partial Public Class fclsMain
             creator.DrawString("0.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(5) - 5))
             creator.DrawString("0.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(6) - 5))
             creator.DrawString("0.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(7) - 5))
-            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
-            creator.DrawString("1.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
-            creator.DrawString("1.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(10) - 5))
-            creator.DrawString("1.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(11) - 5))
-            creator.DrawString("1.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(12) - 5))
-            creator.DrawString("1.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(13) - 5))
-            creator.DrawString("1.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(14) - 5))
-            creator.DrawString("1.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(15) - 5))
-            creator.DrawString("1.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(16) - 5))
-            creator.DrawString("1.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(17) - 5))
-            creator.DrawString("2.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(18) - 5))
+            creator.DrawString("0.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
+            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
+            creator.DrawString("1.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(10) - 5))
+            creator.DrawString("1.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(11) - 5))
+            creator.DrawString("1.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(12) - 5))
+            creator.DrawString("1.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(13) - 5))
+            creator.DrawString("1.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(14) - 5))
+            creator.DrawString("1.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(15) - 5))
+            creator.DrawString("1.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(16) - 5))
+            creator.DrawString("1.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(17) - 5))
+            creator.DrawString("1.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(18) - 5))
+            creator.DrawString("2.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(19) - 5))
         Else
             creator.DrawString("0.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(MaY - 5))
             creator.DrawString("0.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(0) - 5))
@@ -262,32 +264,33 @@ Partial Public Class fclsMain
             creator.DrawString("0.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(5) - 5))
             creator.DrawString("0.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(6) - 5))
             creator.DrawString("0.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(7) - 5))
-            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
-            creator.DrawString("1.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
-            creator.DrawString("1.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(10) - 5))
-            creator.DrawString("1.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(11) - 5))
-            creator.DrawString("1.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(12) - 5))
-            creator.DrawString("1.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(13) - 5))
-            creator.DrawString("1.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(14) - 5))
-            creator.DrawString("1.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(15) - 5))
-            creator.DrawString("1.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(16) - 5))
-            creator.DrawString("1.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(17) - 5))
-            creator.DrawString("2.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(18) - 5))
-            creator.DrawString("2.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(19) - 5))
-            creator.DrawString("2.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(20) - 5))
-            creator.DrawString("2.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(21) - 5))
-            creator.DrawString("2.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(22) - 5))
-            creator.DrawString("2.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(23) - 5))
-            creator.DrawString("2.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(24) - 5))
-            creator.DrawString("2.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(25) - 5))
-            creator.DrawString("2.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(26) - 5))
-            creator.DrawString("2.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(27) - 5))
+            creator.DrawString("0.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
+            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
+            creator.DrawString("1.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(10) - 5))
+            creator.DrawString("1.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(11) - 5))
+            creator.DrawString("1.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(12) - 5))
+            creator.DrawString("1.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(13) - 5))
+            creator.DrawString("1.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(14) - 5))
+            creator.DrawString("1.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(15) - 5))
+            creator.DrawString("1.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(16) - 5))
+            creator.DrawString("1.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(17) - 5))
+            creator.DrawString("1.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(18) - 5))
+            creator.DrawString("2.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(19) - 5))
+            creator.DrawString("2.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(20) - 5))
+            creator.DrawString("2.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(21) - 5))
+            creator.DrawString("2.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(22) - 5))
+            creator.DrawString("2.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(23) - 5))
+            creator.DrawString("2.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(24) - 5))
+            creator.DrawString("2.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(25) - 5))
+            creator.DrawString("2.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(26) - 5))
+            creator.DrawString("2.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(27) - 5))
+            creator.DrawString("2.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(28) - 5))
         End If
 
         'scaling of Y-axis
         If ScaleY <= 1 Then
             ' Scaley2 is CD per pixel, chosen so that the grid top (center) stands for 1.0, 2.0 or
-            ' 2.9. With center 435 it is 1 / 315, so CD 0.2 plots at 750 - 63 = 687.
+            ' 2.9. With center 400 it is 1 / 350, so CD 0.2 plots at 750 - 70 = 680.
             Scaley2 = 1.0# / (MiY - center)
         ElseIf ScaleY > 1 And ScaleY <= 2 Then
             Scaley2 = 2.0# / (MiY - center)
@@ -623,15 +626,24 @@ Partial Public Class fclsMain
         Next LegendNr
 
         ' The control keeps showing this bitmap, and the same bitmap is then used for saving.
+        Dim oldPic As Image = picCd.BackgroundImage
         picCd.BackgroundImage = tmpChordPic
+        If oldPic IsNot Nothing AndAlso oldPic IsNot objGraphCd.BackgroundImage Then oldPic.Dispose()
 
 
         If SavePic = True Then
             ' The file name depends only on the truncated aircraft name, so saving the same
             ' aircraft again writes to the same path.
-            tmpChart = ProgramPath & "\" & TextString & "_CDvsAOA.jpg"
+            tmpChart = ProgramPath & "\" & String.Join("_", TextString.Split(IO.Path.GetInvalidFileNameChars())) & "_CDvsAOA.jpg"
             tmpChordPic.Save(tmpChart, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
+
+        creator.Dispose()
+        ScaleFontMini.Dispose()
+        ScaleFont2.Dispose()
+        ScaleFont.Dispose()
+        PicFont.Dispose()
+        TitleFont.Dispose()
 
     End Sub
 
