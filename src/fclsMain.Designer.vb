@@ -842,7 +842,7 @@ Partial Class fclsMain
         Me.btnSavePicCY.Name = "btnSavePicCY"
         Me.btnSavePicCY.Size = New System.Drawing.Size(110, 23)
         Me.btnSavePicCY.TabIndex = 29
-        Me.btnSavePicCY.Text = "Save CL/CD picture"
+        Me.btnSavePicCY.Text = "Save CY picture"
         Me.btnSavePicCY.UseVisualStyleBackColor = True
         '
         'lblCyGraphInfo
