@@ -200,7 +200,9 @@ Partial Public Class fclsMain
                 arrCheck(i) = 1
             ElseIf strParam = LCase("noTefSound") Then
                 'no tef sounds?
-                If strVal = 1 Then cntFlaps.chbNoTefSound.Checked = True Else cntFlaps.chbNoTefSound.Checked = False
+                If IsNumeric(strVal) Then
+                    If strVal = 1 Then cntFlaps.chbNoTefSound.Checked = True Else cntFlaps.chbNoTefSound.Checked = False
+                End If
                 cntFlaps.txtNoTefSound.Text = strComment
                 arrCheck(i) = 1
             ElseIf strParam = LCase("hasLEF") Then
