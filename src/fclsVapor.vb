@@ -128,8 +128,9 @@ Public Class fclsVapor
     ''' <param name="e">The <see cref="System.EventArgs" /> instance containing the event data.</param>
     Private Sub Vapor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        ' numVaporNumber still has the NumericUpDown default range here. Its Minimum and Maximum
-        ' are only narrowed at the end of this method.
+        ' numVaporNumber still has the NumericUpDown default range here, widened if needed to hold
+        ' Nr. Its Minimum and Maximum are only narrowed at the end of this method.
+        If Nr > numVaporNumber.Maximum Then numVaporNumber.Maximum = Nr
         numVaporNumber.Value = Nr
 
         ' The range is chosen before the slider values are set, because a TrackBar rejects a Value
