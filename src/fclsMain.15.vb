@@ -111,7 +111,7 @@ Partial Public Class fclsMain
 		ElseIf MaxThrust > 20000 And MaxThrust <= 30000 Then
 			YDivisions = 151
 		ElseIf MaxThrust > 30000 And MaxThrust <= 40000 Then
-			YDivisions = 251
+			YDivisions = 201
 		ElseIf MaxThrust > 40000 And MaxThrust <= 50000 Then
 			YDivisions = 251
 		ElseIf MaxThrust > 50000 Then
@@ -208,7 +208,7 @@ Partial Public Class fclsMain
 				ChDiv = 0
 			Else
 				If blnThrFineGrid Then
-					GrT.DrawLine(BlackPens, Vs, YGridPoints(VMajTicks), XP8, YGridPoints(VMajTicks)) 'Minor Tics
+					GrT.DrawLine(GrayPens, Vs, YGridPoints(VMajTicks), XP8, YGridPoints(VMajTicks)) 'Minor Tics
 				End If
 			End If
 
@@ -592,15 +592,23 @@ Partial Public Class fclsMain
 			End Select
 
 		Next z
+		GrT.Dispose()
+		Fnt8.Dispose()
+		Fnt10.Dispose()
+		Fnt10B.Dispose()
+		FntV.Dispose()
+		FntH.Dispose()
 
 		' The chart is put on the panel before the save, so it stays shown even if the save
 		' throws.
+		Dim OldPic As Image = Pic.BackgroundImage
 		Pic.BackgroundImage = BmpT
+		If OldPic IsNot Nothing AndAlso OldPic IsNot objGraphThr1.BackgroundImage AndAlso OldPic IsNot objGraphThr2.BackgroundImage Then OldPic.Dispose()
 
 		If SavePic Then
 			' The file is written under ProgramPath with the title as its name. Characters not
-			' allowed in file names make Save throw.
-			Dim FL As String = ProgramPath & "\" & StrNum & FileEnd
+			' allowed in file names become "_".
+			Dim FL As String = ProgramPath & "\" & String.Join("_", StrNum.Split(IO.Path.GetInvalidFileNameChars())) & FileEnd
 			BmpT.Save(FL, Imaging.ImageFormat.Jpeg)
 		End If
 	End Sub
