@@ -180,6 +180,12 @@ Public Class GraphTests
                            Dim written = Directory.GetFiles(dir, "*" & suffixes(i) & ".jpg", SearchOption.AllDirectories).Where(Function(n) Not n.Contains("_AFM_") OrElse suffixes(i).StartsWith("_AFM_")).ToArray()
                            Assert.True(written.Length = 1, suffixes(i))
                        Next
+                       ' "/" is not allowed in a file name: each picture is saved with "_" in its place.
+                       f.lblAircraft.Text = "F-16C/D"
+                       For Each b In buttons
+                           Raise(b, "OnClick", EventArgs.Empty)
+                       Next
+                       Assert.Equal(buttons.Length, Directory.GetFiles(dir, "*F-16C_D_*.jpg", SearchOption.AllDirectories).Length)
                    End Sub)
     End Sub
 
