@@ -62,6 +62,20 @@ Public Class GraphTests
         Return CountPixels(pic.BackgroundImage, Function(p) p = pen.Color.ToArgb())
     End Function
 
+    ''' <summary>Pixels of grid row <paramref name="row"/>'s curve inside area.</summary>
+    Private Shared Function CurveIn(pic As PictureBox, row As Integer, area As Rectangle) As Integer
+        Dim pen = CType(GetType(fclsMain).GetField("Pen_" & row, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(TestApp.Main), Pen)
+        Dim n = 0
+        Using bmp As New Bitmap(pic.BackgroundImage)
+            For x = area.Left To area.Right - 1
+                For y = area.Top To area.Bottom - 1
+                    If bmp.GetPixel(x, y).ToArgb() = pen.Color.ToArgb() Then n += 1
+                Next
+            Next
+        End Using
+        Return n
+    End Function
+
     Private Shared Function Ink(pic As PictureBox) As Integer
         Return CountPixels(pic.BackgroundImage, Function(p) p <> Color.White.ToArgb())
     End Function
@@ -87,6 +101,23 @@ Public Class GraphTests
                        For Each p In Pictures(f)
                            Assert.True(p.BackgroundImage IsNot Nothing, p.Name)
                            Assert.True(Curve(p, 0) > 0, p.Name)
+                       Next
+                       ' A CD of 0.5 lies on the line labelled 0.5: five 35 px steps above y = 750, or five 25 px steps right of x = 100.
+                       For Each g In {f.dgvWingCd, f.dgvFlapCd}
+                           For c = 2 To g.ColumnCount - 1
+                               g(c, 0).Value = "0.5"
+                           Next
+                       Next
+                       For Each p In {f.picCd, f.picFlapCd}
+                           Assert.True(CurveIn(p, 0, New Rectangle(81, 574, 838, 3)) > 100, p.Name)
+                       Next
+                       Assert.True(CurveIn(f.picClCd, 0, New Rectangle(224, 60, 3, 690)) > 10, f.picClCd.Name)
+                       ' 40000 lbs of mil and AB thrust at sea level: the curve lies on the top line, labelled 40, at y = 150.
+                       Dim dat = Path.Combine(dir, "sample.dat")
+                       File.WriteAllText(dat, File.ReadAllText(dat).Replace("+16000.000000 +15000.000000 +15500.000000 +17000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000").Replace("+25000.000000 +24000.000000 +26000.000000 +29000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000"))
+                       TestApp.CallPrivate(f, "OpenFile", dat)
+                       For Each p In {f.cntPropulsion.picMil, f.cntPropulsion.picAb}
+                           Assert.True(CurveIn(p, 0, New Rectangle(151, 149, 448, 3)) > 100, p.Name)
                        Next
                    End Sub)
     End Sub
