@@ -141,6 +141,10 @@ Public Class GraphTests
                            ClickCell(gp.Item1, 1, row)
                            Assert.Equal(1, CInt(gp.Item1(1, row).Value))
                            Assert.Equal(shown, Curve(gp.Item2, row))
+                           ' A click on the column header leaves the current cell's flag as it is.
+                           Dim h = gp.Item1.GetCellDisplayRectangle(1, -1, False)
+                           Raise(gp.Item1, "OnClick", New MouseEventArgs(MouseButtons.Left, 1, h.X + h.Width \ 2, h.Y + h.Height \ 2, 0))
+                           Assert.True(CInt(gp.Item1(1, row).Value) = 1, gp.Item1.Name)
                        Next
                    End Sub)
     End Sub
@@ -180,10 +184,17 @@ Public Class GraphTests
                        Dim p = f.cntPropulsion
                        Dim charts = {f.picCl, f.picCd, f.picClCd, f.picCy, p.picIdle, p.picMil, p.picAb}
                        Dim coarse = charts.Select(Function(c) Ink(c)).ToArray()
+                       Raise(f.picCl, "OnClick", EventArgs.Empty)
+                       Raise(p.picIdle, "OnClick", EventArgs.Empty)
                        Raise(f.btnClFineGrid, "OnClick", EventArgs.Empty)
                        Raise(p.btnThrFineGrid, "OnClick", EventArgs.Empty)
                        Try
                            Assert.True(f.blnThrFineGrid)
+                           ' The open enlarged windows show the redrawn charts.
+                           Assert.Same(f.picCl.BackgroundImage, f.objGraphCL.BackgroundImage)
+                           Assert.Same(p.picIdle.BackgroundImage, f.objGraphThr1.BackgroundImage)
+                           f.objGraphCL.Hide()
+                           f.objGraphThr1.Hide()
                            For i = 0 To charts.Length - 1
                                Assert.True(Ink(charts(i)) > coarse(i), charts(i).Name)
                            Next
