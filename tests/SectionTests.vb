@@ -202,6 +202,10 @@ Public Class SectionTests
                             g.CurrentCell = g(1, r)
                             Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f.cntVapor, "dgvVapor_DoubleClick", g, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
                         Next
+                        ' A chain numbered above the spinner's default maximum of 100 opens as well.
+                        Dim d As New fclsVapor With {.Nr = 101, .Maximum = 101}
+                        Assert.Equal(1, TestApp.ModalsShown(Sub() d.ShowDialog()))
+                        Assert.Equal(101D, d.numVaporNumber.Value)
                     End Sub)
     End Sub
 
