@@ -58,6 +58,11 @@ Public Class DatabaseTests
                         Assert.True(TestApp.Main.chbBMS433.Checked)
                         Assert.False(TestApp.Main.chbBMS432.Checked)
                         Assert.True(File.Exists(TestApp.Main.sounddir & "gun_start.wav"))
+                        ' Unticking the ticked box reloads nothing: the open file stays shown.
+                        OpenSample()
+                        TestApp.Main.chbBMS433.Checked = False
+                        Assert.Equal(2, TestApp.Main.cntVapor.dgvVapor.RowCount)
+                        TestApp.Main.chbBMS433.Checked = True
                     End Sub)
     End Sub
 
