@@ -12,19 +12,20 @@ Partial Public Class fclsMain
     ''' path or the exception message.
     ''' </summary>
     Private Sub ExportText(ByVal ExportString As String, ByVal Name As String)
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
 
         Try
 
             ' The file name comes from the title box and is written to ProgramPath.
             ' File.CreateText replaces any file of the same name.
-            FileWriter = System.IO.File.CreateText(ProgramPath & "\" & txtTitle.Text & "_" & Name & ".txt")
+            FileWriter = System.IO.File.CreateText(ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_" & Name & ".txt")
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
             FileWriter.Close()
-            MessageBox.Show(Name & " data saved to: " & ProgramPath & "\" & txtTitle.Text & "_" & Name & ".txt")
+            MessageBox.Show(Name & " data saved to: " & ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_" & Name & ".txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -32,7 +33,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub SaveCL()
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
         Dim ExportString As String = ""
         Dim i As Integer = 0
         Dim j As Integer
@@ -62,6 +63,7 @@ Partial Public Class fclsMain
             FileWriter.Close()
             MessageBox.Show("CL table saved to: " & ProgramPath & "\CL.txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -69,7 +71,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub SaveCD()
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
         Dim ExportString As String = ""
         Dim i As Integer = 0
         Dim j As Integer
@@ -94,6 +96,7 @@ Partial Public Class fclsMain
             FileWriter.Close()
             MessageBox.Show("CD table saved to: " & ProgramPath & "\CD.txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -101,7 +104,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub SaveFF1()
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
         Dim ExportString As String = ""
         Dim i As Integer = 0
         Dim j As Integer
@@ -127,6 +130,7 @@ Partial Public Class fclsMain
             FileWriter.Close()
             MessageBox.Show("FuelFlow1 table saved to: " & ProgramPath & "\FuelFlow1_Idle.txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -134,7 +138,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub SaveFF2()
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
         Dim ExportString As String = ""
         Dim i As Integer = 0
         Dim j As Integer
@@ -157,6 +161,7 @@ Partial Public Class fclsMain
             FileWriter.Close()
             MessageBox.Show("FuelFlow2 table saved to: " & ProgramPath & "\FuelFlow2_Mil.txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -164,7 +169,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub SaveFF3()
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
         Dim ExportString As String = ""
         Dim i As Integer = 0
         Dim j As Integer
@@ -187,6 +192,7 @@ Partial Public Class fclsMain
             FileWriter.Close()
             MessageBox.Show("FuelFlow3 table saved to: " & ProgramPath & "\FuelFlow3_AB.txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -194,7 +200,7 @@ Partial Public Class fclsMain
     End Sub
 
     Private Sub SaveRoll()
-        Dim FileWriter As System.IO.StreamWriter
+        Dim FileWriter As System.IO.StreamWriter = Nothing
         Dim ExportString As String = ""
         Dim i As Integer = 0
         Dim j As Integer
@@ -221,6 +227,7 @@ Partial Public Class fclsMain
             FileWriter.Close()
             MessageBox.Show("Roll table saved to: " & ProgramPath & "\Roll.txt")
         Catch e As Exception
+            If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _
                     "Please verify that the filename is correct, and that you have write permissions for the desired directory." _
                 & vbCrLf & vbCrLf & "Exception: " & e.Message)
@@ -267,7 +274,7 @@ Partial Public Class fclsMain
             Dim DataReader As System.IO.StreamReader
             ' From here on the base file is always read, even when the advanced file was the one
             ' selected.
-            CurrentFile = New System.IO.FileStream(FileNameComplete, IO.FileMode.Open)
+            CurrentFile = New System.IO.FileStream(FileNameComplete, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
             DataReader = New System.IO.StreamReader(CurrentFile)
             Dim count As Integer = 0
             'Make sure myArray is empty 
@@ -309,7 +316,7 @@ Partial Public Class fclsMain
             'Open file in order to read avd data
             Dim CurrentFile As System.IO.FileStream
             Dim DataReader As System.IO.StreamReader
-            CurrentFile = New System.IO.FileStream(strAdvanced, IO.FileMode.Open)
+            CurrentFile = New System.IO.FileStream(strAdvanced, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
             DataReader = New System.IO.StreamReader(CurrentFile)
             Dim count As Integer = 0
             'Make sure myArray is empty
