@@ -15,7 +15,13 @@ Partial Public Class fclsMain
 	''' proposes, and reports either the saved path or the exception message.
 	''' </summary>
 	Public Sub ExportThrust()
-		ExportText(CreateExportPropulsion(), "Thrust")
+		Try
+			ExportText(CreateExportPropulsion(), "Thrust")
+		Catch e As Exception
+			MsgBox("File could not be created or written to." & vbCrLf & _
+				"Please verify that the filename is correct, and that you have write permissions for the desired directory." _
+				& vbCrLf & vbCrLf & "Exception: " & e.Message)
+		End Try
 	End Sub
 
 	''' <summary>
