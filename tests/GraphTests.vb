@@ -234,14 +234,17 @@ Public Class GraphTests
     ''' <summary>Export (button), replace the tables from another file, import the export: the tables come back.</summary>
     Private Shared Sub RoundTrip(exportButton As Func(Of fclsMain, Control), import As String, other As String, suffix As String, grids As Func(Of fclsMain, DataGridView()))
         WithSample(Sub(f, dir)
-                       f.txtTitle.Text = "RoundTrip"
+                       f.txtTitle.Text = "Round/Trip" ' a "/" can't be in a file name: it becomes "_"
                        Dim before = Cells(grids(f))
                        Assert.True(TestApp.ModalsShown(Sub() Raise(exportButton(f), "OnClick", EventArgs.Empty)) > 0)
-                       Dim exported = Path.Combine(f.ProgramPath, "RoundTrip" & suffix)
+                       Dim exported = Path.Combine(f.ProgramPath, "Round_Trip" & suffix)
                        Assert.True(File.Exists(exported))
                        TestApp.CallPrivate(f, import, Path.Combine(dir, other))
                        Assert.NotEqual(before, Cells(grids(f)))
-                       TestApp.CallPrivate(f, import, exported)
+                       ' Imported while another program has the file open for writing.
+                       Using held As New FileStream(exported, FileMode.Open, FileAccess.Write, FileShare.Read)
+                           TestApp.CallPrivate(f, import, exported)
+                       End Using
                        Assert.Equal(before, Cells(grids(f)))
                    End Sub)
     End Sub
@@ -250,6 +253,11 @@ Public Class GraphTests
     Public Sub ExportThenImportAeroGivesBackTheTables()
         RoundTrip(Function(f) f.btnExportAeroData, "ImportAero", "TestJet_Aero.txt", "_Aero.txt",
                   Function(f) {f.dgvWingCl, f.dgvWingCd, f.dgvCyBeta})
+        ' An emptied multiplier box is reported, not thrown.
+        WithSample(Sub(f, dir)
+                       f.txtWingCdMultiplier.Text = ""
+                       Assert.Equal(1, TestApp.ModalsShown(Sub() Raise(f.btnExportAeroData, "OnClick", EventArgs.Empty)))
+                   End Sub)
     End Sub
 
     <Fact>
@@ -262,6 +270,10 @@ Public Class GraphTests
     Public Sub ExportThenImportThrustGivesBackTheTables()
         RoundTrip(Function(f) f.cntPropulsion.btnExportData, "ImportThrust", "TestJetAlpha_Thrust.txt", "_Thrust.txt",
                   Function(f) {f.cntPropulsion.dgvThrust1, f.cntPropulsion.dgvThrust2, f.cntPropulsion.dgvThrust3, f.dgvFuelFlow1, f.dgvFuelFlow2, f.dgvFuelFlow3})
+        WithSample(Sub(f, dir)
+                       f.cntPropulsion.txtThrustMultiplier.Text = ""
+                       Assert.Equal(1, TestApp.ModalsShown(Sub() Raise(f.cntPropulsion.btnExportData, "OnClick", EventArgs.Empty)))
+                   End Sub)
     End Sub
 
     <Fact>

@@ -157,6 +157,7 @@ Public Class OpenSaveTests
                         Click(f.cntLimiters.btnApply)
                         f.cntVapor.numNrVapor.Value = 3
                         Click(f.cntVapor.numNrVapor)
+                        f.txtFirstComment.Text = "first" & vbCrLf & vbCrLf & "second"
 
                         SaveAndReopen(f)
 
@@ -167,6 +168,10 @@ Public Class OpenSaveTests
                         Assert.Equal(2000, f.cntSpotLight.trbSpotLight1Attenuation.Value)
                         Assert.Equal("200", f.cntLimiters.txtRollRate_2.Text)
                         Assert.Equal(3, f.cntVapor.dgvVapor.RowCount)
+                        Assert.StartsWith("first" & vbCrLf & vbCrLf & "second" & vbCrLf, f.txtFirstComment.Text)
+                        ' An emptied multiplier box is reported, not thrown.
+                        f.txtWingClMultiplier.Text = ""
+                        Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "SaveOldFile", True)))
                     End Sub)
     End Sub
 
@@ -390,6 +395,10 @@ Public Class OpenSaveTests
                         Open(f, dat)
                         Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "OpenFile", Path.Combine(TestApp.TempDir(), "missing.dat"))))
                         Assert.Equal(dat, f.txtFilename.Text)
+                        ' A file another program has open for writing opens.
+                        Using held As New FileStream(dat, FileMode.Open, FileAccess.Write, FileShare.Read)
+                            Open(f, dat)
+                        End Using
                     End Sub)
     End Sub
 
