@@ -125,13 +125,14 @@ Partial Public Class fclsMain
                 szComment = Mid(szCurrentLine, 2, szCurrentLine.Length)
             End If
 
-            ' Defaulting Y and Z to "0" lets the coordinate keys convert when only X is given. For
-            ' example, "refuellocation 1.5" shows 1.50, 0.00, 0.00. Values from the fourth onward
-            ' get no default.
-            If szParam2 = "" Then
+            ' Defaulting Y and Z to "0" lets the coordinate keys convert when only X is given, also
+            ' when a '#' comment follows. For example, "refuellocation 1.5" shows 1.50, 0.00, 0.00.
+            ' Values from the fourth onward get no default.
+            If szParam2 = "" Or Mid(szParam2, 1, 1) = "#" Then
                 szParam2 = CStr(0)
+                szParam3 = ""
             End If
-            If szParam3 = "" Then
+            If szParam3 = "" Or Mid(szParam3, 1, 1) = "#" Then
                 szParam3 = CStr(0)
             End If
 
