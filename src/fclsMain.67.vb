@@ -114,11 +114,11 @@ Partial Public Class fclsMain
                 sComment = Mid(s, 2, s.Length)
             End If
 
-            ' An empty green or blue word becomes "0" so CDbl in the color cases does not throw
-            ' when a line gives fewer than three values. The position and look-at cases rely on
-            ' IsNumeric instead.
-            If sWord3 = "" Then sWord3 = 0
-            If sWord4 = "" Then sWord4 = 0
+            ' An empty green or blue word, or a '#' comment in its place, becomes "0" so CDbl in
+            ' the color cases does not throw when a line gives fewer than three values. The
+            ' position and look-at cases rely on IsNumeric instead.
+            If sWord3 = "" Or Mid(sWord3, 1, 1) = "#" Then sWord3 = 0 : sWord4 = 0
+            If sWord4 = "" Or Mid(sWord4, 1, 1) = "#" Then sWord4 = 0
             ' Lowercased so the keys below match in any letter case.
             sWord1 = LCase(sWord1)
 
