@@ -82,10 +82,11 @@ Public Class SectionTests
     Public Sub OnboardTgpAndHtsNotesReopenInTheirOwnBoxes()
         TestApp.Run(Sub()
                         Dim f = TestApp.Main
-                        OpenSample(f, "has_TGP 1" & vbLf, "has_TGP 1 #pod tgp" & vbLf & "has_OnboardTGP 1 #onboard tgp" & vbLf & "has_HTS 1 #pod hts" & vbLf & "has_OnboardHTS 1 #onboard hts" & vbLf)
+                        OpenSample(f, "has_TGP 1" & vbLf, "has_TGP 1 #pod tgp" & vbLf & "has_OnboardTGP 1 #onboard tgp" & vbLf & "has_HTS 1 #pod hts" & vbLf & "has_OnboardHTS 1 #onboard hts" & vbLf & "avionicsEGIUpgrade 1 #egi" & vbLf)
                         OpenSaveTests.SaveAndReopen(f)
                         Dim s = f.cntSensors
                         Assert.Equal({"pod tgp", "onboard tgp", "pod hts", "onboard hts"}, {s.txtHas_TGP.Text, s.txtHas_OnboardTGP.Text, s.txtHas_HTS.Text, s.txtHas_OnboardHTS.Text})
+                        Assert.Equal({"egi", ""}, {f.cntAvionics.txtAvionicsEGIUpgrade.Text, f.cntAvionics.txtAvionicsHudLadderTapeType.Text})
                     End Sub)
     End Sub
 
@@ -112,6 +113,23 @@ Public Class SectionTests
                         Assert.Equal(0, TestApp.ModalsShown(Sub() OpenSample(f, "followRate 10", "minTakeoffRunwayLength 20000" & vbLf & "followRate 12")))
                         Assert.Equal(100D, f.cntAi.numMinTakeoffRunwayLength.Value)
                         Assert.Equal(12D, f.cntAi.numFollowRate.Value)
+                        ' A dispenser count above the box, and an airbrake factor of 0 (never moves): the longest time.
+                        Assert.Equal(0, TestApp.ModalsShown(Sub() OpenSample(f, "flareDispensers 2", "flareDispensers 12" & vbLf & "airbrakeInRateFactor 0")))
+                        Assert.Equal({10D, 200000D}, {f.cntCounter.numFlareDispensers.Value, f.cntBrakes.numAirbrakeInRateFactor.Value})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ShortLinesWithANoteReadTheMissingValuesAsZero()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        Dim lines = "hookTipLocation -25.0 #hook" & vbLf & "refuelLocation 10.0 #probe" & vbLf & "flarePos1 -10.0 #left" & vbLf &
+                                    "gunLocation 5.0 -2.0 #gun" & vbLf & "light1Color 0.5 #dim" & vbLf & "spotLight1Color 1.0 #spot" & vbLf & "noTefSound #none" & vbLf
+                        Assert.Equal(0, TestApp.ModalsShown(Sub() OpenSample(f, "END OF DATA", lines & "END OF DATA")))
+                        Assert.Equal({"0.00", "0.00", "0.00", "0.00", "hook", "probe", "gun"}, {f.cntBrakes.lblHookVal_Y.Text, f.cntBrakes.lblHookVal_Z.Text, f.cntFuel.lblRefuelLocationZVal.Text,
+                                     f.cntWeapons.lblGunLocationZVal.Text, f.cntBrakes.txtHook.Text, f.cntFuel.txtRefuelLocation.Text, f.cntWeapons.txtGunLocation.Text})
+                        Assert.Equal({0.0F, 0.0F}, {f.cntCounter.arrFlares(1).PosY, f.cntCounter.arrFlares(1).PosZ})
+                        Assert.Equal({0.0, 0.0}, {f.cntLights.Color1_G, f.cntSpotLight.Color1_B})
                     End Sub)
     End Sub
 
