@@ -4,7 +4,7 @@ Imports System.Reflection
 ''' The section tabs' own jobs on an open file: spin boxes and their value labels, the location,
 ''' colour and vapor dialogs (shown with Show, and the sample's vapor chains by double-click), the
 ''' vapor delete, the gear step buttons, the fuel time to fill, the limiter table, notes that a save
-''' and reopen keep, and an out-of-range AI value.
+''' and reopen keep, an out-of-range AI value, and zero values, short tables and lines that a file may hold.
 ''' </summary>
 Public Class SectionTests
 
@@ -130,6 +130,28 @@ Public Class SectionTests
                                      f.cntWeapons.lblGunLocationZVal.Text, f.cntBrakes.txtHook.Text, f.cntFuel.txtRefuelLocation.Text, f.cntWeapons.txtGunLocation.Text})
                         Assert.Equal({0.0F, 0.0F}, {f.cntCounter.arrFlares(1).PosY, f.cntCounter.arrFlares(1).PosZ})
                         Assert.Equal({0.0, 0.0}, {f.cntLights.Color1_G, f.cntSpotLight.Color1_B})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ZeroValuesFewAlphasShortLocationsAndDecimalFlagsLoadWithNoWarning()
+        Dim dat = Path.Combine(OpenSaveTests.CopySamples(), "sample.dat")
+        Dim text = File.ReadAllText(dat)
+        For Each r In {"+20000.000000  # Empty|+0.000000  # Empty", "+100.000000  # Min|+0.000000  # Min", "+800.000000  # Max Vcas|+0.000000  # Max Vcas",
+                       "+6.000000  # Num Alpha|+5.000000  # Num Alpha", "15.0 0.0 -3.0 #|15.0 #", "-20.0 0.0 0.0 #|-20.0 #", "10.0 4.0 0.0 #|10.0 4.0 #",
+                       "complexNozzle 1 |complexNozzle 1.0 ", "isComplex 1 |isComplex 1.0 ", "lgIdle 1|lgIdle 01", "elevatorRoll 1|elevatorRoll 1.0"}
+            text = text.Replace(r.Split("|"c)(0), r.Split("|"c)(1))
+        Next
+        File.WriteAllText(dat, text)
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        Assert.Equal(0, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f, "OpenFile", dat)))
+                        Assert.Equal({0D, 0D, 0D}, {f.cntAircraft.numEmptyWeight.Value, f.cntAircraft.numMinVcas.Value, f.cntAircraft.numMaxVcas.Value})
+                        Assert.Equal(5, f.cntPropulsion.dgvThrAlphaBreakpoints.RowCount)
+                        Assert.Equal({"15.00", "0.00", "0.00", "pilot eye"}, {f.cntAircraft.lblPilotEyePosXVal.Text, f.cntAircraft.lblPilotEyePosYVal.Text, f.cntAircraft.lblPilotEyePosZVal.Text, f.cntAircraft.txtPilotEyePos.Text})
+                        Assert.Equal({"0.00", "0.00", "engine 1"}, {f.cntEngine.lblEngine1LocationYVal.Text, f.cntEngine.lblEngine1LocationZVal.Text, f.cntEngine.txtEngine1Location.Text})
+                        Assert.Equal({"4.00", "0.00", "hinge"}, {f.cntFlightDynamics.lblSwingWingHingeYVal.Text, f.cntFlightDynamics.lblSwingWingHingeZVal.Text, f.cntFlightDynamics.txtSwingWingHinge.Text})
+                        Assert.Equal({True, True, True, True}, {f.cntNozzle.chbComplexnozzle.Checked, f.cntAircraft.chbIsComplex.Checked, f.cntEngine.chbLGIdle.Checked, f.cntFlightDynamics.chbElevatorRoll.Checked})
                     End Sub)
     End Sub
 
