@@ -107,6 +107,11 @@ Partial Public Class cntSoundEngInt
             cboSndAbInt.Sorted = True
             cboSndAbInt2.Sorted = True  '56p
         Else
+            cboSndInt.Sorted = False
+            cboSndInt2.Sorted = False
+            cboSndInt3.Sorted = False
+            cboSndAbInt.Sorted = False
+            cboSndAbInt2.Sorted = False
             For intCount = -1 To 400 'some mods have SID's in the 200's (NX mod nearly 400)
                 cboSndInt.Items.Add(intCount)
                 cboSndInt2.Items.Add(intCount)      '56p
