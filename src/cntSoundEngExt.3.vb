@@ -161,6 +161,10 @@ Partial Public Class cntSoundEngExt
             cboSndExt3.Sorted = True
             cboSndAbExt.Sorted = True
         Else
+            cboSndExt.Sorted = False
+            cboSndExt2.Sorted = False
+            cboSndExt3.Sorted = False
+            cboSndAbExt.Sorted = False
             For intCount = -1 To 400
                 cboSndExt.Items.Add(intCount)
                 cboSndExt2.Items.Add(intCount)
