@@ -179,7 +179,11 @@ Partial Public Class cntSoundAero
             cboSndAero4.Sorted = True
         Else
             ' Without a sound table the pickers offer every ID from -1 to 400, giving 402 entries
-            ' each.
+            ' each. Sorted is set False first, as a table loaded before left it True.
+            cboSndAero1.Sorted = False
+            cboSndAero2.Sorted = False
+            cboSndAero3.Sorted = False
+            cboSndAero4.Sorted = False
             For i = -1 To 400
                 cboSndAero1.Items.Add(i)
                 cboSndAero2.Items.Add(i)
