@@ -118,6 +118,7 @@ Public Class cntCounter
             arrChaffs(numChaffDisp.Value).PosY = frmPos.LocY
             arrChaffs(numChaffDisp.Value).PosZ = frmPos.LocZ
         End If
+        frmPos.Dispose()
 
         ' Runs even on Cancel, so the labels always show the stored position.
         FillChaffs()
@@ -135,6 +136,7 @@ Public Class cntCounter
             arrFlares(numFlareDisp.Value).PosY = frmPos.LocY
             arrFlares(numFlareDisp.Value).PosZ = frmPos.LocZ
         End If
+        frmPos.Dispose()
 
         FillFlares()
     End Sub
