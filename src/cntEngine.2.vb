@@ -45,6 +45,7 @@ Partial Public Class cntEngine
             lblEngine1LocationYVal.Text = Format(frmloc.LocY, "#0.00")
             lblEngine1LocationZVal.Text = Format(frmloc.LocZ, "#0.00")
         End If
+        frmloc.Dispose()
     End Sub
     Private Sub btnEng2LocChange_Click(sender As Object, e As EventArgs) Handles btnEng2LocChange.Click
         Dim frmloc As New fclsLocation
@@ -60,6 +61,7 @@ Partial Public Class cntEngine
             lblEngine2LocationYVal.Text = Format(frmloc.LocY, "#0.00")
             lblEngine2LocationZVal.Text = Format(frmloc.LocZ, "#0.00")
         End If
+        frmloc.Dispose()
     End Sub
     Private Sub btnEng3LocChange_Click(sender As Object, e As EventArgs) Handles btnEng3LocChange.Click
         Dim frmloc As New fclsLocation
@@ -75,6 +77,7 @@ Partial Public Class cntEngine
             lblEngine3LocationYVal.Text = Format(frmloc.LocY, "#0.00")
             lblEngine3LocationZVal.Text = Format(frmloc.LocZ, "#0.00")
         End If
+        frmloc.Dispose()
     End Sub
     Private Sub btnEng4LocChange_Click(sender As Object, e As EventArgs) Handles btnEng4LocChange.Click
         Dim frmloc As New fclsLocation
@@ -90,6 +93,7 @@ Partial Public Class cntEngine
             lblEngine4LocationYVal.Text = Format(frmloc.LocY, "#0.00")
             lblEngine4LocationZVal.Text = Format(frmloc.LocZ, "#0.00")
         End If
+        frmloc.Dispose()
     End Sub
 
     ''' <summary>
