@@ -58,6 +58,7 @@ Partial Public Class cntFuel
             Me.lblRefuelLocationYVal.Text = Format(oCurLoc.LocY, "#0.00")
             Me.lblRefuelLocationZVal.Text = Format(oCurLoc.LocZ, "#0.00")
         End If
+        oCurLoc.Dispose()
     End Sub
 
     Private Sub btnBoomLocChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBoomLocChange.Click
@@ -75,6 +76,7 @@ Partial Public Class cntFuel
             Me.lblBoomRFPosYVal.Text = Format(oCurLoc.LocY, "#0.00")
             Me.lblBoomRFPosZVal.Text = Format(oCurLoc.LocZ, "#0.00")
         End If
+        oCurLoc.Dispose()
     End Sub
 
 #End Region
