@@ -20,6 +20,7 @@ Partial Public Class cntFuel
             lblDrogueRFPosYVal.Text = Format(Location.LocY, "#0.00")
             lblDrogueRFPosZVal.Text = Format(Location.LocZ, "#0.00")
         End If
+        Location.Dispose()
     End Sub
 
     Private Sub numFuelGaugeMultiplier_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numFuelGaugeMultiplier.ValueChanged
