@@ -22,6 +22,7 @@ Partial Public Class cntSpotLight
             lblSpotLight4PositionVal_Y.Text = Format(frmLoc.LocY, "#0.00")
             lblSpotLight4PositionVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
+        frmLoc.Dispose()
     End Sub
 
     ''' <summary>
@@ -41,6 +42,7 @@ Partial Public Class cntSpotLight
             lblSpotLight1LookAtVal_Y.Text = Format(frmLoc.LocY, "#0.00")
             lblSpotLight1LookAtVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
+        frmLoc.Dispose()
     End Sub
     ''' <summary>
     ''' Same as the light 1 look-at handler, for light 2's labels.
@@ -57,6 +59,7 @@ Partial Public Class cntSpotLight
             lblSpotLight2LookAtVal_Y.Text = Format(frmLoc.LocY, "#0.00")
             lblSpotLight2LookAtVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
+        frmLoc.Dispose()
     End Sub
     ''' <summary>
     ''' Same as the light 1 look-at handler, for light 3's labels.
@@ -73,6 +76,7 @@ Partial Public Class cntSpotLight
             lblSpotLight3LookAtVal_Y.Text = Format(frmLoc.LocY, "#0.00")
             lblSpotLight3LookAtVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
+        frmLoc.Dispose()
     End Sub
     ''' <summary>
     ''' Same as the light 1 look-at handler, for light 4's labels.
@@ -89,6 +93,7 @@ Partial Public Class cntSpotLight
             lblSpotLight4LookAtVal_Y.Text = Format(frmLoc.LocY, "#0.00")
             lblSpotLight4LookAtVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
+        frmLoc.Dispose()
     End Sub
 
     ''' <summary>
