@@ -59,6 +59,7 @@ Public Class cntView
             lblTopGunCamera1Val_Y.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera1Val_Z.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
 
     End Sub
 
@@ -78,6 +79,7 @@ Public Class cntView
             lblTopGunCamera2Val_Y.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera2Val_Z.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
     Private Sub btnCamera3LocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera3LocChange.Click
@@ -93,6 +95,7 @@ Public Class cntView
             lblTopGunCamera3Val_Y.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera3Val_Z.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
     Private Sub btnCamera4LocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera4LocChange.Click
@@ -108,6 +111,7 @@ Public Class cntView
             lblTopGunCamera4Val_Y.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera4Val_Z.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
     Private Sub btnCamera1RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera1RotChange.Click
@@ -129,6 +133,7 @@ Public Class cntView
             lblTopGunCamera1Val_RotY.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera1Val_RotZ.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
     Private Sub btnCamera2RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera2RotChange.Click
@@ -145,6 +150,7 @@ Public Class cntView
             lblTopGunCamera2Val_RotY.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera2Val_RotZ.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
     Private Sub btnCamera3RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera3RotChange.Click
@@ -161,6 +167,7 @@ Public Class cntView
             lblTopGunCamera3Val_RotY.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera3Val_RotZ.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
     Private Sub btnCamera4RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera4RotChange.Click
@@ -177,6 +184,7 @@ Public Class cntView
             lblTopGunCamera4Val_RotY.Text = Format(find.LocY, "#0.00")
             lblTopGunCamera4Val_RotZ.Text = Format(find.LocZ, "#0.00")
         End If
+        find.Dispose()
     End Sub
 
 
