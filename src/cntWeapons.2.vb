@@ -61,6 +61,7 @@ Partial Public Class cntWeapons
             lblGunLocationYVal.Text = Format(objCurrLocation.LocY, "#0.00")
             lblGunLocationZVal.Text = Format(objCurrLocation.LocZ, "#0.00")
         End If
+        objCurrLocation.Dispose()
     End Sub
 
     ''' <summary>
