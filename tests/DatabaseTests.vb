@@ -96,6 +96,8 @@ Public Class DatabaseTests
                         ' A file the aircraft list does not name (any case counts) lists none.
                         OpenSample("Unlisted")
                         Assert.Equal(0, TestApp.Main.cntAircraft.dgvAcUsing.Rows.Count)
+                        ' With no aircraft listed, View 3D Model does nothing.
+                        TestApp.CallPrivate(TestApp.Main.cntAircraft, "btnView3D_Click", TestApp.Main.cntAircraft.btnView3D, EventArgs.Empty)
                         OpenSample("SAMPLE")
                         Assert.Equal(1, TestApp.Main.cntAircraft.dgvAcUsing.Rows.Count)
                     End Sub)
