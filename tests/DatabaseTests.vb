@@ -140,6 +140,10 @@ Public Class DatabaseTests
                                 TestApp.Main.SelRad = 0
                                 Assert.Equal("Radar Data 2", FromDialog(Of fclsRadar)(AddressOf acd.btnSind1.PerformClick, Function(f) f.txtName.Text))
                                 Assert.Equal("ICD 1", FromDialog(Of fclsIRData)(AddressOf acd.btnSind2.PerformClick, Function(f) f.lblName.Text))
+                                ' An index past the Integer range gives the stored index back.
+                                acd.txtSind1.Text = "99999999999"
+                                acd.btnSind1.PerformClick()
+                                Assert.Equal("2", acd.txtSind1.Text)
                             Finally
                                 acd.Close()
                             End Try
