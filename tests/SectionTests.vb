@@ -25,6 +25,8 @@ Public Class SectionTests
         TestApp.Run(Sub()
                         Dim f = TestApp.Main
                         OpenSample(f)
+                        ' Full flap speed of the sample: 370 - 30 / 7 * 8 = 335.71, as the grid's last row.
+                        Assert.Equal("336", f.cntFlaps.lblFullFlapSpeedVal.Text)
                         Dim cases = New List(Of Tuple(Of NumericUpDown, Decimal, Control, String)) From {
                             Tuple.Create(f.cntAircraft.numMaxG, 85D, CType(f.cntAircraft.lblMaxGVal, Control), "8.5"),
                             Tuple.Create(f.cntEngine.numNormSpoolRate, 50D, CType(f.cntEngine.lblNormSpoolRateVal, Control), "5.0"),
@@ -47,6 +49,8 @@ Public Class SectionTests
                             c.Item1.Value = c.Item2
                             Assert.True(c.Item3.Text = c.Item4, c.Item3.Name & " shows " & c.Item3.Text)
                         Next
+                        ' 5 flap stages: 370 - 30 / 5 * 6.
+                        Assert.Equal("334", f.cntFlaps.lblFullFlapSpeedVal.Text)
                     End Sub)
     End Sub
 
