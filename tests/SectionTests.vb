@@ -180,6 +180,15 @@ Public Class SectionTests
                             d.btnApply.PerformClick()
                             Assert.Equal({-15.0F, 2.5F, 6.0F, 65.0F}, {d.LocX, d.LocY, d.LocZ, d.Rng})
                         End Using
+                        ' A camera rotation keeps its ±180 range: X-Small is no rotation preset.
+                        Using r As New fclsLocation With {.strType = "rotation", .ScreenLabel = "Camera 1"}
+                            r.Show()
+                            r.trbX.Value = 9000
+                            r.btnXs.PerformClick()
+                            r.btnFlipFwdAft.PerformClick()
+                            r.btnApply.PerformClick()
+                            Assert.Equal(-90.0F, r.LocX)
+                        End Using
                     End Sub)
     End Sub
 
