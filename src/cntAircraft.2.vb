@@ -76,29 +76,29 @@ Partial Public Class cntAircraft
     End Sub
 
     Private Sub btnView3D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView3D.Click
-        Dim rowt As Object
-        Dim visname, strpath As String
-        Dim currentMouseOverRow, resultatx As Integer
+        Dim vehicleIndex As Object
+        Dim lodNr, viewArgs As String
+        Dim rowIndex, parentIndex As Integer
 
         ' A current row in dgvAcUsing is required here; CurrentRow is Nothing when no row is
         ' selected.
         If dgvAcUsing.CurrentRow Is Nothing Then Exit Sub
-        currentMouseOverRow = dgvAcUsing.CurrentRow.Index
+        rowIndex = dgvAcUsing.CurrentRow.Index
         ' Moves the current cell to column 0 of the same row, so the value read next comes from
         ' the first column whichever cell the user clicked.
-        dgvAcUsing.CurrentCell = dgvAcUsing(0, currentMouseOverRow)
+        dgvAcUsing.CurrentCell = dgvAcUsing(0, rowIndex)
 
-        rowt = dgvAcUsing.CurrentCell.Value
+        vehicleIndex = dgvAcUsing.CurrentCell.Value
         ' Chains three lookups: the first cell's value is taken as an index into
         ' VehicleDataEntries, its Index selects the class table entry, and that entry's first
         ' visual type indexes HDRTable.Parents. Only the first visual type and the first LOD are
         ' used. CInt throws if the cell is empty or not numeric.
-        resultatx = fclsMain.classTableEntries(fclsMain.VehicleDataEntries(CInt(rowt)).Index).visType(0)
-        visname = CStr(fclsMain.HDRTable.Parents(resultatx).Lods(0).Nr)
+        parentIndex = fclsMain.classTableEntries(fclsMain.VehicleDataEntries(CInt(vehicleIndex)).Index).visType(0)
+        lodNr = CStr(fclsMain.HDRTable.Parents(parentIndex).Lods(0).Nr)
         ' The argument is the LOD number, a space, then objectdir, in that order.
-        strpath = visname & " " & fclsMain.objectdir
+        viewArgs = lodNr & " " & fclsMain.objectdir
 
-        fclsMain.ViewModel(strpath)
+        fclsMain.ViewModel(viewArgs)
     End Sub
 #End Region 'Form Events
 
@@ -112,7 +112,7 @@ Partial Public Class cntAircraft
 
         ' Assigning the Double product to an Integer rounds it, e.g. 10000 lbs * 0.453592 =
         ' 4535.92, shown as 4536 kg.
-        intKG = Convert.ToDouble(numEmptyWeight.Value) * 0.453592
+        intKG = numEmptyWeight.Value * 0.453592
         lblEmptyWeightInfo.Text = "lbs (" & intKG & " kg)"
 
         ' Recomputed on every change so the total follows the new empty weight.
@@ -136,7 +136,7 @@ Partial Public Class cntAircraft
 
         ' Same conversion as for empty weight, e.g. 5000 lbs * 0.453592 = 2267.96, shown as 2268
         ' kg.
-        intKG = Convert.ToDouble(numInternalFuel.Value) * 0.453592
+        intKG = numInternalFuel.Value * 0.453592
         lblInternalFuelInfo.Text = "lbs (" & intKG & " kg)"
 
         ' Recomputed on every change so the total follows the new fuel load.
