@@ -140,16 +140,16 @@ Partial Public Class cntAircraft
 
 
     Private Sub TotalWeight()
-        Dim empty As Double
-        Dim ttotalKg As Integer
+        Dim totalLbs As Double
+        Dim totalKg As Integer
         ' Both inputs are in pounds, so their sum is the total in pounds.
-        empty = CDbl(numEmptyWeight.Value + numInternalFuel.Value)
+        totalLbs = CDbl(numEmptyWeight.Value + numInternalFuel.Value)
         ' Assigning the Double to an Integer rounds to the nearest whole kilogram, with ties to
         ' even. For example, 20000 + 5000 = 25000 lbs gives 11339.8, which becomes 11340 kg.
-        ttotalKg = empty * 0.453592
+        totalKg = totalLbs * 0.453592
         ' This label holds only the number. The units go in lblTotalWeightInfo.
-        lblTotalWeightValue.Text = empty
-        lblTotalWeightInfo.Text = "lbs" & " (" & ttotalKg & " kg" & ")"
+        lblTotalWeightValue.Text = totalLbs
+        lblTotalWeightInfo.Text = "lbs" & " (" & totalKg & " kg" & ")"
     End Sub
 
 #End Region
