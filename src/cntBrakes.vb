@@ -110,10 +110,10 @@ Public Class cntBrakes
     Private Sub numRunwayMinLenght_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numDragChuteMinRunwayLength.ValueChanged
         ' The spinner holds hundreds of feet. For example, 50 gives 5000 ft and CInt(5000 *
         ' 0.3048) = 1524 m. The maximum of 200 gives 20000 ft, which is 6096 m.
-        Dim lenght As Integer = CInt(numDragChuteMinRunwayLength.Value * 100)
-        Dim m As Integer = CInt(lenght * 0.3048)
-        lblDragChuteMinRunwayLengthVal.Text = lenght
-        lblDragChuteMinRunwayLengthInfo.Text = "feet, " & m & " m"
+        Dim lenFt As Integer = CInt(numDragChuteMinRunwayLength.Value * 100)
+        Dim lenMet As Integer = CInt(lenFt * 0.3048)
+        lblDragChuteMinRunwayLengthVal.Text = lenFt
+        lblDragChuteMinRunwayLengthInfo.Text = "feet, " & lenMet & " m"
     End Sub
 
     Private Sub numDragChuteDelay_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numDragChuteDelay.ValueChanged
