@@ -179,12 +179,12 @@ Public Class cntFlaps
         If numTefStages.Value = 0 Then Exit Sub
         ' The stage range keeps its fraction and only the result is rounded, as in the grid rows,
         ' so 130 over 3 stages gives 370 - 173.33 = 196.67, shown as 197.
-        Dim iStageRange As Decimal = numFlapVcasRange.Value / numTefStages.Value
-        lblFullFlapSpeedVal.Text = Math.Round(numMaxFlapVcas.Value - (iStageRange * (numTefStages.Value + 1)))
+        Dim stageRange As Decimal = numFlapVcasRange.Value / numTefStages.Value
+        lblFullFlapSpeedVal.Text = Math.Round(numMaxFlapVcas.Value - (stageRange * (numTefStages.Value + 1)))
     End Sub
     Private Sub Flapsettings()
         Dim i As Integer
-        Dim nr As Single
+        Dim angle As Single
         Dim speed As Integer
         dgvFlaps.Rows.Clear()
 
@@ -194,11 +194,11 @@ Public Class cntFlaps
             ' Reads the label texts, not the spin boxes, so each label must be set before this
             ' runs. The angle per stage is max angle over stage count, so 20.0 with 2 stages gives
             ' rows of 10.0 and 20.0.
-            nr = Math.Round(i * (lblTefMaxAngleVal.Text / lblTefStagesVal.Text), 1)
+            angle = Math.Round(i * (lblTefMaxAngleVal.Text / lblTefStagesVal.Text), 1)
             ' Row speed is Max Vcas minus (stage + 1) range steps, so 370, 130 and 2 stages give
             ' 240 and 175.
             speed = Math.Round((lblMaxFlapVcasVal.Text) - ((i + 1) * (lblFlapVcasRangeVal.Text / (lblTefStagesVal.Text))))
-            dgvFlaps.Rows.Add(i, nr, speed)
+            dgvFlaps.Rows.Add(i, angle, speed)
         Next
 
     End Sub
