@@ -290,8 +290,7 @@ Partial Public Class cntFlightDynamics
             .LocZ = CSng(Me.lblSwingWingHingeZVal.Text)
             ' ShowDialog blocks until the dialog closes. Any result other than OK leaves the three
             ' labels exactly as they were.
-            Dim iRtn As DialogResult = .ShowDialog
-            If iRtn = Windows.Forms.DialogResult.OK Then
+            If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' CStr writes the values back in the current culture, so the CSng reads above can
                 ' parse them again on the next click.
                 Me.lblSwingWingHingeXVal.Text = CStr(.LocX)
