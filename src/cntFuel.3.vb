@@ -8,19 +8,19 @@ Partial Public Class cntFuel
     ''' these labels must always hold numbers. On Cancel the labels are left as they were.
     ''' </summary>
     Private Sub btnDrogueLocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnDrogueLocChange.Click
-        Dim Location As New fclsLocation
-        Location.ScreenLabel = "Tanker Drogue"
-        Location.LocX = CSng(lblDrogueRFPosXVal.Text)
-        Location.LocY = CSng(lblDrogueRFPosYVal.Text)
-        Location.LocZ = CSng(lblDrogueRFPosZVal.Text)
-        If Location.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim frmLocation As New fclsLocation
+        frmLocation.ScreenLabel = "Tanker Drogue"
+        frmLocation.LocX = CSng(lblDrogueRFPosXVal.Text)
+        frmLocation.LocY = CSng(lblDrogueRFPosYVal.Text)
+        frmLocation.LocZ = CSng(lblDrogueRFPosZVal.Text)
+        If frmLocation.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Values are written back rounded to two decimals, so the next time the dialog opens
             ' it gets the rounded figures, not what was typed.
-            lblDrogueRFPosXVal.Text = Format(Location.LocX, "#0.00")
-            lblDrogueRFPosYVal.Text = Format(Location.LocY, "#0.00")
-            lblDrogueRFPosZVal.Text = Format(Location.LocZ, "#0.00")
+            lblDrogueRFPosXVal.Text = Format(frmLocation.LocX, "#0.00")
+            lblDrogueRFPosYVal.Text = Format(frmLocation.LocY, "#0.00")
+            lblDrogueRFPosZVal.Text = Format(frmLocation.LocZ, "#0.00")
         End If
-        Location.Dispose()
+        frmLocation.Dispose()
     End Sub
 
     Private Sub numFuelGaugeMultiplier_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numFuelGaugeMultiplier.ValueChanged
