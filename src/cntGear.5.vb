@@ -181,7 +181,7 @@ Partial Public Class cntGear
 
         ' Raises the shown gear by lowering each Z value 0.01 per call. Smaller Z is treated as up
         ' here, and AllGearDown is its exact opposite.
-        Dim singleIncrement As Single
+        Dim position As Single
         ' The step is hard-coded and shared by all four directions. Changing it here alone makes
         ' up and down move at different speeds.
         Dim valueToIncrement As Single = 0.01F
@@ -189,51 +189,51 @@ Partial Public Class cntGear
 
         ' The label text is the only store of the position. It is read, stepped and written back
         ' each call, so it must always hold text that CSng can parse.
-        singleIncrement = CSng(lblGear1LocationZVal.Text)
-        singleIncrement -= valueToIncrement
+        position = CSng(lblGear1LocationZVal.Text)
+        position -= valueToIncrement
         ' The "#0.00" format rounds to two decimals, and the next call parses that rounded value.
         ' Single rounding error therefore never builds up across ticks. For example, 1.25 - 0.01
         ' gives 1.2399999 as a Single, which is shown and stored as "1.24".
-        lblGear1LocationZVal.Text = Format(singleIncrement, "#0.00")
+        lblGear1LocationZVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear2LocationZVal.Text)
-        singleIncrement -= valueToIncrement
-        lblGear2LocationZVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear2LocationZVal.Text)
+        position -= valueToIncrement
+        lblGear2LocationZVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear3LocationZVal.Text)
-        singleIncrement -= valueToIncrement
-        lblGear3LocationZVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear3LocationZVal.Text)
+        position -= valueToIncrement
+        lblGear3LocationZVal.Text = Format(position, "#0.00")
 
         ' Gears 1 to 3 always move. Gears 4 to 8 move only while their Z label is enabled, so a
         ' disabled slot keeps its value unchanged.
         If lblGear4LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear4LocationZVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear4LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear4LocationZVal.Text)
+            position -= valueToIncrement
+            lblGear4LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear5LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear5LocationZVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear5LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear5LocationZVal.Text)
+            position -= valueToIncrement
+            lblGear5LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear6LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear6LocationZVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear6LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear6LocationZVal.Text)
+            position -= valueToIncrement
+            lblGear6LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear7LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear7LocationZVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear7LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear7LocationZVal.Text)
+            position -= valueToIncrement
+            lblGear7LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear8LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear8LocationZVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear8LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear8LocationZVal.Text)
+            position -= valueToIncrement
+            lblGear8LocationZVal.Text = Format(position, "#0.00")
         End If
 
     End Sub
@@ -243,52 +243,52 @@ Partial Public Class cntGear
 
         ' Lowers the shown gear by raising each Z value 0.01 per call. From "0.00" one call gives
         ' "0.01", and 100 calls give "1.00".
-        Dim singleIncrement As Single
+        Dim position As Single
         Dim valueToIncrement As Single = 0.01F
 
 
-        singleIncrement = CSng(lblGear1LocationZVal.Text)
-        singleIncrement += valueToIncrement
-        lblGear1LocationZVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear1LocationZVal.Text)
+        position += valueToIncrement
+        lblGear1LocationZVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear2LocationZVal.Text)
-        singleIncrement += valueToIncrement
-        lblGear2LocationZVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear2LocationZVal.Text)
+        position += valueToIncrement
+        lblGear2LocationZVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear3LocationZVal.Text)
-        singleIncrement += valueToIncrement
-        lblGear3LocationZVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear3LocationZVal.Text)
+        position += valueToIncrement
+        lblGear3LocationZVal.Text = Format(position, "#0.00")
 
         ' The same rule as raising applies: only enabled labels for gears 4 to 8 are stepped.
         If lblGear4LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear4LocationZVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear4LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear4LocationZVal.Text)
+            position += valueToIncrement
+            lblGear4LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear5LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear5LocationZVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear5LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear5LocationZVal.Text)
+            position += valueToIncrement
+            lblGear5LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear6LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear6LocationZVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear6LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear6LocationZVal.Text)
+            position += valueToIncrement
+            lblGear6LocationZVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear7LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear7LocationZVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear7LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear7LocationZVal.Text)
+            position += valueToIncrement
+            lblGear7LocationZVal.Text = Format(position, "#0.00")
         End If
 
 
         If lblGear8LocationZVal.Enabled = True Then
-            singleIncrement = CSng(lblGear8LocationZVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear8LocationZVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear8LocationZVal.Text)
+            position += valueToIncrement
+            lblGear8LocationZVal.Text = Format(position, "#0.00")
         End If
 
     End Sub
@@ -298,54 +298,54 @@ Partial Public Class cntGear
 
         ' Moves the shown gear forward by lowering each X value 0.01 per call. Smaller X is
         ' forward here, and AllGearAft adds the same step.
-        Dim singleIncrement As Single
+        Dim position As Single
         Dim valueToIncrement As Single = 0.01F
 
 
         ' X values may go negative. From "0.00" one call gives "-0.01", and the "#0.00" pattern
         ' keeps the sign and the leading zero.
-        singleIncrement = CSng(lblGear1LocationXVal.Text)
-        singleIncrement -= valueToIncrement
-        lblGear1LocationXVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear1LocationXVal.Text)
+        position -= valueToIncrement
+        lblGear1LocationXVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear2LocationXVal.Text)
-        singleIncrement -= valueToIncrement
-        lblGear2LocationXVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear2LocationXVal.Text)
+        position -= valueToIncrement
+        lblGear2LocationXVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear3LocationXVal.Text)
-        singleIncrement -= valueToIncrement
-        lblGear3LocationXVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear3LocationXVal.Text)
+        position -= valueToIncrement
+        lblGear3LocationXVal.Text = Format(position, "#0.00")
 
         ' For gears 4 to 8 the Enabled state of the X label decides, not that of the Z label. The
         ' two can differ, so a slot may move on one axis and not the other.
         If lblGear4LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear4LocationXVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear4LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear4LocationXVal.Text)
+            position -= valueToIncrement
+            lblGear4LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear5LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear5LocationXVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear5LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear5LocationXVal.Text)
+            position -= valueToIncrement
+            lblGear5LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear6LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear6LocationXVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear6LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear6LocationXVal.Text)
+            position -= valueToIncrement
+            lblGear6LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear7LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear7LocationXVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear7LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear7LocationXVal.Text)
+            position -= valueToIncrement
+            lblGear7LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear8LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear8LocationXVal.Text)
-            singleIncrement -= valueToIncrement
-            lblGear8LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear8LocationXVal.Text)
+            position -= valueToIncrement
+            lblGear8LocationXVal.Text = Format(position, "#0.00")
         End If
 
 
@@ -356,51 +356,51 @@ Partial Public Class cntGear
 
         ' Moves the shown gear aft by raising each X value 0.01 per call. Gears 1 to 3 are
         ' unconditional and 4 to 8 depend on their enabled X labels.
-        Dim singleIncrement As Single
+        Dim position As Single
         Dim valueToIncrement As Single = 0.01F
 
 
-        singleIncrement = CSng(lblGear1LocationXVal.Text)
-        singleIncrement += valueToIncrement
-        lblGear1LocationXVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear1LocationXVal.Text)
+        position += valueToIncrement
+        lblGear1LocationXVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear2LocationXVal.Text)
-        singleIncrement += valueToIncrement
-        lblGear2LocationXVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear2LocationXVal.Text)
+        position += valueToIncrement
+        lblGear2LocationXVal.Text = Format(position, "#0.00")
 
-        singleIncrement = CSng(lblGear3LocationXVal.Text)
-        singleIncrement += valueToIncrement
-        lblGear3LocationXVal.Text = Format(singleIncrement, "#0.00")
+        position = CSng(lblGear3LocationXVal.Text)
+        position += valueToIncrement
+        lblGear3LocationXVal.Text = Format(position, "#0.00")
 
         If lblGear4LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear4LocationXVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear4LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear4LocationXVal.Text)
+            position += valueToIncrement
+            lblGear4LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear5LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear5LocationXVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear5LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear5LocationXVal.Text)
+            position += valueToIncrement
+            lblGear5LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear6LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear6LocationXVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear6LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear6LocationXVal.Text)
+            position += valueToIncrement
+            lblGear6LocationXVal.Text = Format(position, "#0.00")
         End If
 
         If lblGear7LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear7LocationXVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear7LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear7LocationXVal.Text)
+            position += valueToIncrement
+            lblGear7LocationXVal.Text = Format(position, "#0.00")
         End If
 
 
         If lblGear8LocationXVal.Enabled = True Then
-            singleIncrement = CSng(lblGear8LocationXVal.Text)
-            singleIncrement += valueToIncrement
-            lblGear8LocationXVal.Text = Format(singleIncrement, "#0.00")
+            position = CSng(lblGear8LocationXVal.Text)
+            position += valueToIncrement
+            lblGear8LocationXVal.Text = Format(position, "#0.00")
         End If
 
     End Sub
