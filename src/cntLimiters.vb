@@ -86,9 +86,9 @@ Partial Public Class cntLimiters
     ''' </summary>
     Private Sub chbNegG_CheckedChanged(sender As Object, e As EventArgs) Handles chbNegG.CheckedChanged
         If chbNegG.Checked = True Then
-            ' CType(0, String) yields "0". The stored text is the same number as the row index, so
+            ' The stored text "0" is the same number as the row index, so
             ' any new handler must use its own row number in both places.
-            fclsMain.Limiters(0, 1) = CType(0, String)
+            fclsMain.Limiters(0, 1) = "0"
         Else
             fclsMain.Limiters(0, 1) = ""
         End If
@@ -102,7 +102,7 @@ Partial Public Class cntLimiters
     ''' </summary>
     Private Sub chbPosG_CheckedChanged(sender As Object, e As EventArgs) Handles chbPosG.CheckedChanged
         If chbPosG.Checked = True Then
-            fclsMain.Limiters(1, 1) = CType(1, String)
+            fclsMain.Limiters(1, 1) = "1"
         Else
             fclsMain.Limiters(1, 1) = ""
         End If
@@ -111,7 +111,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbRollRateLim_CheckedChanged(sender As Object, e As EventArgs) Handles chbRollRateLim.CheckedChanged
         If chbRollRateLim.Checked = True Then
-            fclsMain.Limiters(2, 1) = CType(2, String)
+            fclsMain.Limiters(2, 1) = "2"
         Else
             fclsMain.Limiters(2, 1) = ""
         End If
@@ -120,7 +120,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbYawAlpha_CheckedChanged(sender As Object, e As EventArgs) Handles chbYawAlpha.CheckedChanged
         If chbYawAlpha.Checked = True Then
-            fclsMain.Limiters(3, 1) = CType(3, String)
+            fclsMain.Limiters(3, 1) = "3"
         Else
             fclsMain.Limiters(3, 1) = ""
         End If
@@ -129,7 +129,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbYawRollRate_CheckedChanged(sender As Object, e As EventArgs) Handles chbYawRollRate.CheckedChanged
         If chbYawRollRate.Checked = True Then
-            fclsMain.Limiters(4, 1) = CType(4, String)
+            fclsMain.Limiters(4, 1) = "4"
         Else
             fclsMain.Limiters(4, 1) = ""
         End If
@@ -138,7 +138,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCat3CommandType_CheckedChanged(sender As Object, e As EventArgs) Handles chbCat3CommandType.CheckedChanged
         If chbCat3CommandType.Checked = True Then
-            fclsMain.Limiters(5, 1) = CType(5, String)
+            fclsMain.Limiters(5, 1) = "5"
         Else
             fclsMain.Limiters(5, 1) = ""
         End If
@@ -147,7 +147,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCat3AOA_CheckedChanged(sender As Object, e As EventArgs) Handles chbCat3AOA.CheckedChanged
         If chbCat3AOA.Checked = True Then
-            fclsMain.Limiters(6, 1) = CType(6, String)
+            fclsMain.Limiters(6, 1) = "6"
         Else
             fclsMain.Limiters(6, 1) = ""
         End If
@@ -156,7 +156,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCat3RollRate_CheckedChanged(sender As Object, e As EventArgs) Handles chbCat3RollRate.CheckedChanged
         If chbCat3RollRate.Checked = True Then
-            fclsMain.Limiters(7, 1) = CType(7, String)
+            fclsMain.Limiters(7, 1) = "7"
         Else
             fclsMain.Limiters(7, 1) = ""
         End If
@@ -165,7 +165,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCat3YawAlpha_CheckedChanged(sender As Object, e As EventArgs) Handles chbCat3YawAlpha.CheckedChanged
         If chbCat3YawAlpha.Checked = True Then
-            fclsMain.Limiters(8, 1) = CType(8, String)
+            fclsMain.Limiters(8, 1) = "8"
         Else
             fclsMain.Limiters(8, 1) = ""
         End If
@@ -174,7 +174,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCat3YawRollRate_CheckedChanged(sender As Object, e As EventArgs) Handles chbCat3YawRollRate.CheckedChanged
         If chbCat3YawRollRate.Checked = True Then
-            fclsMain.Limiters(9, 1) = CType(9, String)
+            fclsMain.Limiters(9, 1) = "9"
         Else
             fclsMain.Limiters(9, 1) = ""
         End If
@@ -188,7 +188,7 @@ Partial Public Class cntLimiters
     ''' </summary>
     Private Sub chbPitchYawDamper_CheckedChanged(sender As Object, e As EventArgs) Handles chbPitchYawDamper.CheckedChanged
         If chbPitchYawDamper.Checked = True Then
-            fclsMain.Limiters(10, 1) = CType(10, String)
+            fclsMain.Limiters(10, 1) = "10"
         Else
             fclsMain.Limiters(10, 1) = ""
         End If
@@ -197,7 +197,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbRollDamper_CheckedChanged(sender As Object, e As EventArgs) Handles chbRollDamper.CheckedChanged
         If chbRollDamper.Checked = True Then
-            fclsMain.Limiters(11, 1) = CType(11, String)
+            fclsMain.Limiters(11, 1) = "11"
         Else
             fclsMain.Limiters(11, 1) = ""
         End If
@@ -206,7 +206,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCommandType_CheckedChanged(sender As Object, e As EventArgs) Handles chbCommandType.CheckedChanged
         If chbCommandType.Checked = True Then
-            fclsMain.Limiters(12, 1) = CType(12, String)
+            fclsMain.Limiters(12, 1) = "12"
         Else
             fclsMain.Limiters(12, 1) = ""
         End If
@@ -215,7 +215,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbLowSpdOmega_CheckedChanged(sender As Object, e As EventArgs) Handles chbLowSpdOmega.CheckedChanged
         If chbLowSpdOmega.Checked = True Then
-            fclsMain.Limiters(13, 1) = CType(13, String)
+            fclsMain.Limiters(13, 1) = "13"
         Else
             fclsMain.Limiters(13, 1) = ""
         End If
@@ -224,7 +224,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbStoresDrag_CheckedChanged(sender As Object, e As EventArgs) Handles chbStoresDrag.CheckedChanged
         If chbStoresDrag.Checked = True Then
-            fclsMain.Limiters(14, 1) = CType(14, String)
+            fclsMain.Limiters(14, 1) = "14"
         Else
             fclsMain.Limiters(14, 1) = ""
         End If
@@ -237,7 +237,7 @@ Partial Public Class cntLimiters
     ''' </summary>
     Private Sub chbLowSpeedPitchDown_CheckedChanged(sender As Object, e As EventArgs) Handles chbLowSpeedPitchDown.CheckedChanged
         If chbLowSpeedPitchDown.Checked = True Then
-            fclsMain.Limiters(15, 1) = CType(15, String)
+            fclsMain.Limiters(15, 1) = "15"
         Else
             fclsMain.Limiters(15, 1) = ""
         End If
@@ -246,7 +246,7 @@ Partial Public Class cntLimiters
 
     Private Sub chbCat3MaxG_CheckedChanged(sender As Object, e As EventArgs) Handles chbCat3MaxG.CheckedChanged
         If chbCat3MaxG.Checked = True Then
-            fclsMain.Limiters(16, 1) = CType(16, String)
+            fclsMain.Limiters(16, 1) = "16"
         Else
             fclsMain.Limiters(16, 1) = ""
         End If
@@ -258,7 +258,7 @@ Partial Public Class cntLimiters
     ''' </summary>
     Private Sub chbAoa_CheckedChanged(sender As Object, e As EventArgs) Handles chbAoa.CheckedChanged
         If chbAoa.Checked = True Then
-            fclsMain.Limiters(17, 1) = CType(17, String)
+            fclsMain.Limiters(17, 1) = "17"
         Else
             fclsMain.Limiters(17, 1) = ""
         End If
