@@ -102,7 +102,7 @@ Partial Public Class cntNozzle
     End Sub
 
     Private Sub dgvIntake1AoaBreakpoints_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIntake1AoaBreakpoints.CellEndEdit
-        Dim bp1, bp2 As Integer
+        Dim bp1 As Integer
         For bp1 = 0 To Intake1AoaBreakPoints.Length - 1
             ' Column 1 holds the breakpoint value; column 0 is only the 1-based row number.
             Intake1AoaBreakPoints(bp1) = dgvIntake1AoaBreakpoints.Item(1, bp1).Value
@@ -113,7 +113,7 @@ Partial Public Class cntNozzle
     End Sub
 
     Private Sub dgvIntake1MachBreakpoints_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIntake1MachBreakpoints.CellEndEdit
-        Dim bp1, bp2 As Integer
+        Dim bp1 As Integer
         For bp1 = 0 To Intake1MachBreakPoints.Length - 1
             Intake1MachBreakPoints(bp1) = dgvIntake1MachBreakpoints.Item(1, bp1).Value
         Next
@@ -132,7 +132,7 @@ Partial Public Class cntNozzle
     End Sub
 
     Private Sub dgvIntake2AoaBreakpoints_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIntake2AoaBreakpoints.CellEndEdit
-        Dim bp1, bp2 As Integer
+        Dim bp1 As Integer
         For bp1 = 0 To Intake2AoaBreakPoints.Length - 1
             Intake2AoaBreakPoints(bp1) = dgvIntake2AoaBreakpoints.Item(1, bp1).Value
         Next
@@ -140,7 +140,7 @@ Partial Public Class cntNozzle
     End Sub
 
     Private Sub dgvIntake2MachBreakpoints_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIntake2MachBreakpoints.CellEndEdit
-        Dim bp1, bp2 As Integer
+        Dim bp1 As Integer
         For bp1 = 0 To Intake2MachBreakPoints.Length - 1
             Intake2MachBreakPoints(bp1) = dgvIntake2MachBreakpoints.Item(1, bp1).Value
         Next
@@ -157,7 +157,7 @@ Partial Public Class cntNozzle
     End Sub
 
     Private Sub dgvIntake3AoaBreakpoints_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIntake3AoaBreakpoints.CellEndEdit
-        Dim bp1, bp2 As Integer
+        Dim bp1 As Integer
         For bp1 = 0 To Intake3AoaBreakPoints.Length - 1
             Intake3AoaBreakPoints(bp1) = dgvIntake3AoaBreakpoints.Item(1, bp1).Value
         Next
@@ -165,7 +165,7 @@ Partial Public Class cntNozzle
     End Sub
 
     Private Sub dgvIntake3MachBreakpoints_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvIntake3MachBreakpoints.CellEndEdit
-        Dim bp1, bp2 As Integer
+        Dim bp1 As Integer
         For bp1 = 0 To Intake3MachBreakPoints.Length - 1
             Intake3MachBreakPoints(bp1) = dgvIntake3MachBreakpoints.Item(1, bp1).Value
         Next
@@ -467,7 +467,7 @@ Partial Public Class cntNozzle
 
     Public Sub SetIntake1Aoa()
         Dim tempintake(0, 0) As String
-        Dim bpOld, bpNew, bp1, bp2, TotalBp As Integer
+        Dim bpOld, bp1, bp2 As Integer
         ' Upper bounds in ReDim are inclusive, so the copy gets one spare row and column beyond
         ' the current breakpoint counts. When a row is added, the copy-back loop below can then
         ' read row bpOld without going out of range; that row is still unset and shows as 0.
@@ -522,7 +522,7 @@ Partial Public Class cntNozzle
 
     Public Sub SetIntake2Aoa()
         Dim tempintake(0, 0) As String
-        Dim bpOld, bpNew, bp1, bp2, TotalBp As Integer
+        Dim bpOld, bp1, bp2 As Integer
         ReDim tempintake((Intake2AoaBreakPoints.Length), (Intake2MachBreakPoints.Length))
         For bp1 = 0 To Intake2AoaBreakPoints.Length - 1
             For bp2 = 0 To Intake2MachBreakPoints.Length - 1
