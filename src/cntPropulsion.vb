@@ -101,7 +101,7 @@ Public Class cntPropulsion
 
     Private Sub dgvThrust1_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvThrust1.Click
         Dim hti As System.Windows.Forms.DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
-        Dim mach As Integer = -1, bpAlpha As Integer = -1, bpAlt As Integer = -1
+        Dim graphValue As Integer = -1, colIndex As Integer = -1, rowIndex As Integer = -1
         If e.Button = MouseButtons.Left Then
             If hti.Type = DataGridViewHitTestType.Cell Then
                 ' Clicking a cell outside the selected row selects that whole row. The Cell check
@@ -115,15 +115,15 @@ Public Class cntPropulsion
             ' the Integer conversion. Either error is swallowed so the graph below is still
             ' redrawn.
             Try
-                bpAlpha = dgvThrust1.CurrentCell.ColumnIndex
-                bpAlt = dgvThrust1.CurrentCell.RowIndex
+                colIndex = dgvThrust1.CurrentCell.ColumnIndex
+                rowIndex = dgvThrust1.CurrentCell.RowIndex
 
                 ' Column 1 is the Graph column. A click flips it between 1 and 0, and any value
                 ' other than 1 becomes 1.
-                If bpAlpha = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvThrust1.CurrentCell = dgvThrust1.Item(1, bpAlt)
-                    mach = dgvThrust1.CurrentCell.Value
-                    If mach = 1 Then 'toggle checkbox
+                If colIndex = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvThrust1.CurrentCell = dgvThrust1.Item(1, rowIndex)
+                    graphValue = dgvThrust1.CurrentCell.Value
+                    If graphValue = 1 Then 'toggle checkbox
                         dgvThrust1.CurrentCell.Value = 0
                     Else
                         dgvThrust1.CurrentCell.Value = 1
@@ -145,7 +145,7 @@ Public Class cntPropulsion
 
     Private Sub dgvThrust2_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvThrust2.Click
         Dim hti As System.Windows.Forms.DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
-        Dim mach As Integer = -1, bpAlpha As Integer = -1, bpAlt As Integer = -1
+        Dim graphValue As Integer = -1, colIndex As Integer = -1, rowIndex As Integer = -1
         If e.Button = MouseButtons.Left Then
             If hti.Type = DataGridViewHitTestType.Cell Then
                 If dgvThrust2.Rows(hti.RowIndex).Selected = False Then
@@ -154,13 +154,13 @@ Public Class cntPropulsion
                 End If
             End If
             Try
-                bpAlpha = dgvThrust2.CurrentCell.ColumnIndex
-                bpAlt = dgvThrust2.CurrentCell.RowIndex
+                colIndex = dgvThrust2.CurrentCell.ColumnIndex
+                rowIndex = dgvThrust2.CurrentCell.RowIndex
 
-                If bpAlpha = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvThrust2.CurrentCell = dgvThrust2.Item(1, bpAlt)
-                    mach = dgvThrust2.CurrentCell.Value
-                    If mach = 1 Then 'toggle checkbox
+                If colIndex = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvThrust2.CurrentCell = dgvThrust2.Item(1, rowIndex)
+                    graphValue = dgvThrust2.CurrentCell.Value
+                    If graphValue = 1 Then 'toggle checkbox
                         dgvThrust2.CurrentCell.Value = 0
                     Else
                         dgvThrust2.CurrentCell.Value = 1
@@ -182,7 +182,7 @@ Public Class cntPropulsion
 
     Private Sub dgvThrust3_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvThrust3.Click
         Dim hti As System.Windows.Forms.DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
-        Dim mach As Integer = -1, bpAt As Integer = -1, bpAlt As Integer = -1
+        Dim graphValue As Integer = -1, colIndex As Integer = -1, rowIndex As Integer = -1
         If e.Button = MouseButtons.Left Then
             If hti.Type = DataGridViewHitTestType.Cell Then
                 If dgvThrust3.Rows(hti.RowIndex).Selected = False Then
@@ -191,13 +191,13 @@ Public Class cntPropulsion
                 End If
             End If
             Try
-                bpAt = dgvThrust3.CurrentCell.ColumnIndex
-                bpAlt = dgvThrust3.CurrentCell.RowIndex
+                colIndex = dgvThrust3.CurrentCell.ColumnIndex
+                rowIndex = dgvThrust3.CurrentCell.RowIndex
 
-                If bpAt = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvThrust3.CurrentCell = dgvThrust3.Item(1, bpAlt)
-                    mach = dgvThrust3.CurrentCell.Value
-                    If mach = 1 Then 'toggle checkbox
+                If colIndex = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvThrust3.CurrentCell = dgvThrust3.Item(1, rowIndex)
+                    graphValue = dgvThrust3.CurrentCell.Value
+                    If graphValue = 1 Then 'toggle checkbox
                         dgvThrust3.CurrentCell.Value = 0
                     Else
                         dgvThrust3.CurrentCell.Value = 1
