@@ -16,12 +16,10 @@ Public Class cntPropulsion
 
     Private Sub btnImportData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportData.Click
         Dim ofd As New OpenFileDialog
-        Dim strFileName As String
 
         ' The suggested file is the title plus "_Thrust.txt" in the program folder; a title of F16
         ' gives ProgramPath\F16_Thrust.txt.
-        strFileName = fclsMain.ProgramPath & "\" & String.Join("_", fclsMain.txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Thrust.txt"
-        ofd.FileName = strFileName
+        ofd.FileName = fclsMain.ProgramPath & "\" & String.Join("_", fclsMain.txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Thrust.txt"
 
         ' Cancelling the dialog imports nothing.
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
