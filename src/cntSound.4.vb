@@ -41,9 +41,9 @@ Partial Class cntSound
                 ' this handle is stale. The check above then treats it as stopped. On a missing
                 ' file or empty selection the returned handle is 0.
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                ' With a handle of 0 this returns False into r and nothing plays. The next click
+                ' With a handle of 0 this returns False and nothing plays. The next click
                 ' tries again, because handle 0 never reads as active.
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
 
@@ -61,7 +61,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndGearOpenEnd.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
 
             End If
         End If
@@ -79,7 +79,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndGearLoop.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
 
             End If
         End If
@@ -99,7 +99,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndCanopyOpenStart.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
 
@@ -116,7 +116,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndCanopyOpenLoop.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -133,7 +133,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndCanopyOpenEnd.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
 
@@ -152,7 +152,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndCanopyCloseStart.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -170,7 +170,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndCanopyCloseLoop.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
 
@@ -188,7 +188,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndCanopyCloseEnd.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -204,7 +204,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndJFSStart.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -220,7 +220,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndJFSLoop.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -236,7 +236,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndJFSEnd.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -252,7 +252,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndJFSStartInt.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -268,7 +268,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndJFSLoopInt.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
             End If
         End If
     End Sub
@@ -284,7 +284,7 @@ Partial Class cntSound
                 Dim sFile As String = fclsMain.sounddir & cboSndJFSendInt.Text
                 Call Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid.Empty)
                 stream = Bass.BASS_StreamCreateFile(sFile, 0, 0, BASSFlag.BASS_STREAM_AUTOFREE)
-                Dim r As Boolean = Bass.BASS_ChannelPlay(stream, False)
+                Bass.BASS_ChannelPlay(stream, False)
 
             End If
         End If
