@@ -423,7 +423,7 @@ Partial Public Class cntSoundEngExt
         ' first click starts playback.
         Dim state As Integer = Bass.BASS_ChannelIsActive(stream)
         Dim freq As Single
-        Dim asfds As Single
+        Dim NewVolume As Single
         ' Because the stream is shared, clicking here while the other sound plays only stops that
         ' sound. A second click is needed to start this one.
         If state <> BASSActive.BASS_ACTIVE_STOPPED Then
@@ -453,14 +453,14 @@ Partial Public Class cntSoundEngExt
             ' With no volume chart points, play at full volume (1) instead of looking up the
             ' chart.
             If numVol = 0 Then
-                asfds = 1
+                NewVolume = 1
             Else
-                asfds = GetVolume(trbRpm.Value)
+                NewVolume = GetVolume(trbRpm.Value)
             End If
             ' For example, 0.756 shows "Volume: 76%". Math.Round rounds halves to even, so 0.125
             ' shows 12%.
-            lblVolumeVal.Text = "Volume: " & Math.Round((asfds * 100), 0) & "%"
-            setVolume(asfds)
+            lblVolumeVal.Text = "Volume: " & Math.Round((NewVolume * 100), 0) & "%"
+            setVolume(NewVolume)
             numPitch = Convert.ToInt32(numSndExtPitchChart.Value)
             ' With no pitch chart points, a pitch factor of 1 is used instead of the chart.
             If numPitch = 0 Then
@@ -483,7 +483,7 @@ Partial Public Class cntSoundEngExt
         SoundToPlay = 2
         Dim state As Integer = Bass.BASS_ChannelIsActive(stream)
         Dim freq As Single
-        Dim asfds As Single
+        Dim NewVolume As Single
         ' Clicking while sound 1 plays only stops it; a second click starts sound 2.
         If state <> BASSActive.BASS_ACTIVE_STOPPED Then
             StopSound()
@@ -500,12 +500,12 @@ Partial Public Class cntSoundEngExt
             numVol = Convert.ToInt32(numSndExt2Chart.Value)
             ' No volume points means full volume (1).
             If numVol = 0 Then
-                asfds = 1
+                NewVolume = 1
             Else
-                asfds = GetVolume(trbRpm.Value)
+                NewVolume = GetVolume(trbRpm.Value)
             End If
-            lblVolumeVal.Text = "Volume: " & Math.Round((asfds * 100), 0) & "%"
-            setVolume(asfds)
+            lblVolumeVal.Text = "Volume: " & Math.Round((NewVolume * 100), 0) & "%"
+            setVolume(NewVolume)
             numPitch = Convert.ToInt32(numSndExt2PitchChart.Value)
             ' No pitch points means a pitch factor of 1.
             If numPitch = 0 Then
