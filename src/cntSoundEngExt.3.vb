@@ -219,40 +219,40 @@ Partial Public Class cntSoundEngExt
         Dim Range, SampleRng1, SampleRng2, Rng1, RngVol1 As Single
         Dim NewValue(10, 1) As Single
         RangeCount = 0
-        Dim inner As Single
+        Dim cellValue As Single
         ' Columns 0-19 of the first grid row are read as ten pairs: an even column is an RPM
         ' breakpoint and the odd column after it is the value there. Non-numeric cells count as 0.
         ' NewValue(10, ...) is never filled, so it stays 0.
         For counter As Integer = 0 To 19
             If SoundToPlay = 1 Then
                 If IsNumeric(dgvSndExtChart(counter, 0).Value) Then
-                    inner = dgvSndExtChart(counter, 0).Value
+                    cellValue = dgvSndExtChart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             ElseIf SoundToPlay = 2 Then
                 If IsNumeric(dgvSndExt2Chart(counter, 0).Value) Then
-                    inner = dgvSndExt2Chart(counter, 0).Value
+                    cellValue = dgvSndExt2Chart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             ElseIf SoundToPlay = 3 Then
                 If IsNumeric(dgvSndExt3Chart(counter, 0).Value) Then
-                    inner = dgvSndExt3Chart(counter, 0).Value
+                    cellValue = dgvSndExt3Chart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             ElseIf SoundToPlay = 4 Then
                 If IsNumeric(dgvSndAbExtChart(counter, 0).Value) Then
-                    inner = dgvSndAbExtChart(counter, 0).Value
+                    cellValue = dgvSndAbExtChart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             End If
             If IsEven(counter) Then
-                NewValue(RangeCount, 0) = inner
+                NewValue(RangeCount, 0) = cellValue
             Else
-                NewValue(RangeCount, 1) = inner
+                NewValue(RangeCount, 1) = cellValue
                 RangeCount += 1
             End If
         Next
@@ -375,37 +375,37 @@ Partial Public Class cntSoundEngExt
         Dim SampleRng1, SampleRng2, Rng1, RngVol1 As Single
         Dim NewValue(10, 1) As Single
         RangeCount = 0
-        Dim inner As Single
+        Dim cellValue As Single
         For counter As Integer = 0 To 19
             If SoundToPlay = 1 Then
                 If IsNumeric(dgvSndExtPitchChart(counter, 0).Value) Then
-                    inner = dgvSndExtPitchChart(counter, 0).Value
+                    cellValue = dgvSndExtPitchChart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             ElseIf SoundToPlay = 2 Then
                 If IsNumeric(dgvSndExt2PitchChart(counter, 0).Value) Then
-                    inner = dgvSndExt2PitchChart(counter, 0).Value
+                    cellValue = dgvSndExt2PitchChart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             ElseIf SoundToPlay = 3 Then
                 If IsNumeric(dgvSndExt3PitchChart(counter, 0).Value) Then
-                    inner = dgvSndExt3PitchChart(counter, 0).Value
+                    cellValue = dgvSndExt3PitchChart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             ElseIf SoundToPlay = 4 Then
                 If IsNumeric(dgvSndAbExtPitchChart(counter, 0).Value) Then
-                    inner = dgvSndAbExtPitchChart(counter, 0).Value
+                    cellValue = dgvSndAbExtPitchChart(counter, 0).Value
                 Else
-                    inner = 0
+                    cellValue = 0
                 End If
             End If
             If IsEven(counter) Then
-                NewValue(RangeCount, 0) = inner
+                NewValue(RangeCount, 0) = cellValue
             Else
-                NewValue(RangeCount, 1) = inner
+                NewValue(RangeCount, 1) = cellValue
                 RangeCount += 1
             End If
         Next
