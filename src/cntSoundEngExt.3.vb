@@ -213,10 +213,10 @@ Partial Public Class cntSoundEngExt
 
     Private Function GetVolume(ByVal RPM As Single) As Single
 
-        Dim InterpolRange, InterpolDistance, InterpolPerc, Rng2, RngVol2 As Single
+        Dim InterpolRange, InterpolDistance, InterpolPerc, RngVol2 As Single
         GetVolume = 1
         Dim RangeCount As Integer
-        Dim Range, SampleRng1, SampleRng2, Rng1, RngVol1 As Single
+        Dim Range, SampleRng1, SampleRng2, RngVol1 As Single
         Dim NewValue(10, 1) As Single
         RangeCount = 0
         Dim cellValue As Single
@@ -361,18 +361,16 @@ Partial Public Class cntSoundEngExt
         End If
         InterpolDistance = RPM - SampleRng1
         InterpolPerc = InterpolDistance / InterpolRange
-        Rng1 = RngVol1
-        Rng2 = RngVol2
-        Range = Rng2 - Rng1
-        GetVolume = InterpolPerc * Range + Rng1
+        Range = RngVol2 - RngVol1
+        GetVolume = InterpolPerc * Range + RngVol1
     End Function
 
     Private Function GetPitch(ByVal RPM As Single) As Single
 
-        Dim InterpolRange, InterpolDistance, InterpolPerc, Rng2, RngVol2 As Single
+        Dim InterpolRange, InterpolDistance, InterpolPerc, RngVol2 As Single
         GetPitch = 1
         Dim RangeCount As Integer
-        Dim SampleRng1, SampleRng2, Rng1, RngVol1 As Single
+        Dim SampleRng1, SampleRng2, RngVol1 As Single
         Dim NewValue(10, 1) As Single
         RangeCount = 0
         Dim cellValue As Single
@@ -557,11 +555,9 @@ Partial Public Class cntSoundEngExt
         End If
         InterpolDistance = RPM - SampleRng1
         InterpolPerc = InterpolDistance / InterpolRange
-        Rng1 = RngVol1
-        Rng2 = RngVol2
         Dim Range As Single
-        Range = Rng2 - Rng1
-        GetPitch = InterpolPerc * Range + Rng1
+        Range = RngVol2 - RngVol1
+        GetPitch = InterpolPerc * Range + RngVol1
     End Function
 
     Private Function IsEven(ByVal Number As Double) As Boolean
