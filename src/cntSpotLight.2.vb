@@ -133,24 +133,24 @@ Partial Public Class cntSpotLight
     ''' </summary>
     Private Sub btnSpot1LocChange_Click(sender As Object, e As EventArgs) Handles btnSpot1LocChange.Click
 
-        Dim clr As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        clr.ScreenLabel = "Spotlight 1"
+        frmLoc.ScreenLabel = "Spotlight 1"
         ' The position is read back from the label text, so that text must stay numeric; CSng
         ' throws on empty or non-numeric text.
-        clr.LocX = CSng(lblSpotLight1PositionVal_X.Text)
-        clr.LocY = CSng(lblSpotLight1PositionVal_Y.Text)
-        clr.LocZ = CSng(lblSpotLight1PositionVal_Z.Text)
+        frmLoc.LocX = CSng(lblSpotLight1PositionVal_X.Text)
+        frmLoc.LocY = CSng(lblSpotLight1PositionVal_Y.Text)
+        frmLoc.LocZ = CSng(lblSpotLight1PositionVal_Z.Text)
 
-        If (clr.ShowDialog = Windows.Forms.DialogResult.OK) Then
+        If (frmLoc.ShowDialog = Windows.Forms.DialogResult.OK) Then
             ' "#0.00" keeps two decimals and a leading zero, e.g. 0.5 shows as "0.50" and 3.14159
             ' as "3.14"; the next dialog opens with the rounded value, so finer precision does not
             ' survive a round trip.
-            lblSpotLight1PositionVal_X.Text = Format(clr.LocX, "#0.00")
-            lblSpotLight1PositionVal_Y.Text = Format(clr.LocY, "#0.00")
-            lblSpotLight1PositionVal_Z.Text = Format(clr.LocZ, "#0.00")
+            lblSpotLight1PositionVal_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblSpotLight1PositionVal_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblSpotLight1PositionVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        clr.Dispose()
+        frmLoc.Dispose()
 
     End Sub
 
@@ -159,19 +159,19 @@ Partial Public Class cntSpotLight
     ''' </summary>
     Private Sub btnSpot2LocChange_Click(sender As Object, e As EventArgs) Handles btnSpot2LocChange.Click
 
-        Dim clr As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        clr.ScreenLabel = "Spotlight 2"
-        clr.LocX = CSng(lblSpotLight2PositionVal_X.Text)
-        clr.LocY = CSng(lblSpotLight2PositionVal_Y.Text)
-        clr.LocZ = CSng(lblSpotLight2PositionVal_Z.Text)
+        frmLoc.ScreenLabel = "Spotlight 2"
+        frmLoc.LocX = CSng(lblSpotLight2PositionVal_X.Text)
+        frmLoc.LocY = CSng(lblSpotLight2PositionVal_Y.Text)
+        frmLoc.LocZ = CSng(lblSpotLight2PositionVal_Z.Text)
 
-        If (clr.ShowDialog = Windows.Forms.DialogResult.OK) Then
-            lblSpotLight2PositionVal_X.Text = Format(clr.LocX, "#0.00")
-            lblSpotLight2PositionVal_Y.Text = Format(clr.LocY, "#0.00")
-            lblSpotLight2PositionVal_Z.Text = Format(clr.LocZ, "#0.00")
+        If (frmLoc.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            lblSpotLight2PositionVal_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblSpotLight2PositionVal_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblSpotLight2PositionVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        clr.Dispose()
+        frmLoc.Dispose()
 
     End Sub
 
@@ -180,19 +180,19 @@ Partial Public Class cntSpotLight
     ''' </summary>
     Private Sub btnSpot3LocChange_Click(sender As Object, e As EventArgs) Handles btnSpot3LocChange.Click
 
-        Dim clr As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        clr.ScreenLabel = "Spotlight 3"
-        clr.LocX = CSng(lblSpotLight3PositionVal_X.Text)
-        clr.LocY = CSng(lblSpotLight3PositionVal_Y.Text)
-        clr.LocZ = CSng(lblSpotLight3PositionVal_Z.Text)
+        frmLoc.ScreenLabel = "Spotlight 3"
+        frmLoc.LocX = CSng(lblSpotLight3PositionVal_X.Text)
+        frmLoc.LocY = CSng(lblSpotLight3PositionVal_Y.Text)
+        frmLoc.LocZ = CSng(lblSpotLight3PositionVal_Z.Text)
 
-        If (clr.ShowDialog = Windows.Forms.DialogResult.OK) Then
-            lblSpotLight3PositionVal_X.Text = Format(clr.LocX, "#0.00")
-            lblSpotLight3PositionVal_Y.Text = Format(clr.LocY, "#0.00")
-            lblSpotLight3PositionVal_Z.Text = Format(clr.LocZ, "#0.00")
+        If (frmLoc.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            lblSpotLight3PositionVal_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblSpotLight3PositionVal_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblSpotLight3PositionVal_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        clr.Dispose()
+        frmLoc.Dispose()
 
     End Sub
 
