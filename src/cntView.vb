@@ -42,149 +42,149 @@ Public Class cntView
 
     Private Sub btnCamera1LocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera1LocChange.Click
 
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 1"
+        frmLoc.ScreenLabel = "Camera 1"
         ' The label text is the only copy of the location in this control, so it must stay numeric
         ' text; CSng throws on anything else. The designer's "-000.00" parses as zero.
-        find.LocX = CSng(lblTopGunCamera1Val_X.Text)
-        find.LocY = CSng(lblTopGunCamera1Val_Y.Text)
-        find.LocZ = CSng(lblTopGunCamera1Val_Z.Text)
+        frmLoc.LocX = CSng(lblTopGunCamera1Val_X.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera1Val_Y.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera1Val_Z.Text)
 
         ' Values are written back only on OK; a cancelled dialog leaves the labels as they were.
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Rounds to two decimals, e.g. 3.14159 shows as "3.14", so a later dialog starts from
             ' the rounded value.
-            lblTopGunCamera1Val_X.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera1Val_Y.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera1Val_Z.Text = Format(find.LocZ, "#0.00")
+            lblTopGunCamera1Val_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera1Val_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera1Val_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
 
     End Sub
 
     Private Sub btnCamera2LocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera2LocChange.Click
 
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 2"
+        frmLoc.ScreenLabel = "Camera 2"
         ' Same round trip as camera 1. The location dialogs leave strType at the dialog's own
         ' value.
-        find.LocX = CSng(lblTopGunCamera2Val_X.Text)
-        find.LocY = CSng(lblTopGunCamera2Val_Y.Text)
-        find.LocZ = CSng(lblTopGunCamera2Val_Z.Text)
+        frmLoc.LocX = CSng(lblTopGunCamera2Val_X.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera2Val_Y.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera2Val_Z.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            lblTopGunCamera2Val_X.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera2Val_Y.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera2Val_Z.Text = Format(find.LocZ, "#0.00")
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lblTopGunCamera2Val_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera2Val_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera2Val_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
     Private Sub btnCamera3LocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera3LocChange.Click
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 3"
-        find.LocX = CSng(lblTopGunCamera3Val_X.Text)
-        find.LocY = CSng(lblTopGunCamera3Val_Y.Text)
-        find.LocZ = CSng(lblTopGunCamera3Val_Z.Text)
+        frmLoc.ScreenLabel = "Camera 3"
+        frmLoc.LocX = CSng(lblTopGunCamera3Val_X.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera3Val_Y.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera3Val_Z.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            lblTopGunCamera3Val_X.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera3Val_Y.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera3Val_Z.Text = Format(find.LocZ, "#0.00")
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lblTopGunCamera3Val_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera3Val_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera3Val_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
     Private Sub btnCamera4LocChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera4LocChange.Click
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 4"
-        find.LocX = CSng(lblTopGunCamera4Val_X.Text)
-        find.LocY = CSng(lblTopGunCamera4Val_Y.Text)
-        find.LocZ = CSng(lblTopGunCamera4Val_Z.Text)
+        frmLoc.ScreenLabel = "Camera 4"
+        frmLoc.LocX = CSng(lblTopGunCamera4Val_X.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera4Val_Y.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera4Val_Z.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            lblTopGunCamera4Val_X.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera4Val_Y.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera4Val_Z.Text = Format(find.LocZ, "#0.00")
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lblTopGunCamera4Val_X.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera4Val_Y.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera4Val_Z.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
     Private Sub btnCamera1RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera1RotChange.Click
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 1"
+        frmLoc.ScreenLabel = "Camera 1"
         ' The same dialog class is used for rotations; only strType tells it which kind of value
         ' it is editing.
-        find.strType = "rotation"
+        frmLoc.strType = "rotation"
         ' As with location, the rotation labels are the only copy and must hold text that CSng
         ' accepts.
-        find.LocX = CSng(lblTopGunCamera1Val_RotX.Text)
-        find.LocY = CSng(lblTopGunCamera1Val_RotY.Text)
-        find.LocZ = CSng(lblTopGunCamera1Val_RotZ.Text)
+        frmLoc.LocX = CSng(lblTopGunCamera1Val_RotX.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera1Val_RotY.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera1Val_RotZ.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Rotations are also rounded to two decimals on the way back.
-            lblTopGunCamera1Val_RotX.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera1Val_RotY.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera1Val_RotZ.Text = Format(find.LocZ, "#0.00")
+            lblTopGunCamera1Val_RotX.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera1Val_RotY.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera1Val_RotZ.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
     Private Sub btnCamera2RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera2RotChange.Click
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 2"
-        find.strType = "rotation"
-        find.LocX = CSng(lblTopGunCamera2Val_RotX.Text)
-        find.LocY = CSng(lblTopGunCamera2Val_RotY.Text)
-        find.LocZ = CSng(lblTopGunCamera2Val_RotZ.Text)
+        frmLoc.ScreenLabel = "Camera 2"
+        frmLoc.strType = "rotation"
+        frmLoc.LocX = CSng(lblTopGunCamera2Val_RotX.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera2Val_RotY.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera2Val_RotZ.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            lblTopGunCamera2Val_RotX.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera2Val_RotY.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera2Val_RotZ.Text = Format(find.LocZ, "#0.00")
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lblTopGunCamera2Val_RotX.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera2Val_RotY.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera2Val_RotZ.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
     Private Sub btnCamera3RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera3RotChange.Click
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 3"
-        find.strType = "rotation"
-        find.LocX = CSng(lblTopGunCamera3Val_RotX.Text)
-        find.LocY = CSng(lblTopGunCamera3Val_RotY.Text)
-        find.LocZ = CSng(lblTopGunCamera3Val_RotZ.Text)
+        frmLoc.ScreenLabel = "Camera 3"
+        frmLoc.strType = "rotation"
+        frmLoc.LocX = CSng(lblTopGunCamera3Val_RotX.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera3Val_RotY.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera3Val_RotZ.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            lblTopGunCamera3Val_RotX.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera3Val_RotY.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera3Val_RotZ.Text = Format(find.LocZ, "#0.00")
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lblTopGunCamera3Val_RotX.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera3Val_RotY.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera3Val_RotZ.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
     Private Sub btnCamera4RotChange_Click(sender As System.Object, e As System.EventArgs) Handles btnCamera4RotChange.Click
-        Dim find As New fclsLocation
+        Dim frmLoc As New fclsLocation
 
-        find.ScreenLabel = "Camera 4"
-        find.strType = "rotation"
-        find.LocX = CSng(lblTopGunCamera4Val_RotX.Text)
-        find.LocY = CSng(lblTopGunCamera4Val_RotY.Text)
-        find.LocZ = CSng(lblTopGunCamera4Val_RotZ.Text)
+        frmLoc.ScreenLabel = "Camera 4"
+        frmLoc.strType = "rotation"
+        frmLoc.LocX = CSng(lblTopGunCamera4Val_RotX.Text)
+        frmLoc.LocY = CSng(lblTopGunCamera4Val_RotY.Text)
+        frmLoc.LocZ = CSng(lblTopGunCamera4Val_RotZ.Text)
 
-        If find.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            lblTopGunCamera4Val_RotX.Text = Format(find.LocX, "#0.00")
-            lblTopGunCamera4Val_RotY.Text = Format(find.LocY, "#0.00")
-            lblTopGunCamera4Val_RotZ.Text = Format(find.LocZ, "#0.00")
+        If frmLoc.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            lblTopGunCamera4Val_RotX.Text = Format(frmLoc.LocX, "#0.00")
+            lblTopGunCamera4Val_RotY.Text = Format(frmLoc.LocY, "#0.00")
+            lblTopGunCamera4Val_RotZ.Text = Format(frmLoc.LocZ, "#0.00")
         End If
-        find.Dispose()
+        frmLoc.Dispose()
     End Sub
 
 
