@@ -44,8 +44,8 @@ Partial Public Class cntSoundEngInt
         End If
 
         Dim strfilename As String = fclsMain.sounddir & cboSndInt3.Text
-        Dim Guid As Guid
-        Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid)
+        Dim clsid As Guid
+        Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, clsid)
         stream = Bass.BASS_StreamCreateFile(strfilename, 0, 0, BASSFlag.BASS_SAMPLE_LOOP)
         ' OrigFreq has to be read before any SetFreq call, because every later pitch is a multiple
         ' of it.
@@ -106,8 +106,8 @@ Partial Public Class cntSoundEngInt
         End If
 
         Dim strfilename As String = fclsMain.sounddir & cboSndAbInt.Text
-        Dim Guid As Guid
-        Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid)
+        Dim clsid As Guid
+        Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, clsid)
         stream = Bass.BASS_StreamCreateFile(strfilename, 0, 0, BASSFlag.BASS_SAMPLE_LOOP)
         Bass.BASS_ChannelGetAttribute(stream, BASSAttribute.BASS_ATTRIB_FREQ, OrigFreq)
         Bass.BASS_ChannelPlay(stream, False)
@@ -164,8 +164,8 @@ Partial Public Class cntSoundEngInt
         End If
 
         Dim strfilename As String = fclsMain.sounddir & cboSndAbInt2.Text
-        Dim Guid As Guid
-        Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, Guid)
+        Dim clsid As Guid
+        Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_CPSPEAKERS, IntPtr.Zero, clsid)
         stream = Bass.BASS_StreamCreateFile(strfilename, 0, 0, BASSFlag.BASS_SAMPLE_LOOP)
         Bass.BASS_ChannelGetAttribute(stream, BASSAttribute.BASS_ATTRIB_FREQ, OrigFreq)
         Bass.BASS_ChannelPlay(stream, False)
