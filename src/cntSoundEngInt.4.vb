@@ -282,22 +282,22 @@ Partial Public Class cntSoundEngInt
     ''' </summary>
     Private Function GetVolume(ByVal RPM As Single) As Single
 
-        Dim VolumeSlope As Single
+        Dim volume As Single
 
         GetVolume = 1
 
         Dim steps As Integer
-        Dim TopOdValue As Single
-        Dim BottomOdvalue As Single
-        Dim RpmSlope As Single
-        Dim VolSlope As Single
+        Dim highRpm As Single
+        Dim lowRpm As Single
+        Dim rpmSpan As Single
+        Dim fraction As Single
 
         Dim Chart(10, 1) As Single
         steps = 0
 
-        Dim fromx As Single
-        Dim fromy As Single
-        Dim tox As Single
+        Dim lowValue As Single
+        Dim pointValue As Single
+        Dim valueSpan As Single
 
         ' Cells are taken in pairs. Column i lands in row i \ 2 of Chart, in column 0 for even i
         ' and column 1 for odd i, so ten pairs fill rows 0 to 9.
@@ -307,11 +307,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndIntChart.Item(i, 0).Value) Then
 
-                    fromy = dgvSndIntChart.Item(i, 0).Value
+                    pointValue = dgvSndIntChart.Item(i, 0).Value
 
                 Else
 
-                    fromy = 0
+                    pointValue = 0
 
                 End If
 
@@ -319,11 +319,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndInt2Chart.Item(i, 0).Value) Then
 
-                    fromy = dgvSndInt2Chart.Item(i, 0).Value
+                    pointValue = dgvSndInt2Chart.Item(i, 0).Value
 
                 Else
 
-                    fromy = 0
+                    pointValue = 0
 
                 End If
 
@@ -331,11 +331,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndInt3Chart.Item(i, 0).Value) Then
 
-                    fromy = dgvSndInt3Chart.Item(i, 0).Value
+                    pointValue = dgvSndInt3Chart.Item(i, 0).Value
 
                 Else
 
-                    fromy = 0
+                    pointValue = 0
 
                 End If
 
@@ -343,11 +343,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndAbIntChart.Item(i, 0).Value) Then
 
-                    fromy = dgvSndAbIntChart.Item(i, 0).Value
+                    pointValue = dgvSndAbIntChart.Item(i, 0).Value
 
                 Else
 
-                    fromy = 0
+                    pointValue = 0
 
                 End If
 
@@ -355,11 +355,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndAbInt2Chart.Item(i, 0).Value) Then
 
-                    fromy = dgvSndAbInt2Chart.Item(i, 0).Value
+                    pointValue = dgvSndAbInt2Chart.Item(i, 0).Value
 
                 Else
 
-                    fromy = 0
+                    pointValue = 0
 
                 End If
 
@@ -367,11 +367,11 @@ Partial Public Class cntSoundEngInt
 
             If IsEven(i) Then
 
-                Chart(steps, 0) = fromy
+                Chart(steps, 0) = pointValue
 
             Else
 
-                Chart(steps, 1) = fromy
+                Chart(steps, 1) = pointValue
 
                 steps = steps + 1
 
@@ -386,114 +386,114 @@ Partial Public Class cntSoundEngInt
         'comparing RPM graph
         If RPM >= Chart(0, 0) And RPM <= Chart(1, 0) Then
 
-            BottomOdvalue = Chart(0, 0)
-            TopOdValue = Chart(1, 0)
-            fromx = Chart(0, 1)
-            fromy = Chart(1, 1)
+            lowRpm = Chart(0, 0)
+            highRpm = Chart(1, 0)
+            lowValue = Chart(0, 1)
+            pointValue = Chart(1, 1)
 
         ElseIf RPM > Chart(1, 0) And RPM <= Chart(2, 0) Then
 
-            BottomOdvalue = Chart(1, 0)
-            TopOdValue = Chart(2, 0)
-            fromx = Chart(1, 1)
-            fromy = Chart(2, 1)
+            lowRpm = Chart(1, 0)
+            highRpm = Chart(2, 0)
+            lowValue = Chart(1, 1)
+            pointValue = Chart(2, 1)
 
         ElseIf RPM > Chart(2, 0) And RPM <= Chart(3, 0) Then
 
-            BottomOdvalue = Chart(2, 0)
-            TopOdValue = Chart(3, 0)
-            fromx = Chart(2, 1)
-            fromy = Chart(3, 1)
+            lowRpm = Chart(2, 0)
+            highRpm = Chart(3, 0)
+            lowValue = Chart(2, 1)
+            pointValue = Chart(3, 1)
 
         ElseIf RPM > Chart(3, 0) And RPM <= Chart(4, 0) Then
 
-            BottomOdvalue = Chart(3, 0)
-            TopOdValue = Chart(4, 0)
-            fromx = Chart(3, 1)
-            fromy = Chart(4, 1)
+            lowRpm = Chart(3, 0)
+            highRpm = Chart(4, 0)
+            lowValue = Chart(3, 1)
+            pointValue = Chart(4, 1)
 
         ElseIf RPM > Chart(4, 0) And RPM <= Chart(5, 0) Then
 
-            BottomOdvalue = Chart(4, 0)
-            TopOdValue = Chart(5, 0)
-            fromx = Chart(4, 1)
-            fromy = Chart(5, 1)
+            lowRpm = Chart(4, 0)
+            highRpm = Chart(5, 0)
+            lowValue = Chart(4, 1)
+            pointValue = Chart(5, 1)
 
         ElseIf RPM > Chart(5, 0) And RPM <= Chart(6, 0) Then
 
-            BottomOdvalue = Chart(5, 0)
-            TopOdValue = Chart(6, 0)
-            fromx = Chart(5, 1)
-            fromy = Chart(6, 1)
+            lowRpm = Chart(5, 0)
+            highRpm = Chart(6, 0)
+            lowValue = Chart(5, 1)
+            pointValue = Chart(6, 1)
 
         ElseIf RPM > Chart(6, 0) And RPM <= Chart(7, 0) Then
 
-            BottomOdvalue = Chart(6, 0)
-            TopOdValue = Chart(7, 0)
-            fromx = Chart(6, 1)
-            fromy = Chart(7, 1)
+            lowRpm = Chart(6, 0)
+            highRpm = Chart(7, 0)
+            lowValue = Chart(6, 1)
+            pointValue = Chart(7, 1)
 
         ElseIf RPM > Chart(7, 0) And RPM <= Chart(8, 0) Then
 
-            BottomOdvalue = Chart(7, 0)
-            TopOdValue = Chart(8, 0)
-            fromx = Chart(7, 1)
-            fromy = Chart(8, 1)
+            lowRpm = Chart(7, 0)
+            highRpm = Chart(8, 0)
+            lowValue = Chart(7, 1)
+            pointValue = Chart(8, 1)
 
         ElseIf RPM > Chart(8, 0) And RPM <= Chart(9, 0) Then
 
-            BottomOdvalue = Chart(8, 0)
-            TopOdValue = Chart(9, 0)
-            fromx = Chart(8, 1)
-            fromy = Chart(9, 1)
+            lowRpm = Chart(8, 0)
+            highRpm = Chart(9, 0)
+            lowValue = Chart(8, 1)
+            pointValue = Chart(9, 1)
 
         ElseIf RPM > Chart(9, 0) And RPM <= Chart(10, 0) Then
 
-            BottomOdvalue = Chart(9, 0)
-            TopOdValue = Chart(10, 0)
-            fromx = Chart(9, 1)
-            fromy = Chart(10, 1)
+            lowRpm = Chart(9, 0)
+            highRpm = Chart(10, 0)
+            lowValue = Chart(9, 1)
+            pointValue = Chart(10, 1)
 
         ElseIf RPM > Chart(10, 0) Then
 
-            BottomOdvalue = Chart(10, 0)
-            TopOdValue = Chart(10, 0)
-            fromx = Chart(10, 1)
-            fromy = Chart(10, 1)
+            lowRpm = Chart(10, 0)
+            highRpm = Chart(10, 0)
+            lowValue = Chart(10, 1)
+            pointValue = Chart(10, 1)
 
         Else
 
-            VolumeSlope = 1
+            volume = 1
 
         End If
 
         ' At 0% the lower point of the matched span is returned without interpolating.
         If RPM = 0 Then
 
-            VolumeSlope = fromx
-            Return VolumeSlope
+            volume = lowValue
+            Return volume
 
         End If
 
-        RpmSlope = TopOdValue - BottomOdvalue
+        rpmSpan = highRpm - lowRpm
 
         ' Below the first breakpoint, or past the last filled one, no real span matches and both
         ' ends stay 0. The span then has zero width, so volume falls back to 1 here instead of
         ' dividing by zero.
-        If RpmSlope = 0 Then
+        If rpmSpan = 0 Then
 
-            VolumeSlope = 1
-            Return VolumeSlope
+            volume = 1
+            Return volume
 
         End If
 
         ' Straight-line interpolation within the matched span. With breakpoints 0.5 and 1.0
         ' holding 0.6 and 1.0, RPM 0.75 gives (0.75 - 0.5) / 0.5 = 0.5, and 0.5 * 0.4 + 0.6 = 0.8.
-        VolSlope = (RPM - BottomOdvalue) / RpmSlope
-        tox = fromy - fromx
-        VolumeSlope = VolSlope * tox + fromx
+        fraction = (RPM - lowRpm) / rpmSpan
+        valueSpan = pointValue - lowValue
+        volume = fraction * valueSpan + lowValue
 
-        Return VolumeSlope
+        Return volume
 
     End Function
 
@@ -503,23 +503,23 @@ Partial Public Class cntSoundEngInt
     ''' </summary>
     Private Function GetPitch(ByVal RPM As Single) As Single
 
-        Dim VolumeSlope As Single
+        Dim pitch As Single
 
         GetPitch = 1
 
         Dim steps As Integer
-        Dim TopOdValue As Single
-        Dim BottomOdvalue As Single
-        Dim RpmSlope As Single
-        Dim VolSlope As Single
+        Dim highRpm As Single
+        Dim lowRpm As Single
+        Dim rpmSpan As Single
+        Dim fraction As Single
 
         Dim Chart(10, 1) As Single
         steps = 0
 
-        Dim fromx As Single
-        Dim fromy As Single
-        Dim tox As Single
-        Dim toy As Single
+        Dim lowValue As Single
+        Dim highValue As Single
+        Dim valueSpan As Single
+        Dim cellValue As Single
 
 
         For i = 0 To 19
@@ -528,11 +528,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndIntPitchChart.Item(i, 0).Value) Then
 
-                    toy = dgvSndIntPitchChart.Item(i, 0).Value
+                    cellValue = dgvSndIntPitchChart.Item(i, 0).Value
 
                 Else
 
-                    toy = 0
+                    cellValue = 0
 
                 End If
 
@@ -540,11 +540,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndInt2PitchChart.Item(i, 0).Value) Then
 
-                    toy = dgvSndInt2PitchChart.Item(i, 0).Value
+                    cellValue = dgvSndInt2PitchChart.Item(i, 0).Value
 
                 Else
 
-                    toy = 0
+                    cellValue = 0
 
                 End If
 
@@ -552,11 +552,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndInt3PitchChart.Item(i, 0).Value) Then
 
-                    toy = dgvSndInt3PitchChart.Item(i, 0).Value
+                    cellValue = dgvSndInt3PitchChart.Item(i, 0).Value
 
                 Else
 
-                    toy = 0
+                    cellValue = 0
 
                 End If
 
@@ -564,11 +564,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndAbIntPitchChart.Item(i, 0).Value) Then
 
-                    toy = dgvSndAbIntPitchChart.Item(i, 0).Value
+                    cellValue = dgvSndAbIntPitchChart.Item(i, 0).Value
 
                 Else
 
-                    toy = 0
+                    cellValue = 0
 
                 End If
 
@@ -576,11 +576,11 @@ Partial Public Class cntSoundEngInt
 
                 If IsNumeric(dgvSndAbInt2PitchChart.Item(i, 0).Value) Then
 
-                    toy = dgvSndAbInt2PitchChart.Item(i, 0).Value
+                    cellValue = dgvSndAbInt2PitchChart.Item(i, 0).Value
 
                 Else
 
-                    toy = 0
+                    cellValue = 0
 
                 End If
 
@@ -588,11 +588,11 @@ Partial Public Class cntSoundEngInt
            
             If IsEven(i) Then
 
-                Chart(steps, 0) = toy
+                Chart(steps, 0) = cellValue
 
             Else
 
-                Chart(steps, 1) = toy
+                Chart(steps, 1) = cellValue
 
                 steps = steps + 1
 
@@ -609,10 +609,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM >= Chart(0, 0) And RPM <= Chart(1, 0) Then
 
-            BottomOdvalue = Chart(0, 0)
-            TopOdValue = Chart(1, 0)
-            fromx = Chart(0, 1)
-            fromy = Chart(1, 1)
+            lowRpm = Chart(0, 0)
+            highRpm = Chart(1, 0)
+            lowValue = Chart(0, 1)
+            highValue = Chart(1, 1)
 
         ElseIf RPM > Chart(1, 0) And Chart(2, 0) = 0 Then
 
@@ -623,10 +623,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(1, 0) And RPM <= Chart(2, 0) Then
 
-            BottomOdvalue = Chart(1, 0)
-            TopOdValue = Chart(2, 0)
-            fromx = Chart(1, 1)
-            fromy = Chart(2, 1)
+            lowRpm = Chart(1, 0)
+            highRpm = Chart(2, 0)
+            lowValue = Chart(1, 1)
+            highValue = Chart(2, 1)
 
         ElseIf RPM > Chart(2, 0) And Chart(3, 0) = 0 Then
 
@@ -635,10 +635,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(2, 0) And RPM <= Chart(3, 0) Then
 
-            BottomOdvalue = Chart(2, 0)
-            TopOdValue = Chart(3, 0)
-            fromx = Chart(2, 1)
-            fromy = Chart(3, 1)
+            lowRpm = Chart(2, 0)
+            highRpm = Chart(3, 0)
+            lowValue = Chart(2, 1)
+            highValue = Chart(3, 1)
 
         ElseIf RPM > Chart(3, 0) And Chart(4, 0) = 0 Then
 
@@ -647,10 +647,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(3, 0) And RPM <= Chart(4, 0) Then
 
-            BottomOdvalue = Chart(3, 0)
-            TopOdValue = Chart(4, 0)
-            fromx = Chart(3, 1)
-            fromy = Chart(4, 1)
+            lowRpm = Chart(3, 0)
+            highRpm = Chart(4, 0)
+            lowValue = Chart(3, 1)
+            highValue = Chart(4, 1)
 
         ElseIf RPM > Chart(4, 0) And Chart(5, 0) = 0 Then
 
@@ -659,10 +659,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(4, 0) And RPM <= Chart(5, 0) Then
 
-            BottomOdvalue = Chart(4, 0)
-            TopOdValue = Chart(5, 0)
-            fromx = Chart(4, 1)
-            fromy = Chart(5, 1)
+            lowRpm = Chart(4, 0)
+            highRpm = Chart(5, 0)
+            lowValue = Chart(4, 1)
+            highValue = Chart(5, 1)
 
         ElseIf RPM > Chart(5, 0) Then
 
@@ -671,10 +671,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(5, 0) And RPM <= Chart(6, 0) Then
 
-            BottomOdvalue = Chart(5, 0)
-            TopOdValue = Chart(6, 0)
-            fromx = Chart(5, 1)
-            fromy = Chart(6, 1)
+            lowRpm = Chart(5, 0)
+            highRpm = Chart(6, 0)
+            lowValue = Chart(5, 1)
+            highValue = Chart(6, 1)
 
         ElseIf RPM > Chart(6, 0) Then
 
@@ -683,10 +683,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(6, 0) And RPM <= Chart(7, 0) Then
 
-            BottomOdvalue = Chart(6, 0)
-            TopOdValue = Chart(7, 0)
-            fromx = Chart(6, 1)
-            fromy = Chart(7, 1)
+            lowRpm = Chart(6, 0)
+            highRpm = Chart(7, 0)
+            lowValue = Chart(6, 1)
+            highValue = Chart(7, 1)
 
         ElseIf RPM > Chart(7, 0) Then
 
@@ -695,10 +695,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(7, 0) And RPM <= Chart(8, 0) Then
 
-            BottomOdvalue = Chart(7, 0)
-            TopOdValue = Chart(8, 0)
-            fromx = Chart(7, 1)
-            fromy = Chart(8, 1)
+            lowRpm = Chart(7, 0)
+            highRpm = Chart(8, 0)
+            lowValue = Chart(7, 1)
+            highValue = Chart(8, 1)
 
         ElseIf RPM > Chart(8, 0) Then
 
@@ -707,10 +707,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(8, 0) And RPM <= Chart(9, 0) Then
 
-            BottomOdvalue = Chart(8, 0)
-            TopOdValue = Chart(9, 0)
-            fromx = Chart(8, 1)
-            fromy = Chart(9, 1)
+            lowRpm = Chart(8, 0)
+            highRpm = Chart(9, 0)
+            lowValue = Chart(8, 1)
+            highValue = Chart(9, 1)
 
         ElseIf RPM > Chart(9, 0) Then
 
@@ -719,10 +719,10 @@ Partial Public Class cntSoundEngInt
 
         ElseIf RPM > Chart(9, 0) And RPM <= Chart(10, 0) Then
 
-            BottomOdvalue = Chart(9, 0)
-            TopOdValue = Chart(10, 0)
-            fromx = Chart(9, 1)
-            fromy = Chart(10, 1)
+            lowRpm = Chart(9, 0)
+            highRpm = Chart(10, 0)
+            lowValue = Chart(9, 1)
+            highValue = Chart(10, 1)
 
         ElseIf RPM > Chart(10, 0) Then
 
@@ -731,32 +731,32 @@ Partial Public Class cntSoundEngInt
 
         Else
 
-            VolumeSlope = 1
+            pitch = 1
 
         End If
 
         If RPM = 0 Then
 
-            VolumeSlope = fromx
-            Return VolumeSlope
+            pitch = lowValue
+            Return pitch
 
         End If
 
-        RpmSlope = TopOdValue - BottomOdvalue
+        rpmSpan = highRpm - lowRpm
 
         ' A zero-width span gives a factor of 1, the file's own rate.
-        If RpmSlope = 0 Then
+        If rpmSpan = 0 Then
 
             GetPitch = 1
             Return GetPitch
 
         End If
 
-        VolSlope = (RPM - BottomOdvalue) / RpmSlope
-        tox = fromy - fromx
-        VolumeSlope = VolSlope * tox + fromx
+        fraction = (RPM - lowRpm) / rpmSpan
+        valueSpan = highValue - lowValue
+        pitch = fraction * valueSpan + lowValue
 
-        Return VolumeSlope
+        Return pitch
 
     End Function
 
@@ -842,7 +842,7 @@ Partial Public Class cntSoundEngInt
     Private Sub ThreadTask()
 
         Dim RpmDiff As Single
-        Dim VolumeSlope As Single
+        Dim volume As Single
         Dim PitchCalc As Single
 
         RpmDiff = 1
@@ -896,13 +896,13 @@ Partial Public Class cntSoundEngInt
             ' charts of the sound last started.
             If numVol = 0 Then
 
-                VolumeSlope = 1
+                volume = 1
 
             Else
 
-                VolumeSlope = GetVolume(RPM)
-                SetLabel(lblVolumeVal, "Volume: " & Math.Round(VolumeSlope * 100, 0) & "%")
-                setVolume(VolumeSlope)
+                volume = GetVolume(RPM)
+                SetLabel(lblVolumeVal, "Volume: " & Math.Round(volume * 100, 0) & "%")
+                setVolume(volume)
 
             End If
 
@@ -936,13 +936,13 @@ Partial Public Class cntSoundEngInt
 
         If numVol = 0 Then
 
-            VolumeSlope = 1
+            volume = 1
 
         Else
 
-            VolumeSlope = GetVolume(RPM)
-            SetLabel(lblVolumeVal, "Volume: " & Math.Round(VolumeSlope * 100, 0) & "%")
-            setVolume(VolumeSlope)
+            volume = GetVolume(RPM)
+            SetLabel(lblVolumeVal, "Volume: " & Math.Round(volume * 100, 0) & "%")
+            setVolume(volume)
 
         End If
 
