@@ -13,9 +13,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -31,14 +31,14 @@ Partial Public Class fclsMain
             ' Integer. Either one throws here, and the click is then ignored.
             Try
 
-                intSpalte = dgvWingCd.CurrentCell.ColumnIndex
-                intZeile = dgvWingCd.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvWingCd.CurrentCell = dgvWingCd(1, intZeile)
+                intCol = dgvWingCd.CurrentCell.ColumnIndex
+                intRow = dgvWingCd.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvWingCd.CurrentCell = dgvWingCd(1, intRow)
                     ' An empty flag converts to 0, so the first click on it sets it to 1. Any
                     ' value other than 1 also becomes 1.
-                    intLinks = dgvWingCd.CurrentCell.Value
-                    If intLinks = 1 Then
+                    intFlag = dgvWingCd.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvWingCd.CurrentCell.Value = 0
                     Else
                         dgvWingCd.CurrentCell.Value = 1
@@ -74,9 +74,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -88,12 +88,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvCyBeta.CurrentCell.ColumnIndex
-                intZeile = dgvCyBeta.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvCyBeta.CurrentCell = dgvCyBeta(1, intZeile)
-                    intLinks = dgvCyBeta.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvCyBeta.CurrentCell.ColumnIndex
+                intRow = dgvCyBeta.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvCyBeta.CurrentCell = dgvCyBeta(1, intRow)
+                    intFlag = dgvCyBeta.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvCyBeta.CurrentCell.Value = 0
                     Else
                         dgvCyBeta.CurrentCell.Value = 1
@@ -168,9 +168,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -182,12 +182,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvFlapCl.CurrentCell.ColumnIndex
-                intZeile = dgvFlapCl.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvFlapCl.CurrentCell = dgvFlapCl(1, intZeile)
-                    intLinks = dgvFlapCl.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvFlapCl.CurrentCell.ColumnIndex
+                intRow = dgvFlapCl.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvFlapCl.CurrentCell = dgvFlapCl(1, intRow)
+                    intFlag = dgvFlapCl.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvFlapCl.CurrentCell.Value = 0
                     Else
                         dgvFlapCl.CurrentCell.Value = 1
@@ -213,9 +213,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -227,12 +227,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvFlapCd.CurrentCell.ColumnIndex
-                intZeile = dgvFlapCd.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvFlapCd.CurrentCell = dgvFlapCd(1, intZeile)
-                    intLinks = dgvFlapCd.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvFlapCd.CurrentCell.ColumnIndex
+                intRow = dgvFlapCd.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvFlapCd.CurrentCell = dgvFlapCd(1, intRow)
+                    intFlag = dgvFlapCd.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvFlapCd.CurrentCell.Value = 0
                     Else
                         dgvFlapCd.CurrentCell.Value = 1
@@ -283,9 +283,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -297,12 +297,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvFuelFlow1.CurrentCell.ColumnIndex
-                intZeile = dgvFuelFlow1.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvFuelFlow1.CurrentCell = dgvFuelFlow1(1, intZeile)
-                    intLinks = dgvFuelFlow1.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvFuelFlow1.CurrentCell.ColumnIndex
+                intRow = dgvFuelFlow1.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvFuelFlow1.CurrentCell = dgvFuelFlow1(1, intRow)
+                    intFlag = dgvFuelFlow1.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvFuelFlow1.CurrentCell.Value = 0
                     Else
                         dgvFuelFlow1.CurrentCell.Value = 1
@@ -329,9 +329,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -343,12 +343,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvFuelFlow2.CurrentCell.ColumnIndex
-                intZeile = dgvFuelFlow2.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvFuelFlow2.CurrentCell = dgvFuelFlow2(1, intZeile)
-                    intLinks = dgvFuelFlow2.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvFuelFlow2.CurrentCell.ColumnIndex
+                intRow = dgvFuelFlow2.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvFuelFlow2.CurrentCell = dgvFuelFlow2(1, intRow)
+                    intFlag = dgvFuelFlow2.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvFuelFlow2.CurrentCell.Value = 0
                     Else
                         dgvFuelFlow2.CurrentCell.Value = 1
@@ -375,9 +375,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -389,12 +389,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvFuelFlow3.CurrentCell.ColumnIndex
-                intZeile = dgvFuelFlow3.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvFuelFlow3.CurrentCell = dgvFuelFlow3(1, intZeile)
-                    intLinks = dgvFuelFlow3.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvFuelFlow3.CurrentCell.ColumnIndex
+                intRow = dgvFuelFlow3.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvFuelFlow3.CurrentCell = dgvFuelFlow3(1, intRow)
+                    intFlag = dgvFuelFlow3.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvFuelFlow3.CurrentCell.Value = 0
                     Else
                         dgvFuelFlow3.CurrentCell.Value = 1
@@ -453,9 +453,9 @@ Partial Public Class fclsMain
 
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
 
-        Dim intLinks As Integer = (-1)
-        Dim intSpalte As Integer = (-1)
-        Dim intZeile As Integer = (-1)
+        Dim intFlag As Integer = (-1)
+        Dim intCol As Integer = (-1)
+        Dim intRow As Integer = (-1)
 
         'Allow a Click Event when User clicks on Row Selector
         If (e.Button = MouseButtons.Left) Then
@@ -467,12 +467,12 @@ Partial Public Class fclsMain
 
             Try
 
-                intSpalte = dgvRoll.CurrentCell.ColumnIndex
-                intZeile = dgvRoll.CurrentCell.RowIndex
-                If intSpalte = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
-                    dgvRoll.CurrentCell = dgvRoll(1, intZeile)
-                    intLinks = dgvRoll.CurrentCell.Value
-                    If intLinks = 1 Then
+                intCol = dgvRoll.CurrentCell.ColumnIndex
+                intRow = dgvRoll.CurrentCell.RowIndex
+                If intCol = 1 AndAlso hti.Type = DataGridViewHitTestType.Cell Then
+                    dgvRoll.CurrentCell = dgvRoll(1, intRow)
+                    intFlag = dgvRoll.CurrentCell.Value
+                    If intFlag = 1 Then
                         dgvRoll.CurrentCell.Value = 0
                     Else
                         dgvRoll.CurrentCell.Value = 1
