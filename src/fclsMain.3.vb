@@ -216,7 +216,7 @@ Partial Public Class fclsMain
     Public Function FirstWord(ByVal Line As String) As String
 
         Dim strTemp As String
-        Dim xIntx As Integer = 1
+        Dim intSpace As Integer = 1
 
         If Line.Length = 0 Then
             Return ""
@@ -225,14 +225,14 @@ Partial Public Class fclsMain
         Line = Replace(Line, vbTab, " ")
         Line = Trim(Line)
 
-        xIntx = FirstSpace(Line)
+        intSpace = FirstSpace(Line)
 
-        If xIntx = -1 Then
+        If intSpace = -1 Then
             strTemp = Line
         Else
             ' Mid takes the space as well, so the trim is needed. A line "  ALT<tab>200" becomes
             ' "ALT".
-            strTemp = Mid(Line, 1, xIntx)
+            strTemp = Mid(Line, 1, intSpace)
             strTemp = Trim(strTemp)
         End If
         Return strTemp
@@ -248,7 +248,6 @@ Partial Public Class fclsMain
         Dim xChar As Char
         Dim intLen As Integer
         Dim intPos As Integer = 1
-        Dim xInt As Integer
 
         intLen = Line.Length
         If intLen = 0 Then Return -1
@@ -258,8 +257,7 @@ Partial Public Class fclsMain
         Do Until intPos = intLen
             xChar = Mid(Line, intPos, 1)
             If xChar = " " Then
-                xInt = intPos
-                Return xInt
+                Return intPos
             End If
             intPos = intPos + 1
         Loop
@@ -272,7 +270,6 @@ Partial Public Class fclsMain
         Dim xChar As Char
         Dim intLen As Integer
         Dim intPos As Integer = 1
-        Dim xInt As Integer
 
         intLen = Line.Length
         If intLen = 0 Then Return -1
@@ -281,8 +278,7 @@ Partial Public Class fclsMain
         Do Until intPos = intLen + 1
             xChar = Mid(Line, intPos, 1)
             If xChar = "," Then
-                xInt = intPos
-                Return xInt
+                Return intPos
             End If
             intPos = intPos + 1
         Loop
@@ -293,21 +289,21 @@ Partial Public Class fclsMain
     Public Function CutFirstWord(ByVal Line As String) As String
 
         Dim strTemp As String
-        Dim xIntx As Integer
+        Dim intSpace As Integer
 
         ' The length check runs on the untrimmed line. A one-character line returns "", and " x"
         ' also ends with "" because no space remains after trimming.
         If Line.Length <= 1 Then Return ""
         Line = Replace(Line, vbTab, " ")
         Line = Trim(Line)
-        xIntx = FirstSpace(Line)
+        intSpace = FirstSpace(Line)
 
-        If xIntx = -1 Then
+        If intSpace = -1 Then
             strTemp = ""
         Else
             ' Starting at the space and trimming leaves the rest of the line, so "ALT 200 300"
             ' gives "200 300".
-            strTemp = Mid(Line, xIntx, Line.Length)
+            strTemp = Mid(Line, intSpace, Line.Length)
             strTemp = Trim(strTemp)
         End If
         Return strTemp
@@ -318,7 +314,6 @@ Partial Public Class fclsMain
         Dim xChar As Char
         Dim intLen As Integer
         Dim intPos As Integer = 1
-        Dim xInt As Integer
 
         intLen = Line.Length
         ' Requires the line to hold at least one space. With none, FirstSpace returns -1 and Mid
@@ -332,8 +327,7 @@ Partial Public Class fclsMain
             End If
             intPos = intPos + 1
         Loop
-        xInt = intPos
-        Return xInt
+        Return intPos
     End Function
 
     Private Function FirstSharp(ByVal Line As String) As Integer
@@ -341,7 +335,6 @@ Partial Public Class fclsMain
         Dim xChar As Char
         Dim intLen As Integer
         Dim intPos As Integer = 1
-        Dim xInt As Integer
 
         intLen = Line.Length
         ' Returns the 1-based position of the first "#", or the line length when there is none.
@@ -354,8 +347,7 @@ Partial Public Class fclsMain
             End If
             intPos = intPos + 1
         Loop
-        xInt = intPos
-        Return xInt
+        Return intPos
     End Function
 
     Private Function FirstColon(ByVal Line As String) As Integer
@@ -363,7 +355,6 @@ Partial Public Class fclsMain
         Dim xChar As Char
         Dim intLen As Integer
         Dim intPos As Integer = 1
-        Dim xInt As Integer
 
         intLen = Line.Length
         ' Same scan as FirstSharp, for ":". A colon in the last place is indistinguishable from no
@@ -375,13 +366,11 @@ Partial Public Class fclsMain
             End If
             intPos = intPos + 1
         Loop
-        xInt = intPos
-        Return xInt
+        Return intPos
     End Function
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
 
-        Dim strName As String
         Dim ofile As New OpenFileDialog
 
         StopAllSounds()
@@ -396,7 +385,6 @@ Partial Public Class fclsMain
             ' The chosen path becomes the starting file for the next dialog and is written to the
             ' INI on close.
             strLastFile = ofile.FileName
-            strName = Path.GetFileName(ofile.FileName)
             OpenFile(ofile.FileName)
         End If
 
@@ -752,7 +740,6 @@ Partial Public Class fclsMain
     Private Sub dgvAdvAcUsing_DoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvAdvAcUsing.DoubleClick
         Dim hti As DataGridView.HitTestInfo = sender.HitTest(e.X, e.Y)
         Dim selRow As Integer = -1
-        Dim selCol As Integer = -1
         Dim selValue As Integer = -1
 
         If e.Button <> Windows.Forms.MouseButtons.Left Then
@@ -769,7 +756,6 @@ Partial Public Class fclsMain
         ' Any failure here, such as no current cell or a non-numeric value in column 0, leaves
         ' selValue at -1 and no window opens. A stored value of -1 is treated the same way.
         Try
-            selCol = dgvAdvAcUsing.CurrentCell.ColumnIndex
             selRow = dgvAdvAcUsing.CurrentCell.RowIndex
             dgvAdvAcUsing.CurrentCell = dgvAdvAcUsing.Item(0, selRow)
             selValue = dgvAdvAcUsing.CurrentCell.Value
