@@ -78,9 +78,8 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub FillLift()
         Dim Alt As Integer = 1000
-        Dim cl, ref_area, CoeffNum, Den, Tas As Single
+        Dim cl, ref_area, rhoSeaLevel, Den, Tas As Single
         Dim rho As Single
-        Dim temp
 
 
         ' CSng parses the label with the current culture. A blank or non-numeric label throws
@@ -90,17 +89,15 @@ Partial Public Class fclsMain
 
         ' Standard sea-level density, 0.0023769 slug/ft^3. Below 36089 ft the troposphere power
         ' law applies, above it the exponential stratosphere decay.
-        CoeffNum = 0.0023769
+        rhoSeaLevel = 0.0023769
         If Alt <= 36089 Then
-            temp = 1 - (Alt / 145442)
             ' At 1000 ft: (1 - 1000/145442)^4.255876 = 0.97106, so rho = 0.0023769 * 0.97106 =
             ' 0.0023081.
             Den = (1 - (Alt / 145442)) ^ 4.255876
         Else
-            temp = 0.751865
             Den = 0.297076 * (Math.Exp((36089 - Alt) / 20806))
         End If
-        rho = CoeffNum * Den
+        rho = rhoSeaLevel * Den
 
         ' ReDim takes upper bounds, so this allocates (WingNrMach + 1) x (WingNrAlpha + 1) cells.
         ReDim WingLift(WingNrMach, WingNrAlpha)
