@@ -203,7 +203,7 @@ Public Class fclsVehicle
 
         Dim helper As New F4Utils.CampLib
         Dim rackIdx As Integer
-        Dim newName As Integer
+        Dim ammo As Integer
 
         ' Rows for slots 0 to 4 hold seven values, one per visible grid column. Rows for slots 5
         ' to 15 hold eight, the last being rackIdx for the hidden column added in Load. For weapons
@@ -235,13 +235,13 @@ Public Class fclsVehicle
         ' Slot 0 alone is skipped rather than ending the fill when its Weapon entry is 0. The
         ' check on slot 1 below is what first stops the list.
         If rackIdx <> 0 Then
-            newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(0)
+            ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(0)
 
             ' A Weapons value of 255 marks the slot as a hardpoint. Its name then comes from
             ' WeaponListDataTable and the Ammunition column shows "-". Any other value is shown as
             ' the ammunition, and the name comes from WeaponDataEntries. Both tables are indexed
             ' by the same rackIdx, so it must be in range for whichever table the marker selects.
-            If newName = 255 Then
+            If ammo = 255 Then
                 ' hardpoint
 
                 h0(0) = "Hardpoint"
@@ -277,9 +277,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(1)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(1)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h1(0) = "Hardpoint"
@@ -311,9 +311,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(2)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(2)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h2(0) = "Hardpoint"
@@ -345,9 +345,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(3)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(3)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h3(0) = "Hardpoint"
@@ -379,9 +379,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(4)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(4)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h4(0) = "Hardpoint"
@@ -413,9 +413,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(5)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(5)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h5(0) = "Hardpoint"
@@ -449,9 +449,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(6)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(6)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h6(0) = "Hardpoint"
@@ -485,9 +485,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(7)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(7)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h7(0) = "Hardpoint"
@@ -521,9 +521,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(8)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(8)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h8(0) = "Hardpoint"
@@ -557,9 +557,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(9)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(9)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h9(0) = "Hardpoint"
@@ -593,9 +593,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(10)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(10)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h10(0) = "Hardpoint"
@@ -629,9 +629,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(11)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(11)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h11(0) = "Hardpoint"
@@ -665,9 +665,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(12)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(12)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h12(0) = "Hardpoint"
@@ -702,9 +702,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(13)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(13)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h13(0) = "Hardpoint"
@@ -738,9 +738,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(14)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(14)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h14(0) = "Hardpoint"
@@ -774,9 +774,9 @@ Public Class fclsVehicle
             Exit Sub
         End If
 
-        newName = fclsMain.VehicleDataEntries(SelVeh).Weapons(15)
+        ammo = fclsMain.VehicleDataEntries(SelVeh).Weapons(15)
 
-        If newName = 255 Then
+        If ammo = 255 Then
             ' hardpoint
 
             h15(0) = "Hardpoint"
@@ -879,7 +879,7 @@ Public Class fclsVehicle
         ' for it nor checks its exit.
         objSI.UseShellExecute = True
         objSI.WindowStyle = ProcessWindowStyle.Normal
-        Dim objP As Process = Process.Start(objSI)
+        Process.Start(objSI)
 
     End Sub
 
@@ -898,12 +898,12 @@ Public Class fclsVehicle
         ' columns 5 and 6 reads the row's Ammunition and WCD/WLD values, which may be "-" rather
         ' than numbers. The current cell is left on column 6 afterwards.
         Dim idx As Integer = dgvHptWpn.CurrentCell.RowIndex
-        Dim typ, nam As String
+        Dim ammo, wcdNr As String
 
         dgvHptWpn.CurrentCell = dgvHptWpn.Item(5, idx)
-        typ = dgvHptWpn.CurrentCell.Value
+        ammo = dgvHptWpn.CurrentCell.Value
 
         dgvHptWpn.CurrentCell = dgvHptWpn.Item(6, idx)
-        nam = dgvHptWpn.CurrentCell.Value
+        wcdNr = dgvHptWpn.CurrentCell.Value
     End Sub
 End Class
