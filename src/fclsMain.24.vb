@@ -147,190 +147,190 @@ Partial Public Class fclsMain
 
     Private Function CreateAirframe() As String
         Dim TxtFile() As String
-        Dim GearLocation2 As String, GearLocation3 As String
-        Dim GearLocation4 As Object, GearLocation5 As Object, GearLocation6 As Object
+        Dim GearX2 As String, GearX3 As String
+        Dim GearX4 As Object, GearX5 As Object, GearX6 As Object
         Dim GearRngVal As String, GearRngVal2 As String, GearRngVal3 As String
         Dim GearRngVal4 As Object, GearRngVal5 As Object, GearRngVal6 As Object
-        Dim PosStr2 As String, PosStr3 As String
-        Dim PosStr4 As Object, PosStr5 As Object, PosStr6 As Object
-        Dim CGStr2 As String, CGStr3 As String
-        Dim CGStr4 As Object, CGStr5 As Object, CGStr6 As Object
-        Dim MWord4 As Object, MWord5 As Object, MWord6 As Object
+        Dim GearY2 As String, GearY3 As String
+        Dim GearY4 As Object, GearY5 As Object, GearY6 As Object
+        Dim GearZ2 As String, GearZ3 As String
+        Dim GearZ4 As Object, GearZ5 As Object, GearZ6 As Object
+        Dim Pad4 As Object, Pad5 As Object, Pad6 As Object
         Dim tmpTxt2 As String, tmpTxt3 As String
         Dim tmpTxt4 As Object, tmpTxt5 As Object, tmpTxt6 As Object
         Dim tmpInt As Integer
         Dim MLen As Integer, PadLen As Integer, PosLen As Integer
-        Dim NumCmt As Integer
+        Dim NumLines As Integer
         Dim tmpStr As String
-        Dim MWord As String
+        Dim Pad As String
         Dim i As Integer
         Dim StrFile As String
-        Dim PosStr As String, GearLocationVal As String
-        Dim CGStr As String
+        Dim GearY As String, GearX As String
+        Dim GearZ As String
 
         StrFile = ""
 
         'List Airframe Parameters
         ReDim TxtFile(100)
-        NumCmt = 0
-        TxtFile(NumCmt) = "#"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "# SIMULATION INPUT PANEL"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "# INPUT MASS AND GEOMETRIC PROPERTIES"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
+        NumLines = 0
+        TxtFile(NumLines) = "#"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "# SIMULATION INPUT PANEL"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "# INPUT MASS AND GEOMETRIC PROPERTIES"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numEmptyWeight.Value, "#0.000000")
         PosLen = tmpStr.Length
         tmpInt = 0
-        MWord = ""
+        Pad = ""
         MLen = 9
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtEmptyWeight.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtEmptyWeight.Text
+        NumLines = NumLines + 1
 
         'AirFrame//RefArea
         If IsNumeric(Me.cntAircraft.lblRefAreaVal.Text) Then
             tmpStr = "+" & Format((cntAircraft.numRefArea.Value / 10), "#0.000000")
             PadLen = tmpStr.Length
             tmpInt = PosLen - PadLen
-            MWord = getSpaces(MLen, tmpInt)
-            TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtRefArea.Text
+            Pad = getSpaces(MLen, tmpInt)
+            TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtRefArea.Text
         Else
             MessageBox.Show("Reference Area is not a valid number." & vbNewLine & "File NOT saved")
             Return ""
         End If
-        NumCmt = NumCmt + 1
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numInternalFuel.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtInternalFuel.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtInternalFuel.Text
+        NumLines = NumLines + 1
 
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "# ANGLE OF ATTACK AND SIDESLIP LIMITS"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "# ANGLE OF ATTACK AND SIDESLIP LIMITS"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numAoaMax.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtAoaMax.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtAoaMax.Text
+        NumLines = NumLines + 1
 
         tmpStr = Format(cntAircraft.numAoaMin.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtAoaMin.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtAoaMin.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numBetaMax.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtBetaMax.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtBetaMax.Text
+        NumLines = NumLines + 1
 
         tmpStr = Format(cntAircraft.numBetaMin.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtBetaMin.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtBetaMin.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numMaxG.Value / 10, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtMaxG.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtMaxG.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numMaxRoll.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtMaxRoll.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtMaxRoll.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numMinVcas.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtMinVcas.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtMinVcas.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numMaxVcas.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtMaxVcas.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtMaxVcas.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAircraft.numCornerVcas.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtCornerVcas.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtCornerVcas.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntAi.numThetaMax.Value / 10, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAi.txtThetaMax.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAi.txtThetaMax.Text
+        NumLines = NumLines + 1
 
         tmpStr = "+" & Format(cntGear.numNrGear.Value, "#0.000000")
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntGear.txtNrGear.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntGear.txtNrGear.Text
+        NumLines = NumLines + 1
 
-        TxtFile(NumCmt) = "#"
-        NumCmt = NumCmt + 1
+        TxtFile(NumLines) = "#"
+        NumLines = NumLines + 1
 
         'Insert Gear Locations data
         Dim tmpTxt As String
 
-        MWord = getSpaces(MLen, 0)
-        Dim MWord1 As String = MWord
-        Dim MWord2 As String = MWord
-        Dim MWord3 As String = MWord
+        Pad = getSpaces(MLen, 0)
+        Dim Pad1 As String = Pad
+        Dim Pad2 As String = Pad
+        Dim Pad3 As String = Pad
 
-        TxtFile(NumCmt) = "#Gear    xPos [ft] " & MWord1 & "yPos [ft]" & MWord2 & "zPos [ft]" & MWord3 & "Extent [deg]"
-        NumCmt = NumCmt + 1
+        TxtFile(NumLines) = "#Gear    xPos [ft] " & Pad1 & "yPos [ft]" & Pad2 & "zPos [ft]" & Pad3 & "Extent [deg]"
+        NumLines = NumLines + 1
 
         If CDbl(Me.cntGear.lblGear1LocationXVal.Text) >= 0 Then
-            GearLocationVal = "+" & Me.cntGear.lblGear1LocationXVal.Text
+            GearX = "+" & Me.cntGear.lblGear1LocationXVal.Text
         Else
-            GearLocationVal = Me.cntGear.lblGear1LocationXVal.Text
+            GearX = Me.cntGear.lblGear1LocationXVal.Text
         End If
         If CDbl(cntGear.lblGear1LocationYVal.Text) >= 0 Then
-            PosStr = "+" & cntGear.lblGear1LocationYVal.Text
+            GearY = "+" & cntGear.lblGear1LocationYVal.Text
         Else
-            PosStr = cntGear.lblGear1LocationYVal.Text
+            GearY = cntGear.lblGear1LocationYVal.Text
         End If
         If CDbl(cntGear.lblGear1LocationZVal.Text) >= 0 Then
-            CGStr = "+" & cntGear.lblGear1LocationZVal.Text
+            GearZ = "+" & cntGear.lblGear1LocationZVal.Text
         Else
-            CGStr = cntGear.lblGear1LocationZVal.Text
+            GearZ = cntGear.lblGear1LocationZVal.Text
         End If
         If CDbl(Me.cntGear.lblGear1RngVal.Text) >= 0 Then
             GearRngVal = "+" & Me.cntGear.lblGear1RngVal.Text
@@ -338,26 +338,26 @@ Partial Public Class fclsMain
             GearRngVal = Me.cntGear.lblGear1RngVal.Text
         End If
         tmpTxt = Me.cntGear.txtGear1Location.Text
-        TxtFile(NumCmt) = MWord & GearLocationVal & MWord1 & PosStr & MWord2 & CGStr & MWord3 & GearRngVal
+        TxtFile(NumLines) = Pad & GearX & Pad1 & GearY & Pad2 & GearZ & Pad3 & GearRngVal
         If Not tmpTxt = "" Then
-            TxtFile(NumCmt) &= " # " & tmpTxt
+            TxtFile(NumLines) &= " # " & tmpTxt
         End If
-        NumCmt = NumCmt + 1
+        NumLines = NumLines + 1
 
         If CDbl(cntGear.lblGear2LocationXVal.Text) >= 0 Then
-            GearLocation2 = "+" & cntGear.lblGear2LocationXVal.Text
+            GearX2 = "+" & cntGear.lblGear2LocationXVal.Text
         Else
-            GearLocation2 = cntGear.lblGear2LocationXVal.Text
+            GearX2 = cntGear.lblGear2LocationXVal.Text
         End If
         If CDbl(cntGear.lblGear2LocationYVal.Text) >= 0 Then
-            PosStr2 = "+" & cntGear.lblGear2LocationYVal.Text
+            GearY2 = "+" & cntGear.lblGear2LocationYVal.Text
         Else
-            PosStr2 = cntGear.lblGear2LocationYVal.Text
+            GearY2 = cntGear.lblGear2LocationYVal.Text
         End If
         If CDbl(cntGear.lblGear2LocationZVal.Text) >= 0 Then
-            CGStr2 = "+" & cntGear.lblGear2LocationZVal.Text
+            GearZ2 = "+" & cntGear.lblGear2LocationZVal.Text
         Else
-            CGStr2 = cntGear.lblGear2LocationZVal.Text
+            GearZ2 = cntGear.lblGear2LocationZVal.Text
         End If
         If CDbl(cntGear.lblGear2RngVal.Text) >= 0 Then
             GearRngVal2 = "+" & cntGear.lblGear2RngVal.Text
@@ -366,35 +366,35 @@ Partial Public Class fclsMain
         End If
 
         tmpTxt2 = Me.cntGear.txtGear2Location.Text
-        tmpInt = GearLocationVal.Length - GearLocation2.Length
-        MWord = getSpaces(MLen, tmpInt)
-        tmpInt = PosStr.Length - PosStr2.Length
-        MWord1 = getSpaces(MLen, tmpInt)
-        tmpInt = CGStr.Length - CGStr2.Length
-        MWord2 = getSpaces(MLen, tmpInt)
+        tmpInt = GearX.Length - GearX2.Length
+        Pad = getSpaces(MLen, tmpInt)
+        tmpInt = GearY.Length - GearY2.Length
+        Pad1 = getSpaces(MLen, tmpInt)
+        tmpInt = GearZ.Length - GearZ2.Length
+        Pad2 = getSpaces(MLen, tmpInt)
         tmpInt = GearRngVal.Length - GearRngVal2.Length
-        MWord3 = getSpaces(MLen, tmpInt)
+        Pad3 = getSpaces(MLen, tmpInt)
 
-        TxtFile(NumCmt) = MWord & GearLocation2 & MWord1 & PosStr2 & MWord2 & CGStr2 & MWord3 & GearRngVal2
+        TxtFile(NumLines) = Pad & GearX2 & Pad1 & GearY2 & Pad2 & GearZ2 & Pad3 & GearRngVal2
         If Not tmpTxt2 = "" Then
-            TxtFile(NumCmt) &= " # " & tmpTxt2
+            TxtFile(NumLines) &= " # " & tmpTxt2
         End If
-        NumCmt = NumCmt + 1
+        NumLines = NumLines + 1
 
         If CDbl(cntGear.lblGear3LocationXVal.Text) >= 0 Then
-            GearLocation3 = "+" & cntGear.lblGear3LocationXVal.Text
+            GearX3 = "+" & cntGear.lblGear3LocationXVal.Text
         Else
-            GearLocation3 = cntGear.lblGear3LocationXVal.Text
+            GearX3 = cntGear.lblGear3LocationXVal.Text
         End If
         If CDbl(cntGear.lblGear3LocationYVal.Text) >= 0 Then
-            PosStr3 = "+" & cntGear.lblGear3LocationYVal.Text
+            GearY3 = "+" & cntGear.lblGear3LocationYVal.Text
         Else
-            PosStr3 = cntGear.lblGear3LocationYVal.Text
+            GearY3 = cntGear.lblGear3LocationYVal.Text
         End If
         If CDbl(cntGear.lblGear3LocationZVal.Text) >= 0 Then
-            CGStr3 = "+" & cntGear.lblGear3LocationZVal.Text
+            GearZ3 = "+" & cntGear.lblGear3LocationZVal.Text
         Else
-            CGStr3 = cntGear.lblGear3LocationZVal.Text
+            GearZ3 = cntGear.lblGear3LocationZVal.Text
         End If
         If CDbl(cntGear.lblGear3RngVal.Text) >= 0 Then
             GearRngVal3 = "+" & cntGear.lblGear3RngVal.Text
@@ -402,36 +402,36 @@ Partial Public Class fclsMain
             GearRngVal3 = cntGear.lblGear3RngVal.Text
         End If
         tmpTxt3 = Me.cntGear.txtGear3Location.Text
-        tmpInt = GearLocationVal.Length - GearLocation3.Length
-        MWord = getSpaces(MLen, tmpInt)
-        tmpInt = PosStr.Length - PosStr3.Length
-        MWord1 = getSpaces(MLen, tmpInt)
-        tmpInt = CGStr.Length - CGStr3.Length
-        MWord2 = getSpaces(MLen, tmpInt)
+        tmpInt = GearX.Length - GearX3.Length
+        Pad = getSpaces(MLen, tmpInt)
+        tmpInt = GearY.Length - GearY3.Length
+        Pad1 = getSpaces(MLen, tmpInt)
+        tmpInt = GearZ.Length - GearZ3.Length
+        Pad2 = getSpaces(MLen, tmpInt)
         tmpInt = GearRngVal.Length - GearRngVal3.Length
-        MWord3 = getSpaces(MLen, tmpInt)
+        Pad3 = getSpaces(MLen, tmpInt)
 
-        TxtFile(NumCmt) = MWord & GearLocation3 & MWord1 & PosStr3 & MWord2 & CGStr3 & MWord3 & GearRngVal3
+        TxtFile(NumLines) = Pad & GearX3 & Pad1 & GearY3 & Pad2 & GearZ3 & Pad3 & GearRngVal3
         If Not tmpTxt3 = "" Then
-            TxtFile(NumCmt) &= " # " & tmpTxt3
+            TxtFile(NumLines) &= " # " & tmpTxt3
         End If
-        NumCmt = NumCmt + 1
+        NumLines = NumLines + 1
 
         If cntGear.numNrGear.Value > 3 Then
             If CDbl(cntGear.lblGear4LocationXVal.Text) >= 0 Then
-                GearLocation4 = "+" & cntGear.lblGear4LocationXVal.Text
+                GearX4 = "+" & cntGear.lblGear4LocationXVal.Text
             Else
-                GearLocation4 = cntGear.lblGear4LocationXVal.Text
+                GearX4 = cntGear.lblGear4LocationXVal.Text
             End If
             If CDbl(cntGear.lblGear4LocationYVal.Text) >= 0 Then
-                PosStr4 = "+" & cntGear.lblGear4LocationYVal.Text
+                GearY4 = "+" & cntGear.lblGear4LocationYVal.Text
             Else
-                PosStr4 = cntGear.lblGear4LocationYVal.Text
+                GearY4 = cntGear.lblGear4LocationYVal.Text
             End If
             If CDbl(cntGear.lblGear4LocationZVal.Text) >= 0 Then
-                CGStr4 = "+" & cntGear.lblGear4LocationZVal.Text
+                GearZ4 = "+" & cntGear.lblGear4LocationZVal.Text
             Else
-                CGStr4 = cntGear.lblGear4LocationZVal.Text
+                GearZ4 = cntGear.lblGear4LocationZVal.Text
             End If
             If CDbl(cntGear.lblGear4RngVal.Text) >= 0 Then
                 GearRngVal4 = "+" & cntGear.lblGear4RngVal.Text
@@ -439,37 +439,37 @@ Partial Public Class fclsMain
                 GearRngVal4 = cntGear.lblGear4RngVal.Text
             End If
             tmpTxt4 = Me.cntGear.txtGear4Location.Text
-            tmpInt = GearLocationVal.Length - GearLocation4.Length
-            MWord = getSpaces(MLen, tmpInt)
-            tmpInt = PosStr.Length - PosStr4.Length
-            MWord1 = getSpaces(MLen, tmpInt)
-            tmpInt = CGStr.Length - CGStr4.Length
-            MWord2 = getSpaces(MLen, tmpInt)
+            tmpInt = GearX.Length - GearX4.Length
+            Pad = getSpaces(MLen, tmpInt)
+            tmpInt = GearY.Length - GearY4.Length
+            Pad1 = getSpaces(MLen, tmpInt)
+            tmpInt = GearZ.Length - GearZ4.Length
+            Pad2 = getSpaces(MLen, tmpInt)
             tmpInt = GearRngVal.Length - GearRngVal4.Length
-            MWord4 = getSpaces(MLen, tmpInt)
+            Pad4 = getSpaces(MLen, tmpInt)
 
-            TxtFile(NumCmt) = MWord & GearLocation4 & MWord1 & PosStr4 & MWord2 & CGStr4 & MWord4 & GearRngVal4
+            TxtFile(NumLines) = Pad & GearX4 & Pad1 & GearY4 & Pad2 & GearZ4 & Pad4 & GearRngVal4
             If Not tmpTxt4 = "" Then
-                TxtFile(NumCmt) += " # " & tmpTxt4
+                TxtFile(NumLines) += " # " & tmpTxt4
             End If
-            NumCmt = NumCmt + 1
+            NumLines = NumLines + 1
         End If
 
         If cntGear.numNrGear.Value > 4 Then
             If CDbl(cntGear.lblGear5LocationXVal.Text) >= 0 Then
-                GearLocation5 = "+" & cntGear.lblGear5LocationXVal.Text
+                GearX5 = "+" & cntGear.lblGear5LocationXVal.Text
             Else
-                GearLocation5 = cntGear.lblGear5LocationXVal.Text
+                GearX5 = cntGear.lblGear5LocationXVal.Text
             End If
             If CDbl(cntGear.lblGear5LocationYVal.Text) >= 0 Then
-                PosStr5 = "+" & cntGear.lblGear5LocationYVal.Text
+                GearY5 = "+" & cntGear.lblGear5LocationYVal.Text
             Else
-                PosStr5 = cntGear.lblGear5LocationYVal.Text
+                GearY5 = cntGear.lblGear5LocationYVal.Text
             End If
             If CDbl(cntGear.lblGear5LocationZVal.Text) >= 0 Then
-                CGStr5 = "+" & cntGear.lblGear5LocationZVal.Text
+                GearZ5 = "+" & cntGear.lblGear5LocationZVal.Text
             Else
-                CGStr5 = cntGear.lblGear5LocationZVal.Text
+                GearZ5 = cntGear.lblGear5LocationZVal.Text
             End If
             If CDbl(cntGear.lblGear5RngVal.Text) >= 0 Then
                 GearRngVal5 = "+" & cntGear.lblGear5RngVal.Text
@@ -477,37 +477,37 @@ Partial Public Class fclsMain
                 GearRngVal5 = cntGear.lblGear5RngVal.Text
             End If
             tmpTxt5 = Me.cntGear.txtGear5Location.Text
-            tmpInt = GearLocationVal.Length - GearLocation5.Length
-            MWord = getSpaces(MLen, tmpInt)
-            tmpInt = PosStr.Length - PosStr5.Length
-            MWord1 = getSpaces(MLen, tmpInt)
-            tmpInt = CGStr.Length - CGStr5.Length
-            MWord2 = getSpaces(MLen, tmpInt)
+            tmpInt = GearX.Length - GearX5.Length
+            Pad = getSpaces(MLen, tmpInt)
+            tmpInt = GearY.Length - GearY5.Length
+            Pad1 = getSpaces(MLen, tmpInt)
+            tmpInt = GearZ.Length - GearZ5.Length
+            Pad2 = getSpaces(MLen, tmpInt)
             tmpInt = GearRngVal.Length - GearRngVal5.Length
-            MWord5 = getSpaces(MLen, tmpInt)
+            Pad5 = getSpaces(MLen, tmpInt)
 
-            TxtFile(NumCmt) = MWord & GearLocation5 & MWord1 & PosStr5 & MWord2 & CGStr5 & MWord5 & GearRngVal5
+            TxtFile(NumLines) = Pad & GearX5 & Pad1 & GearY5 & Pad2 & GearZ5 & Pad5 & GearRngVal5
             If Not tmpTxt5 = "" Then
-                TxtFile(NumCmt) += " # " & tmpTxt5
+                TxtFile(NumLines) += " # " & tmpTxt5
             End If
-            NumCmt = NumCmt + 1
+            NumLines = NumLines + 1
         End If
 
         If cntGear.numNrGear.Value > 5 Then
             If CDbl(cntGear.lblGear6LocationXVal.Text) >= 0 Then
-                GearLocation6 = "+" & cntGear.lblGear6LocationXVal.Text
+                GearX6 = "+" & cntGear.lblGear6LocationXVal.Text
             Else
-                GearLocation6 = cntGear.lblGear6LocationXVal.Text
+                GearX6 = cntGear.lblGear6LocationXVal.Text
             End If
             If CDbl(cntGear.lblGear6LocationYVal.Text) >= 0 Then
-                PosStr6 = "+" & cntGear.lblGear6LocationYVal.Text
+                GearY6 = "+" & cntGear.lblGear6LocationYVal.Text
             Else
-                PosStr6 = cntGear.lblGear6LocationYVal.Text
+                GearY6 = cntGear.lblGear6LocationYVal.Text
             End If
             If CDbl(cntGear.lblGear6LocationZVal.Text) >= 0 Then
-                CGStr6 = "+" & cntGear.lblGear6LocationZVal.Text
+                GearZ6 = "+" & cntGear.lblGear6LocationZVal.Text
             Else
-                CGStr6 = cntGear.lblGear6LocationZVal.Text
+                GearZ6 = cntGear.lblGear6LocationZVal.Text
             End If
             If CDbl(cntGear.lblGear6RngVal.Text) >= 0 Then
                 GearRngVal6 = "+" & cntGear.lblGear6RngVal.Text
@@ -515,43 +515,43 @@ Partial Public Class fclsMain
                 GearRngVal6 = cntGear.lblGear6RngVal.Text
             End If
             tmpTxt6 = Me.cntGear.txtGear6Location.Text
-            tmpInt = GearLocationVal.Length - GearLocation6.Length
-            MWord = getSpaces(MLen, tmpInt)
-            tmpInt = PosStr.Length - PosStr6.Length
-            MWord1 = getSpaces(MLen, tmpInt)
-            tmpInt = CGStr.Length - CGStr6.Length
-            MWord2 = getSpaces(MLen, tmpInt)
+            tmpInt = GearX.Length - GearX6.Length
+            Pad = getSpaces(MLen, tmpInt)
+            tmpInt = GearY.Length - GearY6.Length
+            Pad1 = getSpaces(MLen, tmpInt)
+            tmpInt = GearZ.Length - GearZ6.Length
+            Pad2 = getSpaces(MLen, tmpInt)
             tmpInt = GearRngVal.Length - GearRngVal6.Length
-            MWord6 = getSpaces(MLen, tmpInt)
+            Pad6 = getSpaces(MLen, tmpInt)
 
-            TxtFile(NumCmt) = MWord & GearLocation6 & MWord1 & PosStr6 & MWord2 & CGStr6 & MWord6 & GearRngVal6
+            TxtFile(NumLines) = Pad & GearX6 & Pad1 & GearY6 & Pad2 & GearZ6 & Pad6 & GearRngVal6
             If Not tmpTxt6 = "" Then
-                TxtFile(NumCmt) += " # " & tmpTxt6
+                TxtFile(NumLines) += " # " & tmpTxt6
             End If
-            NumCmt = NumCmt + 1
+            NumLines = NumLines + 1
         End If
 
         ' Gears 7 and 8 are written like gear 6, each value signed.
         Dim Gear78 As Control(,) = {{cntGear.lblGear7LocationXVal, cntGear.lblGear7LocationYVal, cntGear.lblGear7LocationZVal, cntGear.lblGear7RngVal, cntGear.txtGear7Location}, _
                                     {cntGear.lblGear8LocationXVal, cntGear.lblGear8LocationYVal, cntGear.lblGear8LocationZVal, cntGear.lblGear8RngVal, cntGear.txtGear8Location}}
-        Dim Gear1Cols() As String = {GearLocationVal, PosStr, CGStr, GearRngVal}
+        Dim Gear1Cols() As String = {GearX, GearY, GearZ, GearRngVal}
         For n As Integer = 0 To CInt(cntGear.numNrGear.Value) - 7
-            TxtFile(NumCmt) = ""
+            TxtFile(NumLines) = ""
             For m As Integer = 0 To 3
                 tmpStr = If(CDbl(Gear78(n, m).Text) >= 0, "+", "") & Gear78(n, m).Text
-                TxtFile(NumCmt) &= getSpaces(MLen, Gear1Cols(m).Length - tmpStr.Length) & tmpStr
+                TxtFile(NumLines) &= getSpaces(MLen, Gear1Cols(m).Length - tmpStr.Length) & tmpStr
             Next
-            If Not Gear78(n, 4).Text = "" Then TxtFile(NumCmt) &= " # " & Gear78(n, 4).Text
-            NumCmt = NumCmt + 1
+            If Not Gear78(n, 4).Text = "" Then TxtFile(NumLines) &= " # " & Gear78(n, 4).Text
+            NumLines = NumLines + 1
         Next
 
         'Airframe//Physical
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "# Physical data"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#-----------------------------------------------------"
-        NumCmt = NumCmt + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "# Physical data"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#-----------------------------------------------------"
+        NumLines = NumLines + 1
 
         If Me.cntAircraft.numCg.Value >= 0 Then
             tmpStr = "+" & Format(cntAircraft.numCg.Value / 10, "#0.000000")
@@ -560,9 +560,9 @@ Partial Public Class fclsMain
         End If
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtCg.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtCg.Text
+        NumLines = NumLines + 1
 
         'Calculate and insert Length
         If Me.cntAircraft.numLength.Value >= 0 Then
@@ -572,9 +572,9 @@ Partial Public Class fclsMain
         End If
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtLength.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtLength.Text
+        NumLines = NumLines + 1
 
         'Calculate and insert Span
         If Me.cntAircraft.numSpan.Value >= 0 Then
@@ -584,9 +584,9 @@ Partial Public Class fclsMain
         End If
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtSpan.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtSpan.Text
+        NumLines = NumLines + 1
 
         'Calculate and insert FuselageRadius
         If Me.cntAircraft.numFusRadius.Value >= 0 Then
@@ -596,9 +596,9 @@ Partial Public Class fclsMain
         End If
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtFusRadius.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtFusRadius.Text
+        NumLines = NumLines + 1
 
         'Calculate and insert Tail Height
         If Me.cntAircraft.numTailHeight.Value >= 0 Then
@@ -608,21 +608,21 @@ Partial Public Class fclsMain
         End If
         PadLen = tmpStr.Length
         tmpInt = PosLen - PadLen
-        MWord = getSpaces(MLen, tmpInt)
-        TxtFile(NumCmt) = MWord & tmpStr & "  # " & cntAircraft.txtTailHeight.Text
-        NumCmt = NumCmt + 1
+        Pad = getSpaces(MLen, tmpInt)
+        TxtFile(NumLines) = Pad & tmpStr & "  # " & cntAircraft.txtTailHeight.Text
+        NumLines = NumLines + 1
 
         'Close Airframe Space
-        TxtFile(NumCmt) = "#"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "# End of Airframe data"
-        NumCmt = NumCmt + 1
-        TxtFile(NumCmt) = "#"
-        NumCmt = NumCmt + 1
+        TxtFile(NumLines) = "#"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "# End of Airframe data"
+        NumLines = NumLines + 1
+        TxtFile(NumLines) = "#"
+        NumLines = NumLines + 1
 
-        Array.Resize(TxtFile, NumCmt)
+        Array.Resize(TxtFile, NumLines)
         'Output TxtFile to StrFile
-        For i = 0 To NumCmt - 1
+        For i = 0 To NumLines - 1
             StrFile = StrFile & TxtFile(i) & vbNewLine
         Next i
 
