@@ -15,10 +15,10 @@ Partial Public Class fclsMain
         ' IndexOutOfRangeException.
         Dim FileContents(1000) As String
         Dim ii, jj, rr, cc As Integer
-        Dim vv As Single
+        Dim mach As Single
         Dim CD As Single
         Dim cy As Single
-        Dim tl, tr As Single
+        Dim cl, alpha As Single
         Dim ic As Integer
 
         ' Header
@@ -67,25 +67,25 @@ Partial Public Class fclsMain
             ' Breakpoint values are read from column 1. An empty or non-numeric cell is written as
             ' 0.
             If IsNumeric(dgvMachBreakpoints.Rows(ii).Cells(1).Value) Then
-                vv = dgvMachBreakpoints.Rows(ii).Cells(1).Value
+                mach = dgvMachBreakpoints.Rows(ii).Cells(1).Value
             Else
-                vv = 0
+                mach = 0
             End If
             ' Each value takes 11 characters while |v| < 100. For example, 3.5 gives "
             ' +3.500000", 12.5 gives " +12.500000", -3.5 gives "  -3.500000" and -12.5 gives "
             ' -12.500000". Values of 100 or more in size make the field one character wider and
             ' break the column alignment.
-            If vv >= 0 Then
-                If vv >= 10 Then
-                    OutStr = OutStr & " +" & Format(vv, "#0.000000")
+            If mach >= 0 Then
+                If mach >= 10 Then
+                    OutStr = OutStr & " +" & Format(mach, "#0.000000")
                 Else
-                    OutStr = OutStr & "  +" & Format(vv, "#0.000000")
+                    OutStr = OutStr & "  +" & Format(mach, "#0.000000")
                 End If
             Else
-                If vv <= -10 Then
-                    OutStr = OutStr & " " & Format(vv, "#0.000000")
+                If mach <= -10 Then
+                    OutStr = OutStr & " " & Format(mach, "#0.000000")
                 Else
-                    OutStr = OutStr & "  " & Format(vv, "#0.000000")
+                    OutStr = OutStr & "  " & Format(mach, "#0.000000")
                 End If
             End If
             ' Ends a line after every tenth value, up to index 49. Every value from index 50
@@ -114,21 +114,21 @@ Partial Public Class fclsMain
         OutStr = ""
         For jj = 0 To dgvAlphaBreakpoints.Rows.Count - 1
             If IsNumeric(dgvAlphaBreakpoints.Rows(jj).Cells(1).Value) Then
-                tr = dgvAlphaBreakpoints.Rows(jj).Cells(1).Value
+                alpha = dgvAlphaBreakpoints.Rows(jj).Cells(1).Value
             Else
-                tr = 0
+                alpha = 0
             End If
-            If tr >= 0 Then
-                If tr >= 10 Then
-                    OutStr = OutStr & " +" & Format(tr, "#0.000000")
+            If alpha >= 0 Then
+                If alpha >= 10 Then
+                    OutStr = OutStr & " +" & Format(alpha, "#0.000000")
                 Else
-                    OutStr = OutStr & "  +" & Format(tr, "#0.000000")
+                    OutStr = OutStr & "  +" & Format(alpha, "#0.000000")
                 End If
             Else
-                If tr <= -10 Then
-                    OutStr = OutStr & " " & Format(tr, "#0.000000")
+                If alpha <= -10 Then
+                    OutStr = OutStr & " " & Format(alpha, "#0.000000")
                 Else
-                    OutStr = OutStr & "  " & Format(tr, "#0.000000")
+                    OutStr = OutStr & "  " & Format(alpha, "#0.000000")
                 End If
             End If
             If jj = 9 Or jj = 19 Or jj = 29 Or jj = 39 Or jj = 49 Then
@@ -164,21 +164,21 @@ Partial Public Class fclsMain
                 ' start at column 2, so each row needs at least alpha-count + 2 cells, or indexing
                 ' throws.
                 If IsNumeric(dgvWingCl.Rows(cc).Cells(rr + 2).Value) Then
-                    tl = dgvWingCl.Rows(cc).Cells(rr + 2).Value
+                    cl = dgvWingCl.Rows(cc).Cells(rr + 2).Value
                 Else
-                    tl = 0
+                    cl = 0
                 End If
-                If tl >= 0 Then
-                    If tl >= 10 Then
-                        OutStr = OutStr & " +" & Format(tl, "#0.000000")
+                If cl >= 0 Then
+                    If cl >= 10 Then
+                        OutStr = OutStr & " +" & Format(cl, "#0.000000")
                     Else
-                        OutStr = OutStr & "  +" & Format(tl, "#0.000000")
+                        OutStr = OutStr & "  +" & Format(cl, "#0.000000")
                     End If
                 Else
-                    If tl <= -10 Then
-                        OutStr = OutStr & " " & Format(tl, "#0.000000")
+                    If cl <= -10 Then
+                        OutStr = OutStr & " " & Format(cl, "#0.000000")
                     Else
-                        OutStr = OutStr & "  " & Format(tl, "#0.000000")
+                        OutStr = OutStr & "  " & Format(cl, "#0.000000")
                     End If
                 End If
                 If rr = 9 Or rr = 19 Or rr = 29 Or rr = 39 Or rr = 49 Then
@@ -316,21 +316,21 @@ Partial Public Class fclsMain
                 OutStr = ""
                 For ii = 0 To dgvFlapMachBreakpoints.Rows.Count - 1
                     If IsNumeric(dgvFlapMachBreakpoints.Rows(ii).Cells(1).Value) Then
-                        vv = dgvFlapMachBreakpoints.Rows(ii).Cells(1).Value
+                        mach = dgvFlapMachBreakpoints.Rows(ii).Cells(1).Value
                     Else
-                        vv = 0
+                        mach = 0
                     End If
-                    If vv >= 0 Then
-                        If vv >= 10 Then
-                            OutStr = OutStr & " +" & Format(vv, "#0.000000")
+                    If mach >= 0 Then
+                        If mach >= 10 Then
+                            OutStr = OutStr & " +" & Format(mach, "#0.000000")
                         Else
-                            OutStr = OutStr & "  +" & Format(vv, "#0.000000")
+                            OutStr = OutStr & "  +" & Format(mach, "#0.000000")
                         End If
                     Else
-                        If vv <= -10 Then
-                            OutStr = OutStr & " " & Format(vv, "#0.000000")
+                        If mach <= -10 Then
+                            OutStr = OutStr & " " & Format(mach, "#0.000000")
                         Else
-                            OutStr = OutStr & "  " & Format(vv, "#0.000000")
+                            OutStr = OutStr & "  " & Format(mach, "#0.000000")
                         End If
                     End If
                     If ii = 9 Or ii = 19 Or ii = 29 Or ii = 39 Or ii = 49 Then
@@ -355,21 +355,21 @@ Partial Public Class fclsMain
                 OutStr = ""
                 For jj = 0 To dgvFlapAlphaBreakpoints.Rows.Count - 1
                     If IsNumeric(dgvFlapAlphaBreakpoints.Rows(jj).Cells(1).Value) Then
-                        tr = dgvFlapAlphaBreakpoints.Rows(jj).Cells(1).Value
+                        alpha = dgvFlapAlphaBreakpoints.Rows(jj).Cells(1).Value
                     Else
-                        tr = 0
+                        alpha = 0
                     End If
-                    If tr >= 0 Then
-                        If tr >= 10 Then
-                            OutStr = OutStr & " +" & Format(tr, "#0.000000")
+                    If alpha >= 0 Then
+                        If alpha >= 10 Then
+                            OutStr = OutStr & " +" & Format(alpha, "#0.000000")
                         Else
-                            OutStr = OutStr & "  +" & Format(tr, "#0.000000")
+                            OutStr = OutStr & "  +" & Format(alpha, "#0.000000")
                         End If
                     Else
-                        If tr <= -10 Then
-                            OutStr = OutStr & " " & Format(tr, "#0.000000")
+                        If alpha <= -10 Then
+                            OutStr = OutStr & " " & Format(alpha, "#0.000000")
                         Else
-                            OutStr = OutStr & "  " & Format(tr, "#0.000000")
+                            OutStr = OutStr & "  " & Format(alpha, "#0.000000")
                         End If
                     End If
                     If jj = 9 Or jj = 19 Or jj = 29 Or jj = 39 Or jj = 49 Then
@@ -399,21 +399,21 @@ Partial Public Class fclsMain
                         ' They need one row per flap Mach breakpoint and flap-alpha-count + 2
                         ' cells per row.
                         If IsNumeric(dgvFlapCl.Rows(cc).Cells(rr + 2).Value) Then
-                            tl = dgvFlapCl.Rows(cc).Cells(rr + 2).Value
+                            cl = dgvFlapCl.Rows(cc).Cells(rr + 2).Value
                         Else
-                            tl = 0
+                            cl = 0
                         End If
-                        If tl >= 0 Then
-                            If tl >= 10 Then
-                                OutStr = OutStr & " +" & Format(tl, "#0.000000")
+                        If cl >= 0 Then
+                            If cl >= 10 Then
+                                OutStr = OutStr & " +" & Format(cl, "#0.000000")
                             Else
-                                OutStr = OutStr & "  +" & Format(tl, "#0.000000")
+                                OutStr = OutStr & "  +" & Format(cl, "#0.000000")
                             End If
                         Else
-                            If tl <= -10 Then
-                                OutStr = OutStr & " " & Format(tl, "#0.000000")
+                            If cl <= -10 Then
+                                OutStr = OutStr & " " & Format(cl, "#0.000000")
                             Else
-                                OutStr = OutStr & "  " & Format(tl, "#0.000000")
+                                OutStr = OutStr & "  " & Format(cl, "#0.000000")
                             End If
                         End If
                         If rr = 9 Or rr = 19 Or rr = 29 Or rr = 39 Or rr = 49 Then
