@@ -17,7 +17,7 @@ Partial Public Class fclsMain
         ' three thrust tables, then, with engine options on, the alpha, fuel-flow and advanced
         ' charts.
         Dim intPropCounter, intActualCount As Integer
-        Dim impact As Single
+        Dim cellValue As Single
         Dim spaces As String
         Dim columnswidth As Integer
         Dim c As Integer
@@ -123,27 +123,27 @@ Partial Public Class fclsMain
             ' Column 1 holds the breakpoint value. A non-numeric or empty cell is written as 0
             ' rather than rejected.
             If IsNumeric(cntPropulsion.dgvThrMachBreakpoints.Rows(c).Cells(1).Value) Then
-                impact = CSng(cntPropulsion.dgvThrMachBreakpoints.Rows(c).Cells(1).Value)
+                cellValue = CSng(cntPropulsion.dgvThrMachBreakpoints.Rows(c).Cells(1).Value)
             Else
-                impact = 0
+                cellValue = 0
             End If
 
             ' Pads each value to an 11-character field: two spaces before a one-digit integer
             ' part, one space before two digits, and the sign takes one character. Examples: 0.9
             ' gives '  +0.900000', 12.5 gives ' +12.500000', -3 gives '  -3.000000'. A magnitude
             ' of 100 or more makes a wider field and shifts the columns after it.
-            If impact >= 0 Then
-                If impact >= 10 Then
-                    strAct = strAct + " " + "+" + Format(impact, "#0.000000")
+            If cellValue >= 0 Then
+                If cellValue >= 10 Then
+                    strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
                 Else
-                    strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
+                    strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
                 End If
 
             Else
-                If impact <= -10 Then
-                    strAct = strAct + " " + Format(impact, "#0.000000")
+                If cellValue <= -10 Then
+                    strAct = strAct + " " + Format(cellValue, "#0.000000")
                 Else
-                    strAct = strAct + "  " + Format(impact, "#0.000000")
+                    strAct = strAct + "  " + Format(cellValue, "#0.000000")
                 End If
             End If
 
@@ -187,24 +187,24 @@ Partial Public Class fclsMain
 
         For c = 0 To cntPropulsion.dgvThrAltBreakpoints.Rows.Count - 1
             If IsNumeric(cntPropulsion.dgvThrAltBreakpoints.Rows(c).Cells(1).Value) Then
-                impact = CSng(cntPropulsion.dgvThrAltBreakpoints.Rows(c).Cells(1).Value)
+                cellValue = CSng(cntPropulsion.dgvThrAltBreakpoints.Rows(c).Cells(1).Value)
             Else
-                impact = 0
+                cellValue = 0
             End If
 
 
-            If impact >= 0 Then
-                If impact >= 10 Then
-                    strAct = strAct + " " + "+" + Format(impact, "#0.000000")
+            If cellValue >= 0 Then
+                If cellValue >= 10 Then
+                    strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
                 Else
-                    strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
+                    strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
                 End If
 
             Else
-                If impact <= -10 Then
-                    strAct = strAct + " " + Format(impact, "#0.000000")
+                If cellValue <= -10 Then
+                    strAct = strAct + " " + Format(cellValue, "#0.000000")
                 Else
-                    strAct = strAct + "  " + Format(impact, "#0.000000")
+                    strAct = strAct + "  " + Format(cellValue, "#0.000000")
                 End If
             End If
 
@@ -246,24 +246,24 @@ Partial Public Class fclsMain
                 ' Same 11-character padding and ten-per-row layout as the Mach list.
                 For c = 0 To cntPropulsion.dgvThrAlphaBreakpoints.Rows.Count - 1
                     If IsNumeric(cntPropulsion.dgvThrAlphaBreakpoints.Rows(c).Cells(1).Value) Then
-                        impact = CSng(cntPropulsion.dgvThrAlphaBreakpoints.Rows(c).Cells(1).Value)
+                        cellValue = CSng(cntPropulsion.dgvThrAlphaBreakpoints.Rows(c).Cells(1).Value)
                     Else
-                        impact = 0
+                        cellValue = 0
                     End If
 
 
-                    If impact >= 0 Then
-                        If impact >= 10 Then
-                            strAct = strAct + " " + "+" + Format(impact, "#0.000000")
+                    If cellValue >= 0 Then
+                        If cellValue >= 10 Then
+                            strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
+                            strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
                         End If
 
                     Else
-                        If impact <= -10 Then
-                            strAct = strAct + " " + Format(impact, "#0.000000")
+                        If cellValue <= -10 Then
+                            strAct = strAct + " " + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "  " + Format(impact, "#0.000000")
+                            strAct = strAct + "  " + Format(cellValue, "#0.000000")
                         End If
                     End If
 
@@ -310,24 +310,24 @@ Partial Public Class fclsMain
                         ' Table values start at cell index 2; cells 0 and 1 are skipped. A
                         ' non-numeric or empty cell is written as 0.
                         If IsNumeric(cntPropulsion.dgvThrustAlpha.Rows(c).Cells(i + 2).Value) Then
-                            impact = CSng(cntPropulsion.dgvThrustAlpha.Rows(c).Cells(i + 2).Value)
+                            cellValue = CSng(cntPropulsion.dgvThrustAlpha.Rows(c).Cells(i + 2).Value)
                         Else
-                            impact = 0
+                            cellValue = 0
                         End If
 
 
-                        If impact >= 0 Then
-                            If impact >= 10 Then
-                                strAct = strAct + " " + "+" + Format(impact, "#0.000000")
+                        If cellValue >= 0 Then
+                            If cellValue >= 10 Then
+                                strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
                             Else
-                                strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
+                                strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
                             End If
 
                         Else
-                            If impact <= -10 Then
-                                strAct = strAct + " " + Format(impact, "#0.000000")
+                            If cellValue <= -10 Then
+                                strAct = strAct + " " + Format(cellValue, "#0.000000")
                             Else
-                                strAct = strAct + "  " + Format(impact, "#0.000000")
+                                strAct = strAct + "  " + Format(cellValue, "#0.000000")
                             End If
                         End If
 
@@ -374,9 +374,9 @@ Partial Public Class fclsMain
 
 
                 If IsNumeric(cntPropulsion.dgvThrust1.Rows(c).Cells(i + 2).Value) Then
-                    impact = CSng(cntPropulsion.dgvThrust1.Rows(c).Cells(i + 2).Value)
+                    cellValue = CSng(cntPropulsion.dgvThrust1.Rows(c).Cells(i + 2).Value)
                 Else
-                    impact = 0
+                    cellValue = 0
                 End If
 
 
@@ -384,30 +384,30 @@ Partial Public Class fclsMain
                 ' one digit, down to one space before five. Examples: 7 gives '     +7.000000',
                 ' 850 gives '   +850.000000', 12345 gives ' +12345.000000'. Values of 100000 or
                 ' more widen the field.
-                If impact >= 0 Then
-                    If impact >= 10000 Then
-                        strAct = strAct + " " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 1000 Then
-                        strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 100 Then
-                        strAct = strAct + "   " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 10 Then
-                        strAct = strAct + "    " + "+" + Format(impact, "#0.000000")
+                If cellValue >= 0 Then
+                    If cellValue >= 10000 Then
+                        strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 1000 Then
+                        strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 100 Then
+                        strAct = strAct + "   " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 10 Then
+                        strAct = strAct + "    " + "+" + Format(cellValue, "#0.000000")
                     Else
-                        strAct = strAct + "     " + "+" + Format(impact, "#0.000000")
+                        strAct = strAct + "     " + "+" + Format(cellValue, "#0.000000")
                     End If
 
                 Else
-                    If impact <= -10000 Then
-                        strAct = strAct + " " + Format(impact, "#0.000000")
-                    ElseIf impact <= -1000 Then
-                        strAct = strAct + "  " + Format(impact, "#0.000000")
-                    ElseIf impact <= -100 Then
-                        strAct = strAct + "   " + Format(impact, "#0.000000")
-                    ElseIf impact <= -10 Then
-                        strAct = strAct + "    " + Format(impact, "#0.000000")
+                    If cellValue <= -10000 Then
+                        strAct = strAct + " " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -1000 Then
+                        strAct = strAct + "  " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -100 Then
+                        strAct = strAct + "   " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -10 Then
+                        strAct = strAct + "    " + Format(cellValue, "#0.000000")
                     Else
-                        strAct = strAct + "     " + Format(impact, "#0.000000")
+                        strAct = strAct + "     " + Format(cellValue, "#0.000000")
                     End If
                 End If
 
@@ -452,36 +452,36 @@ Partial Public Class fclsMain
                 ' Same row and column layout as dgvThrust1, with altitude rows and Mach columns
                 ' starting at cell 2.
                 If IsNumeric(cntPropulsion.dgvThrust2.Rows(c).Cells(i + 2).Value) Then
-                    impact = CSng(cntPropulsion.dgvThrust2.Rows(c).Cells(i + 2).Value)
+                    cellValue = CSng(cntPropulsion.dgvThrust2.Rows(c).Cells(i + 2).Value)
                 Else
-                    impact = 0
+                    cellValue = 0
                 End If
 
 
-                If impact >= 0 Then
-                    If impact >= 10000 Then
-                        strAct = strAct + " " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 1000 Then
-                        strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 100 Then
-                        strAct = strAct + "   " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 10 Then
-                        strAct = strAct + "    " + "+" + Format(impact, "#0.000000")
+                If cellValue >= 0 Then
+                    If cellValue >= 10000 Then
+                        strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 1000 Then
+                        strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 100 Then
+                        strAct = strAct + "   " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 10 Then
+                        strAct = strAct + "    " + "+" + Format(cellValue, "#0.000000")
                     Else
-                        strAct = strAct + "     " + "+" + Format(impact, "#0.000000")
+                        strAct = strAct + "     " + "+" + Format(cellValue, "#0.000000")
                     End If
 
                 Else
-                    If impact <= -10000 Then
-                        strAct = strAct + " " + Format(impact, "#0.000000")
-                    ElseIf impact <= -1000 Then
-                        strAct = strAct + "  " + Format(impact, "#0.000000")
-                    ElseIf impact <= -100 Then
-                        strAct = strAct + "   " + Format(impact, "#0.000000")
-                    ElseIf impact <= -10 Then
-                        strAct = strAct + "    " + Format(impact, "#0.000000")
+                    If cellValue <= -10000 Then
+                        strAct = strAct + " " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -1000 Then
+                        strAct = strAct + "  " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -100 Then
+                        strAct = strAct + "   " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -10 Then
+                        strAct = strAct + "    " + Format(cellValue, "#0.000000")
                     Else
-                        strAct = strAct + "     " + Format(impact, "#0.000000")
+                        strAct = strAct + "     " + Format(cellValue, "#0.000000")
                     End If
                 End If
 
@@ -526,36 +526,36 @@ Partial Public Class fclsMain
                 ' Same row and column layout as dgvThrust1, with altitude rows and Mach columns
                 ' starting at cell 2.
                 If IsNumeric(cntPropulsion.dgvThrust3.Rows(c).Cells(i + 2).Value) Then
-                    impact = CSng(cntPropulsion.dgvThrust3.Rows(c).Cells(i + 2).Value)
+                    cellValue = CSng(cntPropulsion.dgvThrust3.Rows(c).Cells(i + 2).Value)
                 Else
-                    impact = 0
+                    cellValue = 0
                 End If
 
 
-                If impact >= 0 Then
-                    If impact >= 10000 Then
-                        strAct = strAct + " " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 1000 Then
-                        strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 100 Then
-                        strAct = strAct + "   " + "+" + Format(impact, "#0.000000")
-                    ElseIf impact >= 10 Then
-                        strAct = strAct + "    " + "+" + Format(impact, "#0.000000")
+                If cellValue >= 0 Then
+                    If cellValue >= 10000 Then
+                        strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 1000 Then
+                        strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 100 Then
+                        strAct = strAct + "   " + "+" + Format(cellValue, "#0.000000")
+                    ElseIf cellValue >= 10 Then
+                        strAct = strAct + "    " + "+" + Format(cellValue, "#0.000000")
                     Else
-                        strAct = strAct + "     " + "+" + Format(impact, "#0.000000")
+                        strAct = strAct + "     " + "+" + Format(cellValue, "#0.000000")
                     End If
 
                 Else
-                    If impact <= -10000 Then
-                        strAct = strAct + " " + Format(impact, "#0.000000")
-                    ElseIf impact <= -1000 Then
-                        strAct = strAct + "  " + Format(impact, "#0.000000")
-                    ElseIf impact <= -100 Then
-                        strAct = strAct + "   " + Format(impact, "#0.000000")
-                    ElseIf impact <= -10 Then
-                        strAct = strAct + "    " + Format(impact, "#0.000000")
+                    If cellValue <= -10000 Then
+                        strAct = strAct + " " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -1000 Then
+                        strAct = strAct + "  " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -100 Then
+                        strAct = strAct + "   " + Format(cellValue, "#0.000000")
+                    ElseIf cellValue <= -10 Then
+                        strAct = strAct + "    " + Format(cellValue, "#0.000000")
                     Else
-                        strAct = strAct + "     " + Format(impact, "#0.000000")
+                        strAct = strAct + "     " + Format(cellValue, "#0.000000")
                     End If
                 End If
 
@@ -605,36 +605,36 @@ Partial Public Class fclsMain
                     ' They are indexed like the thrust tables: altitude rows, with Mach columns
                     ' from cell 2.
                     If IsNumeric(dgvFuelFlow1.Rows(c).Cells(i + 2).Value) Then
-                        impact = CSng(dgvFuelFlow1.Rows(c).Cells(i + 2).Value)
+                        cellValue = CSng(dgvFuelFlow1.Rows(c).Cells(i + 2).Value)
                     Else
-                        impact = 0
+                        cellValue = 0
                     End If
 
 
-                    If impact >= 0 Then
-                        If impact >= 10000 Then
-                            strAct = strAct + " " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 1000 Then
-                            strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 100 Then
-                            strAct = strAct + "   " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 10 Then
-                            strAct = strAct + "    " + "+" + Format(impact, "#0.000000")
+                    If cellValue >= 0 Then
+                        If cellValue >= 10000 Then
+                            strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 1000 Then
+                            strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 100 Then
+                            strAct = strAct + "   " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 10 Then
+                            strAct = strAct + "    " + "+" + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "     " + "+" + Format(impact, "#0.000000")
+                            strAct = strAct + "     " + "+" + Format(cellValue, "#0.000000")
                         End If
 
                     Else
-                        If impact <= -10000 Then
-                            strAct = strAct + " " + Format(impact, "#0.000000")
-                        ElseIf impact <= -1000 Then
-                            strAct = strAct + "  " + Format(impact, "#0.000000")
-                        ElseIf impact <= -100 Then
-                            strAct = strAct + "   " + Format(impact, "#0.000000")
-                        ElseIf impact <= -10 Then
-                            strAct = strAct + "    " + Format(impact, "#0.000000")
+                        If cellValue <= -10000 Then
+                            strAct = strAct + " " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -1000 Then
+                            strAct = strAct + "  " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -100 Then
+                            strAct = strAct + "   " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -10 Then
+                            strAct = strAct + "    " + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "     " + Format(impact, "#0.000000")
+                            strAct = strAct + "     " + Format(cellValue, "#0.000000")
                         End If
                     End If
 
@@ -673,36 +673,36 @@ Partial Public Class fclsMain
                 For i = 0 To cntPropulsion.dgvThrMachBreakpoints.Rows.Count - 1
 
                     If IsNumeric(dgvFuelFlow2.Rows(c).Cells(i + 2).Value) Then
-                        impact = CSng(dgvFuelFlow2.Rows(c).Cells(i + 2).Value)
+                        cellValue = CSng(dgvFuelFlow2.Rows(c).Cells(i + 2).Value)
                     Else
-                        impact = 0
+                        cellValue = 0
                     End If
 
 
-                    If impact >= 0 Then
-                        If impact >= 10000 Then
-                            strAct = strAct + " " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 1000 Then
-                            strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 100 Then
-                            strAct = strAct + "   " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 10 Then
-                            strAct = strAct + "    " + "+" + Format(impact, "#0.000000")
+                    If cellValue >= 0 Then
+                        If cellValue >= 10000 Then
+                            strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 1000 Then
+                            strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 100 Then
+                            strAct = strAct + "   " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 10 Then
+                            strAct = strAct + "    " + "+" + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "     " + "+" + Format(impact, "#0.000000")
+                            strAct = strAct + "     " + "+" + Format(cellValue, "#0.000000")
                         End If
 
                     Else
-                        If impact <= -10000 Then
-                            strAct = strAct + " " + Format(impact, "#0.000000")
-                        ElseIf impact <= -1000 Then
-                            strAct = strAct + "  " + Format(impact, "#0.000000")
-                        ElseIf impact <= -100 Then
-                            strAct = strAct + "   " + Format(impact, "#0.000000")
-                        ElseIf impact <= -10 Then
-                            strAct = strAct + "    " + Format(impact, "#0.000000")
+                        If cellValue <= -10000 Then
+                            strAct = strAct + " " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -1000 Then
+                            strAct = strAct + "  " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -100 Then
+                            strAct = strAct + "   " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -10 Then
+                            strAct = strAct + "    " + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "     " + Format(impact, "#0.000000")
+                            strAct = strAct + "     " + Format(cellValue, "#0.000000")
                         End If
                     End If
 
@@ -740,36 +740,36 @@ Partial Public Class fclsMain
                 For i = 0 To cntPropulsion.dgvThrMachBreakpoints.Rows.Count - 1
 
                     If IsNumeric(dgvFuelFlow3.Rows(c).Cells(i + 2).Value) Then
-                        impact = CSng(dgvFuelFlow3.Rows(c).Cells(i + 2).Value)
+                        cellValue = CSng(dgvFuelFlow3.Rows(c).Cells(i + 2).Value)
                     Else
-                        impact = 0
+                        cellValue = 0
                     End If
 
 
-                    If impact >= 0 Then
-                        If impact >= 10000 Then
-                            strAct = strAct + " " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 1000 Then
-                            strAct = strAct + "  " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 100 Then
-                            strAct = strAct + "   " + "+" + Format(impact, "#0.000000")
-                        ElseIf impact >= 10 Then
-                            strAct = strAct + "    " + "+" + Format(impact, "#0.000000")
+                    If cellValue >= 0 Then
+                        If cellValue >= 10000 Then
+                            strAct = strAct + " " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 1000 Then
+                            strAct = strAct + "  " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 100 Then
+                            strAct = strAct + "   " + "+" + Format(cellValue, "#0.000000")
+                        ElseIf cellValue >= 10 Then
+                            strAct = strAct + "    " + "+" + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "     " + "+" + Format(impact, "#0.000000")
+                            strAct = strAct + "     " + "+" + Format(cellValue, "#0.000000")
                         End If
 
                     Else
-                        If impact <= -10000 Then
-                            strAct = strAct + " " + Format(impact, "#0.000000")
-                        ElseIf impact <= -1000 Then
-                            strAct = strAct + "  " + Format(impact, "#0.000000")
-                        ElseIf impact <= -100 Then
-                            strAct = strAct + "   " + Format(impact, "#0.000000")
-                        ElseIf impact <= -10 Then
-                            strAct = strAct + "    " + Format(impact, "#0.000000")
+                        If cellValue <= -10000 Then
+                            strAct = strAct + " " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -1000 Then
+                            strAct = strAct + "  " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -100 Then
+                            strAct = strAct + "   " + Format(cellValue, "#0.000000")
+                        ElseIf cellValue <= -10 Then
+                            strAct = strAct + "    " + Format(cellValue, "#0.000000")
                         Else
-                            strAct = strAct + "     " + Format(impact, "#0.000000")
+                            strAct = strAct + "     " + Format(cellValue, "#0.000000")
                         End If
                     End If
 
