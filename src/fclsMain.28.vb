@@ -8,7 +8,7 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Function CreateEngine() As String
 
-        Dim sTexte As String = ""
+        Dim sText As String = ""
         Dim Line() As String
 
 
@@ -100,8 +100,7 @@ Partial Public Class fclsMain
         ' "100" becomes "1.00". CSng throws InvalidCastException if the label text is not numeric.
         ' Both CSng and Format follow the current culture, so the decimal separator may be a
         ' comma.
-        Dim Hilf As Single = CSng(cntEngine.lblJfsSpoolUpLimitVal.Text)
-        Line(Cnt) = "jfsSpoolUpLimit " & Format(Hilf / 100, "#0.00")
+        Line(Cnt) = "jfsSpoolUpLimit " & Format(CSng(cntEngine.lblJfsSpoolUpLimitVal.Text) / 100, "#0.00")
         If cntEngine.txtJfsSpoolUpLimit.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtJfsSpoolUpLimit.Text
         Cnt += 1
 
@@ -117,8 +116,7 @@ Partial Public Class fclsMain
         If cntEngine.txtJfsRechargeTime.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtJfsRechargeTime.Text
         Cnt += 1
 
-        Hilf = CSng(cntEngine.lblJfsMinRechargeRpmVal.Text)
-        Line(Cnt) = "jfsMinRechargeRpm " & Format(Hilf / 100, "#0.00")
+        Line(Cnt) = "jfsMinRechargeRpm " & Format(CSng(cntEngine.lblJfsMinRechargeRpmVal.Text) / 100, "#0.00")
         If cntEngine.txtJfsMinRechargeRpm.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtJfsMinRechargeRpm.Text
         Cnt += 1
 
@@ -145,13 +143,11 @@ Partial Public Class fclsMain
         If cntEngine.txtFTITAB.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtFTITAB.Text
         Cnt += 1
 
-        Hilf = CSng(cntEngine.lblMainGenRpmVal.Text)
-        Line(Cnt) = "mainGenRpm " & Format(Hilf / 100, "#0.00")
+        Line(Cnt) = "mainGenRpm " & Format(CSng(cntEngine.lblMainGenRpmVal.Text) / 100, "#0.00")
         If cntEngine.txtMainGenRpm.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtMainGenRpm.Text
         Cnt += 1
 
-        Hilf = CSng(cntEngine.lblStbyGenRpmVal.Text)
-        Line(Cnt) = "stbyGenRpm " & Format(Hilf / 100, "#0.00")
+        Line(Cnt) = "stbyGenRpm " & Format(CSng(cntEngine.lblStbyGenRpmVal.Text) / 100, "#0.00")
         If cntEngine.txtStbyGenRpm.Text <> "" Then Line(Cnt) += " #" & cntEngine.txtStbyGenRpm.Text
         Cnt += 1
 
@@ -277,11 +273,11 @@ Partial Public Class fclsMain
         For i As Integer = 0 To (Cnt - 1)
             ' Every line, including the last, gets vbCrLf, so a non-empty result always ends with
             ' a line break.
-            sTexte &= Line(i) & vbCrLf
+            sText &= Line(i) & vbCrLf
         Next
 
 
-        Return sTexte
+        Return sText
     End Function
 
 
@@ -290,7 +286,7 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Function CreateVtol() As String
 
-        Dim sTexte As String = ""
+        Dim sText As String = ""
         Dim Line() As String
 
 
@@ -323,11 +319,11 @@ Partial Public Class fclsMain
 
         'text
         For i As Integer = 0 To (Cnt - 1)
-            sTexte &= Line(i) & vbCrLf
+            sText &= Line(i) & vbCrLf
         Next
 
 
-        Return sTexte
+        Return sText
     End Function
 
 
