@@ -3,7 +3,7 @@ Partial Public Class fclsMain
 
 #Region "Intake"
     ''' <summary>
-    ''' Builds the intake ramp section, with a table line and a rate line for each checked ramp. If
+    ''' Builds the aoaBreakpoints ramp section, with a table line and a rate line for each checked ramp. If
     ''' none of the three ramps is checked it returns an empty string, without even the banner, so
     ''' the caller can concatenate it unconditionally.
     ''' </summary>
@@ -16,7 +16,7 @@ Partial Public Class fclsMain
         Dim strLine(100) As String
         Dim lineCount As Integer = 0
 
-        Dim intake As String = ""
+        Dim aoaBreakpoints As String = ""
         Dim machBreakpoints As String = ""
         Dim values As String = ""
 
@@ -33,14 +33,14 @@ Partial Public Class fclsMain
 
             If cntNozzle.chbUseMovingIntake1.Checked Then
 
-                intake = ""
+                aoaBreakpoints = ""
                 machBreakpoints = ""
                 values = ""
 
                 ' Breakpoint grids are read from column 1 only. Each value gets a leading space,
                 ' so the list joins as " 0 10 20".
                 For I1 = 0 To cntNozzle.dgvIntake1AoaBreakpoints.RowCount - 1
-                    intake += " " & cntNozzle.dgvIntake1AoaBreakpoints.Item(1, I1).Value
+                    aoaBreakpoints += " " & cntNozzle.dgvIntake1AoaBreakpoints.Item(1, I1).Value
                 Next I1
 
                 For I2 = 0 To cntNozzle.dgvIntake1MachBreakpoints.RowCount - 1
@@ -51,7 +51,7 @@ Partial Public Class fclsMain
                 ' must match its grid or the header disagrees with the data that follows. Example
                 ' with 2 AoA and 2 Mach rows: "animIntakeRamp1Table 2, 0 10, 2, 0.5 1.0" before
                 ' the values are added.
-                strLine(lineCount) = "animIntakeRamp1Table " & cntNozzle.lblIntake1AoaBreakpointsVal.Text & "," & intake & ", " & cntNozzle.lblIntake1MachBreakpointsVal.Text & "," & machBreakpoints
+                strLine(lineCount) = "animIntakeRamp1Table " & cntNozzle.lblIntake1AoaBreakpointsVal.Text & "," & aoaBreakpoints & ", " & cntNozzle.lblIntake1MachBreakpointsVal.Text & "," & machBreakpoints
 
                 ' Each AoA row becomes one comma-separated group, so the whole table stays on a
                 ' single line. Example continuing the above: ", 1 2, 3 4".
@@ -88,19 +88,19 @@ Partial Public Class fclsMain
             ' Same layout as ramp 1, using the ramp 2 grids, labels and notes.
             If cntNozzle.chbUseMovingIntake2.Checked Then
 
-                intake = ""
+                aoaBreakpoints = ""
                 machBreakpoints = ""
                 values = ""
 
                 For I1 = 0 To cntNozzle.dgvIntake2AoaBreakpoints.RowCount - 1
-                    intake += " " & cntNozzle.dgvIntake2AoaBreakpoints.Item(1, I1).Value
+                    aoaBreakpoints += " " & cntNozzle.dgvIntake2AoaBreakpoints.Item(1, I1).Value
                 Next I1
 
                 For I2 = 0 To cntNozzle.dgvIntake2MachBreakpoints.RowCount - 1
                     machBreakpoints += " " & cntNozzle.dgvIntake2MachBreakpoints.Item(1, I2).Value
                 Next I2
 
-                strLine(lineCount) = "animIntakeRamp2Table " & cntNozzle.lblIntake2AoaBreakpointsVal.Text & "," & intake & ", " & cntNozzle.lblIntake2MachBreakpointsVal.Text & "," & machBreakpoints
+                strLine(lineCount) = "animIntakeRamp2Table " & cntNozzle.lblIntake2AoaBreakpointsVal.Text & "," & aoaBreakpoints & ", " & cntNozzle.lblIntake2MachBreakpointsVal.Text & "," & machBreakpoints
 
                 For I3 = 0 To cntNozzle.dgvIntake2AoaBreakpoints.RowCount - 1
 
@@ -130,19 +130,19 @@ Partial Public Class fclsMain
             ' Same layout as ramp 1, using the ramp 3 grids, labels and notes.
             If cntNozzle.chbUseMovingIntake3.Checked Then
 
-                intake = ""
+                aoaBreakpoints = ""
                 machBreakpoints = ""
                 values = ""
 
                 For I1 = 0 To cntNozzle.dgvIntake3AoaBreakpoints.RowCount - 1
-                    intake += " " & cntNozzle.dgvIntake3AoaBreakpoints.Item(1, I1).Value
+                    aoaBreakpoints += " " & cntNozzle.dgvIntake3AoaBreakpoints.Item(1, I1).Value
                 Next I1
 
                 For I2 = 0 To cntNozzle.dgvIntake3MachBreakpoints.RowCount - 1
                     machBreakpoints += " " & cntNozzle.dgvIntake3MachBreakpoints.Item(1, I2).Value
                 Next I2
 
-                strLine(lineCount) = "animIntakeRamp3Table " & cntNozzle.lblIntake3AoaBreakpointsVal.Text & "," & intake & ", " & cntNozzle.lblIntake3MachBreakpointsVal.Text & "," & machBreakpoints
+                strLine(lineCount) = "animIntakeRamp3Table " & cntNozzle.lblIntake3AoaBreakpointsVal.Text & "," & aoaBreakpoints & ", " & cntNozzle.lblIntake3MachBreakpointsVal.Text & "," & machBreakpoints
 
                 For I3 = 0 To cntNozzle.dgvIntake3AoaBreakpoints.RowCount - 1
 
