@@ -3,7 +3,7 @@ Partial Public Class fclsMain
 
 #Region "Intake"
     ''' <summary>
-    ''' Builds the aoaBreakpoints ramp section, with a table line and a rate line for each checked ramp. If
+    ''' Builds the intake ramp section, with a table line and a rate line for each checked ramp. If
     ''' none of the three ramps is checked it returns an empty string, without even the banner, so
     ''' the caller can concatenate it unconditionally.
     ''' </summary>
