@@ -45,12 +45,8 @@ Partial Public Class fclsMain
             If cntFlightDynamics.chbSwingWing.Checked Then TempStr(i) = "hasSwingWing 1" Else TempStr(i) = "hasSwingWing 0"
             If cntFlightDynamics.txtSwingWing.Text <> "" Then TempStr(i) &= " #" & cntFlightDynamics.txtSwingWing.Text
             i += 1
-            ' Object is enough here because & turns each value into text. The hinge is written as
-            ' X, Y and Z separated by single spaces on one line.
-            Dim PX As Object = cntFlightDynamics.lblSwingWingHingeXVal.Text
-            Dim PY As Object = cntFlightDynamics.lblSwingWingHingeYVal.Text
-            Dim PZ As Object = cntFlightDynamics.lblSwingWingHingeZVal.Text
-            TempStr(i) = "swingwingHinge " & PX & " " & PY & " " & PZ
+            ' The hinge is written as X, Y and Z separated by single spaces on one line.
+            TempStr(i) = "swingwingHinge " & cntFlightDynamics.lblSwingWingHingeXVal.Text & " " & cntFlightDynamics.lblSwingWingHingeYVal.Text & " " & cntFlightDynamics.lblSwingWingHingeZVal.Text
             If cntFlightDynamics.txtSwingWingHinge.Text <> "" Then TempStr(i) &= " #" & cntFlightDynamics.txtSwingWingHinge.Text
             i += 1
             TempStr(i) = "animSwingWingStages " & cntFlightDynamics.lblAnimSwingWingStagesVal.Text
@@ -108,7 +104,7 @@ Partial Public Class fclsMain
         For j As Integer = 0 To i - 1
             ' Every line, including the last, ends in CR LF. This lets the returned sections be
             ' joined back to back without adding separators.
-            TheText &= TempStr(j) & Chr(13) & Chr(10)
+            TheText &= TempStr(j) & vbCrLf
         Next
         Return TheText
     End Function
@@ -232,7 +228,7 @@ Partial Public Class fclsMain
         ' output.
         Array.Resize(TempStr, i)
         For j As Integer = 0 To i - 1
-            TheText &= TempStr(j) & Chr(13) & Chr(10)
+            TheText &= TempStr(j) & vbCrLf
         Next
         Return TheText
     End Function
@@ -289,7 +285,7 @@ Partial Public Class fclsMain
         ' lines that are joined below.
         Array.Resize(TempStr, i)
         For j As Integer = 0 To i - 1
-            TheText &= TempStr(j) & Chr(13) & Chr(10)
+            TheText &= TempStr(j) & vbCrLf
         Next
         Return TheText
     End Function
