@@ -12,7 +12,6 @@ Partial Public Class fclsMain
         ' tanker lines, 1 receiver line, 9 shared refuel lines and 3 optional lines. Adding
         ' settings past 101 lines would overflow the array.
         Dim fm As String = "", a(100) As String, l As Integer = 0
-        Dim x As Object, y As Object, z As Object
 
 
         a(l) = "#-----------------------------------------------------" : l += 1
@@ -80,8 +79,7 @@ Partial Public Class fclsMain
 
             ' The three axis labels are joined with single spaces on one line. For example, 1, 0
             ' and -2 give "BoomRFPos 1 0 -2".
-            x = cntFuel.lblBoomRFPosXVal.Text : y = cntFuel.lblBoomRFPosYVal.Text : z = cntFuel.lblBoomRFPosZVal.Text
-            a(l) = "BoomRFPos " & x & " " & y & " " & z : If cntFuel.txtBoomRFPos.Text <> "" Then a(l) += " #" & cntFuel.txtBoomRFPos.Text
+            a(l) = "BoomRFPos " & cntFuel.lblBoomRFPosXVal.Text & " " & cntFuel.lblBoomRFPosYVal.Text & " " & cntFuel.lblBoomRFPosZVal.Text : If cntFuel.txtBoomRFPos.Text <> "" Then a(l) += " #" & cntFuel.txtBoomRFPos.Text
             l += 1
 
             a(l) = "BoomStoredAngle " & cntFuel.lblBoomStoredAngleVal.Text : If cntFuel.txtBoomStoredAngle.Text <> "" Then a(l) += " #" & cntFuel.txtBoomStoredAngle.Text
@@ -90,8 +88,7 @@ Partial Public Class fclsMain
             a(l) = "nDrogues " & cntFuel.lblnDroguesVal.Text : If cntFuel.txtnDrogues.Text <> "" Then a(l) += " #" & cntFuel.txtnDrogues.Text
             l += 1
 
-            x = cntFuel.lblDrogueRFPosXVal.Text : y = cntFuel.lblDrogueRFPosYVal.Text : z = cntFuel.lblDrogueRFPosZVal.Text
-            a(l) = "DrogueRFPos " & x & " " & y & " " & z : If cntFuel.txtDrogueRFPos.Text <> "" Then a(l) += " #" & cntFuel.txtDrogueRFPos.Text
+            a(l) = "DrogueRFPos " & cntFuel.lblDrogueRFPosXVal.Text & " " & cntFuel.lblDrogueRFPosYVal.Text & " " & cntFuel.lblDrogueRFPosZVal.Text : If cntFuel.txtDrogueRFPos.Text <> "" Then a(l) += " #" & cntFuel.txtDrogueRFPos.Text
             l += 1
 
             a(l) = "DrogueExt " & cntFuel.lblDrogueExtVal.Text : If cntFuel.txtDrogueExt.Text <> "" Then a(l) += " #" & cntFuel.txtDrogueExt.Text
@@ -120,8 +117,7 @@ Partial Public Class fclsMain
 
         ' The refuel location and the lines below it are always written, whether or not the
         ' aircraft is a tanker.
-        x = cntFuel.lblRefuelLocationXVal.Text : y = cntFuel.lblRefuelLocationYVal.Text : z = cntFuel.lblRefuelLocationZVal.Text
-        a(l) = "refuelLocation " & x & " " & y & " " & z : If cntFuel.txtRefuelLocation.Text <> "" Then a(l) += " #" & cntFuel.txtRefuelLocation.Text
+        a(l) = "refuelLocation " & cntFuel.lblRefuelLocationXVal.Text & " " & cntFuel.lblRefuelLocationYVal.Text & " " & cntFuel.lblRefuelLocationZVal.Text : If cntFuel.txtRefuelLocation.Text <> "" Then a(l) += " #" & cntFuel.txtRefuelLocation.Text
         l += 1
 
         a(l) = "refuelSpeed " & cntFuel.lblRefuelSpeedVal.Text : If cntFuel.txtRefuelSpeed.Text <> "" Then a(l) += " #" & cntFuel.txtRefuelSpeed.Text
