@@ -20,7 +20,6 @@ Partial Public Class fclsMain
         Dim strOutput As String
         ' Declared as Object, so whatever is assigned keeps its own type; only lines built into
         ' strLineTbl reach the output.
-        Dim strComment As Object        'comments for new line
         Dim strValStr1 As Object        'value for any value
         Dim strValStr2 As Object        'value for any value
         Dim strValStr3 As Object        'value for any value
@@ -118,7 +117,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(1).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(1).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(1).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(1).VecComm
                 strLineTbl(intLineCnt) = "FlareVec1 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(1).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(1).VecComm
                 intLineCnt = intLineCnt + 1
@@ -138,7 +136,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(2).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(2).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(2).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(2).PosComm
                 strLineTbl(intLineCnt) = "FlarePos2 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(2).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(2).PosComm
                 intLineCnt = intLineCnt + 1
@@ -148,7 +145,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(2).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(2).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(2).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(2).VecComm
                 strLineTbl(intLineCnt) = "FlareVec2 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(2).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(2).VecComm
                 intLineCnt = intLineCnt + 1
@@ -164,7 +160,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(3).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(3).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(3).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(3).PosComm
                 strLineTbl(intLineCnt) = "FlarePos3 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(3).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(3).PosComm
                 intLineCnt = intLineCnt + 1
@@ -174,7 +169,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(3).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(3).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(3).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(3).VecComm
                 strLineTbl(intLineCnt) = "FlareVec3 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(3).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(3).VecComm
                 intLineCnt = intLineCnt + 1
@@ -190,7 +184,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(4).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(4).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(4).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(4).PosComm
                 strLineTbl(intLineCnt) = "FlarePos4 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(4).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(4).PosComm
                 intLineCnt = intLineCnt + 1
@@ -200,7 +193,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(4).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(4).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(4).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(4).VecComm
                 strLineTbl(intLineCnt) = "FlareVec4 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(4).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(4).VecComm
                 intLineCnt = intLineCnt + 1
@@ -216,7 +208,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(5).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(5).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(5).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(5).PosComm
                 strLineTbl(intLineCnt) = "FlarePos5 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(5).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(5).PosComm
                 intLineCnt = intLineCnt + 1
@@ -226,7 +217,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(5).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(5).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(5).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(5).VecComm
                 strLineTbl(intLineCnt) = "FlareVec5 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(5).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(5).VecComm
                 intLineCnt = intLineCnt + 1
@@ -242,7 +232,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(6).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(6).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(6).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(6).PosComm
                 strLineTbl(intLineCnt) = "FlarePos6 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(6).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(6).PosComm
                 intLineCnt = intLineCnt + 1
@@ -252,7 +241,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(6).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(6).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(6).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(6).VecComm
                 strLineTbl(intLineCnt) = "FlareVec6 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(6).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(6).VecComm
                 intLineCnt = intLineCnt + 1
@@ -268,7 +256,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(7).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(7).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(7).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(7).PosComm
                 strLineTbl(intLineCnt) = "FlarePos7 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(7).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(7).PosComm
                 intLineCnt = intLineCnt + 1
@@ -278,7 +265,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(7).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(7).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(7).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(7).VecComm
                 strLineTbl(intLineCnt) = "FlareVec7 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(7).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(7).VecComm
                 intLineCnt = intLineCnt + 1
@@ -294,7 +280,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(8).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(8).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(8).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(8).PosComm
                 strLineTbl(intLineCnt) = "FlarePos8 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(8).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(8).PosComm
                 intLineCnt = intLineCnt + 1
@@ -304,7 +289,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(8).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(8).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(8).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(8).VecComm
                 strLineTbl(intLineCnt) = "FlareVec8 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(8).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(8).VecComm
                 intLineCnt = intLineCnt + 1
@@ -320,7 +304,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(9).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(9).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(9).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(9).PosComm
                 strLineTbl(intLineCnt) = "FlarePos9 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(9).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(9).PosComm
                 intLineCnt = intLineCnt + 1
@@ -330,7 +313,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(9).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(9).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(9).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(9).VecComm
                 strLineTbl(intLineCnt) = "FlareVec9 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(9).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(9).VecComm
                 intLineCnt = intLineCnt + 1
@@ -349,7 +331,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(10).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(10).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(10).PosZ, "#0.00")
-                strComment = cntCounter.arrFlares(10).PosComm
                 strLineTbl(intLineCnt) = "FlarePos10 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(10).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(10).PosComm
                 intLineCnt = intLineCnt + 1
@@ -359,7 +340,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrFlares(10).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrFlares(10).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrFlares(10).VecZ, "#0.00")
-                strComment = cntCounter.arrFlares(10).VecComm
                 strLineTbl(intLineCnt) = "FlareVec10 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrFlares(10).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrFlares(10).VecComm
                 intLineCnt = intLineCnt + 1
@@ -406,7 +386,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(1).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(1).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(1).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(1).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec1 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(1).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(1).VecComm
                 intLineCnt = intLineCnt + 1
@@ -423,7 +402,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(2).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(2).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(2).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(2).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos2 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(2).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(2).PosComm
                 intLineCnt = intLineCnt + 1
@@ -433,7 +411,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(2).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(2).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(2).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(2).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec2 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(2).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(2).VecComm
                 intLineCnt = intLineCnt + 1
@@ -449,7 +426,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(3).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(3).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(3).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(3).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos3 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(3).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(3).PosComm
                 intLineCnt = intLineCnt + 1
@@ -459,7 +435,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(3).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(3).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(3).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(3).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec3 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(3).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(3).VecComm
                 intLineCnt = intLineCnt + 1
@@ -475,7 +450,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(4).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(4).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(4).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(4).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos4 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(4).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(4).PosComm
                 intLineCnt = intLineCnt + 1
@@ -485,7 +459,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(4).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(4).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(4).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(4).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec4 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(4).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(4).VecComm
                 intLineCnt = intLineCnt + 1
@@ -501,7 +474,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(5).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(5).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(5).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(5).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos5 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(5).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(5).PosComm
                 intLineCnt = intLineCnt + 1
@@ -511,7 +483,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(5).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(5).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(5).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(5).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec5 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(5).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(5).VecComm
                 intLineCnt = intLineCnt + 1
@@ -527,7 +498,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(6).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(6).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(6).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(6).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos6 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(6).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(6).PosComm
                 intLineCnt = intLineCnt + 1
@@ -537,7 +507,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(6).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(6).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(6).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(6).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec6 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(6).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(6).VecComm
                 intLineCnt = intLineCnt + 1
@@ -553,7 +522,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(7).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(7).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(7).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(7).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos7 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(7).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(7).PosComm
                 intLineCnt = intLineCnt + 1
@@ -563,7 +531,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(7).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(7).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(7).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(7).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec7 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(7).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(7).VecComm
                 intLineCnt = intLineCnt + 1
@@ -579,7 +546,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(8).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(8).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(8).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(8).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos8 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(8).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(8).PosComm
                 intLineCnt = intLineCnt + 1
@@ -589,7 +555,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(8).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(8).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(8).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(8).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec8 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(8).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(8).VecComm
                 intLineCnt = intLineCnt + 1
@@ -605,7 +570,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(9).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(9).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(9).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(9).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos9 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(9).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(9).PosComm
                 intLineCnt = intLineCnt + 1
@@ -615,7 +579,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(9).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(9).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(9).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(9).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec9 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(9).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(9).VecComm
                 intLineCnt = intLineCnt + 1
@@ -633,7 +596,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(10).PosX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(10).PosY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(10).PosZ, "#0.00")
-                strComment = cntCounter.arrChaffs(10).PosComm
                 strLineTbl(intLineCnt) = "ChaffPos10 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(10).PosComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(10).PosComm
                 intLineCnt = intLineCnt + 1
@@ -643,7 +605,6 @@ Partial Public Class fclsMain
                 strValStr1 = Format(cntCounter.arrChaffs(10).VecX, "#0.00")
                 strValStr2 = Format(cntCounter.arrChaffs(10).VecY, "#0.00")
                 strValStr3 = Format(cntCounter.arrChaffs(10).VecZ, "#0.00")
-                strComment = cntCounter.arrChaffs(10).VecComm
                 strLineTbl(intLineCnt) = "ChaffVec10 " & strValStr1 & " " & strValStr2 & " " & strValStr3
                 If cntCounter.arrChaffs(10).VecComm <> "" Then strLineTbl(intLineCnt) += " #" & cntCounter.arrChaffs(10).VecComm
                 intLineCnt = intLineCnt + 1
