@@ -9,7 +9,7 @@ Partial Public Class fclsMain
     ''' strings.
     ''' </summary>
     Private Function CreateAvionics() As String
-        Dim objString As String = ""
+        Dim strResult As String = ""
         ' The buffer holds 101 lines and this section fills 40: three header lines plus 37
         ' settings. More settings fit only while intLine stays below 101; the next write past that
         ' throws IndexOutOfRangeException.
@@ -189,9 +189,9 @@ Partial Public Class fclsMain
         ' appended one after another.
         Array.Resize(astrLines, intLine)
         For intCount = 0 To intLine - 1
-            objString &= astrLines(intCount) & vbNewLine
+            strResult &= astrLines(intCount) & vbNewLine
         Next
-        Return objString
+        Return strResult
     End Function
 
     ''' <summary>
@@ -199,7 +199,7 @@ Partial Public Class fclsMain
     ''' Y Z and an optional inline note.
     ''' </summary>
     Private Function CreateLocations() As String
-        Dim objString As String = ""
+        Dim strResult As String = ""
         Dim astrLines(0 To 100) As String : Dim intLine As Integer = 0
         Dim intCount As Integer
 
@@ -208,29 +208,22 @@ Partial Public Class fclsMain
         astrLines(intLine) = "#-----------------------------------------------------" : intLine += 1
 
         ' Coordinates are taken from the display labels' Text rather than from parsed numbers, so
-        ' each value is written exactly as the label shows it. The Object locals are joined with
-        ' &, which turns them back into strings.
-        Dim varPilotEyePosX As Object = cntAircraft.lblPilotEyePosXVal.Text
-        Dim varPilotEyePosY As Object = cntAircraft.lblPilotEyePosYVal.Text
-        Dim varPilotEyePosZ As Object = cntAircraft.lblPilotEyePosZVal.Text
+        ' each value is written exactly as the label shows it.
         ' For example, labels showing 1.5, 0 and -2.3 with the note "eye" give "PilotEyePos 1.5 0
         ' -2.3 #eye". The axis order is always X, Y, Z.
-        astrLines(intLine) = "PilotEyePos " & varPilotEyePosX & " " & varPilotEyePosY & " " & varPilotEyePosZ
+        astrLines(intLine) = "PilotEyePos " & cntAircraft.lblPilotEyePosXVal.Text & " " & cntAircraft.lblPilotEyePosYVal.Text & " " & cntAircraft.lblPilotEyePosZVal.Text
         If Not cntAircraft.txtPilotEyePos.Text = "" Then astrLines(intLine) &= " #" & cntAircraft.txtPilotEyePos.Text
         intLine += 1
 
-        Dim varWingTipLocationX As Object = cntAircraft.lblWingTipLocationXVal.Text
-        Dim varWingTipLocationY As Object = cntAircraft.lblWingTipLocationYVal.Text
-        Dim varWingTipLocationZ As Object = cntAircraft.lblWingTipLocationZVal.Text
-        astrLines(intLine) = "wingTipLocation " & varWingTipLocationX & " " & varWingTipLocationY & " " & varWingTipLocationZ
+        astrLines(intLine) = "wingTipLocation " & cntAircraft.lblWingTipLocationXVal.Text & " " & cntAircraft.lblWingTipLocationYVal.Text & " " & cntAircraft.lblWingTipLocationZVal.Text
         If Not cntAircraft.txtWingTipLocation.Text = "" Then astrLines(intLine) &= " #" & cntAircraft.txtWingTipLocation.Text
         intLine += 1
 
         Array.Resize(astrLines, intLine)
         For intCount = 0 To intLine - 1
-            objString &= astrLines(intCount) & vbNewLine
+            strResult &= astrLines(intCount) & vbNewLine
         Next
-        Return objString
+        Return strResult
     End Function
 
     ''' <summary>
@@ -238,7 +231,7 @@ Partial Public Class fclsMain
     ''' 16 in order. That is 19 of the 101 buffer slots.
     ''' </summary>
     Private Function CreateHardpoints() As String
-        Dim objString As String = ""
+        Dim strResult As String = ""
         Dim astrLines(0 To 100) As String : Dim intLine As Integer = 0
         Dim intCount As Integer
 
@@ -268,9 +261,9 @@ Partial Public Class fclsMain
 
         Array.Resize(astrLines, intLine)
         For intCount = 0 To intLine - 1
-            objString &= astrLines(intCount) & vbNewLine
+            strResult &= astrLines(intCount) & vbNewLine
         Next
-        Return objString
+        Return strResult
     End Function
 
 End Class
