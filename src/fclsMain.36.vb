@@ -10,7 +10,7 @@ Partial Public Class fclsMain
         Dim t As Integer
         Dim u As Integer
 
-        Dim Line As String = "" 'line
+        Dim Result As String = "" 'text of all lines
         ' Holds indices 0 to 100. At most 41 entries are written (18 exterior, 20 interior and 3
         ' header lines, so j ends at 40 or less). Adding slots must keep the total under 101 or
         ' the writes throw IndexOutOfRangeException.
@@ -279,11 +279,11 @@ Partial Public Class fclsMain
         System.Array.Resize(BlockLines, j)
         ' Each kept entry is followed by vbCrLf, so the result ends with a line break.
         For k = 0 To j - 1
-            Line &= BlockLines(k) & vbCrLf
+            Result &= BlockLines(k) & vbCrLf
         Next
 
         ' The function returns one string; the caller gets the whole section, not the array.
-        CreateSoundEngine = Line
+        CreateSoundEngine = Result
 
     End Function
 End Class
