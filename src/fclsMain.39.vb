@@ -7,7 +7,7 @@ Partial Public Class fclsMain
     ''' not empty, its text is appended as " #note", for example "gunPitch 2 #aim".
     ''' </summary>
     Private Function CreateWeapons() As String
-        Dim strCockpit As String = ""
+        Dim strResult As String = ""
 
         ' Holds at most 101 lines (indices 0 to 100). This method writes 32; writing past index
         ' 100 would throw IndexOutOfRangeException.
@@ -26,11 +26,8 @@ Partial Public Class fclsMain
         sa(i) = "#-----------------------------------------------------"
         i = i + 1
 
-        Dim GunLocationX As Object = Me.cntWeapons.lblGunLocationXVal.Text
-        Dim GunLocationY As Object = Me.cntWeapons.lblGunLocationYVal.Text
-        Dim GunLocationZ As Object = Me.cntWeapons.lblGunLocationZVal.Text
         ' The three coordinates go out in X Y Z order, separated by single spaces.
-        sa(i) = "gunLocation " & GunLocationX & " " & GunLocationY & " " & GunLocationZ
+        sa(i) = "gunLocation " & Me.cntWeapons.lblGunLocationXVal.Text & " " & Me.cntWeapons.lblGunLocationYVal.Text & " " & Me.cntWeapons.lblGunLocationZVal.Text
 
         ' Only an empty note is skipped; any other note text is written as typed after " #".
         If Me.cntWeapons.txtGunLocation.Text <> "" Then
@@ -207,15 +204,14 @@ Partial Public Class fclsMain
         ' plus 6 gun, 9 weapon and 8 rocket entries.
         Array.Resize(sa, i)
 
-        Dim max As Integer = i - 1
         Dim j As Integer
         ' Every line, the last included, ends with vbCrLf, so the returned text ends with a line
         ' break and can be joined directly to another section.
-        For j = 0 To max
-            strCockpit = strCockpit & sa(j) & vbCrLf
+        For j = 0 To i - 1
+            strResult = strResult & sa(j) & vbCrLf
         Next
 
-        Return strCockpit
+        Return strResult
 
     End Function
     ''' <summary>
@@ -223,7 +219,7 @@ Partial Public Class fclsMain
     ''' each ending with CRLF.
     ''' </summary>
     Private Function CreateCamera() As String
-        Dim strCockpit As String = ""
+        Dim strResult As String = ""
 
         ' Same 101-line limit as in CreateWeapons; only 7 slots are used.
         Dim sa(100) As String
@@ -297,13 +293,12 @@ Partial Public Class fclsMain
         ' Trims the array to the 7 lines written, dropping the unused slots.
         Array.Resize(sa, i)
 
-        Dim max As Integer = i - 1
         Dim j As Integer
-        For j = 0 To max
-            strCockpit = strCockpit & sa(j) & vbCrLf
+        For j = 0 To i - 1
+            strResult = strResult & sa(j) & vbCrLf
         Next
 
-        Return strCockpit
+        Return strResult
 
     End Function
 
