@@ -41,11 +41,6 @@ Partial Public Class fclsMain
         strx(intLPtr) = "#-----------------------------------------------------"
         intLPtr += 1
 
-        ' Each variable holds the type number of one light and is set only inside that light's
-        ' block.
-        Dim strType1, strType2, strType3, strType4, strType5, strType6, strType7 As String
-        Dim strType8, strType9, strType10, strType11, strType12 As String
-
         ' Generate Lights
 
         If cntLights.chbLightInclude1.Checked = True Then
@@ -61,9 +56,8 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType1 = CStr(LightTypeInteger(cntLights.cboLight1Type.Text))
             ' The file gets the number from LightTypeInteger, not the text shown in the combo box.
-            strx(intLPtr) = "Light1Type " & strType1
+            strx(intLPtr) = "Light1Type " & LightTypeInteger(cntLights.cboLight1Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -94,8 +88,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType2 = CStr(LightTypeInteger(cntLights.cboLight2Type.Text))
-            strx(intLPtr) = "Light2Type " & strType2
+            strx(intLPtr) = "Light2Type " & LightTypeInteger(cntLights.cboLight2Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -121,8 +114,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType3 = CStr(LightTypeInteger(cntLights.cboLight3Type.Text))
-            strx(intLPtr) = "Light3Type " & strType3
+            strx(intLPtr) = "Light3Type " & LightTypeInteger(cntLights.cboLight3Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -148,8 +140,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType4 = CStr(LightTypeInteger(cntLights.cboLight4Type.Text))
-            strx(intLPtr) = "Light4Type " & strType4
+            strx(intLPtr) = "Light4Type " & LightTypeInteger(cntLights.cboLight4Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -175,8 +166,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType5 = CStr(LightTypeInteger(cntLights.cboLight5Type.Text))
-            strx(intLPtr) = "Light5Type " & strType5
+            strx(intLPtr) = "Light5Type " & LightTypeInteger(cntLights.cboLight5Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -202,8 +192,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType6 = CStr(LightTypeInteger(cntLights.cboLight6Type.Text))
-            strx(intLPtr) = "Light6Type " & strType6
+            strx(intLPtr) = "Light6Type " & LightTypeInteger(cntLights.cboLight6Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -229,8 +218,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType7 = CStr(LightTypeInteger(cntLights.cboLight7Type.Text))
-            strx(intLPtr) = "Light7Type " & strType7
+            strx(intLPtr) = "Light7Type " & LightTypeInteger(cntLights.cboLight7Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -256,8 +244,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType8 = CStr(LightTypeInteger(cntLights.cboLight8Type.Text))
-            strx(intLPtr) = "Light8Type " & strType8
+            strx(intLPtr) = "Light8Type " & LightTypeInteger(cntLights.cboLight8Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -283,8 +270,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType9 = CStr(LightTypeInteger(cntLights.cboLight9Type.Text))
-            strx(intLPtr) = "Light9Type " & strType9
+            strx(intLPtr) = "Light9Type " & LightTypeInteger(cntLights.cboLight9Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -310,8 +296,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType10 = CStr(LightTypeInteger(cntLights.cboLight10Type.Text))
-            strx(intLPtr) = "Light10Type " & strType10
+            strx(intLPtr) = "Light10Type " & LightTypeInteger(cntLights.cboLight10Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -337,8 +322,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType11 = CStr(LightTypeInteger(cntLights.cboLight11Type.Text))
-            strx(intLPtr) = "Light11Type " & strType11
+            strx(intLPtr) = "Light11Type " & LightTypeInteger(cntLights.cboLight11Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
@@ -364,8 +348,7 @@ Partial Public Class fclsMain
 
             intLPtr += 1
             ' Light Type: Enumerated (integer)
-            strType12 = CStr(LightTypeInteger(cntLights.cboLight12Type.Text))
-            strx(intLPtr) = "Light12Type " & strType12
+            strx(intLPtr) = "Light12Type " & LightTypeInteger(cntLights.cboLight12Type.Text)
 
             intLPtr += 1
             ' Light Radius: FE (float)
