@@ -249,7 +249,7 @@ Partial Public Class fclsMain
         Dim arrTextAdd(1000) As String ' # of lines allocated to be written in aero.cfg file
         Dim cnt As Integer  ' # of lines in aero.cfg file
         Dim i As Integer
-        Dim savValue As Single
+        Dim cellValue As Single
 
         cnt = 0
         arrTextAdd(cnt) = "#"
@@ -278,25 +278,25 @@ Partial Public Class fclsMain
             ' Column 1 holds the breakpoint value. An empty or non-numeric cell is written as 0
             ' rather than skipped, so the line always has one value per grid row.
             If IsNumeric(dgvMachBreakpoints.Rows(i).Cells(1).Value) Then
-                savValue = CSng(dgvMachBreakpoints.Rows(i).Cells(1).Value)
+                cellValue = CSng(dgvMachBreakpoints.Rows(i).Cells(1).Value)
             Else
-                savValue = 0
+                cellValue = 0
             End If
             ' The padding keeps every value 11 characters wide while its magnitude is below 100:
             ' 0.5 gives "  +0.500000", 12.25 gives " +12.250000", -3 gives "  -3.000000" and -12.5
             ' gives " -12.500000". A value just under 10 that rounds to "10.000000" still gets the
             ' short-value padding and comes out 12 wide.
-            If savValue >= 0 Then
-                If savValue >= 10 Then
-                    MACHStr = MACHStr & " +" & Format(savValue, "#0.000000")
+            If cellValue >= 0 Then
+                If cellValue >= 10 Then
+                    MACHStr = MACHStr & " +" & Format(cellValue, "#0.000000")
                 Else
-                    MACHStr = MACHStr & "  +" & Format(savValue, "#0.000000")
+                    MACHStr = MACHStr & "  +" & Format(cellValue, "#0.000000")
                 End If
             Else
-                If savValue <= -10 Then
-                    MACHStr = MACHStr & " " & Format(savValue, "#0.000000")
+                If cellValue <= -10 Then
+                    MACHStr = MACHStr & " " & Format(cellValue, "#0.000000")
                 Else
-                    MACHStr = MACHStr & "  " & Format(savValue, "#0.000000")
+                    MACHStr = MACHStr & "  " & Format(cellValue, "#0.000000")
                 End If
             End If
         Next i
@@ -319,21 +319,21 @@ Partial Public Class fclsMain
         ALPHAStr = ""
         For i = 0 To dgvAlphaBreakpoints.Rows.Count - 1
             If IsNumeric(dgvAlphaBreakpoints.Rows(i).Cells(1).Value) Then
-                savValue = CSng(dgvAlphaBreakpoints.Rows(i).Cells(1).Value)
+                cellValue = CSng(dgvAlphaBreakpoints.Rows(i).Cells(1).Value)
             Else
-                savValue = 0
+                cellValue = 0
             End If
-            If savValue >= 0 Then
-                If savValue >= 10 Then
-                    ALPHAStr = ALPHAStr & " +" & Format(savValue, "#0.000000")
+            If cellValue >= 0 Then
+                If cellValue >= 10 Then
+                    ALPHAStr = ALPHAStr & " +" & Format(cellValue, "#0.000000")
                 Else
-                    ALPHAStr = ALPHAStr & "  +" & Format(savValue, "#0.000000")
+                    ALPHAStr = ALPHAStr & "  +" & Format(cellValue, "#0.000000")
                 End If
             Else
-                If savValue <= -10 Then
-                    ALPHAStr = ALPHAStr & " " & Format(savValue, "#0.000000")
+                If cellValue <= -10 Then
+                    ALPHAStr = ALPHAStr & " " & Format(cellValue, "#0.000000")
                 Else
-                    ALPHAStr = ALPHAStr & "  " & Format(savValue, "#0.000000")
+                    ALPHAStr = ALPHAStr & "  " & Format(cellValue, "#0.000000")
                 End If
             End If
         Next i
@@ -366,21 +366,21 @@ Partial Public Class fclsMain
                 ' many rows as dgvMachBreakpoints and at least (alpha rows + 2) columns, or the
                 ' cell lookup throws.
                 If IsNumeric(dgvWingCl.Rows(i).Cells(k + 2).Value) Then
-                    savValue = CSng(dgvWingCl.Rows(i).Cells(k + 2).Value)
+                    cellValue = CSng(dgvWingCl.Rows(i).Cells(k + 2).Value)
                 Else
-                    savValue = 0
+                    cellValue = 0
                 End If
-                If savValue >= 0 Then
-                    If savValue >= 10 Then
-                        CLStr = CLStr & " +" & Format(savValue, "#0.000000")
+                If cellValue >= 0 Then
+                    If cellValue >= 10 Then
+                        CLStr = CLStr & " +" & Format(cellValue, "#0.000000")
                     Else
-                        CLStr = CLStr & "  +" & Format(savValue, "#0.000000")
+                        CLStr = CLStr & "  +" & Format(cellValue, "#0.000000")
                     End If
                 Else
-                    If savValue <= -10 Then
-                        CLStr = CLStr & " " & Format(savValue, "#0.000000")
+                    If cellValue <= -10 Then
+                        CLStr = CLStr & " " & Format(cellValue, "#0.000000")
                     Else
-                        CLStr = CLStr & "  " & Format(savValue, "#0.000000")
+                        CLStr = CLStr & "  " & Format(cellValue, "#0.000000")
                     End If
                 End If
             Next k
@@ -410,21 +410,21 @@ Partial Public Class fclsMain
             CDStr = ""
             For k = 0 To dgvAlphaBreakpoints.Rows.Count - 1
                 If IsNumeric(dgvWingCd.Rows(i).Cells(k + 2).Value) Then
-                    savValue = CSng(dgvWingCd.Rows(i).Cells(k + 2).Value)
+                    cellValue = CSng(dgvWingCd.Rows(i).Cells(k + 2).Value)
                 Else
-                    savValue = 0
+                    cellValue = 0
                 End If
-                If savValue >= 0 Then
-                    If savValue >= 10 Then
-                        CDStr = CDStr & " +" & Format(savValue, "#0.000000")
+                If cellValue >= 0 Then
+                    If cellValue >= 10 Then
+                        CDStr = CDStr & " +" & Format(cellValue, "#0.000000")
                     Else
-                        CDStr = CDStr & "  +" & Format(savValue, "#0.000000")
+                        CDStr = CDStr & "  +" & Format(cellValue, "#0.000000")
                     End If
                 Else
-                    If savValue <= -10 Then
-                        CDStr = CDStr & " " & Format(savValue, "#0.000000")
+                    If cellValue <= -10 Then
+                        CDStr = CDStr & " " & Format(cellValue, "#0.000000")
                     Else
-                        CDStr = CDStr & "  " & Format(savValue, "#0.000000")
+                        CDStr = CDStr & "  " & Format(cellValue, "#0.000000")
                     End If
                 End If
             Next k
@@ -452,21 +452,21 @@ Partial Public Class fclsMain
             CYStr = ""
             For k = 0 To dgvAlphaBreakpoints.Rows.Count - 1
                 If IsNumeric(dgvCyBeta.Rows(i).Cells(k + 2).Value) Then
-                    savValue = CSng(dgvCyBeta.Rows(i).Cells(k + 2).Value)
+                    cellValue = CSng(dgvCyBeta.Rows(i).Cells(k + 2).Value)
                 Else
-                    savValue = 0
+                    cellValue = 0
                 End If
-                If savValue >= 0 Then
-                    If savValue >= 10 Then
-                        CYStr = CYStr & " +" & Format(savValue, "#0.000000")
+                If cellValue >= 0 Then
+                    If cellValue >= 10 Then
+                        CYStr = CYStr & " +" & Format(cellValue, "#0.000000")
                     Else
-                        CYStr = CYStr & "  +" & Format(savValue, "#0.000000")
+                        CYStr = CYStr & "  +" & Format(cellValue, "#0.000000")
                     End If
                 Else
-                    If savValue <= -10 Then
-                        CYStr = CYStr & " " & Format(savValue, "#0.000000")
+                    If cellValue <= -10 Then
+                        CYStr = CYStr & " " & Format(cellValue, "#0.000000")
                     Else
-                        CYStr = CYStr & "  " & Format(savValue, "#0.000000")
+                        CYStr = CYStr & "  " & Format(cellValue, "#0.000000")
                     End If
                 End If
             Next k
