@@ -16,7 +16,7 @@ Partial Public Class fclsMain
         Dim i As Integer, j As Integer, Counter As Integer
         Dim strData() As String, index As Integer, tempString As String
         Dim ThrustAlphaRatio As Single
-        Dim AFS As String = ""
+        Dim Result As String = ""
 
         ' The buffer holds 1001 lines, indexes 0 to 1000, and never grows. Large tables or many
         ' charts that push index past 1000 raise IndexOutOfRangeException before anything is
@@ -880,9 +880,9 @@ Partial Public Class fclsMain
         Array.Resize(strData, index)
         ' Every line, including the last, ends with vbCrLf.
         For i = 0 To index - 1
-            AFS &= strData(i) & vbCrLf
+            Result &= strData(i) & vbCrLf
         Next
         'Return the final string
-        Return AFS
+        Return Result
     End Function
 End Class
