@@ -242,9 +242,7 @@ Partial Public Class fclsMain
         ResetChecks()
 
         Dim strAdvanced As String = ""
-        Dim FileNameTemp As String
         Dim FileNameComplete As String
-        Dim FileNameTemp2 As String
 
         If IO.File.Exists(FileName) Then
             Me.Cursor = Cursors.WaitCursor
@@ -263,8 +261,7 @@ Partial Public Class fclsMain
                 FileNameComplete = Replace(FileName, "_afm", "")
             Else
                 FileNameComplete = FileName
-                FileNameTemp2 = Replace(FileName, ".dat", "")
-                strAdvanced = FileNameTemp2 & "_afm.dat"
+                strAdvanced = Replace(FileName, ".dat", "") & "_afm.dat"
             End If
 
             ' Using the base name means both files of a pair resolve to the same airframe index.
@@ -349,14 +346,13 @@ Partial Public Class fclsMain
         txtFilename.Text = FileNameComplete
 
         'Get Title
-        Dim TitleTxt As String = "title"
         Dim cline As Integer
 
         ' The first line that contains "title" in any letter case supplies the label, using the
         ' text after the position FirstColon returns. The file name is the fallback when no line
         ' matches. If arrLines is empty, the label keeps its previous text.
         For cline = 0 To arrLines.Length - 1
-            If InStr(LCase(arrLines(cline)), LCase(TitleTxt)) Then
+            If InStr(LCase(arrLines(cline)), "title") Then
                 lblAircraft.Text = Mid(arrLines(cline), FirstColon(arrLines(cline)) + 1)
                 Exit For
             Else
@@ -607,8 +603,6 @@ Partial Public Class fclsMain
         Me.Cursor = Cursors.Arrow
     End Sub
     Private Sub ResetChecks()
-        Dim status As Object
-        status = False
     End Sub
 
     Private Sub CheckForUnused()
