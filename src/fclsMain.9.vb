@@ -12,54 +12,53 @@ Partial Public Class fclsMain
     ''' Draws the drag coefficient
     ''' </summary>
     Private Sub DrawCd(ByVal SavePic As Boolean)
-        Dim reversey, reversey2 As Double
+        Dim Cd1, Cd2 As Double
         Dim Alpha1, Alpha2, ShiftX1, ShiftX2 As Double
-        Dim CalcY, CalcY2 As Double
-        Dim tmpY() As Double
-        Dim tmpX() As Double
-        Dim tmpChordPic As Bitmap
-        Dim tmpChart As String
-        Dim C1, C2, C3 As Integer
-        Dim NewX() As Integer
+        Dim MajorY() As Double
+        Dim MajorX() As Double
+        Dim CdBitmap As Bitmap
+        Dim PicPath As String
+        Dim StepCount, MapIndex, CentreX As Integer
+        Dim GridY() As Integer
         Dim i, j As Integer
-        Dim ScaleX As Object
-        Dim ScaleBase As Integer
-        Dim ScaleY, ScaleYp As Single
+        Dim GridStep As Object
+        Dim StepDivisor As Integer
+        Dim MaxCd, CdValue As Single
         Dim creator As Graphics
-        Dim center As Integer
-        Dim ScaleXm() As Integer
-        Dim MiY As Integer
-        Dim MaY As Integer
-        Dim MiX As Integer
-        Dim MaX As Integer
-        Dim MaX_Alpha As Object
-        Dim MaX_Mach As Object
-        Dim LineA, LineB, LineC As Integer
+        Dim PlotTop As Integer
+        Dim GridX() As Integer
+        Dim ZeroLineY As Integer
+        Dim PlotBottom As Integer
+        Dim PlotLeft As Integer
+        Dim PlotRight As Integer
+        Dim AlphaSteps As Object
+        Dim CdSteps As Object
+        Dim LineNr, LineX, LineY As Integer
         Dim X1, Y1, X2, Y2 As Integer
         Dim TextX As Integer
-        Dim ScaleXp As Double
-        Dim Scaley2 As Double
+        Dim AlphaPerPixel As Double
+        Dim CdPerPixel As Double
         Dim MachNr, AlphaNr, LegendNr As Integer
-        Dim tmpMach, tmpLine As String
+        Dim MachText, LabelText As String
         Dim ScaleFont As Font
-        Dim ScaleFont2 As Font
-        Dim PicFont As Font
-        Dim TextString As String
+        Dim ValueFont As Font
         Dim TitleFont As Font
-        Dim TextNr As Integer
-        Dim ScaleFontMini As Font
+        Dim AircraftName As String
+        Dim MachFont As Font
+        Dim TextLength As Integer
+        Dim CopyrightFont As Font
 
 
-        ScaleFontMini = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
-        ScaleFont2 = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+        CopyrightFont = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        ValueFont = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
         ScaleFont = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        PicFont = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
         TitleFont = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        MachFont = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         ' All layout below is derived from this fixed 1200 x 800 size, so changing it moves every
         ' grid line and label.
-        tmpChordPic = New Bitmap(1200, 800, Imaging.PixelFormat.Format32bppPArgb)
-        creator = Graphics.FromImage(tmpChordPic)
+        CdBitmap = New Bitmap(1200, 800, Imaging.PixelFormat.Format32bppPArgb)
+        creator = Graphics.FromImage(CdBitmap)
         ' A new bitmap starts fully transparent. Clearing it to white gives the window and the
         ' JPEG, which has no alpha channel, a white background.
         creator.Clear(White)
@@ -67,239 +66,239 @@ Partial Public Class fclsMain
           Drawing2D.InterpolationMode.HighQualityBicubic
 
         'Find the maximum drag coefficient
-        ScaleY = WingCd(0, 0)
+        MaxCd = WingCd(0, 0)
 
         ' WingCd is indexed (Mach, alpha). The seed value WingCd(0, 0) requires at least one Mach
         ' and one alpha.
         For j = 0 To WingAlpha.Length - 1
             For i = 0 To WingMach.Length - 1
-                ScaleYp = WingCd(i, j)
-                If ScaleYp > ScaleY Then ScaleY = ScaleYp
+                CdValue = WingCd(i, j)
+                If CdValue > MaxCd Then MaxCd = CdValue
             Next i
         Next j
 
 
         ' initialize the scaling used in this picture
-        ScaleBase = 180
-        center = 50
+        StepDivisor = 180
+        PlotTop = 50
 
-        MiX = 80
-        ' MaY is the zero line for CD and the bottom of the grid (750). MiY is set equal to it
+        PlotLeft = 80
+        ' PlotBottom is the zero line for CD and the bottom of the grid (750). ZeroLineY is set equal to it
         ' below.
-        MaY = tmpChordPic.Height - 50
-        MaX = tmpChordPic.Width - 50
-        MaX_Alpha = 121
+        PlotBottom = CdBitmap.Height - 50
+        PlotRight = CdBitmap.Width - 50
+        AlphaSteps = 121
 
         'Determine the scaling of Y
-        If ScaleY <= 1 Then
-            ' MaX_Mach is the number of horizontal grid positions. 51 gives 50 steps of 7 px, so
+        If MaxCd <= 1 Then
+            ' CdSteps is the number of horizontal grid positions. 51 gives 50 steps of 7 px, so
             ' the plot is 350 px tall; larger drag ranges get a taller grid.
-            MaX_Mach = 51
-        ElseIf ScaleY > 1 And ScaleY <= 2 Then
-            MaX_Mach = 101
+            CdSteps = 51
+        ElseIf MaxCd > 1 And MaxCd <= 2 Then
+            CdSteps = 101
         Else
-            MaX_Mach = 146
+            CdSteps = 146
         End If
 
-        ' ReDim sizes are upper bounds, so ScaleXm has 122 slots and NewX has MaX_Mach + 1 slots.
-        ReDim ScaleXm(MaX_Alpha)
-        ReDim NewX(MaX_Mach)
+        ' ReDim sizes are upper bounds, so GridX has 122 slots and GridY has CdSteps + 1 slots.
+        ReDim GridX(AlphaSteps)
+        ReDim GridY(CdSteps)
 
         'draw reference lines
-        MiY = MaY
-        ' ScaleX is 800 * 0.4 / 180, about 1.778, so 4 * ScaleX is about 7.11 px. LineB and LineC
+        ZeroLineY = PlotBottom
+        ' GridStep is 800 * 0.4 / 180, about 1.778, so 4 * GridStep is about 7.11 px. LineX and LineY
         ' are Integer, so each step rounds and drops the fraction, and every grid step ends up
         ' exactly 7 px. For example, 80 + 7.11 stores 87, then 87 + 7.11 stores 94.
-        ScaleX = tmpChordPic.Height * 0.4 / ScaleBase
+        GridStep = CdBitmap.Height * 0.4 / StepDivisor
 
         'New X values
-        ScaleXm(0) = MiX
-        LineA = 1
-        LineB = MiX + 4 * ScaleX
+        GridX(0) = PlotLeft
+        LineNr = 1
+        LineX = PlotLeft + 4 * GridStep
 
-        ' This fills ScaleXm(1) to ScaleXm(120), giving 121 vertical positions from 80 to 80 + 120
+        ' This fills GridX(1) to GridX(120), giving 121 vertical positions from 80 to 80 + 120
         ' * 7 = 920. Those cover alpha -30 to 90 at one degree per step.
-        While LineA <> MaX_Alpha
-            ScaleXm(LineA) = LineB
-            LineB = LineB + 4 * ScaleX
-            LineA = LineA + 1
+        While LineNr <> AlphaSteps
+            GridX(LineNr) = LineX
+            LineX = LineX + 4 * GridStep
+            LineNr = LineNr + 1
         End While
 
         'New Y values
-        LineC = MaY
-        LineA = 0
-        While LineA <> MaX_Mach
-            NewX(LineA) = LineC
-            LineC = LineC - 4 * ScaleX
-            LineA = LineA + 1
+        LineY = PlotBottom
+        LineNr = 0
+        While LineNr <> CdSteps
+            GridY(LineNr) = LineY
+            LineY = LineY - 4 * GridStep
+            LineNr = LineNr + 1
         End While
-        ' center is the topmost horizontal grid line and the top of the plot. With MaX_Mach = 51
+        ' PlotTop is the topmost horizontal grid line and the top of the plot. With CdSteps = 51
         ' it is 750 - 50 * 7 = 400.
-        center = NewX(LineA - 1)
+        PlotTop = GridY(LineNr - 1)
 
         'Labels
 
-        ReDim tmpX(MaX_Alpha / 5 + 2)
-        ReDim tmpY(MaX_Mach / 5 + 2)
+        ReDim MajorX(AlphaSteps / 5 + 2)
+        ReDim MajorY(CdSteps / 5 + 2)
 
         'Lines
-        C1 = 5
-        C2 = 0
-        LineA = 0
-        While LineA <> MaX_Alpha
-            If C1 = 5 Then
-                tmpX(C2) = ScaleXm(LineA)
-                creator.DrawLine(BlackPen, ScaleXm(LineA), center, ScaleXm(LineA), MaY)
-                C2 = C2 + 1
-                C1 = 0
+        StepCount = 5
+        MapIndex = 0
+        LineNr = 0
+        While LineNr <> AlphaSteps
+            If StepCount = 5 Then
+                MajorX(MapIndex) = GridX(LineNr)
+                creator.DrawLine(BlackPen, GridX(LineNr), PlotTop, GridX(LineNr), PlotBottom)
+                MapIndex = MapIndex + 1
+                StepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    creator.DrawLine(GrayPens, ScaleXm(LineA), center, ScaleXm(LineA), MaY)
+                    creator.DrawLine(GrayPens, GridX(LineNr), PlotTop, GridX(LineNr), PlotBottom)
                 End If
             End If
 
-            C1 = C1 + 1
-            LineA = LineA + 1
+            StepCount = StepCount + 1
+            LineNr = LineNr + 1
         End While
 
-        ' MaX is moved from width - 50 to the last vertical grid line (920). The horizontal lines,
+        ' PlotRight is moved from width - 50 to the last vertical grid line (920). The horizontal lines,
         ' the x scale and the legend all hang off this value.
-        MaX = ScaleXm(LineA - 1)
-        C2 = 0
-        ' C1 starts at 0 here, so the first major horizontal line is 5 steps above the zero line
-        ' and lands in tmpY(0). The zero line itself is drawn separately at MiY.
-        C1 = 0
-        LineA = 0
-        While LineA <> MaX_Mach
-            If C1 = 5 Then
-                tmpY(C2) = NewX(LineA)
-                creator.DrawLine(BlackPen, MiX, NewX(LineA), MaX, NewX(LineA))
-                C2 = C2 + 1
-                C1 = 0
+        PlotRight = GridX(LineNr - 1)
+        MapIndex = 0
+        ' StepCount starts at 0 here, so the first major horizontal line is 5 steps above the zero line
+        ' and lands in MajorY(0). The zero line itself is drawn separately at ZeroLineY.
+        StepCount = 0
+        LineNr = 0
+        While LineNr <> CdSteps
+            If StepCount = 5 Then
+                MajorY(MapIndex) = GridY(LineNr)
+                creator.DrawLine(BlackPen, PlotLeft, GridY(LineNr), PlotRight, GridY(LineNr))
+                MapIndex = MapIndex + 1
+                StepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    creator.DrawLine(GrayPens, MiX, NewX(LineA), MaX, NewX(LineA))
+                    creator.DrawLine(GrayPens, PlotLeft, GridY(LineNr), PlotRight, GridY(LineNr))
                 End If
             End If
 
-            C1 = C1 + 1
-            LineA = LineA + 1
+            StepCount = StepCount + 1
+            LineNr = LineNr + 1
         End While
 
         'Draw zero line
-        creator.DrawLine(BlackPen, MiX, MiY, MaX, MiY)
+        creator.DrawLine(BlackPen, PlotLeft, ZeroLineY, PlotRight, ZeroLineY)
 
         'Draw Alpha-Values
-        creator.DrawString("-30", ScaleFont2, Brushes.Black, CSng(MiX - 10), CSng(MaY + 5))
+        creator.DrawString("-30", ValueFont, Brushes.Black, CSng(PlotLeft - 10), CSng(PlotBottom + 5))
         ' The -10 offset roughly centres each label under its major vertical line, one label every
         ' 5 degrees.
-        creator.DrawString("-25", ScaleFont2, Brushes.Black, CSng(tmpX(1) - 10), CSng(MaY + 5))
-        creator.DrawString("-20", ScaleFont2, Brushes.Black, CSng(tmpX(2) - 10), CSng(MaY + 5))
-        creator.DrawString("-15", ScaleFont2, Brushes.Black, CSng(tmpX(3) - 10), CSng(MaY + 5))
-        creator.DrawString("-10", ScaleFont2, Brushes.Black, CSng(tmpX(4) - 10), CSng(MaY + 5))
-        creator.DrawString("-5", ScaleFont2, Brushes.Black, CSng(tmpX(5) - 10), CSng(MaY + 5))
-        creator.DrawString("0", ScaleFont2, Brushes.Black, CSng(tmpX(6) - 10), CSng(MaY + 5))
-        creator.DrawString("5", ScaleFont2, Brushes.Black, CSng(tmpX(7) - 10), CSng(MaY + 5))
-        creator.DrawString("10", ScaleFont2, Brushes.Black, CSng(tmpX(8) - 10), CSng(MaY + 5))
-        creator.DrawString("15", ScaleFont2, Brushes.Black, CSng(tmpX(9) - 10), CSng(MaY + 5))
-        creator.DrawString("20", ScaleFont2, Brushes.Black, CSng(tmpX(10) - 10), CSng(MaY + 5))
-        creator.DrawString("25", ScaleFont2, Brushes.Black, CSng(tmpX(11) - 10), CSng(MaY + 5))
-        creator.DrawString("30", ScaleFont2, Brushes.Black, CSng(tmpX(12) - 10), CSng(MaY + 5))
-        creator.DrawString("35", ScaleFont2, Brushes.Black, CSng(tmpX(13) - 10), CSng(MaY + 5))
-        creator.DrawString("40", ScaleFont2, Brushes.Black, CSng(tmpX(14) - 10), CSng(MaY + 5))
-        creator.DrawString("45", ScaleFont2, Brushes.Black, CSng(tmpX(15) - 10), CSng(MaY + 5))
-        creator.DrawString("50", ScaleFont2, Brushes.Black, CSng(tmpX(16) - 10), CSng(MaY + 5))
-        creator.DrawString("55", ScaleFont2, Brushes.Black, CSng(tmpX(17) - 10), CSng(MaY + 5))
-        creator.DrawString("60", ScaleFont2, Brushes.Black, CSng(tmpX(18) - 10), CSng(MaY + 5))
-        creator.DrawString("65", ScaleFont2, Brushes.Black, CSng(tmpX(19) - 10), CSng(MaY + 5))
-        creator.DrawString("70", ScaleFont2, Brushes.Black, CSng(tmpX(20) - 10), CSng(MaY + 5))
-        creator.DrawString("75", ScaleFont2, Brushes.Black, CSng(tmpX(21) - 10), CSng(MaY + 5))
-        creator.DrawString("80", ScaleFont2, Brushes.Black, CSng(tmpX(22) - 10), CSng(MaY + 5))
-        creator.DrawString("85", ScaleFont2, Brushes.Black, CSng(tmpX(23) - 10), CSng(MaY + 5))
-        creator.DrawString("90", ScaleFont2, Brushes.Black, CSng(tmpX(24) - 10), CSng(MaY + 5))
+        creator.DrawString("-25", ValueFont, Brushes.Black, CSng(MajorX(1) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("-20", ValueFont, Brushes.Black, CSng(MajorX(2) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("-15", ValueFont, Brushes.Black, CSng(MajorX(3) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("-10", ValueFont, Brushes.Black, CSng(MajorX(4) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("-5", ValueFont, Brushes.Black, CSng(MajorX(5) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("0", ValueFont, Brushes.Black, CSng(MajorX(6) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("5", ValueFont, Brushes.Black, CSng(MajorX(7) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("10", ValueFont, Brushes.Black, CSng(MajorX(8) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("15", ValueFont, Brushes.Black, CSng(MajorX(9) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("20", ValueFont, Brushes.Black, CSng(MajorX(10) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("25", ValueFont, Brushes.Black, CSng(MajorX(11) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("30", ValueFont, Brushes.Black, CSng(MajorX(12) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("35", ValueFont, Brushes.Black, CSng(MajorX(13) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("40", ValueFont, Brushes.Black, CSng(MajorX(14) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("45", ValueFont, Brushes.Black, CSng(MajorX(15) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("50", ValueFont, Brushes.Black, CSng(MajorX(16) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("55", ValueFont, Brushes.Black, CSng(MajorX(17) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("60", ValueFont, Brushes.Black, CSng(MajorX(18) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("65", ValueFont, Brushes.Black, CSng(MajorX(19) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("70", ValueFont, Brushes.Black, CSng(MajorX(20) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("75", ValueFont, Brushes.Black, CSng(MajorX(21) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("80", ValueFont, Brushes.Black, CSng(MajorX(22) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("85", ValueFont, Brushes.Black, CSng(MajorX(23) - 10), CSng(PlotBottom + 5))
+        creator.DrawString("90", ValueFont, Brushes.Black, CSng(MajorX(24) - 10), CSng(PlotBottom + 5))
 
         ' Draw CD values
-        If ScaleY <= 1 Then
-            ' The "0.0" label sits on the zero line, and tmpY(k) is the k-th major line above it.
-            creator.DrawString("0.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(MaY - 5))
-            creator.DrawString("0.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(0) - 5))
-            creator.DrawString("0.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(1) - 5))
-            creator.DrawString("0.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(2) - 5))
-            creator.DrawString("0.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(3) - 5))
-            creator.DrawString("0.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(4) - 5))
-            creator.DrawString("0.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(5) - 5))
-            creator.DrawString("0.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(6) - 5))
-            creator.DrawString("0.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(7) - 5))
-            creator.DrawString("0.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
-            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
-        ElseIf ScaleY > 1 And ScaleY <= 2 Then
-            creator.DrawString("0.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(MaY - 5))
-            creator.DrawString("0.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(0) - 5))
-            creator.DrawString("0.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(1) - 5))
-            creator.DrawString("0.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(2) - 5))
-            creator.DrawString("0.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(3) - 5))
-            creator.DrawString("0.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(4) - 5))
-            creator.DrawString("0.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(5) - 5))
-            creator.DrawString("0.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(6) - 5))
-            creator.DrawString("0.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(7) - 5))
-            creator.DrawString("0.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
-            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
-            creator.DrawString("1.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(10) - 5))
-            creator.DrawString("1.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(11) - 5))
-            creator.DrawString("1.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(12) - 5))
-            creator.DrawString("1.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(13) - 5))
-            creator.DrawString("1.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(14) - 5))
-            creator.DrawString("1.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(15) - 5))
-            creator.DrawString("1.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(16) - 5))
-            creator.DrawString("1.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(17) - 5))
-            creator.DrawString("1.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(18) - 5))
-            creator.DrawString("2.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(19) - 5))
+        If MaxCd <= 1 Then
+            ' The "0.0" label sits on the zero line, and MajorY(k) is the k-th major line above it.
+            creator.DrawString("0.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(PlotBottom - 5))
+            creator.DrawString("0.1", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(0) - 5))
+            creator.DrawString("0.2", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(1) - 5))
+            creator.DrawString("0.3", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(2) - 5))
+            creator.DrawString("0.4", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(3) - 5))
+            creator.DrawString("0.5", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(4) - 5))
+            creator.DrawString("0.6", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(5) - 5))
+            creator.DrawString("0.7", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(6) - 5))
+            creator.DrawString("0.8", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(7) - 5))
+            creator.DrawString("0.9", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(8) - 5))
+            creator.DrawString("1.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(9) - 5))
+        ElseIf MaxCd > 1 And MaxCd <= 2 Then
+            creator.DrawString("0.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(PlotBottom - 5))
+            creator.DrawString("0.1", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(0) - 5))
+            creator.DrawString("0.2", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(1) - 5))
+            creator.DrawString("0.3", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(2) - 5))
+            creator.DrawString("0.4", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(3) - 5))
+            creator.DrawString("0.5", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(4) - 5))
+            creator.DrawString("0.6", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(5) - 5))
+            creator.DrawString("0.7", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(6) - 5))
+            creator.DrawString("0.8", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(7) - 5))
+            creator.DrawString("0.9", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(8) - 5))
+            creator.DrawString("1.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(9) - 5))
+            creator.DrawString("1.1", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(10) - 5))
+            creator.DrawString("1.2", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(11) - 5))
+            creator.DrawString("1.3", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(12) - 5))
+            creator.DrawString("1.4", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(13) - 5))
+            creator.DrawString("1.5", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(14) - 5))
+            creator.DrawString("1.6", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(15) - 5))
+            creator.DrawString("1.7", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(16) - 5))
+            creator.DrawString("1.8", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(17) - 5))
+            creator.DrawString("1.9", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(18) - 5))
+            creator.DrawString("2.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(19) - 5))
         Else
-            creator.DrawString("0.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(MaY - 5))
-            creator.DrawString("0.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(0) - 5))
-            creator.DrawString("0.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(1) - 5))
-            creator.DrawString("0.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(2) - 5))
-            creator.DrawString("0.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(3) - 5))
-            creator.DrawString("0.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(4) - 5))
-            creator.DrawString("0.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(5) - 5))
-            creator.DrawString("0.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(6) - 5))
-            creator.DrawString("0.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(7) - 5))
-            creator.DrawString("0.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(8) - 5))
-            creator.DrawString("1.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(9) - 5))
-            creator.DrawString("1.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(10) - 5))
-            creator.DrawString("1.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(11) - 5))
-            creator.DrawString("1.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(12) - 5))
-            creator.DrawString("1.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(13) - 5))
-            creator.DrawString("1.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(14) - 5))
-            creator.DrawString("1.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(15) - 5))
-            creator.DrawString("1.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(16) - 5))
-            creator.DrawString("1.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(17) - 5))
-            creator.DrawString("1.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(18) - 5))
-            creator.DrawString("2.0", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(19) - 5))
-            creator.DrawString("2.1", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(20) - 5))
-            creator.DrawString("2.2", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(21) - 5))
-            creator.DrawString("2.3", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(22) - 5))
-            creator.DrawString("2.4", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(23) - 5))
-            creator.DrawString("2.5", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(24) - 5))
-            creator.DrawString("2.6", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(25) - 5))
-            creator.DrawString("2.7", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(26) - 5))
-            creator.DrawString("2.8", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(27) - 5))
-            creator.DrawString("2.9", ScaleFont2, Brushes.Black, CSng(MiX - 25), CSng(tmpY(28) - 5))
+            creator.DrawString("0.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(PlotBottom - 5))
+            creator.DrawString("0.1", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(0) - 5))
+            creator.DrawString("0.2", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(1) - 5))
+            creator.DrawString("0.3", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(2) - 5))
+            creator.DrawString("0.4", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(3) - 5))
+            creator.DrawString("0.5", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(4) - 5))
+            creator.DrawString("0.6", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(5) - 5))
+            creator.DrawString("0.7", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(6) - 5))
+            creator.DrawString("0.8", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(7) - 5))
+            creator.DrawString("0.9", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(8) - 5))
+            creator.DrawString("1.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(9) - 5))
+            creator.DrawString("1.1", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(10) - 5))
+            creator.DrawString("1.2", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(11) - 5))
+            creator.DrawString("1.3", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(12) - 5))
+            creator.DrawString("1.4", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(13) - 5))
+            creator.DrawString("1.5", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(14) - 5))
+            creator.DrawString("1.6", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(15) - 5))
+            creator.DrawString("1.7", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(16) - 5))
+            creator.DrawString("1.8", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(17) - 5))
+            creator.DrawString("1.9", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(18) - 5))
+            creator.DrawString("2.0", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(19) - 5))
+            creator.DrawString("2.1", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(20) - 5))
+            creator.DrawString("2.2", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(21) - 5))
+            creator.DrawString("2.3", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(22) - 5))
+            creator.DrawString("2.4", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(23) - 5))
+            creator.DrawString("2.5", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(24) - 5))
+            creator.DrawString("2.6", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(25) - 5))
+            creator.DrawString("2.7", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(26) - 5))
+            creator.DrawString("2.8", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(27) - 5))
+            creator.DrawString("2.9", ValueFont, Brushes.Black, CSng(PlotLeft - 25), CSng(MajorY(28) - 5))
         End If
 
         'scaling of Y-axis
-        If ScaleY <= 1 Then
-            ' Scaley2 is CD per pixel, chosen so that the grid top (center) stands for 1.0, 2.0 or
-            ' 2.9. With center 400 it is 1 / 350, so CD 0.2 plots at 750 - 70 = 680.
-            Scaley2 = 1.0# / (MiY - center)
-        ElseIf ScaleY > 1 And ScaleY <= 2 Then
-            Scaley2 = 2.0# / (MiY - center)
+        If MaxCd <= 1 Then
+            ' CdPerPixel is CD per pixel, chosen so that the grid top (PlotTop) stands for 1.0, 2.0 or
+            ' 2.9. With PlotTop 400 it is 1 / 350, so CD 0.2 plots at 750 - 70 = 680.
+            CdPerPixel = 1.0# / (ZeroLineY - PlotTop)
+        ElseIf MaxCd > 1 And MaxCd <= 2 Then
+            CdPerPixel = 2.0# / (ZeroLineY - PlotTop)
         Else
-            Scaley2 = 2.9 / (MiY - center)
+            CdPerPixel = 2.9 / (ZeroLineY - PlotTop)
         End If
 
         'scale of x-axis
-        ScaleXp = 120.0# / (MaX - MiX)
+        AlphaPerPixel = 120.0# / (PlotRight - PlotLeft)
 
         'Draw drag coefficient
         For MachNr = 0 To WingNrMach - 1
@@ -310,22 +309,20 @@ Partial Public Class fclsMain
                 ' The axis range comes from WingCd, but the plotted values are read from the grid.
                 ' The grid must hold the same numbers as WingCd for the curves to stay inside the
                 ' chart.
-                reversey = CDbl(dgvWingCd.Rows(MachNr).Cells(AlphaNr + 2).Value)
-                reversey2 = CDbl(dgvWingCd.Rows(MachNr).Cells(AlphaNr + 3).Value)
+                Cd1 = CDbl(dgvWingCd.Rows(MachNr).Cells(AlphaNr + 2).Value)
+                Cd2 = CDbl(dgvWingCd.Rows(MachNr).Cells(AlphaNr + 3).Value)
                 Alpha1 = WingAlpha(AlphaNr)
                 Alpha2 = WingAlpha(AlphaNr + 1)
 
-                CalcY = reversey
-                CalcY2 = reversey2
                 ' The x axis starts at alpha -30, so 30 is added to make the left edge zero.
                 ShiftX1 = Alpha1 + 30
                 ShiftX2 = Alpha2 + 30
 
-                ' Example: alpha 0 gives 80 + 30 * 7 = 290, which is tmpX(6), the "0" label.
-                X1 = MiX + ShiftX1 / ScaleXp
-                Y1 = MiY - CalcY / Scaley2
-                X2 = MiX + ShiftX2 / ScaleXp
-                Y2 = MiY - CalcY2 / Scaley2
+                ' Example: alpha 0 gives 80 + 30 * 7 = 290, which is MajorX(6), the "0" label.
+                X1 = PlotLeft + ShiftX1 / AlphaPerPixel
+                Y1 = ZeroLineY - Cd1 / CdPerPixel
+                X2 = PlotLeft + ShiftX2 / AlphaPerPixel
+                Y2 = ZeroLineY - Cd2 / CdPerPixel
 
                 ' Only Mach rows 0 to 25 have a pen, so any further rows are never drawn.
                 Select Case MachNr
@@ -467,52 +464,52 @@ Partial Public Class fclsMain
 
 
         'create Scale
-        C3 = (MaX - MiX) / 2 + MiX
+        CentreX = (PlotRight - PlotLeft) / 2 + PlotLeft
 
         ' The name is cut to 20 characters because it is both the chart title and part of the
         ' saved file name.
-        tmpLine = lblAircraft.Text
-        If tmpLine.Length > 20 Then
-            tmpLine = Mid(tmpLine, 1, 20)
+        LabelText = lblAircraft.Text
+        If LabelText.Length > 20 Then
+            LabelText = Mid(LabelText, 1, 20)
         End If
 
-        TextString = tmpLine
+        AircraftName = LabelText
 
-        TextNr = tmpLine.Length
-        ' Each character is taken as roughly one font size wide to centre the text on C3. For
-        ' example, "CD vs AOA" is 9 * 14 / 2 = 63 px left of C3 = 500.
-        TextX = CInt(C3 - PicFont.Size * TextNr / 2)
-        creator.DrawString(TextString, PicFont, Brushes.Black, CSng(TextX), CSng(center - 50))
+        TextLength = LabelText.Length
+        ' Each character is taken as roughly one font size wide to centre the text on CentreX. For
+        ' example, "CD vs AOA" is 9 * 14 / 2 = 63 px left of CentreX = 500.
+        TextX = CInt(CentreX - TitleFont.Size * TextLength / 2)
+        creator.DrawString(AircraftName, TitleFont, Brushes.Black, CSng(TextX), CSng(PlotTop - 50))
 
-        tmpLine = "CD vs AOA"
-        TextNr = tmpLine.Length
-        TextX = CInt(C3 - PicFont.Size * TextNr / 2)
-        creator.DrawString(tmpLine, PicFont, Brushes.Black, CSng(TextX), CSng(center - 30))
+        LabelText = "CD vs AOA"
+        TextLength = LabelText.Length
+        TextX = CInt(CentreX - TitleFont.Size * TextLength / 2)
+        creator.DrawString(LabelText, TitleFont, Brushes.Black, CSng(TextX), CSng(PlotTop - 30))
 
         'create label
-        tmpLine = "AOA"
-        TextNr = tmpLine.Length
-        TextX = CInt(C3 - PicFont.Size * TextNr / 2)
-        creator.DrawString(tmpLine, PicFont, Brushes.Black, CSng(TextX), CSng(MaY + 18))
+        LabelText = "AOA"
+        TextLength = LabelText.Length
+        TextX = CInt(CentreX - TitleFont.Size * TextLength / 2)
+        creator.DrawString(LabelText, TitleFont, Brushes.Black, CSng(TextX), CSng(PlotBottom + 18))
 
         ' The CD label is placed about halfway up the plot, left of the value labels.
-        creator.DrawString("CD", PicFont, Brushes.Black, CSng(MiX - 60), CSng(MaY - 20 - (MaY - center) / 2))
-        creator.DrawString("Mach", PicFont, Brushes.Black, CSng(MaX + 20), CSng(center))
+        creator.DrawString("CD", TitleFont, Brushes.Black, CSng(PlotLeft - 60), CSng(PlotBottom - 20 - (PlotBottom - PlotTop) / 2))
+        creator.DrawString("Mach", TitleFont, Brushes.Black, CSng(PlotRight + 20), CSng(PlotTop))
         ' DateTime.Today is turned into text using the current culture, so the footer date format
         ' follows the user's settings.
-        creator.DrawString("Created by Flight Model Manager (" & DateTime.Today & ")", ScaleFontMini, Brushes.Black, CSng(5), CSng(tmpChordPic.Height - 20))
+        creator.DrawString("Created by Flight Model Manager (" & DateTime.Today & ")", CopyrightFont, Brushes.Black, CSng(5), CSng(CdBitmap.Height - 20))
 
         'draw the MACH-values
         For LegendNr = 0 To WingMach.Length - 1
-            tmpMach = Format(WingMach(LegendNr), "0.00")
-            ' Legend rows are 20 px apart, starting just below the "Mach" heading at center.
-            creator.DrawString(tmpMach, PicFont, Brushes.Black, CSng(MaX + 20), CSng(center + 20 + LegendNr * 20))
-            X1 = MaX + 60
-            X2 = MaX + 100
+            MachText = Format(WingMach(LegendNr), "0.00")
+            ' Legend rows are 20 px apart, starting just below the "Mach" heading at PlotTop.
+            creator.DrawString(MachText, TitleFont, Brushes.Black, CSng(PlotRight + 20), CSng(PlotTop + 20 + LegendNr * 20))
+            X1 = PlotRight + 60
+            X2 = PlotRight + 100
 
             ' The sample line sits 10 px below its text so that it lines up with the middle of the
             ' label.
-            Y1 = center + 30 + LegendNr * 20
+            Y1 = PlotTop + 30 + LegendNr * 20
             Y2 = Y1
 
 
@@ -627,23 +624,23 @@ Partial Public Class fclsMain
 
         ' The control keeps showing this bitmap, and the same bitmap is then used for saving.
         Dim oldPic As Image = picCd.BackgroundImage
-        picCd.BackgroundImage = tmpChordPic
+        picCd.BackgroundImage = CdBitmap
         If oldPic IsNot Nothing AndAlso oldPic IsNot objGraphCd.BackgroundImage Then oldPic.Dispose()
 
 
         If SavePic = True Then
             ' The file name depends only on the truncated aircraft name, so saving the same
             ' aircraft again writes to the same path.
-            tmpChart = ProgramPath & "\" & String.Join("_", TextString.Split(IO.Path.GetInvalidFileNameChars())) & "_CDvsAOA.jpg"
-            tmpChordPic.Save(tmpChart, System.Drawing.Imaging.ImageFormat.Jpeg)
+            PicPath = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_CDvsAOA.jpg"
+            CdBitmap.Save(PicPath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
 
         creator.Dispose()
-        ScaleFontMini.Dispose()
-        ScaleFont2.Dispose()
+        CopyrightFont.Dispose()
+        ValueFont.Dispose()
         ScaleFont.Dispose()
-        PicFont.Dispose()
         TitleFont.Dispose()
+        MachFont.Dispose()
 
     End Sub
 
