@@ -13,7 +13,7 @@ Partial Public Class fclsMain
     ''' is True, it also writes the bitmap as a JPEG into ProgramPath.
     ''' </summary>
     Private Sub DrawCLCD(ByVal SavePic As Boolean)
-        Dim FileNamePurged As String
+        Dim AircraftName As String
         Dim XMajorGrid() As Double
         Dim YMajorGrid() As Double
         Dim bmp As Bitmap
@@ -26,24 +26,24 @@ Partial Public Class fclsMain
         Dim Y1, Y2 As Double
         Dim XPix1, XPix2 As Integer
         Dim YPix1, YPix2 As Integer
-        Dim XMaxScale As Integer
+        Dim MapIndex As Integer
         Dim i As Integer
-        Dim Y0, X0 As Integer
+        Dim PlotBottom, PlotRight As Integer
 
         'Define Font
-        Dim FontStyleMediumReg As New Font(FontFamily.GenericSansSerif, 8 _
+        Dim CopyrightFont As New Font(FontFamily.GenericSansSerif, 8 _
                                        , FontStyle.Regular)
 
-        Dim FontStyleMedium As New Font(FontFamily.GenericSansSerif, 10 _
+        Dim ValueFont As New Font(FontFamily.GenericSansSerif, 10 _
                                        , FontStyle.Regular)
 
-        Dim FontStyleMediumBold As New Font(FontFamily.GenericSerif, 10 _
+        Dim BoldFont As New Font(FontFamily.GenericSerif, 10 _
                                        , FontStyle.Bold)
 
-        Dim FontStyleLargeBold As New Font(FontFamily.GenericSansSerif, 14 _
+        Dim TitleFont As New Font(FontFamily.GenericSansSerif, 14 _
                                        , FontStyle.Regular)
 
-        Dim FontStyleLargeBoldPrint As New Font(FontFamily.GenericSansSerif, 14 _
+        Dim LargeFont As New Font(FontFamily.GenericSansSerif, 14 _
                                        , FontStyle.Regular)
 
         'Prepare bitmap
@@ -52,14 +52,14 @@ Partial Public Class fclsMain
         Gr.Clear(Color.White)
         Gr.InterpolationMode = InterpolationMode.HighQualityBicubic
 
-        Dim NrXmGridLines As Integer = 240
-        Dim Y0Line As Integer = 50
-        Dim X0Line As Integer = 100
+        Dim StepDivisor As Integer = 240
+        Dim PlotTop As Integer = 50
+        Dim PlotLeft As Integer = 100
 
-        Y0 = bmp.Height - 50
-        ' X0 is only provisional here; it is replaced by the last vertical grid line once the grid
+        PlotBottom = bmp.Height - 50
+        ' PlotRight is only provisional here; it is replaced by the last vertical grid line once the grid
         ' is built.
-        X0 = bmp.Width - 50
+        PlotRight = bmp.Width - 50
 
         Dim NrXGridLines As Object = 146
         Dim NrYGridLines As Object = 139
@@ -68,34 +68,34 @@ Partial Public Class fclsMain
         Dim XGridLines(CType(NrXGridLines, Integer)) As Integer
         Dim YGridLines(CType(NrYGridLines, Integer)) As Integer
         Dim MajorGridCounter As Integer
-        Dim XGridLineSpacing As Object
+        Dim GridStep As Object
         Dim GridLineCounter As Integer
 
         ' 800 * 0.4 / 240 = 1.333, so each step adds 5.333. Because i is an Integer, every sum is
         ' rounded back: 100, 105, 110 and so on. The real pitch is therefore 5 px, not 5.333.
-        XGridLineSpacing = bmp.Height * 0.4 / NrXmGridLines
-        XGridLines(0) = X0Line
+        GridStep = bmp.Height * 0.4 / StepDivisor
+        XGridLines(0) = PlotLeft
         GridLineCounter = 1
-        i = (X0Line + 4 * XGridLineSpacing)
+        i = (PlotLeft + 4 * GridStep)
         ' The last vertical line is at 100 + 145 * 5 = 825.
         Do While GridLineCounter <> NrXGridLines
             XGridLines(GridLineCounter) = i
-            i = i + 4 * XGridLineSpacing
+            i = i + 4 * GridStep
             GridLineCounter = GridLineCounter + 1
         Loop
 
-        ' Horizontal lines run upward from Y0 = 750 in the same 5 px steps, down to 750 - 138 * 5
+        ' Horizontal lines run upward from PlotBottom = 750 in the same 5 px steps, down to 750 - 138 * 5
         ' = 60.
-        i = Y0
+        i = PlotBottom
         GridLineCounter = 0
         Do While GridLineCounter <> NrYGridLines
             YGridLines(GridLineCounter) = i
-            i = i - 4 * XGridLineSpacing
+            i = i - 4 * GridStep
             GridLineCounter = GridLineCounter + 1
         Loop
 
         ' The top of the plot becomes 60, which replaces the starting value of 50.
-        Y0Line = YGridLines(GridLineCounter - 1)
+        PlotTop = YGridLines(GridLineCounter - 1)
         ' 146 / 5 + 2 = 31.2 becomes a bound of 31, and 139 / 5 + 2 = 29.8 becomes 30. Only
         ' indices 0 to 29 and 0 to 22 get filled.
         ReDim XMajorGrid(NrXGridLines / 5 + 2)
@@ -104,18 +104,18 @@ Partial Public Class fclsMain
         ' Starting at 5 makes index 0 a major line. After that, every fifth line (25 px apart) is
         ' major, giving 30 major lines at x = 100 + 25k.
         MajorGridCounter = 5
-        XMaxScale = 0
+        MapIndex = 0
         GridLineCounter = 0
         Do While GridLineCounter <> NrXGridLines
 
             If MajorGridCounter = 5 Then
-                XMajorGrid(XMaxScale) = XGridLines(GridLineCounter) ' Horizontal Major divisions
-                Gr.DrawLine(BlackPen, XGridLines(GridLineCounter), Y0Line, XGridLines(GridLineCounter), Y0)
-                XMaxScale = XMaxScale + 1
+                XMajorGrid(MapIndex) = XGridLines(GridLineCounter) ' Horizontal Major divisions
+                Gr.DrawLine(BlackPen, XGridLines(GridLineCounter), PlotTop, XGridLines(GridLineCounter), PlotBottom)
+                MapIndex = MapIndex + 1
                 MajorGridCounter = 0
             Else
                 If blnCLFineGrid = True Then
-                    Gr.DrawLine(GrayPens, XGridLines(GridLineCounter), Y0Line, XGridLines(GridLineCounter), Y0)
+                    Gr.DrawLine(GrayPens, XGridLines(GridLineCounter), PlotTop, XGridLines(GridLineCounter), PlotBottom)
                 End If
             End If
 
@@ -123,94 +123,94 @@ Partial Public Class fclsMain
             GridLineCounter = GridLineCounter + 1
         Loop
 
-        ' X0 becomes 825, the right edge of the plot. The space to its right is left for the Mach
+        ' PlotRight becomes 825, the right edge of the plot. The space to its right is left for the Mach
         ' legend.
-        X0 = XGridLines(GridLineCounter - 1) ' Max Horizontal Scale Value
+        PlotRight = XGridLines(GridLineCounter - 1) ' Max Horizontal Scale Value
 
-        ' XMaxScale is reused here as the fill index for YMajorGrid.
-        XMaxScale = 0
+        ' MapIndex is reused here as the fill index for YMajorGrid.
+        MapIndex = 0
 
         'loop for vertical major grid lines
         MajorGridCounter = 0
         GridLineCounter = 0
         Do While GridLineCounter <> NrYGridLines
             If MajorGridCounter = 6 Then
-                YMajorGrid(XMaxScale) = YGridLines(GridLineCounter) ' Vertical Major divisions
-                Gr.DrawLine(BlackPen, X0Line, YGridLines(GridLineCounter), X0, YGridLines(GridLineCounter))
-                XMaxScale = XMaxScale + 1
+                YMajorGrid(MapIndex) = YGridLines(GridLineCounter) ' Vertical Major divisions
+                Gr.DrawLine(BlackPen, PlotLeft, YGridLines(GridLineCounter), PlotRight, YGridLines(GridLineCounter))
+                MapIndex = MapIndex + 1
                 MajorGridCounter = 0
             Else
                 If blnCLFineGrid = True Then
-                    Gr.DrawLine(GrayPens, X0Line, YGridLines(GridLineCounter), X0, YGridLines(GridLineCounter))
+                    Gr.DrawLine(GrayPens, PlotLeft, YGridLines(GridLineCounter), PlotRight, YGridLines(GridLineCounter))
                 End If
             End If
             MajorGridCounter = MajorGridCounter + 1
             GridLineCounter = GridLineCounter + 1
         Loop
 
-        ' Draws the bottom axis at Y0, which the loop above leaves out.
-        Gr.DrawLine(BlackPen, X0Line, Y0, X0, Y0)
-        Gr.DrawString("0", FontStyleMedium, Brushes.Black, X0Line - 5, Y0 + 5)
+        ' Draws the bottom axis at PlotBottom, which the loop above leaves out.
+        Gr.DrawLine(BlackPen, PlotLeft, PlotBottom, PlotRight, PlotBottom)
+        Gr.DrawString("0", ValueFont, Brushes.Black, PlotLeft - 5, PlotBottom + 5)
 
         ' Each label assumes the grid constants above. If the line counts or pitch change, the
         ' number of major lines changes and these indices no longer line up.
-        Gr.DrawString("0.1", FontStyleMedium, Brushes.Black, XMajorGrid(1) - 5, Y0 + 5)
-        Gr.DrawString("0.2", FontStyleMedium, Brushes.Black, XMajorGrid(2) - 5, Y0 + 5)
-        Gr.DrawString("0.3", FontStyleMedium, Brushes.Black, XMajorGrid(3) - 5, Y0 + 5)
-        Gr.DrawString("0.4", FontStyleMedium, Brushes.Black, XMajorGrid(4) - 5, Y0 + 5)
-        Gr.DrawString("0.5", FontStyleMedium, Brushes.Black, XMajorGrid(5) - 5, Y0 + 5)
-        Gr.DrawString("0.6", FontStyleMedium, Brushes.Black, XMajorGrid(6) - 5, Y0 + 5)
-        Gr.DrawString("0.7", FontStyleMedium, Brushes.Black, XMajorGrid(7) - 5, Y0 + 5)
-        Gr.DrawString("0.8", FontStyleMedium, Brushes.Black, XMajorGrid(8) - 5, Y0 + 5)
-        Gr.DrawString("0.9", FontStyleMedium, Brushes.Black, XMajorGrid(9) - 5, Y0 + 5)
-        Gr.DrawString("1.0", FontStyleMedium, Brushes.Black, XMajorGrid(10) - 5, Y0 + 5)
-        Gr.DrawString("1.1", FontStyleMedium, Brushes.Black, XMajorGrid(11) - 5, Y0 + 5)
-        Gr.DrawString("1.2", FontStyleMedium, Brushes.Black, XMajorGrid(12) - 5, Y0 + 5)
-        Gr.DrawString("1.3", FontStyleMedium, Brushes.Black, XMajorGrid(13) - 5, Y0 + 5)
-        Gr.DrawString("1.4", FontStyleMedium, Brushes.Black, XMajorGrid(14) - 5, Y0 + 5)
-        Gr.DrawString("1.5", FontStyleMedium, Brushes.Black, XMajorGrid(15) - 5, Y0 + 5)
-        Gr.DrawString("1.6", FontStyleMedium, Brushes.Black, XMajorGrid(16) - 5, Y0 + 5)
-        Gr.DrawString("1.7", FontStyleMedium, Brushes.Black, XMajorGrid(17) - 5, Y0 + 5)
-        Gr.DrawString("1.8", FontStyleMedium, Brushes.Black, XMajorGrid(18) - 5, Y0 + 5)
-        Gr.DrawString("1.9", FontStyleMedium, Brushes.Black, XMajorGrid(19) - 5, Y0 + 5)
-        Gr.DrawString("2.0", FontStyleMedium, Brushes.Black, XMajorGrid(20) - 5, Y0 + 5)
-        Gr.DrawString("2.1", FontStyleMedium, Brushes.Black, XMajorGrid(21) - 5, Y0 + 5)
-        Gr.DrawString("2.2", FontStyleMedium, Brushes.Black, XMajorGrid(22) - 5, Y0 + 5)
-        Gr.DrawString("2.3", FontStyleMedium, Brushes.Black, XMajorGrid(23) - 5, Y0 + 5)
-        Gr.DrawString("2.4", FontStyleMedium, Brushes.Black, XMajorGrid(24) - 5, Y0 + 5)
-        Gr.DrawString("2.5", FontStyleMedium, Brushes.Black, XMajorGrid(25) - 5, Y0 + 5)
-        Gr.DrawString("2.6", FontStyleMedium, Brushes.Black, XMajorGrid(26) - 5, Y0 + 5)
-        Gr.DrawString("2.7", FontStyleMedium, Brushes.Black, XMajorGrid(27) - 5, Y0 + 5)
-        Gr.DrawString("2.8", FontStyleMedium, Brushes.Black, XMajorGrid(28) - 5, Y0 + 5)
-        Gr.DrawString("2.9", FontStyleMedium, Brushes.Black, XMajorGrid(29) - 5, Y0 + 5)
+        Gr.DrawString("0.1", ValueFont, Brushes.Black, XMajorGrid(1) - 5, PlotBottom + 5)
+        Gr.DrawString("0.2", ValueFont, Brushes.Black, XMajorGrid(2) - 5, PlotBottom + 5)
+        Gr.DrawString("0.3", ValueFont, Brushes.Black, XMajorGrid(3) - 5, PlotBottom + 5)
+        Gr.DrawString("0.4", ValueFont, Brushes.Black, XMajorGrid(4) - 5, PlotBottom + 5)
+        Gr.DrawString("0.5", ValueFont, Brushes.Black, XMajorGrid(5) - 5, PlotBottom + 5)
+        Gr.DrawString("0.6", ValueFont, Brushes.Black, XMajorGrid(6) - 5, PlotBottom + 5)
+        Gr.DrawString("0.7", ValueFont, Brushes.Black, XMajorGrid(7) - 5, PlotBottom + 5)
+        Gr.DrawString("0.8", ValueFont, Brushes.Black, XMajorGrid(8) - 5, PlotBottom + 5)
+        Gr.DrawString("0.9", ValueFont, Brushes.Black, XMajorGrid(9) - 5, PlotBottom + 5)
+        Gr.DrawString("1.0", ValueFont, Brushes.Black, XMajorGrid(10) - 5, PlotBottom + 5)
+        Gr.DrawString("1.1", ValueFont, Brushes.Black, XMajorGrid(11) - 5, PlotBottom + 5)
+        Gr.DrawString("1.2", ValueFont, Brushes.Black, XMajorGrid(12) - 5, PlotBottom + 5)
+        Gr.DrawString("1.3", ValueFont, Brushes.Black, XMajorGrid(13) - 5, PlotBottom + 5)
+        Gr.DrawString("1.4", ValueFont, Brushes.Black, XMajorGrid(14) - 5, PlotBottom + 5)
+        Gr.DrawString("1.5", ValueFont, Brushes.Black, XMajorGrid(15) - 5, PlotBottom + 5)
+        Gr.DrawString("1.6", ValueFont, Brushes.Black, XMajorGrid(16) - 5, PlotBottom + 5)
+        Gr.DrawString("1.7", ValueFont, Brushes.Black, XMajorGrid(17) - 5, PlotBottom + 5)
+        Gr.DrawString("1.8", ValueFont, Brushes.Black, XMajorGrid(18) - 5, PlotBottom + 5)
+        Gr.DrawString("1.9", ValueFont, Brushes.Black, XMajorGrid(19) - 5, PlotBottom + 5)
+        Gr.DrawString("2.0", ValueFont, Brushes.Black, XMajorGrid(20) - 5, PlotBottom + 5)
+        Gr.DrawString("2.1", ValueFont, Brushes.Black, XMajorGrid(21) - 5, PlotBottom + 5)
+        Gr.DrawString("2.2", ValueFont, Brushes.Black, XMajorGrid(22) - 5, PlotBottom + 5)
+        Gr.DrawString("2.3", ValueFont, Brushes.Black, XMajorGrid(23) - 5, PlotBottom + 5)
+        Gr.DrawString("2.4", ValueFont, Brushes.Black, XMajorGrid(24) - 5, PlotBottom + 5)
+        Gr.DrawString("2.5", ValueFont, Brushes.Black, XMajorGrid(25) - 5, PlotBottom + 5)
+        Gr.DrawString("2.6", ValueFont, Brushes.Black, XMajorGrid(26) - 5, PlotBottom + 5)
+        Gr.DrawString("2.7", ValueFont, Brushes.Black, XMajorGrid(27) - 5, PlotBottom + 5)
+        Gr.DrawString("2.8", ValueFont, Brushes.Black, XMajorGrid(28) - 5, PlotBottom + 5)
+        Gr.DrawString("2.9", ValueFont, Brushes.Black, XMajorGrid(29) - 5, PlotBottom + 5)
 
 
         ' The bottom edge carries -1.6, and each 30 px major step adds 0.2. Index 22 (y = 60) is
         ' therefore -1.6 + 23 * 0.2 = 3.0.
-        Gr.DrawString("-1.6", FontStyleMedium, Brushes.Black, X0Line - 30, Y0 - 5)
-        Gr.DrawString("-1.4", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(0) - 5)
-        Gr.DrawString("-1.2", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(1) - 5)
-        Gr.DrawString("-1.0", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(2) - 5)
-        Gr.DrawString("-0.8", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(3) - 5)
-        Gr.DrawString("-0.6", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(4) - 5)
-        Gr.DrawString("-0.4", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(5) - 5)
-        Gr.DrawString("-0.2", FontStyleMedium, Brushes.Black, X0Line - 30, YMajorGrid(6) - 5)
-        Gr.DrawString("0.0", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(7) - 5)
-        Gr.DrawString("0.2", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(8) - 5)
-        Gr.DrawString("0.4", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(9) - 5)
-        Gr.DrawString("0.6", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(10) - 5)
-        Gr.DrawString("0.8", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(11) - 5)
-        Gr.DrawString("1.0", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(12) - 5)
-        Gr.DrawString("1.2", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(13) - 5)
-        Gr.DrawString("1.4", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(14) - 5)
-        Gr.DrawString("1.6", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(15) - 5)
-        Gr.DrawString("1.8", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(16) - 5)
-        Gr.DrawString("2.0", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(17) - 5)
-        Gr.DrawString("2.2", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(18) - 5)
-        Gr.DrawString("2.4", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(19) - 5)
-        Gr.DrawString("2.6", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(20) - 5)
-        Gr.DrawString("2.8", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(21) - 5)
-        Gr.DrawString("3.0", FontStyleMedium, Brushes.Black, X0Line - 25, YMajorGrid(22) - 5)
+        Gr.DrawString("-1.6", ValueFont, Brushes.Black, PlotLeft - 30, PlotBottom - 5)
+        Gr.DrawString("-1.4", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(0) - 5)
+        Gr.DrawString("-1.2", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(1) - 5)
+        Gr.DrawString("-1.0", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(2) - 5)
+        Gr.DrawString("-0.8", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(3) - 5)
+        Gr.DrawString("-0.6", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(4) - 5)
+        Gr.DrawString("-0.4", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(5) - 5)
+        Gr.DrawString("-0.2", ValueFont, Brushes.Black, PlotLeft - 30, YMajorGrid(6) - 5)
+        Gr.DrawString("0.0", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(7) - 5)
+        Gr.DrawString("0.2", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(8) - 5)
+        Gr.DrawString("0.4", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(9) - 5)
+        Gr.DrawString("0.6", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(10) - 5)
+        Gr.DrawString("0.8", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(11) - 5)
+        Gr.DrawString("1.0", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(12) - 5)
+        Gr.DrawString("1.2", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(13) - 5)
+        Gr.DrawString("1.4", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(14) - 5)
+        Gr.DrawString("1.6", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(15) - 5)
+        Gr.DrawString("1.8", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(16) - 5)
+        Gr.DrawString("2.0", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(17) - 5)
+        Gr.DrawString("2.2", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(18) - 5)
+        Gr.DrawString("2.4", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(19) - 5)
+        Gr.DrawString("2.6", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(20) - 5)
+        Gr.DrawString("2.8", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(21) - 5)
+        Gr.DrawString("3.0", ValueFont, Brushes.Black, PlotLeft - 25, YMajorGrid(22) - 5)
 
 
         'loop to draw results
@@ -218,7 +218,7 @@ Partial Public Class fclsMain
 
         ' The 690 px height spans CL -1.6 to 3.0, which is 150 px per unit. Each 25 px major
         ' step is 0.1 CD, so the 725 px width spans CD 0 to 2.9, which is 250 px per unit.
-        YScale = 4.6 / (Y0 - Y0Line)
+        YScale = 4.6 / (PlotBottom - PlotTop)
         XScale = 0.1 / (XMajorGrid(1) - XMajorGrid(0))
 
         ' The grid counters are reused as row index (Mach) and column index (alpha). Rows 0 to
@@ -243,10 +243,10 @@ Partial Public Class fclsMain
                 Y2 = ClNext + 1.6 '>>>> offset to center plot
 
                 'next line is to convert into pixels to plot it
-                XPix1 = X0Line + X1 / XScale
-                YPix1 = Y0 - Y1 / YScale
-                XPix2 = X0Line + X2 / XScale
-                YPix2 = Y0 - Y2 / YScale
+                XPix1 = PlotLeft + X1 / XScale
+                YPix1 = PlotBottom - Y1 / YScale
+                XPix2 = PlotLeft + X2 / XScale
+                YPix2 = PlotBottom - Y2 / YScale
 
                 ' The pen follows the row index. Rows beyond 25 match no case and are skipped.
                 Select Case MajorGridCounter
@@ -312,42 +312,42 @@ Partial Public Class fclsMain
         Dim XPos As Integer
 
         ' Centre of the plot: (825 - 100) / 2 + 100 = 462.5, stored as 462.
-        i = (X0 - X0Line) / 2 + X0Line
+        i = (PlotRight - PlotLeft) / 2 + PlotLeft
 
-        FileNamePurged = lblAircraft.Text
+        AircraftName = lblAircraft.Text
         ' Cuts the label to at most 20 characters. The same text later forms the file name.
-        If FileNamePurged.Length > 20 Then FileNamePurged = Mid(FileNamePurged, 1, 20)
-        Dim Text As String = FileNamePurged
+        If AircraftName.Length > 20 Then AircraftName = Mid(AircraftName, 1, 20)
+        Dim LabelText As String = AircraftName
 
-        TextLen = Text.Length
+        TextLen = LabelText.Length
         ' Width is estimated as font size times character count. For example, "CL vs CD" gives 14
         ' * 8 = 112, so it starts at 462 - 56 = 406.
-        XPos = CType((i - FontStyleLargeBold.Size * TextLen / 2), Integer)
-        Gr.DrawString(Text, FontStyleLargeBold, Brushes.Black, XPos, Y0Line - 50)
+        XPos = i - TitleFont.Size * TextLen / 2
+        Gr.DrawString(LabelText, TitleFont, Brushes.Black, XPos, PlotTop - 50)
 
-        Text = "CL vs CD"
-        TextLen = Text.Length
-        XPos = CType((i - FontStyleLargeBold.Size * TextLen / 2), Integer)
-        Gr.DrawString(Text, FontStyleLargeBold, Brushes.Black, XPos, Y0Line - 30)
+        LabelText = "CL vs CD"
+        TextLen = LabelText.Length
+        XPos = i - TitleFont.Size * TextLen / 2
+        Gr.DrawString(LabelText, TitleFont, Brushes.Black, XPos, PlotTop - 30)
 
-        Text = "CD"
-        TextLen = Text.Length
-        XPos = CType((i - FontStyleLargeBold.Size * TextLen / 2), Integer)
-        Gr.DrawString(Text, FontStyleLargeBold, Brushes.Black, XPos, Y0 + 18)
+        LabelText = "CD"
+        TextLen = LabelText.Length
+        XPos = i - TitleFont.Size * TextLen / 2
+        Gr.DrawString(LabelText, TitleFont, Brushes.Black, XPos, PlotBottom + 18)
 
-        Gr.DrawString("CL", FontStyleLargeBold, Brushes.Black, X0Line - 60, Y0 - 20 - (Y0 - Y0Line) / 2)
-        Gr.DrawString("Mach", FontStyleLargeBold, Brushes.Black, X0 + 20, Y0Line)
+        Gr.DrawString("CL", TitleFont, Brushes.Black, PlotLeft - 60, PlotBottom - 20 - (PlotBottom - PlotTop) / 2)
+        Gr.DrawString("Mach", TitleFont, Brushes.Black, PlotRight + 20, PlotTop)
 
         'signature
-        Gr.DrawString("Created by Flight Model Manager (" + Today + ")", FontStyleMediumReg, Brushes.Black, 5, CSng(bmp.Height - 20))
+        Gr.DrawString("Created by Flight Model Manager (" + Today + ")", CopyrightFont, Brushes.Black, 5, CSng(bmp.Height - 20))
 
         'draw legend
         For i = 0 To WingMach.Length - 1
-            Text = Format(WingMach(i), "0.00")
-            Gr.DrawString(Text, FontStyleLargeBold, Brushes.Black, X0 + 20, (Y0Line + 20) + i * 20)
-            XPix1 = X0 + 60
-            XPix2 = X0 + 100
-            YPix1 = (Y0Line + 30) + i * 20
+            LabelText = Format(WingMach(i), "0.00")
+            Gr.DrawString(LabelText, TitleFont, Brushes.Black, PlotRight + 20, (PlotTop + 20) + i * 20)
+            XPix1 = PlotRight + 60
+            XPix2 = PlotRight + 100
+            YPix1 = (PlotTop + 30) + i * 20
             YPix2 = YPix1
 
             Select Case i
@@ -434,11 +434,11 @@ Partial Public Class fclsMain
         Next i
 
         Gr.Dispose()
-        FontStyleMediumReg.Dispose()
-        FontStyleMedium.Dispose()
-        FontStyleMediumBold.Dispose()
-        FontStyleLargeBold.Dispose()
-        FontStyleLargeBoldPrint.Dispose()
+        CopyrightFont.Dispose()
+        ValueFont.Dispose()
+        BoldFont.Dispose()
+        TitleFont.Dispose()
+        LargeFont.Dispose()
 
         'put image in picturebox and save image
         Dim OldImage As Image = picClCd.BackgroundImage
@@ -450,7 +450,7 @@ Partial Public Class fclsMain
 
             ' The file name is the truncated label plus "_CLvsCD.jpg", placed directly in
             ' ProgramPath.
-            FileName = ProgramPath + "\" + String.Join("_", FileNamePurged.Split(IO.Path.GetInvalidFileNameChars())) + "_CLvsCD.jpg"
+            FileName = ProgramPath + "\" + String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) + "_CLvsCD.jpg"
             bmp.Save(FileName, Imaging.ImageFormat.Jpeg)
         End If
 
