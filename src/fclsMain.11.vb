@@ -3,23 +3,23 @@ Partial Public Class fclsMain
 
     Private Sub DrawCy(ByVal SavePic As Boolean)
 
-        Dim fntCourier8 As New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
-        Dim fntCourier10 As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
-        Dim fntCourier10B As New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        Dim fntCourier14 As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        Dim fntCourier14B As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim fntCopyright As New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        Dim fntValues As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+        Dim fntBold As New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
+        Dim fntTitle As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim fntLarge As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         Dim bmp As New Bitmap(1200, 800, Drawing.Imaging.PixelFormat.Format32bppPArgb)
         Dim gfx As Graphics = Graphics.FromImage(bmp)
         gfx.Clear(Color.White)
         gfx.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
 
-        Dim CyRange As Integer = 300
-        Dim CyPlotTop As Integer = 50
+        Dim StepDivisor As Integer = 300
+        Dim PlotTop As Integer = 50
 
-        Dim CyMinAOARange As Integer = 100
-        Dim CyMaxAOARange As Integer = bmp.Height - 50
-        Dim CxMaxAOARange As Integer = bmp.Width - 50
+        Dim PlotLeft As Integer = 100
+        Dim PlotBottom As Integer = bmp.Height - 50
+        Dim PlotRight As Integer = bmp.Width - 50
 
         Dim NrAOAPoints 'As Integer
         Dim NrCyPoints 'As Integer
@@ -27,65 +27,64 @@ Partial Public Class fclsMain
         NrAOAPoints = 121
         NrCyPoints = 181
 
-        Dim CyLoc(NrAOAPoints) As Integer
-        Dim AOALoc(NrCyPoints) As Integer
+        Dim AoaLines(NrAOAPoints) As Integer
+        Dim CyLines(NrCyPoints) As Integer
 
-        Dim CyPlot As Integer = CyMaxAOARange
-        ' dyCy ends up as a Double of (800 * 0.4 - 50) / 300 = 0.9, so each grid step of 4 * dyCy
+        ' GridStep ends up as a Double of (800 * 0.4 - 50) / 300 = 0.9, so each grid step of 4 * GridStep
         ' is 3.6 px before rounding.
-        Dim dyCy As Object = (bmp.Height * 0.4 - 50) / CyRange
+        Dim GridStep As Object = (bmp.Height * 0.4 - 50) / StepDivisor
 
-        CyLoc(0) = CyMinAOARange
+        AoaLines(0) = PlotLeft
         Dim i As Integer = 1
-        ' CyScale is an Integer, so every step rounds: 103.6 becomes 104, 107.6 becomes 108.
-        ' CyLoc(i) therefore equals 100 + 4i, and CyLoc(120) = 580.
-        Dim CyScale As Integer = CyMinAOARange + (4 * dyCy)
+        ' LineX is an Integer, so every step rounds: 103.6 becomes 104, 107.6 becomes 108.
+        ' AoaLines(i) therefore equals 100 + 4i, and AoaLines(120) = 580.
+        Dim LineX As Integer = PlotLeft + (4 * GridStep)
         Do Until i = NrAOAPoints
-            CyLoc(i) = CyScale
-            CyScale = CyScale + 4 * dyCy
+            AoaLines(i) = LineX
+            LineX = LineX + 4 * GridStep
             i = i + 1
         Loop
 
-        ' AOAPlot rounds the same way (746.4 to 746), so AOALoc(i) = 750 - 4i, and AOALoc(180) =
+        ' LineY rounds the same way (746.4 to 746), so CyLines(i) = 750 - 4i, and CyLines(180) =
         ' 30.
-        Dim AOAPlot As Integer = CyMaxAOARange
+        Dim LineY As Integer = PlotBottom
         i = 0
         Do Until i = NrCyPoints
-            AOALoc(i) = AOAPlot
-            AOAPlot = AOAPlot - 4 * dyCy
+            CyLines(i) = LineY
+            LineY = LineY - 4 * GridStep
 
             i = i + 1
         Loop
 
         ' The top of the grid becomes 30, replacing the 50 set above. Titles and the legend are
         ' placed from this value.
-        CyPlotTop = AOALoc(i - 1)
+        PlotTop = CyLines(i - 1)
 
         'Set scales on plot
-        Dim CyAOA(NrAOAPoints / 5 + 2) As Double
+        Dim AoaMap(NrAOAPoints / 5 + 2) As Double
         ' Both bounds are worked out from Object values and rounded: 121 / 5 + 2 = 26.2 gives
-        ' CyAOA 27 slots, and 181 / 5 + 2 = 38.2 gives this array 39. The loops below fill 25 and
+        ' AoaMap 27 slots, and 181 / 5 + 2 = 38.2 gives this array 39. The loops below fill 25 and
         ' 30 of them.
-        Dim CyCurve(NrCyPoints / 5 + 2) As Double
+        Dim CyMap(NrCyPoints / 5 + 2) As Double
 
         '------------------------------------------------
         'X-axis and grid
         Dim iSteps As Integer = 5
         ' iSteps starts at 5 so that column 0 (AOA -30) is a dark line. After that every 5th
-        ' column, 20 px or 5 degrees, is dark, which gives CyAOA(0..24) = 100, 120, ... 580.
+        ' column, 20 px or 5 degrees, is dark, which gives AoaMap(0..24) = 100, 120, ... 580.
         Dim iCntr As Integer = 0
         i = 0
         Do Until i = NrAOAPoints
             If iSteps = 5 Then
                 'Set a (dark) line
-                CyAOA(iCntr) = CyLoc(i)
-                gfx.DrawLine(BlackPen, CyLoc(i), CyPlotTop, CyLoc(i), CyMaxAOARange)
+                AoaMap(iCntr) = AoaLines(i)
+                gfx.DrawLine(BlackPen, AoaLines(i), PlotTop, AoaLines(i), PlotBottom)
                 iCntr += 1
                 iSteps = 0
             Else
                 If blnCLFineGrid Then
                     'set a grey line
-                    gfx.DrawLine(GrayPens, CyLoc(i), CyPlotTop, CyLoc(i), CyMaxAOARange)
+                    gfx.DrawLine(GrayPens, AoaLines(i), PlotTop, AoaLines(i), PlotBottom)
                 End If
             End If
             iSteps += 1
@@ -94,112 +93,112 @@ Partial Public Class fclsMain
 
         ' The grid's right edge is now 580, not 1150. The Cy lines and the Mach legend are
         ' positioned from it.
-        CxMaxAOARange = CyLoc(i - 1)
+        PlotRight = AoaLines(i - 1)
 
         '------------------------------------------------
         'Y-axis and grid
         iCntr = 0
         ' iSteps starts at 0 and a dark line is drawn at 6, so the first dark row is i = 6 (y =
-        ' 726) and row 0 is never dark. CyCurve(k) = 750 - 24 * (k + 1), which runs from 726 down
-        ' to CyCurve(29) = 30. The baseline below fills in the missing bottom line.
+        ' 726) and row 0 is never dark. CyMap(k) = 750 - 24 * (k + 1), which runs from 726 down
+        ' to CyMap(29) = 30. The baseline below fills in the missing bottom line.
         iSteps = 0
         i = 0
         Do Until i = NrCyPoints
             If iSteps = 6 Then
                 'Set a (dark) line
-                CyCurve(iCntr) = AOALoc(i)
-                gfx.DrawLine(BlackPen, CyMinAOARange, AOALoc(i), CxMaxAOARange, AOALoc(i))
+                CyMap(iCntr) = CyLines(i)
+                gfx.DrawLine(BlackPen, PlotLeft, CyLines(i), PlotRight, CyLines(i))
                 iCntr += 1
                 iSteps = 0
             Else
                 If blnCLFineGrid Then
                     'set a grey line
-                    gfx.DrawLine(GrayPens, CyMinAOARange, AOALoc(i), CxMaxAOARange, AOALoc(i))
+                    gfx.DrawLine(GrayPens, PlotLeft, CyLines(i), PlotRight, CyLines(i))
                 End If
             End If
             iSteps += 1
             i = i + 1
         Loop
         'Now draw the baseline more prominent
-        gfx.DrawLine(BlackPen, CyMinAOARange, CyPlot, CxMaxAOARange, CyPlot)
+        gfx.DrawLine(BlackPen, PlotLeft, PlotBottom, PlotRight, PlotBottom)
 
         'Draw line name in prominent black
-        gfx.DrawString("-30", fntCourier10, Brushes.Black, CyMinAOARange - 10, CyMaxAOARange + 5)
+        gfx.DrawString("-30", fntValues, Brushes.Black, PlotLeft - 10, PlotBottom + 5)
         ' The AOA labels assume exactly 25 dark columns, 5 degrees apart, starting at -30.
-        ' CyAOA(0) is the same as CyMinAOARange, so "-30" uses that value. If the point count or
+        ' AoaMap(0) is the same as PlotLeft, so "-30" uses that value. If the point count or
         ' the step of 5 changes, these labels must change with it.
-        gfx.DrawString("-25", fntCourier10, Brushes.Black, CyAOA(1) - 10, CyMaxAOARange + 5)
-        gfx.DrawString("-20", fntCourier10, Brushes.Black, CyAOA(2) - 10, CyMaxAOARange + 5)
-        gfx.DrawString("-15", fntCourier10, Brushes.Black, CyAOA(3) - 10, CyMaxAOARange + 5)
-        gfx.DrawString("-10", fntCourier10, Brushes.Black, CyAOA(4) - 10, CyMaxAOARange + 5)
-        gfx.DrawString("-5", fntCourier10, Brushes.Black, CyAOA(5) - 10, CyMaxAOARange + 5)
-        gfx.DrawString("0", fntCourier10, Brushes.Black, CyAOA(6) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("5", fntCourier10, Brushes.Black, CyAOA(7) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("10", fntCourier10, Brushes.Black, CyAOA(8) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("15", fntCourier10, Brushes.Black, CyAOA(9) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("20", fntCourier10, Brushes.Black, CyAOA(10) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("25", fntCourier10, Brushes.Black, CyAOA(11) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("30", fntCourier10, Brushes.Black, CyAOA(12) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("35", fntCourier10, Brushes.Black, CyAOA(13) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("40", fntCourier10, Brushes.Black, CyAOA(14) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("45", fntCourier10, Brushes.Black, CyAOA(15) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("50", fntCourier10, Brushes.Black, CyAOA(16) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("55", fntCourier10, Brushes.Black, CyAOA(17) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("60", fntCourier10, Brushes.Black, CyAOA(18) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("65", fntCourier10, Brushes.Black, CyAOA(19) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("70", fntCourier10, Brushes.Black, CyAOA(20) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("75", fntCourier10, Brushes.Black, CyAOA(21) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("80", fntCourier10, Brushes.Black, CyAOA(22) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("85", fntCourier10, Brushes.Black, CyAOA(23) - 5, CyMaxAOARange + 5)
-        gfx.DrawString("90", fntCourier10, Brushes.Black, CyAOA(24) - 5, CyMaxAOARange + 5)
+        gfx.DrawString("-25", fntValues, Brushes.Black, AoaMap(1) - 10, PlotBottom + 5)
+        gfx.DrawString("-20", fntValues, Brushes.Black, AoaMap(2) - 10, PlotBottom + 5)
+        gfx.DrawString("-15", fntValues, Brushes.Black, AoaMap(3) - 10, PlotBottom + 5)
+        gfx.DrawString("-10", fntValues, Brushes.Black, AoaMap(4) - 10, PlotBottom + 5)
+        gfx.DrawString("-5", fntValues, Brushes.Black, AoaMap(5) - 10, PlotBottom + 5)
+        gfx.DrawString("0", fntValues, Brushes.Black, AoaMap(6) - 5, PlotBottom + 5)
+        gfx.DrawString("5", fntValues, Brushes.Black, AoaMap(7) - 5, PlotBottom + 5)
+        gfx.DrawString("10", fntValues, Brushes.Black, AoaMap(8) - 5, PlotBottom + 5)
+        gfx.DrawString("15", fntValues, Brushes.Black, AoaMap(9) - 5, PlotBottom + 5)
+        gfx.DrawString("20", fntValues, Brushes.Black, AoaMap(10) - 5, PlotBottom + 5)
+        gfx.DrawString("25", fntValues, Brushes.Black, AoaMap(11) - 5, PlotBottom + 5)
+        gfx.DrawString("30", fntValues, Brushes.Black, AoaMap(12) - 5, PlotBottom + 5)
+        gfx.DrawString("35", fntValues, Brushes.Black, AoaMap(13) - 5, PlotBottom + 5)
+        gfx.DrawString("40", fntValues, Brushes.Black, AoaMap(14) - 5, PlotBottom + 5)
+        gfx.DrawString("45", fntValues, Brushes.Black, AoaMap(15) - 5, PlotBottom + 5)
+        gfx.DrawString("50", fntValues, Brushes.Black, AoaMap(16) - 5, PlotBottom + 5)
+        gfx.DrawString("55", fntValues, Brushes.Black, AoaMap(17) - 5, PlotBottom + 5)
+        gfx.DrawString("60", fntValues, Brushes.Black, AoaMap(18) - 5, PlotBottom + 5)
+        gfx.DrawString("65", fntValues, Brushes.Black, AoaMap(19) - 5, PlotBottom + 5)
+        gfx.DrawString("70", fntValues, Brushes.Black, AoaMap(20) - 5, PlotBottom + 5)
+        gfx.DrawString("75", fntValues, Brushes.Black, AoaMap(21) - 5, PlotBottom + 5)
+        gfx.DrawString("80", fntValues, Brushes.Black, AoaMap(22) - 5, PlotBottom + 5)
+        gfx.DrawString("85", fntValues, Brushes.Black, AoaMap(23) - 5, PlotBottom + 5)
+        gfx.DrawString("90", fntValues, Brushes.Black, AoaMap(24) - 5, PlotBottom + 5)
 
         ' "-0.060" sits on the baseline at y = 750. Each dark row adds 0.002 up to "0.000" at
-        ' CyCurve(29) = 30. This matches the 720 px span used in dyCy1 below.
-        gfx.DrawString("-0.060", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyMaxAOARange - 5)
-        gfx.DrawString("-0.058", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(0) - 5)
-        gfx.DrawString("-0.056", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(1) - 5)
-        gfx.DrawString("-0.054", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(2) - 5)
-        gfx.DrawString("-0.052", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(3) - 5)
-        gfx.DrawString("-0.050", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(4) - 5)
-        gfx.DrawString("-0.048", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(5) - 5)
-        gfx.DrawString("-0.046", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(6) - 5)
-        gfx.DrawString("-0.044", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(7) - 5)
-        gfx.DrawString("-0.042", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(8) - 5)
-        gfx.DrawString("-0.040", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(9) - 5)
-        gfx.DrawString("-0.038", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(10) - 5)
-        gfx.DrawString("-0.036", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(11) - 5)
-        gfx.DrawString("-0.034", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(12) - 5)
-        gfx.DrawString("-0.032", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(13) - 5)
-        gfx.DrawString("-0.030", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(14) - 5)
-        gfx.DrawString("-0.028", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(15) - 5)
-        gfx.DrawString("-0.026", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(16) - 5)
-        gfx.DrawString("-0.024", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(17) - 5)
-        gfx.DrawString("-0.022", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(18) - 5)
-        gfx.DrawString("-0.020", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(19) - 5)
-        gfx.DrawString("-0.018", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(20) - 5)
-        gfx.DrawString("-0.016", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(21) - 5)
-        gfx.DrawString("-0.014", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(22) - 5)
-        gfx.DrawString("-0.012", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(23) - 5)
-        gfx.DrawString("-0.010", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(24) - 5)
-        gfx.DrawString("-0.008", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(25) - 5)
-        gfx.DrawString("-0.006", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(26) - 5)
-        gfx.DrawString("-0.004", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(27) - 5)
-        gfx.DrawString("-0.002", fntCourier10, Brushes.Black, CyMinAOARange - 45, CyCurve(28) - 5)
-        gfx.DrawString("0.000", fntCourier10, Brushes.Black, CyMinAOARange - 40, CyCurve(29) - 5)
+        ' CyMap(29) = 30. This matches the 720 px span used in CyPerPixel below.
+        gfx.DrawString("-0.060", fntValues, Brushes.Black, PlotLeft - 45, PlotBottom - 5)
+        gfx.DrawString("-0.058", fntValues, Brushes.Black, PlotLeft - 45, CyMap(0) - 5)
+        gfx.DrawString("-0.056", fntValues, Brushes.Black, PlotLeft - 45, CyMap(1) - 5)
+        gfx.DrawString("-0.054", fntValues, Brushes.Black, PlotLeft - 45, CyMap(2) - 5)
+        gfx.DrawString("-0.052", fntValues, Brushes.Black, PlotLeft - 45, CyMap(3) - 5)
+        gfx.DrawString("-0.050", fntValues, Brushes.Black, PlotLeft - 45, CyMap(4) - 5)
+        gfx.DrawString("-0.048", fntValues, Brushes.Black, PlotLeft - 45, CyMap(5) - 5)
+        gfx.DrawString("-0.046", fntValues, Brushes.Black, PlotLeft - 45, CyMap(6) - 5)
+        gfx.DrawString("-0.044", fntValues, Brushes.Black, PlotLeft - 45, CyMap(7) - 5)
+        gfx.DrawString("-0.042", fntValues, Brushes.Black, PlotLeft - 45, CyMap(8) - 5)
+        gfx.DrawString("-0.040", fntValues, Brushes.Black, PlotLeft - 45, CyMap(9) - 5)
+        gfx.DrawString("-0.038", fntValues, Brushes.Black, PlotLeft - 45, CyMap(10) - 5)
+        gfx.DrawString("-0.036", fntValues, Brushes.Black, PlotLeft - 45, CyMap(11) - 5)
+        gfx.DrawString("-0.034", fntValues, Brushes.Black, PlotLeft - 45, CyMap(12) - 5)
+        gfx.DrawString("-0.032", fntValues, Brushes.Black, PlotLeft - 45, CyMap(13) - 5)
+        gfx.DrawString("-0.030", fntValues, Brushes.Black, PlotLeft - 45, CyMap(14) - 5)
+        gfx.DrawString("-0.028", fntValues, Brushes.Black, PlotLeft - 45, CyMap(15) - 5)
+        gfx.DrawString("-0.026", fntValues, Brushes.Black, PlotLeft - 45, CyMap(16) - 5)
+        gfx.DrawString("-0.024", fntValues, Brushes.Black, PlotLeft - 45, CyMap(17) - 5)
+        gfx.DrawString("-0.022", fntValues, Brushes.Black, PlotLeft - 45, CyMap(18) - 5)
+        gfx.DrawString("-0.020", fntValues, Brushes.Black, PlotLeft - 45, CyMap(19) - 5)
+        gfx.DrawString("-0.018", fntValues, Brushes.Black, PlotLeft - 45, CyMap(20) - 5)
+        gfx.DrawString("-0.016", fntValues, Brushes.Black, PlotLeft - 45, CyMap(21) - 5)
+        gfx.DrawString("-0.014", fntValues, Brushes.Black, PlotLeft - 45, CyMap(22) - 5)
+        gfx.DrawString("-0.012", fntValues, Brushes.Black, PlotLeft - 45, CyMap(23) - 5)
+        gfx.DrawString("-0.010", fntValues, Brushes.Black, PlotLeft - 45, CyMap(24) - 5)
+        gfx.DrawString("-0.008", fntValues, Brushes.Black, PlotLeft - 45, CyMap(25) - 5)
+        gfx.DrawString("-0.006", fntValues, Brushes.Black, PlotLeft - 45, CyMap(26) - 5)
+        gfx.DrawString("-0.004", fntValues, Brushes.Black, PlotLeft - 45, CyMap(27) - 5)
+        gfx.DrawString("-0.002", fntValues, Brushes.Black, PlotLeft - 45, CyMap(28) - 5)
+        gfx.DrawString("0.000", fntValues, Brushes.Black, PlotLeft - 40, CyMap(29) - 5)
 
         Dim X1, Y1, X2, Y2 As Integer
 
         ' 0.06 of Cy spread over 720 px gives 12000 px per unit of Cy.
-        Dim dyCy1 As Double = 0.06 / (CyPlot - CyPlotTop)
+        Dim CyPerPixel As Double = 0.06 / (PlotBottom - PlotTop)
         ' 120 degrees of AOA spread over 480 px gives 0.25 degree per px, or 4 px per degree.
-        Dim dxCy1 As Double = 120 / (CxMaxAOARange - CyMinAOARange)
+        Dim AoaPerPixel As Double = 120 / (PlotRight - PlotLeft)
 
-        Dim sValx2 As String
-        Dim sValy2 As String
-        Dim valx2 As Double
-        Dim valy2 As Double
-        Dim valxaoa1 As Double
-        Dim valxaoa2 As Double
+        Dim sCy1 As String
+        Dim sCy2 As String
+        Dim Cy1 As Double
+        Dim Cy2 As Double
+        Dim Aoa1 As Double
+        Dim Aoa2 As Double
 
 
         ' Column 1 of each row is the show flag, and only a value of 1 draws that row. Only rows 0
@@ -209,35 +208,35 @@ Partial Public Class fclsMain
             ' nothing. Column i + 2 holds the Cy value for alpha i, so the grid needs WingNrAlpha
             ' + 2 columns.
             For i = 0 To WingNrAlpha - 2
-                sValx2 = dgvCyBeta.Rows(j).Cells(i + 2).Value
+                sCy1 = dgvCyBeta.Rows(j).Cells(i + 2).Value
                 ' A cell holding Nothing converts to 0. Text that is not a number throws here.
-                valx2 = Convert.ToDouble(sValx2)
-                sValy2 = dgvCyBeta.Rows(j).Cells(i + 3).Value
-                valy2 = Convert.ToDouble(sValy2)
-                valxaoa1 = WingAlpha(i)
-                valxaoa2 = WingAlpha(i + 1)
+                Cy1 = Convert.ToDouble(sCy1)
+                sCy2 = dgvCyBeta.Rows(j).Cells(i + 3).Value
+                Cy2 = Convert.ToDouble(sCy2)
+                Aoa1 = WingAlpha(i)
+                Aoa2 = WingAlpha(i + 1)
 
                 ' The shift moves Cy -0.06 to 0 on the plot. Values outside -0.06 to 0 land
                 ' outside the grid, and nothing clips them.
-                valx2 = valx2 + 0.06
-                valy2 = valy2 + 0.06
+                Cy1 = Cy1 + 0.06
+                Cy2 = Cy2 + 0.06
 
                 ' The shift moves AOA -30 to the left edge of the grid.
-                valxaoa1 = valxaoa1 + 30
-                valxaoa2 = valxaoa2 + 30
+                Aoa1 = Aoa1 + 30
+                Aoa2 = Aoa2 + 30
 
 
 
                 'For sakes on simplicity, just connect these lines no matter what the difference
-                X1 = CInt(CyMinAOARange + valxaoa1 / dxCy1)
+                X1 = PlotLeft + Aoa1 / AoaPerPixel
                 ' For example, alpha 10 and Cy -0.03 give X = 100 + 40 / 0.25 = 260, which is the
                 ' "10" column, and Y = 750 - 0.03 * 12000 = 390.
-                Y1 = CInt(CyPlot - valx2 / dyCy1)
+                Y1 = PlotBottom - Cy1 / CyPerPixel
 
 
                 'Second point
-                X2 = CInt(CyMinAOARange + valxaoa2 / dxCy1)
-                Y2 = CInt(CyPlot - valy2 / dyCy1)
+                X2 = PlotLeft + Aoa2 / AoaPerPixel
+                Y2 = PlotBottom - Cy2 / CyPerPixel
 
                 Select Case j
                     Case 0
@@ -299,9 +298,9 @@ Partial Public Class fclsMain
         Next
 
         ' XLoc = (580 - 100) / 2 + 100 = 340, the centre of the grid.
-        Dim XLoc As Integer = CInt((CxMaxAOARange - CyMinAOARange) / 2 + CyMinAOARange)
+        Dim XLoc As Integer = (PlotRight - PlotLeft) / 2 + PlotLeft
         Dim sTitle As String
-        Dim Cntr As Integer
+        Dim TextLength As Integer
         Dim XPos As Integer
         sTitle = lblAircraft.Text
         ' The title is cut to 20 characters. The cut text is also used as the JPEG file name.
@@ -310,27 +309,27 @@ Partial Public Class fclsMain
         End If
 
         Dim s As String = sTitle
-        Cntr = sTitle.Length
+        TextLength = sTitle.Length
         ' Centring is approximate: it allows half the font size per character, so 14 * 9 / 2 = 63
         ' px for "Cy vs AOA".
-        XPos = XLoc - (fntCourier14.Size * Cntr / 2)
-        gfx.DrawString(s, fntCourier14, Brushes.Black, XPos, CyPlotTop - 50)
+        XPos = XLoc - (fntTitle.Size * TextLength / 2)
+        gfx.DrawString(s, fntTitle, Brushes.Black, XPos, PlotTop - 50)
 
         sTitle = "Cy vs AOA"
-        Cntr = sTitle.Length
-        XPos = XLoc - (fntCourier14.Size * Cntr / 2)
-        gfx.DrawString(sTitle, fntCourier14, Brushes.Black, XPos, CyPlotTop - 30)
+        TextLength = sTitle.Length
+        XPos = XLoc - (fntTitle.Size * TextLength / 2)
+        gfx.DrawString(sTitle, fntTitle, Brushes.Black, XPos, PlotTop - 30)
 
         sTitle = "AOA"
-        Cntr = sTitle.Length
-        XPos = XLoc - (fntCourier14.Size * Cntr / 2)
-        gfx.DrawString(sTitle, fntCourier14, Brushes.Black, XPos, CyMaxAOARange + 18)
+        TextLength = sTitle.Length
+        XPos = XLoc - (fntTitle.Size * TextLength / 2)
+        gfx.DrawString(sTitle, fntTitle, Brushes.Black, XPos, PlotBottom + 18)
 
-        gfx.DrawString("Cy", fntCourier14, Brushes.Black, CyMinAOARange - 90, CyMaxAOARange - 20 - (CyMaxAOARange - CyPlotTop) / 2)
+        gfx.DrawString("Cy", fntTitle, Brushes.Black, PlotLeft - 90, PlotBottom - 20 - (PlotBottom - PlotTop) / 2)
 
-        gfx.DrawString("Mach", fntCourier14, Brushes.Black, CxMaxAOARange + 20, CyPlotTop)
+        gfx.DrawString("Mach", fntTitle, Brushes.Black, PlotRight + 20, PlotTop)
 
-        gfx.DrawString("Created by Flight Model Manager (" & Date.Today & ")", fntCourier8, Brushes.Black, 5, bmp.Height - 20)
+        gfx.DrawString("Created by Flight Model Manager (" & Date.Today & ")", fntCopyright, Brushes.Black, 5, bmp.Height - 20)
 
         Dim sMach As String
 
@@ -343,12 +342,12 @@ Partial Public Class fclsMain
             sMach = Format(WingMach(iMach), "0.00")
 
             ' Legend rows are 20 px apart, starting 20 px below the top of the grid.
-            gfx.DrawString(sMach, fntCourier14, Brushes.Black, CxMaxAOARange + 20, CyPlotTop + 20 + iMach * 20)
+            gfx.DrawString(sMach, fntTitle, Brushes.Black, PlotRight + 20, PlotTop + 20 + iMach * 20)
 
             ' Each swatch runs from x = 640 to 680, to the right of its Mach label at x = 600.
-            X1 = CxMaxAOARange + 60
-            X2 = CxMaxAOARange + 100
-            Y1 = CyPlotTop + 30 + iMach * 20
+            X1 = PlotRight + 60
+            X2 = PlotRight + 100
+            Y1 = PlotTop + 30 + iMach * 20
 
             Y2 = Y1
 
@@ -437,11 +436,11 @@ Partial Public Class fclsMain
         Next
 
         gfx.Dispose()
-        fntCourier8.Dispose()
-        fntCourier10.Dispose()
-        fntCourier10B.Dispose()
-        fntCourier14.Dispose()
-        fntCourier14B.Dispose()
+        fntCopyright.Dispose()
+        fntValues.Dispose()
+        fntBold.Dispose()
+        fntTitle.Dispose()
+        fntLarge.Dispose()
 
         ' The picture box shows this bitmap, and it is also what gets saved below.
         Dim oldImage As Image = picCy.BackgroundImage
