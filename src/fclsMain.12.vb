@@ -13,14 +13,14 @@ Partial Public Class fclsMain
     Private Sub DrawLift(ByVal SavePic As Boolean)
 
         ' draw the diagram
-        Dim ac, ah2, aht, aht2 As Font
-        Dim ah As Font
+        Dim copyrightFont, boldFont, titleFont, largeFont As Font
+        Dim valueFont As Font
 
-        ac = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
-        ah = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
-        ah2 = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        aht = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        aht2 = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        copyrightFont = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        valueFont = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+        boldFont = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
+        titleFont = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        largeFont = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         Dim bmpLift As New Bitmap(1200, 800, Imaging.PixelFormat.Format32bppPArgb)
         Dim g As Graphics = Graphics.FromImage(bmpLift)
@@ -29,7 +29,6 @@ Partial Public Class fclsMain
 
         'min ypos, min xpos, max ypos, max xpos
         Dim minY As Integer = 200
-        Dim minX As Integer = 50
         Dim zeroX = 100
 
         Dim maxY As Integer = bmpLift.Height - 50
@@ -43,27 +42,27 @@ Partial Public Class fclsMain
         Dim yPos(nvgridlines) As Integer
 
         Dim i, ip, ipt As Integer
-        Dim XIstep As Double
+        Dim gridStep As Double
         Dim xmax, ymax As Double
         Dim xLbl(), yLbl() As Double
 
         xmax = 120
         ymax = 230000
 
-        ' XIstep = (800 * 0.4 - 50) / 200 = 1.35, so each grid step is 4 * 1.35 = 5.4 px. Storing
+        ' gridStep = (800 * 0.4 - 50) / 200 = 1.35, so each grid step is 4 * 1.35 = 5.4 px. Storing
         ' into the Integer arrays rounds every step to 5 px, giving xPos(i) = 100 + 5i and yPos(i)
         ' = 750 - 5i.
-        XIstep = (bmpLift.Height * 0.4 - 50) / (minY)
+        gridStep = (bmpLift.Height * 0.4 - 50) / (minY)
         xPos(0) = zeroX
 
         For i = 1 To nhgridlines - 1
-            xPos(i) = xPos(i - 1) + 4 * (XIstep)
+            xPos(i) = xPos(i - 1) + 4 * (gridStep)
         Next
 
         ip = maxY
         For i = 0 To nvgridlines - 1
             yPos(i) = ip
-            ip = ip - 4 * (XIstep)
+            ip = ip - 4 * (gridStep)
         Next
 
         ' After the loop i is 139, so minY becomes yPos(138) = 60 and replaces the 200 set above.
@@ -119,65 +118,65 @@ Partial Public Class fclsMain
         g.DrawLine(BlackPen, zeroX, maxY, maxX, maxY)
 
         'draw the x axis
-        g.DrawString("-30", ah, Brushes.Black, zeroX - 10, maxY + 5)
-        g.DrawString("-25", ah, Brushes.Black, xLbl(1) - 10, maxY + 5)
-        g.DrawString("-20", ah, Brushes.Black, xLbl(2) - 10, maxY + 5)
-        g.DrawString("-15", ah, Brushes.Black, xLbl(3) - 10, maxY + 5)
-        g.DrawString("-10", ah, Brushes.Black, xLbl(4) - 10, maxY + 5)
-        g.DrawString("-5", ah, Brushes.Black, xLbl(5) - 10, maxY + 5)
-        g.DrawString("0", ah, Brushes.Black, xLbl(6) - 5, maxY + 5)
-        g.DrawString("5", ah, Brushes.Black, xLbl(7) - 5, maxY + 5)
-        g.DrawString("10", ah, Brushes.Black, xLbl(8) - 5, maxY + 5)
-        g.DrawString("15", ah, Brushes.Black, xLbl(9) - 5, maxY + 5)
-        g.DrawString("20", ah, Brushes.Black, xLbl(10) - 5, maxY + 5)
-        g.DrawString("25", ah, Brushes.Black, xLbl(11) - 5, maxY + 5)
-        g.DrawString("30", ah, Brushes.Black, xLbl(12) - 5, maxY + 5)
-        g.DrawString("35", ah, Brushes.Black, xLbl(13) - 5, maxY + 5)
-        g.DrawString("40", ah, Brushes.Black, xLbl(14) - 5, maxY + 5)
-        g.DrawString("45", ah, Brushes.Black, xLbl(15) - 5, maxY + 5)
-        g.DrawString("50", ah, Brushes.Black, xLbl(16) - 5, maxY + 5)
-        g.DrawString("55", ah, Brushes.Black, xLbl(17) - 5, maxY + 5)
-        g.DrawString("60", ah, Brushes.Black, xLbl(18) - 5, maxY + 5)
-        g.DrawString("65", ah, Brushes.Black, xLbl(19) - 5, maxY + 5)
-        g.DrawString("70", ah, Brushes.Black, xLbl(20) - 5, maxY + 5)
-        g.DrawString("75", ah, Brushes.Black, xLbl(21) - 5, maxY + 5)
-        g.DrawString("80", ah, Brushes.Black, xLbl(22) - 5, maxY + 5)
-        g.DrawString("85", ah, Brushes.Black, xLbl(23) - 5, maxY + 5)
-        g.DrawString("90", ah, Brushes.Black, xLbl(24) - 5, maxY + 5)
+        g.DrawString("-30", valueFont, Brushes.Black, zeroX - 10, maxY + 5)
+        g.DrawString("-25", valueFont, Brushes.Black, xLbl(1) - 10, maxY + 5)
+        g.DrawString("-20", valueFont, Brushes.Black, xLbl(2) - 10, maxY + 5)
+        g.DrawString("-15", valueFont, Brushes.Black, xLbl(3) - 10, maxY + 5)
+        g.DrawString("-10", valueFont, Brushes.Black, xLbl(4) - 10, maxY + 5)
+        g.DrawString("-5", valueFont, Brushes.Black, xLbl(5) - 10, maxY + 5)
+        g.DrawString("0", valueFont, Brushes.Black, xLbl(6) - 5, maxY + 5)
+        g.DrawString("5", valueFont, Brushes.Black, xLbl(7) - 5, maxY + 5)
+        g.DrawString("10", valueFont, Brushes.Black, xLbl(8) - 5, maxY + 5)
+        g.DrawString("15", valueFont, Brushes.Black, xLbl(9) - 5, maxY + 5)
+        g.DrawString("20", valueFont, Brushes.Black, xLbl(10) - 5, maxY + 5)
+        g.DrawString("25", valueFont, Brushes.Black, xLbl(11) - 5, maxY + 5)
+        g.DrawString("30", valueFont, Brushes.Black, xLbl(12) - 5, maxY + 5)
+        g.DrawString("35", valueFont, Brushes.Black, xLbl(13) - 5, maxY + 5)
+        g.DrawString("40", valueFont, Brushes.Black, xLbl(14) - 5, maxY + 5)
+        g.DrawString("45", valueFont, Brushes.Black, xLbl(15) - 5, maxY + 5)
+        g.DrawString("50", valueFont, Brushes.Black, xLbl(16) - 5, maxY + 5)
+        g.DrawString("55", valueFont, Brushes.Black, xLbl(17) - 5, maxY + 5)
+        g.DrawString("60", valueFont, Brushes.Black, xLbl(18) - 5, maxY + 5)
+        g.DrawString("65", valueFont, Brushes.Black, xLbl(19) - 5, maxY + 5)
+        g.DrawString("70", valueFont, Brushes.Black, xLbl(20) - 5, maxY + 5)
+        g.DrawString("75", valueFont, Brushes.Black, xLbl(21) - 5, maxY + 5)
+        g.DrawString("80", valueFont, Brushes.Black, xLbl(22) - 5, maxY + 5)
+        g.DrawString("85", valueFont, Brushes.Black, xLbl(23) - 5, maxY + 5)
+        g.DrawString("90", valueFont, Brushes.Black, xLbl(24) - 5, maxY + 5)
 
         'draw the y axis
-        g.DrawString("0", ah, Brushes.Black, zeroX - 30, maxY - 5)
-        g.DrawString("10", ah, Brushes.Black, zeroX - 30, yLbl(0) - 5)
-        g.DrawString("20", ah, Brushes.Black, zeroX - 30, yLbl(1) - 5)
-        g.DrawString("30", ah, Brushes.Black, zeroX - 30, yLbl(2) - 5)
-        g.DrawString("40", ah, Brushes.Black, zeroX - 30, yLbl(3) - 5)
-        g.DrawString("50", ah, Brushes.Black, zeroX - 30, yLbl(4) - 5)
-        g.DrawString("60", ah, Brushes.Black, zeroX - 30, yLbl(5) - 5)
-        g.DrawString("70", ah, Brushes.Black, zeroX - 30, yLbl(6) - 5)
-        g.DrawString("80", ah, Brushes.Black, zeroX - 25, yLbl(7) - 5)
-        g.DrawString("90", ah, Brushes.Black, zeroX - 25, yLbl(8) - 5)
-        g.DrawString("100", ah, Brushes.Black, zeroX - 25, yLbl(9) - 5)
-        g.DrawString("110", ah, Brushes.Black, zeroX - 25, yLbl(10) - 5)
-        g.DrawString("120", ah, Brushes.Black, zeroX - 25, yLbl(11) - 5)
-        g.DrawString("130", ah, Brushes.Black, zeroX - 25, yLbl(12) - 5)
-        g.DrawString("140", ah, Brushes.Black, zeroX - 25, yLbl(13) - 5)
-        g.DrawString("150", ah, Brushes.Black, zeroX - 25, yLbl(14) - 5)
-        g.DrawString("160", ah, Brushes.Black, zeroX - 25, yLbl(15) - 5)
-        g.DrawString("170", ah, Brushes.Black, zeroX - 25, yLbl(16) - 5)
-        g.DrawString("180", ah, Brushes.Black, zeroX - 25, yLbl(17) - 5)
-        g.DrawString("190", ah, Brushes.Black, zeroX - 25, yLbl(18) - 5)
-        g.DrawString("200", ah, Brushes.Black, zeroX - 25, yLbl(19) - 5)
-        g.DrawString("210", ah, Brushes.Black, zeroX - 25, yLbl(20) - 5)
-        g.DrawString("220", ah, Brushes.Black, zeroX - 25, yLbl(21) - 5)
-        g.DrawString("230", ah, Brushes.Black, zeroX - 25, yLbl(22) - 5)
+        g.DrawString("0", valueFont, Brushes.Black, zeroX - 30, maxY - 5)
+        g.DrawString("10", valueFont, Brushes.Black, zeroX - 30, yLbl(0) - 5)
+        g.DrawString("20", valueFont, Brushes.Black, zeroX - 30, yLbl(1) - 5)
+        g.DrawString("30", valueFont, Brushes.Black, zeroX - 30, yLbl(2) - 5)
+        g.DrawString("40", valueFont, Brushes.Black, zeroX - 30, yLbl(3) - 5)
+        g.DrawString("50", valueFont, Brushes.Black, zeroX - 30, yLbl(4) - 5)
+        g.DrawString("60", valueFont, Brushes.Black, zeroX - 30, yLbl(5) - 5)
+        g.DrawString("70", valueFont, Brushes.Black, zeroX - 30, yLbl(6) - 5)
+        g.DrawString("80", valueFont, Brushes.Black, zeroX - 25, yLbl(7) - 5)
+        g.DrawString("90", valueFont, Brushes.Black, zeroX - 25, yLbl(8) - 5)
+        g.DrawString("100", valueFont, Brushes.Black, zeroX - 25, yLbl(9) - 5)
+        g.DrawString("110", valueFont, Brushes.Black, zeroX - 25, yLbl(10) - 5)
+        g.DrawString("120", valueFont, Brushes.Black, zeroX - 25, yLbl(11) - 5)
+        g.DrawString("130", valueFont, Brushes.Black, zeroX - 25, yLbl(12) - 5)
+        g.DrawString("140", valueFont, Brushes.Black, zeroX - 25, yLbl(13) - 5)
+        g.DrawString("150", valueFont, Brushes.Black, zeroX - 25, yLbl(14) - 5)
+        g.DrawString("160", valueFont, Brushes.Black, zeroX - 25, yLbl(15) - 5)
+        g.DrawString("170", valueFont, Brushes.Black, zeroX - 25, yLbl(16) - 5)
+        g.DrawString("180", valueFont, Brushes.Black, zeroX - 25, yLbl(17) - 5)
+        g.DrawString("190", valueFont, Brushes.Black, zeroX - 25, yLbl(18) - 5)
+        g.DrawString("200", valueFont, Brushes.Black, zeroX - 25, yLbl(19) - 5)
+        g.DrawString("210", valueFont, Brushes.Black, zeroX - 25, yLbl(20) - 5)
+        g.DrawString("220", valueFont, Brushes.Black, zeroX - 25, yLbl(21) - 5)
+        g.DrawString("230", valueFont, Brushes.Black, zeroX - 25, yLbl(22) - 5)
 
 
         'Calculate the scale factors
         Dim scaley As Double = (ymax / (maxY - minY))
         Dim scalex As Double = (xmax / (maxX - zeroX))
 
-        Dim alpha As Double
-        Dim lift As Double
+        Dim lift1 As Double
+        Dim lift2 As Double
         Dim xl As Double
         Dim xh As Double
 
@@ -186,17 +185,15 @@ Partial Public Class fclsMain
         For j = 0 To WingNrMach - 1
             For k = 0 To WingNrAlpha - 2
                 Dim c1 As String = dgvLift.Rows(j).Cells(k + 2).Value
-                alpha = Convert.ToDouble(c1)
+                lift1 = Convert.ToDouble(c1)
                 Dim c2 As String = dgvLift.Rows(j).Cells(k + 3).Value
-                lift = Convert.ToDouble(c2)
+                lift2 = Convert.ToDouble(c2)
 
                 xl = WingAlpha(k)
                 xh = WingAlpha(k + 1)
 
                 '-- translate the current cell to it's own start point
                 '-- based on the the applicable start values
-                Dim yl As Double = alpha
-                Dim yh As Double = lift
 
                 ' The x axis starts at -30 degrees, so adding 30 puts alpha -30 at zeroX. Alpha 0
                 ' maps to 100 + 30 / 0.2 = 250, which is the "0" label at xLbl(6).
@@ -206,10 +203,10 @@ Partial Public Class fclsMain
                 ' Points outside -30..90 degrees or 0..230000 lift are not clipped, so they land
                 ' on the labels or outside the grid.
                 Dim xllPos As Integer = xPos(0) + xl / scalex
-                Dim yllPos As Integer = maxY - yl / scaley
+                Dim yllPos As Integer = maxY - lift1 / scaley
 
                 Dim xlhPos As Integer = xPos(0) + xh / scalex
-                Dim ylhPos As Integer = maxY - yh / scaley
+                Dim ylhPos As Integer = maxY - lift2 / scaley
 
                 ' Only row indices 0 to 25 have a pen, so later Mach rows are never drawn. Column
                 ' 1 of each row is the show flag, and only a value of 1 draws the segment.
@@ -274,10 +271,10 @@ Partial Public Class fclsMain
         Dim titlex As Integer
 
         'Title
-        Dim MyString As String = lblAircraft.Text
+        Dim labelText As String = lblAircraft.Text
         ' The title is capped at 20 characters so the centred text stays inside the plot width.
         ' The same truncated text also forms the saved file name.
-        If MyString.Length > 20 Then MyString = Mid$(MyString, 1, 20)
+        If labelText.Length > 20 Then labelText = Mid$(labelText, 1, 20)
 
         titlex = (maxX - zeroX) / 2 + zeroX
 
@@ -285,49 +282,49 @@ Partial Public Class fclsMain
         Dim Length As Integer
         Dim StartX As Integer
 
-        s = MyString
-        Length = MyString.Length
+        s = labelText
+        Length = labelText.Length
         ' Text width is estimated as the font size (14) per character. With titlex = 400, "Lift vs
         ' AOA" (11 chars) starts at 400 - 77 = 323.
-        StartX = titlex - aht.Size * Length / 2
+        StartX = titlex - titleFont.Size * Length / 2
         ' minY is 60 here, so the title sits at y = 10 and the subtitle at y = 30.
-        g.DrawString(s, aht, Brushes.Black, StartX, minY - 50)
+        g.DrawString(s, titleFont, Brushes.Black, StartX, minY - 50)
 
         'Sub title
-        MyString = "Lift vs AOA"
-        Length = MyString.Length
-        StartX = titlex - aht.Size * Length / 2
-        g.DrawString(MyString, aht, Brushes.Black, StartX, minY - 30)
+        labelText = "Lift vs AOA"
+        Length = labelText.Length
+        StartX = titlex - titleFont.Size * Length / 2
+        g.DrawString(labelText, titleFont, Brushes.Black, StartX, minY - 30)
 
         '--"AOA" centered string
-        MyString = "AOA"
-        Length = MyString.Length
-        StartX = titlex - aht.Size * Length / 2
-        g.DrawString(MyString, aht, Brushes.Black, StartX, maxY + 18)
+        labelText = "AOA"
+        Length = labelText.Length
+        StartX = titlex - titleFont.Size * Length / 2
+        g.DrawString(labelText, titleFont, Brushes.Black, StartX, maxY + 18)
 
         '-- "Lift" on the left
-        g.DrawString("Lift", aht, Brushes.Black, zeroX - 60, maxY - 20 - (maxY - minY) / 2)
+        g.DrawString("Lift", titleFont, Brushes.Black, zeroX - 60, maxY - 20 - (maxY - minY) / 2)
 
         '-- "Mach" on the right
-        g.DrawString("Mach", aht, Brushes.Black, maxX + 20, minY)
+        g.DrawString("Mach", titleFont, Brushes.Black, maxX + 20, minY)
 
         ' Date.Today is formatted with the current culture.
-        g.DrawString("Created by Flight Model Manager (" & Date.Today & ")", ac, Brushes.Black, 5, bmpLift.Height - 20)
+        g.DrawString("Created by Flight Model Manager (" & Date.Today & ")", copyrightFont, Brushes.Black, 5, bmpLift.Height - 20)
         '-- draw the mach legends
-        Dim mnl As Integer
+        Dim machIndex As Integer
         ' The legend loops over WingMach rather than WingNrMach and ignores the show flag, so
         ' hidden Mach rows still get an entry. Entries past index 25 get their text but no line.
-        For mnl = 0 To WingMach.Length - 1
-            Dim tv As String = Format(WingMach(mnl), "0.0")
-            g.DrawString(tv, aht, Brushes.Black, maxX + 20, minY + 20 + mnl * 20)
+        For machIndex = 0 To WingMach.Length - 1
+            Dim machText As String = Format(WingMach(machIndex), "0.0")
+            g.DrawString(machText, titleFont, Brushes.Black, maxX + 20, minY + 20 + machIndex * 20)
 
             Dim xllPos As Integer = maxX + 60
             Dim xlhPos As Integer = maxX + 100
             ' Each entry sits 20 px below the previous one. The swatch is drawn 10 px below the
             ' top of its text, twice and 2 px apart, so it looks thicker.
-            Dim yllPos As Integer = minY + 30 + mnl * 20
+            Dim yllPos As Integer = minY + 30 + machIndex * 20
             Dim ylhPos As Integer = yllPos
-            Select Case mnl
+            Select Case machIndex
                 Case 0
                     g.DrawLine(Pen_0, xllPos, yllPos, xlhPos, ylhPos)
                     g.DrawLine(Pen_0, xllPos, yllPos + 2, xlhPos, ylhPos + 2)
@@ -410,11 +407,11 @@ Partial Public Class fclsMain
         Next
 
         g.Dispose()
-        ac.Dispose()
-        ah.Dispose()
-        ah2.Dispose()
-        aht.Dispose()
-        aht2.Dispose()
+        copyrightFont.Dispose()
+        valueFont.Dispose()
+        boldFont.Dispose()
+        titleFont.Dispose()
+        largeFont.Dispose()
 
         Dim oldImage As Image = picLift.BackgroundImage
         picLift.BackgroundImage = bmpLift
