@@ -15,11 +15,11 @@ Partial Public Class fclsMain
     ''' </summary>
     Public Sub DrawThrustAb(ByVal SavePic As Boolean)
 
-        Dim PicFont As New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
-        Dim StrFont As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
-        Dim AircraftFont As New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
+        Dim CopyrightFont As New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        Dim ValueFont As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+        Dim BoldFont As New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
         Dim TitleFont As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        Dim InfoFont As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim LargeFont As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         ' The canvas is 1200 x 800 px. The plot uses a 150 px left margin and a baseline at y =
         ' 750. The right margin set below is replaced by the last grid line.
@@ -51,22 +51,22 @@ Partial Public Class fclsMain
             Next
         Next
 
-        ' Only the ratio 800 / GridYHeight is used. Times 4, it gives the horizontal line step
+        ' Only the ratio 800 / YStepDivisor is used. Times 4, it gives the horizontal line step
         ' before rounding.
-        Dim GridYHeight As Integer
+        Dim YStepDivisor As Integer
         If ThrustMaxValue <= 20000 Then
-            GridYHeight = 500
+            YStepDivisor = 500
         ElseIf ThrustMaxValue > 20000 And ThrustMaxValue <= 30000 Then
-            GridYHeight = 800
+            YStepDivisor = 800
         ElseIf ThrustMaxValue > 30000 And ThrustMaxValue <= 40000 Then
-            GridYHeight = 950
+            YStepDivisor = 950
         ElseIf ThrustMaxValue > 40000 And ThrustMaxValue <= 50000 Then
-            GridYHeight = 1300
+            YStepDivisor = 1300
         Else
-            GridYHeight = 1300
+            YStepDivisor = 1300
         End If
 
-        Dim GridXWidth As Integer = 500
+        Dim XStepDivisor As Integer = 500
 
         Dim BorderSpace_Left As Integer = 150
         Dim BorderSpace_Bottom As Integer = ThrustPic.Height - 50
@@ -85,7 +85,7 @@ Partial Public Class fclsMain
 
         ' The same pattern holds for thrust: 101 lines give 20 majors for 20000, 151 give 30 for
         ' 30000, and 301 give 60 for 60000. The 40000 band uses 201 lines and the 50000 band 251;
-        ' their pixel spacing differs through GridYHeight.
+        ' their pixel spacing differs through YStepDivisor.
         If ThrustMaxValue <= 20000 Then
             NrGridHor = 101
         ElseIf ThrustMaxValue > 20000 And ThrustMaxValue <= 30000 Then
@@ -105,20 +105,19 @@ Partial Public Class fclsMain
         Dim BorderSpace_Top As Integer = BorderSpace_Bottom
         ' Both steps divide the picture height, 800, for example 800 / 500 = 1.6 px. Grid lines
         ' are four steps apart.
-        Dim Gridstep_Hor As Double = ThrustPic.Height / GridXWidth
-        Dim Gridstep_Vert As Double = ThrustPic.Height / GridYHeight
-        Dim GridBeginY As Integer = BorderSpace_Bottom
+        Dim Gridstep_Hor As Double = ThrustPic.Height / XStepDivisor
+        Dim Gridstep_Vert As Double = ThrustPic.Height / YStepDivisor
 
         GridVert(0) = BorderSpace_Left
         Dim j As Integer = 1
 
         'vert grids
-        Dim CurVert As Integer = CInt(BorderSpace_Left + Gridstep_Hor * 4)
+        Dim CurVert As Integer = BorderSpace_Left + Gridstep_Hor * 4
 
         While j <> NrGridVert
             GridVert(j) = CurVert
 
-            CurVert = CInt(CurVert + Gridstep_Hor * 4)
+            CurVert = CurVert + Gridstep_Hor * 4
             j = j + 1
         End While
 
@@ -131,7 +130,7 @@ Partial Public Class fclsMain
 
             ' The same rounding applies on this axis. 750 - 6.4 gives 744, so the 500 height band
             ' steps 6 px. The 800 band steps 4 px, 950 steps 3 px and 1300 steps 2 px.
-            CurHor = CInt(CurHor - Gridstep_Vert * 4)
+            CurHor = CurHor - Gridstep_Vert * 4
             j = j + 1
         End While
 
@@ -194,147 +193,147 @@ Partial Public Class fclsMain
         Next j
 
 
-        g.DrawLine(BlackPen, BorderSpace_Left, GridBeginY, BorderSpace_Right, GridBeginY)
+        g.DrawLine(BlackPen, BorderSpace_Left, BorderSpace_Bottom, BorderSpace_Right, BorderSpace_Bottom)
 
 
-        Dim CurMark As Integer
+        Dim TextX As Integer
 
         'draw marks
         If ThrustMaxMach <= 1.5 Then
-            g.DrawString("0.0", StrFont, Brushes.Black, BorderSpace_Left - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.0", ValueFont, Brushes.Black, BorderSpace_Left - 5, BorderSpace_Bottom + 5)
 
-            g.DrawString("0.1", StrFont, Brushes.Black, MarkValuesVert(1) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.2", StrFont, Brushes.Black, MarkValuesVert(2) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.3", StrFont, Brushes.Black, MarkValuesVert(3) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.4", StrFont, Brushes.Black, MarkValuesVert(4) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.5", StrFont, Brushes.Black, MarkValuesVert(5) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.6", StrFont, Brushes.Black, MarkValuesVert(6) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.7", StrFont, Brushes.Black, MarkValuesVert(7) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.8", StrFont, Brushes.Black, MarkValuesVert(8) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.9", StrFont, Brushes.Black, MarkValuesVert(9) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.0", StrFont, Brushes.Black, MarkValuesVert(10) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.1", StrFont, Brushes.Black, MarkValuesVert(11) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.2", StrFont, Brushes.Black, MarkValuesVert(12) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.3", StrFont, Brushes.Black, MarkValuesVert(13) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.4", StrFont, Brushes.Black, MarkValuesVert(14) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.5", StrFont, Brushes.Black, MarkValuesVert(15) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.1", ValueFont, Brushes.Black, MarkValuesVert(1) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.2", ValueFont, Brushes.Black, MarkValuesVert(2) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.3", ValueFont, Brushes.Black, MarkValuesVert(3) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.4", ValueFont, Brushes.Black, MarkValuesVert(4) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.5", ValueFont, Brushes.Black, MarkValuesVert(5) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.6", ValueFont, Brushes.Black, MarkValuesVert(6) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.7", ValueFont, Brushes.Black, MarkValuesVert(7) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.8", ValueFont, Brushes.Black, MarkValuesVert(8) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.9", ValueFont, Brushes.Black, MarkValuesVert(9) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.0", ValueFont, Brushes.Black, MarkValuesVert(10) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.1", ValueFont, Brushes.Black, MarkValuesVert(11) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.2", ValueFont, Brushes.Black, MarkValuesVert(12) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.3", ValueFont, Brushes.Black, MarkValuesVert(13) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.4", ValueFont, Brushes.Black, MarkValuesVert(14) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.5", ValueFont, Brushes.Black, MarkValuesVert(15) - 5, BorderSpace_Bottom + 5)
         ElseIf ThrustMaxMach > 1.5 And ThrustMaxMach <= 2 Then
-            g.DrawString("0.0", StrFont, Brushes.Black, BorderSpace_Left - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.0", ValueFont, Brushes.Black, BorderSpace_Left - 5, BorderSpace_Bottom + 5)
 
-            g.DrawString("0.1", StrFont, Brushes.Black, MarkValuesVert(1) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.2", StrFont, Brushes.Black, MarkValuesVert(2) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.3", StrFont, Brushes.Black, MarkValuesVert(3) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.4", StrFont, Brushes.Black, MarkValuesVert(4) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.5", StrFont, Brushes.Black, MarkValuesVert(5) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.6", StrFont, Brushes.Black, MarkValuesVert(6) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.7", StrFont, Brushes.Black, MarkValuesVert(7) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.8", StrFont, Brushes.Black, MarkValuesVert(8) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.9", StrFont, Brushes.Black, MarkValuesVert(9) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.0", StrFont, Brushes.Black, MarkValuesVert(10) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.1", StrFont, Brushes.Black, MarkValuesVert(11) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.2", StrFont, Brushes.Black, MarkValuesVert(12) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.3", StrFont, Brushes.Black, MarkValuesVert(13) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.4", StrFont, Brushes.Black, MarkValuesVert(14) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.5", StrFont, Brushes.Black, MarkValuesVert(15) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.6", StrFont, Brushes.Black, MarkValuesVert(16) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.7", StrFont, Brushes.Black, MarkValuesVert(17) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.8", StrFont, Brushes.Black, MarkValuesVert(18) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.9", StrFont, Brushes.Black, MarkValuesVert(19) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("2.0", StrFont, Brushes.Black, MarkValuesVert(20) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.1", ValueFont, Brushes.Black, MarkValuesVert(1) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.2", ValueFont, Brushes.Black, MarkValuesVert(2) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.3", ValueFont, Brushes.Black, MarkValuesVert(3) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.4", ValueFont, Brushes.Black, MarkValuesVert(4) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.5", ValueFont, Brushes.Black, MarkValuesVert(5) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.6", ValueFont, Brushes.Black, MarkValuesVert(6) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.7", ValueFont, Brushes.Black, MarkValuesVert(7) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.8", ValueFont, Brushes.Black, MarkValuesVert(8) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.9", ValueFont, Brushes.Black, MarkValuesVert(9) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.0", ValueFont, Brushes.Black, MarkValuesVert(10) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.1", ValueFont, Brushes.Black, MarkValuesVert(11) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.2", ValueFont, Brushes.Black, MarkValuesVert(12) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.3", ValueFont, Brushes.Black, MarkValuesVert(13) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.4", ValueFont, Brushes.Black, MarkValuesVert(14) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.5", ValueFont, Brushes.Black, MarkValuesVert(15) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.6", ValueFont, Brushes.Black, MarkValuesVert(16) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.7", ValueFont, Brushes.Black, MarkValuesVert(17) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.8", ValueFont, Brushes.Black, MarkValuesVert(18) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.9", ValueFont, Brushes.Black, MarkValuesVert(19) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("2.0", ValueFont, Brushes.Black, MarkValuesVert(20) - 5, BorderSpace_Bottom + 5)
         Else
-            g.DrawString("0.0", StrFont, Brushes.Black, BorderSpace_Left - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.0", ValueFont, Brushes.Black, BorderSpace_Left - 5, BorderSpace_Bottom + 5)
 
-            g.DrawString("0.2", StrFont, Brushes.Black, MarkValuesVert(2) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.4", StrFont, Brushes.Black, MarkValuesVert(4) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.6", StrFont, Brushes.Black, MarkValuesVert(6) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("0.8", StrFont, Brushes.Black, MarkValuesVert(8) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.0", StrFont, Brushes.Black, MarkValuesVert(10) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.2", StrFont, Brushes.Black, MarkValuesVert(12) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.4", StrFont, Brushes.Black, MarkValuesVert(14) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.6", StrFont, Brushes.Black, MarkValuesVert(16) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("1.8", StrFont, Brushes.Black, MarkValuesVert(18) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("2.0", StrFont, Brushes.Black, MarkValuesVert(20) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("2.2", StrFont, Brushes.Black, MarkValuesVert(22) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("2.4", StrFont, Brushes.Black, MarkValuesVert(24) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("2.6", StrFont, Brushes.Black, MarkValuesVert(26) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("2.8", StrFont, Brushes.Black, MarkValuesVert(28) - 5, BorderSpace_Bottom + 5)
-            g.DrawString("3.0", StrFont, Brushes.Black, MarkValuesVert(30) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.2", ValueFont, Brushes.Black, MarkValuesVert(2) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.4", ValueFont, Brushes.Black, MarkValuesVert(4) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.6", ValueFont, Brushes.Black, MarkValuesVert(6) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("0.8", ValueFont, Brushes.Black, MarkValuesVert(8) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.0", ValueFont, Brushes.Black, MarkValuesVert(10) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.2", ValueFont, Brushes.Black, MarkValuesVert(12) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.4", ValueFont, Brushes.Black, MarkValuesVert(14) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.6", ValueFont, Brushes.Black, MarkValuesVert(16) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("1.8", ValueFont, Brushes.Black, MarkValuesVert(18) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("2.0", ValueFont, Brushes.Black, MarkValuesVert(20) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("2.2", ValueFont, Brushes.Black, MarkValuesVert(22) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("2.4", ValueFont, Brushes.Black, MarkValuesVert(24) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("2.6", ValueFont, Brushes.Black, MarkValuesVert(26) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("2.8", ValueFont, Brushes.Black, MarkValuesVert(28) - 5, BorderSpace_Bottom + 5)
+            g.DrawString("3.0", ValueFont, Brushes.Black, MarkValuesVert(30) - 5, BorderSpace_Bottom + 5)
         End If
 
-        g.DrawString("0", StrFont, Brushes.Black, BorderSpace_Left - 15, BorderSpace_Bottom - 5)
-        g.DrawString("2", StrFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(1) - 5)
-        g.DrawString("4", StrFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(3) - 5)
-        g.DrawString("6", StrFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(5) - 5)
-        g.DrawString("8", StrFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(7) - 5)
-        g.DrawString("10", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(9) - 5)
-        g.DrawString("12", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(11) - 5)
-        g.DrawString("14", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(13) - 5)
-        g.DrawString("16", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(15) - 5)
-        g.DrawString("18", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(17) - 5)
-        g.DrawString("20", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(19) - 5)
+        g.DrawString("0", ValueFont, Brushes.Black, BorderSpace_Left - 15, BorderSpace_Bottom - 5)
+        g.DrawString("2", ValueFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(1) - 5)
+        g.DrawString("4", ValueFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(3) - 5)
+        g.DrawString("6", ValueFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(5) - 5)
+        g.DrawString("8", ValueFont, Brushes.Black, BorderSpace_Left - 15, MarkValuesHor(7) - 5)
+        g.DrawString("10", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(9) - 5)
+        g.DrawString("12", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(11) - 5)
+        g.DrawString("14", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(13) - 5)
+        g.DrawString("16", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(15) - 5)
+        g.DrawString("18", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(17) - 5)
+        g.DrawString("20", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(19) - 5)
 
         ' Each band adds labels up to its full scale, and the highest index must exist for that
         ' band's NrGridHor. For example, 301 lines give 62 slots, 60 filled, and "60" uses index
         ' 59.
         If ThrustMaxValue > 20000 And ThrustMaxValue <= 30000 Then
-            g.DrawString("22", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
-            g.DrawString("24", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
-            g.DrawString("26", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
-            g.DrawString("28", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
-            g.DrawString("30", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
+            g.DrawString("22", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
+            g.DrawString("24", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
+            g.DrawString("26", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
+            g.DrawString("28", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
+            g.DrawString("30", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
         End If
         If ThrustMaxValue > 30000 And ThrustMaxValue <= 40000 Then
-            g.DrawString("22", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
-            g.DrawString("24", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
-            g.DrawString("26", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
-            g.DrawString("28", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
-            g.DrawString("30", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
-            g.DrawString("32", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(31) - 5)
-            g.DrawString("34", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(33) - 5)
-            g.DrawString("36", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(35) - 5)
-            g.DrawString("38", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(37) - 5)
-            g.DrawString("40", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(39) - 5)
+            g.DrawString("22", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
+            g.DrawString("24", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
+            g.DrawString("26", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
+            g.DrawString("28", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
+            g.DrawString("30", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
+            g.DrawString("32", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(31) - 5)
+            g.DrawString("34", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(33) - 5)
+            g.DrawString("36", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(35) - 5)
+            g.DrawString("38", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(37) - 5)
+            g.DrawString("40", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(39) - 5)
         End If
 
         If ThrustMaxValue > 40000 And ThrustMaxValue <= 50000 Then
-            g.DrawString("22", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
-            g.DrawString("24", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
-            g.DrawString("26", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
-            g.DrawString("28", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
-            g.DrawString("30", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
-            g.DrawString("32", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(31) - 5)
-            g.DrawString("34", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(33) - 5)
-            g.DrawString("36", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(35) - 5)
-            g.DrawString("38", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(37) - 5)
-            g.DrawString("40", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(39) - 5)
-            g.DrawString("42", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(41) - 5)
-            g.DrawString("44", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(43) - 5)
-            g.DrawString("46", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(45) - 5)
-            g.DrawString("48", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(47) - 5)
-            g.DrawString("50", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(49) - 5)
+            g.DrawString("22", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
+            g.DrawString("24", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
+            g.DrawString("26", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
+            g.DrawString("28", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
+            g.DrawString("30", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
+            g.DrawString("32", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(31) - 5)
+            g.DrawString("34", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(33) - 5)
+            g.DrawString("36", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(35) - 5)
+            g.DrawString("38", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(37) - 5)
+            g.DrawString("40", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(39) - 5)
+            g.DrawString("42", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(41) - 5)
+            g.DrawString("44", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(43) - 5)
+            g.DrawString("46", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(45) - 5)
+            g.DrawString("48", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(47) - 5)
+            g.DrawString("50", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(49) - 5)
         End If
         If ThrustMaxValue > 50000 Then
-            g.DrawString("22", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
-            g.DrawString("24", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
-            g.DrawString("26", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
-            g.DrawString("28", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
-            g.DrawString("30", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
-            g.DrawString("32", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(31) - 5)
-            g.DrawString("34", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(33) - 5)
-            g.DrawString("36", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(35) - 5)
-            g.DrawString("38", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(37) - 5)
-            g.DrawString("40", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(39) - 5)
-            g.DrawString("42", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(41) - 5)
-            g.DrawString("44", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(43) - 5)
-            g.DrawString("46", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(45) - 5)
-            g.DrawString("48", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(47) - 5)
-            g.DrawString("50", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(49) - 5)
+            g.DrawString("22", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(21) - 5)
+            g.DrawString("24", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(23) - 5)
+            g.DrawString("26", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(25) - 5)
+            g.DrawString("28", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(27) - 5)
+            g.DrawString("30", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(29) - 5)
+            g.DrawString("32", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(31) - 5)
+            g.DrawString("34", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(33) - 5)
+            g.DrawString("36", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(35) - 5)
+            g.DrawString("38", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(37) - 5)
+            g.DrawString("40", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(39) - 5)
+            g.DrawString("42", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(41) - 5)
+            g.DrawString("44", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(43) - 5)
+            g.DrawString("46", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(45) - 5)
+            g.DrawString("48", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(47) - 5)
+            g.DrawString("50", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(49) - 5)
 
-            g.DrawString("52", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(51) - 5)
-            g.DrawString("54", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(53) - 5)
-            g.DrawString("56", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(55) - 5)
-            g.DrawString("58", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(57) - 5)
-            g.DrawString("60", StrFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(59) - 5)
+            g.DrawString("52", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(51) - 5)
+            g.DrawString("54", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(53) - 5)
+            g.DrawString("56", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(55) - 5)
+            g.DrawString("58", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(57) - 5)
+            g.DrawString("60", ValueFont, Brushes.Black, BorderSpace_Left - 20, MarkValuesHor(59) - 5)
         End If
 
         ' The full scale of the band is spread over the plot height. For 20000 lbs that is 20000 /
@@ -342,15 +341,15 @@ Partial Public Class fclsMain
         Dim RealValueStepY As Double
 
         If ThrustMaxValue <= 20000 Then
-            RealValueStepY = 20000 / (GridBeginY - BorderSpace_Top)
+            RealValueStepY = 20000 / (BorderSpace_Bottom - BorderSpace_Top)
         ElseIf ThrustMaxValue > 20000 And ThrustMaxValue <= 30000 Then
-            RealValueStepY = 30000 / (GridBeginY - BorderSpace_Top)
+            RealValueStepY = 30000 / (BorderSpace_Bottom - BorderSpace_Top)
         ElseIf ThrustMaxValue > 30000 And ThrustMaxValue <= 40000 Then
-            RealValueStepY = 40000 / (GridBeginY - BorderSpace_Top)
+            RealValueStepY = 40000 / (BorderSpace_Bottom - BorderSpace_Top)
         ElseIf ThrustMaxValue > 40000 And ThrustMaxValue <= 50000 Then
-            RealValueStepY = 50000 / (GridBeginY - BorderSpace_Top)
+            RealValueStepY = 50000 / (BorderSpace_Bottom - BorderSpace_Top)
         ElseIf ThrustMaxValue > 50000 Then
-            RealValueStepY = 60000 / (GridBeginY - BorderSpace_Top)
+            RealValueStepY = 60000 / (BorderSpace_Bottom - BorderSpace_Top)
         End If
 
         ' The same rule applies for Mach. For the 1.5 band, 1.5 / (600 - 150) gives 0.1 Mach per
@@ -367,17 +366,13 @@ Partial Public Class fclsMain
         End If
 
 
-        Dim CurrentMach_1 As String
-        Dim CurrentMach_2 As String
+        Dim ThrustText_1 As String
+        Dim ThrustText_2 As String
 
         Dim CurrentThrust_1 As Double
         Dim CurrentThrust_2 As Double
-        Dim CurrentX_1 As Double
-        Dim CurrentX_2 As Double
-        Dim CurrentY_1 As Double
-        Dim CurrentY_2 As Double
 
-        Dim CurrentValue_X1 As Integer
+        Dim TextLength As Integer
         Dim CurrentMach_X1 As Double
         Dim CurrentMach_X2 As Double
 
@@ -394,26 +389,20 @@ Partial Public Class fclsMain
             ' drawn for any altitude.
             For L As Integer = 0 To ThrustNrMach - 2
 
-                CurrentMach_1 = cntPropulsion.dgvThrust3.Rows(K).Cells(L + 2).Value
-                CurrentThrust_1 = Convert.ToDouble(CurrentMach_1)
+                ThrustText_1 = cntPropulsion.dgvThrust3.Rows(K).Cells(L + 2).Value
+                CurrentThrust_1 = Convert.ToDouble(ThrustText_1)
 
-                CurrentMach_2 = cntPropulsion.dgvThrust3.Rows(K).Cells(L + 3).Value
-                CurrentThrust_2 = Convert.ToDouble(CurrentMach_2)
+                ThrustText_2 = cntPropulsion.dgvThrust3.Rows(K).Cells(L + 3).Value
+                CurrentThrust_2 = Convert.ToDouble(ThrustText_2)
 
                 CurrentMach_X1 = ThrustMach(L)
                 CurrentMach_X2 = ThrustMach(L + 1)
 
-                CurrentX_1 = (CurrentMach_X1) + 0
-                CurrentX_2 = (CurrentMach_X2) + 0
+                CurrentX1 = BorderSpace_Left + CurrentMach_X1 / RealValueStepX
+                CurrentY1 = BorderSpace_Bottom - (CurrentThrust_1 / RealValueStepY)
 
-                CurrentY_1 = CurrentThrust_1 + 0
-                CurrentY_2 = CurrentThrust_2 + 0
-
-                CurrentX1 = CInt(BorderSpace_Left + CurrentX_1 / RealValueStepX)
-                CurrentY1 = CInt(BorderSpace_Bottom - (CurrentY_1 / RealValueStepY))
-
-                CurrentX2 = CInt(BorderSpace_Left + CurrentX_2 / RealValueStepX)
-                CurrentY2 = CInt(BorderSpace_Bottom - (CurrentY_2 / RealValueStepY))
+                CurrentX2 = BorderSpace_Left + CurrentMach_X2 / RealValueStepX
+                CurrentY2 = BorderSpace_Bottom - (CurrentThrust_2 / RealValueStepY)
 
                 ' dgvThrust3(1, K) is column 1 of row K, because the indexer takes the column
                 ' first. A curve is drawn only when that cell equals 1. Rows past 25 have no pen
@@ -528,36 +517,36 @@ Partial Public Class fclsMain
             Next
         Next
 
-        Dim AircraftName As String
+        Dim LabelText As String
 
         ' This is the middle of the plot area, for example (600 - 150) / 2 + 150 = 375 for the
         ' Mach 1.5 band.
         Dim Centre As Integer = (BorderSpace_Right - BorderSpace_Left) / 2 + BorderSpace_Left
 
-        AircraftName = lblAircraft.Text
+        LabelText = lblAircraft.Text
 
         ' Cutting the name to 20 characters bounds the title width. It also shortens the saved
         ' file name, since PlaneName is reused there.
-        If AircraftName.Length > 20 Then AircraftName = Mid(AircraftName, 1, 20)
+        If LabelText.Length > 20 Then LabelText = Mid(LabelText, 1, 20)
 
-        PlaneName = AircraftName
-        CurrentValue_X1 = AircraftName.Length
+        PlaneName = LabelText
+        TextLength = LabelText.Length
 
 
         ' Text width is estimated as font size times character count. A 20 character name at size
         ' 14 therefore starts 140 px left of Centre.
-        CurMark = CInt(Centre - (TitleFont.Size * CurrentValue_X1) / 2)
-        g.DrawString(PlaneName, TitleFont, Brushes.Black, CurMark, BorderSpace_Top - 50)
+        TextX = Centre - (TitleFont.Size * TextLength) / 2
+        g.DrawString(PlaneName, TitleFont, Brushes.Black, TextX, BorderSpace_Top - 50)
 
-        AircraftName = "Thrust AB Power"
-        CurrentValue_X1 = AircraftName.Length
-        CurMark = CInt(Centre - 80)
-        g.DrawString(AircraftName, TitleFont, Brushes.Black, CurMark, BorderSpace_Top - 30)
+        LabelText = "Thrust AB Power"
+        TextLength = LabelText.Length
+        TextX = Centre - 80
+        g.DrawString(LabelText, TitleFont, Brushes.Black, TextX, BorderSpace_Top - 30)
 
-        AircraftName = "Mach"
-        CurrentValue_X1 = AircraftName.Length
-        CurMark = CInt(Centre - (TitleFont.Size * CurrentValue_X1) / 2)
-        g.DrawString(AircraftName, TitleFont, Brushes.Black, CurMark, BorderSpace_Bottom + 18)
+        LabelText = "Mach"
+        TextLength = LabelText.Length
+        TextX = Centre - (TitleFont.Size * TextLength) / 2
+        g.DrawString(LabelText, TitleFont, Brushes.Black, TextX, BorderSpace_Bottom + 18)
 
         ' The axis caption sits at the vertical midpoint of the plot. For the 20000 band that is
         ' 750 - 300 = 450, with "Thrust" 20 px above and "x1000 lbs" on it.
@@ -566,7 +555,7 @@ Partial Public Class fclsMain
 
         g.DrawString("Alt", TitleFont, Brushes.Black, BorderSpace_Right + 20, BorderSpace_Top)
 
-        g.DrawString("Created by Flight Model Manager (" & DateTime.Today & ")", PicFont, Brushes.Black, 5, ThrustPic.Height - 20)
+        g.DrawString("Created by Flight Model Manager (" & DateTime.Today & ")", CopyrightFont, Brushes.Black, 5, ThrustPic.Height - 20)
 
 
         For I = 0 To ThrustAlt.Length - 1
@@ -670,11 +659,11 @@ Partial Public Class fclsMain
         Next
 
         g.Dispose()
-        PicFont.Dispose()
-        StrFont.Dispose()
-        AircraftFont.Dispose()
+        CopyrightFont.Dispose()
+        ValueFont.Dispose()
+        BoldFont.Dispose()
         TitleFont.Dispose()
-        InfoFont.Dispose()
+        LargeFont.Dispose()
 
         ' Each call replaces the image shown in the panel.
         Dim OldPic As Image = cntPropulsion.picAb.BackgroundImage
