@@ -19,43 +19,38 @@ Partial Public Class fclsMain
         Dim myBitMap As Bitmap
         Dim Afont8 As New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
         Dim Afont10 As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
-        Dim Afont12 As New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        Dim Afont16 As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        Dim Afont20 As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim Afont10B As New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
+        Dim AfontTitle As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim Afont14 As New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
         Dim MyGraphics As Graphics
-        Dim TitleSize As Integer
+        Dim CentreX As Integer
         Dim TitleStart As Integer
-        Dim floatoffsetY As Object
-        Dim PicYmin As Integer
-        Dim PicYmax As Integer
-        Dim PicXmin As Integer
-        Dim PicXmax As Integer
+        Dim GridStep As Object
+        Dim PicRight As Integer
+        Dim PicTop As Integer
+        Dim PicLeft As Integer
+        Dim PicBottom As Integer
         Dim i As Integer
         Dim j As Integer
         Dim k As Integer
         Dim Divisor As Integer
-        Dim xstep As Integer
-        Dim ystep As Integer
+        Dim LineX As Integer
+        Dim LineY As Integer
         Dim xArray() As Integer
         Dim yArray() As Integer
-        Dim intCount As Object
-        Dim intCount2 As Object
-        Dim f As Integer
-        Dim fValue As Double
-        Dim fvalue2 As Double
+        Dim XLineCount As Object
+        Dim YLineCount As Object
         Dim FF_idle1, FF_idle2 As String
         Dim FFvalue As Double
         Dim FFvalue2 As Double
         Dim MachValue As Double
         Dim MachValue2 As Double
-        Dim MachVal As Double
-        Dim MachVal2 As Double
         Dim xpos As Integer
         Dim ypos As Integer
         Dim xpos2 As Integer
         Dim ypos2 As Integer
-        Dim stringForCharMeasurement As String
-        Dim stringLenght As Integer
+        Dim AircraftName As String
+        Dim TextLength As Integer
         Dim myTitle As String
 
         myBitMap = New Bitmap(1280, 800, Imaging.PixelFormat.Format32bppPArgb)
@@ -68,9 +63,9 @@ Partial Public Class fclsMain
             MyGraphics.Dispose()
             Afont8.Dispose()
             Afont10.Dispose()
-            Afont12.Dispose()
-            Afont16.Dispose()
-            Afont20.Dispose()
+            Afont10B.Dispose()
+            AfontTitle.Dispose()
+            Afont14.Dispose()
             Dim blankOldImage As Image = picFF_Idle.BackgroundImage
             picFF_Idle.BackgroundImage = myBitMap
             If blankOldImage IsNot Nothing AndAlso blankOldImage IsNot objGraphFF1.BackgroundImage Then blankOldImage.Dispose()
@@ -78,132 +73,131 @@ Partial Public Class fclsMain
         End If
 
         Divisor = 180
-        PicYmax = 50
-        PicXmin = 200
-        ' PicXmax holds the y pixel of the Mach axis (800 - 50 = 750). PicYmin is replaced further
+        PicTop = 50
+        PicLeft = 200
+        ' PicBottom holds the y pixel of the Mach axis (800 - 50 = 750). PicRight is replaced further
         ' down by the x pixel of the right grid edge.
-        PicXmax = myBitMap.Height - 50
-        PicYmin = myBitMap.Width - 50
-        intCount = 20 * 6 + 1
-        intCount2 = 17 * 6 + 1
-        ReDim xArray(intCount)
-        ReDim yArray(intCount2)
-        f = PicXmax
+        PicBottom = myBitMap.Height - 50
+        PicRight = myBitMap.Width - 50
+        XLineCount = 20 * 6 + 1
+        YLineCount = 17 * 6 + 1
+        ReDim xArray(XLineCount)
+        ReDim yArray(YLineCount)
         ' (320 - 50) / 180 = 1.5, so each fine step is 4 * 1.5 = 6 pixels. It is a late-bound
         ' Object, so the products are Double before they are stored in Integers.
-        floatoffsetY = (myBitMap.Height * 0.4 - 50) / Divisor
-        xArray(0) = PicXmin
+        GridStep = (myBitMap.Height * 0.4 - 50) / Divisor
+        xArray(0) = PicLeft
         i = 1
-        xstep = PicXmin + 4 * floatoffsetY
+        LineX = PicLeft + 4 * GridStep
         ' Fills xArray(0..120) with 200, 206, ..., 920. xArray(121) is never set or read.
-        Do Until i = intCount
-            xArray(i) = xstep
-            xstep = xstep + 4 * floatoffsetY
+        Do Until i = XLineCount
+            xArray(i) = LineX
+            LineX = LineX + 4 * GridStep
             i = i + 1
         Loop
-        ystep = PicXmax
+        LineY = PicBottom
         i = 0
         ' Fills yArray(0..102) from 750 up to 138 in 6-pixel steps. The last one becomes the top
         ' of the grid.
-        Do Until i = intCount2
-            yArray(i) = ystep
-            ystep = ystep - 4 * floatoffsetY
+        Do Until i = YLineCount
+            yArray(i) = LineY
+            LineY = LineY - 4 * GridStep
             i = i + 1
         Loop
-        PicYmax = yArray(i - 1)
-        ' intCount / 5 is floating division (24.2), so the bounds round to 26 and 23. The loops
+        PicTop = yArray(i - 1)
+        ' XLineCount / 5 is floating division (24.2), so the bounds round to 26 and 23. The loops
         ' below fill only 25 and 17 entries.
-        ReDim xval(intCount / 5 + 2)
-        ReDim yval(intCount2 / 5 + 2)
+        ReDim xval(XLineCount / 5 + 2)
+        ReDim yval(YLineCount / 5 + 2)
         ' j starts at 5, so index 0 is a major line. After that every fifth fine line (30 pixels)
         ' is major, one per 0.1 Mach, giving xval(0..24) at 200..920.
         j = 5
         k = 0
         i = 0
-        Do Until i = intCount
+        Do Until i = XLineCount
             If j = 5 Then
                 xval(k) = xArray(i)
-                MyGraphics.DrawLine(BlackPen, xArray(i), PicYmax, xArray(i), PicXmax)
+                MyGraphics.DrawLine(BlackPen, xArray(i), PicTop, xArray(i), PicBottom)
                 k = k + 1
                 j = 0
             Else
-                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, xArray(i), PicYmax, xArray(i), PicXmax)
+                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, xArray(i), PicTop, xArray(i), PicBottom)
             End If
             j = j + 1
             i = i + 1
         Loop
         ' Right edge of the grid, 200 + 120 * 6 = 920.
-        PicYmin = xArray(i - 1)
+        PicRight = xArray(i - 1)
         k = 0
         ' Here j starts at 0, so the first major line is index 6. Every sixth fine line (36
         ' pixels) is one 2000 lb/h step, giving yval(0..16) at 714..138. Index 0 is the axis
         ' itself, which is drawn in black further down.
         j = 0
         i = 0
-        Do Until i = intCount2
+        Do Until i = YLineCount
             If j = 6 Then
                 yval(k) = yArray(i)
-                MyGraphics.DrawLine(BlackPen, PicXmin, yArray(i), PicYmin, yArray(i))
+                MyGraphics.DrawLine(BlackPen, PicLeft, yArray(i), PicRight, yArray(i))
                 k = k + 1
                 j = 0
             Else
-                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, PicXmin, yArray(i), PicYmin, yArray(i))
+                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, PicLeft, yArray(i), PicRight, yArray(i))
             End If
             j = j + 1
             i = i + 1
         Loop
         ' The Mach axis at y = 750. The horizontal loop draws this row only as a fine line.
-        MyGraphics.DrawLine(BlackPen, PicXmin, f, PicYmin, f)
-        MyGraphics.DrawString("0", Afont10, Brushes.Black, PicXmin - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.1", Afont10, Brushes.Black, xval(1) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.2", Afont10, Brushes.Black, xval(2) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.3", Afont10, Brushes.Black, xval(3) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.4", Afont10, Brushes.Black, xval(4) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.5", Afont10, Brushes.Black, xval(5) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.6", Afont10, Brushes.Black, xval(6) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.7", Afont10, Brushes.Black, xval(7) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.8", Afont10, Brushes.Black, xval(8) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0.9", Afont10, Brushes.Black, xval(9) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.0", Afont10, Brushes.Black, xval(10) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.1", Afont10, Brushes.Black, xval(11) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.2", Afont10, Brushes.Black, xval(12) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.3", Afont10, Brushes.Black, xval(13) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.4", Afont10, Brushes.Black, xval(14) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.5", Afont10, Brushes.Black, xval(15) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.6", Afont10, Brushes.Black, xval(16) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.7", Afont10, Brushes.Black, xval(17) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.8", Afont10, Brushes.Black, xval(18) - 5, PicXmax + 5)
-        MyGraphics.DrawString("1.9", Afont10, Brushes.Black, xval(19) - 5, PicXmax + 5)
-        MyGraphics.DrawString("2.0", Afont10, Brushes.Black, xval(20) - 5, PicXmax + 5)
-        MyGraphics.DrawString("2.1", Afont10, Brushes.Black, xval(21) - 5, PicXmax + 5)
-        MyGraphics.DrawString("2.2", Afont10, Brushes.Black, xval(22) - 5, PicXmax + 5)
-        MyGraphics.DrawString("2.3", Afont10, Brushes.Black, xval(23) - 5, PicXmax + 5)
-        MyGraphics.DrawString("2.4", Afont10, Brushes.Black, xval(24) - 5, PicXmax + 5)
-        MyGraphics.DrawString("0", Afont10, Brushes.Black, PicXmin - 10, PicXmax - 5)
-        MyGraphics.DrawString("2000", Afont10, Brushes.Black, PicXmin - 35, yval(0) - 5)
-        MyGraphics.DrawString("4000", Afont10, Brushes.Black, PicXmin - 35, yval(1) - 5)
-        MyGraphics.DrawString("6000", Afont10, Brushes.Black, PicXmin - 35, yval(2) - 5)
-        MyGraphics.DrawString("8000", Afont10, Brushes.Black, PicXmin - 35, yval(3) - 5)
-        MyGraphics.DrawString("10000", Afont10, Brushes.Black, PicXmin - 42, yval(4) - 5)
-        MyGraphics.DrawString("12000", Afont10, Brushes.Black, PicXmin - 42, yval(5) - 5)
-        MyGraphics.DrawString("14000", Afont10, Brushes.Black, PicXmin - 42, yval(6) - 5)
-        MyGraphics.DrawString("16000", Afont10, Brushes.Black, PicXmin - 42, yval(7) - 5)
-        MyGraphics.DrawString("18000", Afont10, Brushes.Black, PicXmin - 42, yval(8) - 5)
-        MyGraphics.DrawString("20000", Afont10, Brushes.Black, PicXmin - 42, yval(9) - 5)
-        MyGraphics.DrawString("22000", Afont10, Brushes.Black, PicXmin - 42, yval(10) - 5)
-        MyGraphics.DrawString("24000", Afont10, Brushes.Black, PicXmin - 42, yval(11) - 5)
-        MyGraphics.DrawString("26000", Afont10, Brushes.Black, PicXmin - 42, yval(12) - 5)
-        MyGraphics.DrawString("28000", Afont10, Brushes.Black, PicXmin - 42, yval(13) - 5)
-        MyGraphics.DrawString("30000", Afont10, Brushes.Black, PicXmin - 42, yval(14) - 5)
-        MyGraphics.DrawString("32000", Afont10, Brushes.Black, PicXmin - 42, yval(15) - 5)
-        MyGraphics.DrawString("34000", Afont10, Brushes.Black, PicXmin - 42, yval(16) - 5)
+        MyGraphics.DrawLine(BlackPen, PicLeft, PicBottom, PicRight, PicBottom)
+        MyGraphics.DrawString("0", Afont10, Brushes.Black, PicLeft - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.1", Afont10, Brushes.Black, xval(1) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.2", Afont10, Brushes.Black, xval(2) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.3", Afont10, Brushes.Black, xval(3) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.4", Afont10, Brushes.Black, xval(4) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.5", Afont10, Brushes.Black, xval(5) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.6", Afont10, Brushes.Black, xval(6) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.7", Afont10, Brushes.Black, xval(7) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.8", Afont10, Brushes.Black, xval(8) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0.9", Afont10, Brushes.Black, xval(9) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.0", Afont10, Brushes.Black, xval(10) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.1", Afont10, Brushes.Black, xval(11) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.2", Afont10, Brushes.Black, xval(12) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.3", Afont10, Brushes.Black, xval(13) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.4", Afont10, Brushes.Black, xval(14) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.5", Afont10, Brushes.Black, xval(15) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.6", Afont10, Brushes.Black, xval(16) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.7", Afont10, Brushes.Black, xval(17) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.8", Afont10, Brushes.Black, xval(18) - 5, PicBottom + 5)
+        MyGraphics.DrawString("1.9", Afont10, Brushes.Black, xval(19) - 5, PicBottom + 5)
+        MyGraphics.DrawString("2.0", Afont10, Brushes.Black, xval(20) - 5, PicBottom + 5)
+        MyGraphics.DrawString("2.1", Afont10, Brushes.Black, xval(21) - 5, PicBottom + 5)
+        MyGraphics.DrawString("2.2", Afont10, Brushes.Black, xval(22) - 5, PicBottom + 5)
+        MyGraphics.DrawString("2.3", Afont10, Brushes.Black, xval(23) - 5, PicBottom + 5)
+        MyGraphics.DrawString("2.4", Afont10, Brushes.Black, xval(24) - 5, PicBottom + 5)
+        MyGraphics.DrawString("0", Afont10, Brushes.Black, PicLeft - 10, PicBottom - 5)
+        MyGraphics.DrawString("2000", Afont10, Brushes.Black, PicLeft - 35, yval(0) - 5)
+        MyGraphics.DrawString("4000", Afont10, Brushes.Black, PicLeft - 35, yval(1) - 5)
+        MyGraphics.DrawString("6000", Afont10, Brushes.Black, PicLeft - 35, yval(2) - 5)
+        MyGraphics.DrawString("8000", Afont10, Brushes.Black, PicLeft - 35, yval(3) - 5)
+        MyGraphics.DrawString("10000", Afont10, Brushes.Black, PicLeft - 42, yval(4) - 5)
+        MyGraphics.DrawString("12000", Afont10, Brushes.Black, PicLeft - 42, yval(5) - 5)
+        MyGraphics.DrawString("14000", Afont10, Brushes.Black, PicLeft - 42, yval(6) - 5)
+        MyGraphics.DrawString("16000", Afont10, Brushes.Black, PicLeft - 42, yval(7) - 5)
+        MyGraphics.DrawString("18000", Afont10, Brushes.Black, PicLeft - 42, yval(8) - 5)
+        MyGraphics.DrawString("20000", Afont10, Brushes.Black, PicLeft - 42, yval(9) - 5)
+        MyGraphics.DrawString("22000", Afont10, Brushes.Black, PicLeft - 42, yval(10) - 5)
+        MyGraphics.DrawString("24000", Afont10, Brushes.Black, PicLeft - 42, yval(11) - 5)
+        MyGraphics.DrawString("26000", Afont10, Brushes.Black, PicLeft - 42, yval(12) - 5)
+        MyGraphics.DrawString("28000", Afont10, Brushes.Black, PicLeft - 42, yval(13) - 5)
+        MyGraphics.DrawString("30000", Afont10, Brushes.Black, PicLeft - 42, yval(14) - 5)
+        MyGraphics.DrawString("32000", Afont10, Brushes.Black, PicLeft - 42, yval(15) - 5)
+        MyGraphics.DrawString("34000", Afont10, Brushes.Black, PicLeft - 42, yval(16) - 5)
 
         ' Scale factors come from the grid built above: 34000 / (750 - 138) ≈ 55.6 lb/h per pixel
         ' and 2.4 / (920 - 200) ≈ 0.00333 Mach per pixel, which is 300 pixels per Mach. They must
         ' match the axis labels, so changing the grid steps or the label ranges means changing
         ' both.
-        Dim multiplicator_alt As Double = 34000 / (f - PicYmax)
-        Dim multiplicator_mach As Double = 2.4 / (PicYmin - PicXmin)
+        Dim FlowPerPixel As Double = 34000 / (PicBottom - PicTop)
+        Dim MachPerPixel As Double = 2.4 / (PicRight - PicLeft)
         For i = 0 To ThrustNrAlt - 1
             For j = 0 To ThrustNrMach - 2
                 ' Columns j + 2 and j + 3 hold the flows at Mach breakpoints j and j + 1, so each
@@ -218,20 +212,16 @@ Partial Public Class fclsMain
                 FFvalue2 = Convert.ToDouble(FF_idle2)
                 MachValue = ThrustMach(j)
                 MachValue2 = ThrustMach(j + 1)
-                fValue = FFvalue
-                fvalue2 = FFvalue2
-                MachVal = MachValue
-                MachVal2 = MachValue2
 
                 'calculate values
-                xpos = PicXmin + MachVal / multiplicator_mach
+                xpos = PicLeft + MachValue / MachPerPixel
                 ' Example: 5000 lb/h gives 750 - 5000 / 55.6 = 660, and Mach 0.8 gives 200 + 0.8 *
                 ' 300 = 440. Results are rounded into Integer. Flows above 34000 land above the
                 ' top gridline and Mach above 2.4 lands right of the grid, because nothing clips
                 ' them.
-                ypos = f - fValue / multiplicator_alt
-                xpos2 = PicXmin + MachVal2 / multiplicator_mach
-                ypos2 = f - fvalue2 / multiplicator_alt
+                ypos = PicBottom - FFvalue / FlowPerPixel
+                xpos2 = PicLeft + MachValue2 / MachPerPixel
+                ypos2 = PicBottom - FFvalue2 / FlowPerPixel
 
                 'draw the lines
                 Select Case i
@@ -294,43 +284,43 @@ Partial Public Class fclsMain
         Next i
 
         ' Centre of the grid, (920 - 200) / 2 + 200 = 560.
-        TitleSize = (PicYmin - PicXmin) / 2 + PicXmin
+        CentreX = (PicRight - PicLeft) / 2 + PicLeft
         myTitle = lblAircraft.Text
         ' The name is capped at 20 characters, and this same text also names the saved file.
         If myTitle.Length > 20 Then
             myTitle = Mid(myTitle, 1, 20)
         End If
-        stringForCharMeasurement = myTitle
-        stringLenght = myTitle.Length
+        AircraftName = myTitle
+        TextLength = myTitle.Length
         ' Width is estimated as font size times characters, 14 pixels each, so a 20-character name
         ' starts at 560 - 140 = 420.
-        TitleStart = TitleSize - (Afont16.Size * stringLenght) / 2
-        MyGraphics.DrawString(stringForCharMeasurement, Afont16, Brushes.Black, TitleStart, PicYmax - 50)
+        TitleStart = CentreX - (AfontTitle.Size * TextLength) / 2
+        MyGraphics.DrawString(AircraftName, AfontTitle, Brushes.Black, TitleStart, PicTop - 50)
 
         myTitle = "Idle FuelFlow vs Mach"
-        stringLenght = myTitle.Length
+        TextLength = myTitle.Length
         ' This title is placed with a fixed offset rather than the width estimate.
-        TitleStart = TitleSize - 80
-        MyGraphics.DrawString(myTitle, Afont16, Brushes.Black, TitleStart, PicYmax - 30)
+        TitleStart = CentreX - 80
+        MyGraphics.DrawString(myTitle, AfontTitle, Brushes.Black, TitleStart, PicTop - 30)
 
         myTitle = "Mach"
-        stringLenght = myTitle.Length
-        TitleStart = TitleSize - (Afont16.Size * stringLenght) / 2
-        MyGraphics.DrawString(myTitle, Afont16, Brushes.Black, TitleStart, PicXmax + 18)
+        TextLength = myTitle.Length
+        TitleStart = CentreX - (AfontTitle.Size * TextLength) / 2
+        MyGraphics.DrawString(myTitle, AfontTitle, Brushes.Black, TitleStart, PicBottom + 18)
 
         ' Centred on the grid height: (750 - 138) / 2 = 306 above the axis.
-        MyGraphics.DrawString("FuelFlow", Afont16, Brushes.Black, PicXmin - 150, PicXmax - 20 - (PicXmax - PicYmax) / 2)
-        MyGraphics.DrawString("lbs/hour", Afont16, Brushes.Black, PicXmin - 150, PicXmax - (PicXmax - PicYmax) / 2)
+        MyGraphics.DrawString("FuelFlow", AfontTitle, Brushes.Black, PicLeft - 150, PicBottom - 20 - (PicBottom - PicTop) / 2)
+        MyGraphics.DrawString("lbs/hour", AfontTitle, Brushes.Black, PicLeft - 150, PicBottom - (PicBottom - PicTop) / 2)
 
-        MyGraphics.DrawString("Alt", Afont16, Brushes.Black, 1100, PicYmax)
+        MyGraphics.DrawString("Alt", AfontTitle, Brushes.Black, 1100, PicTop)
 
         MyGraphics.DrawString("Created by Flight Model Manager (" & DateTime.Today & ")", Afont8, Brushes.Black, 5, myBitMap.Height - 20)
 
         For i = 0 To ThrustAlt.Length - 1
-            MyGraphics.DrawString(ThrustAlt(i), Afont16, Brushes.Black, 1100, PicYmax + 20 + i * 20)
+            MyGraphics.DrawString(ThrustAlt(i), AfontTitle, Brushes.Black, 1100, PicTop + 20 + i * 20)
             xpos = 1160
             xpos2 = 1200
-            ypos = PicYmax + 30 + i * 20
+            ypos = PicTop + 30 + i * 20
             ypos2 = ypos
             Select Case i
                 Case 0
@@ -417,9 +407,9 @@ Partial Public Class fclsMain
         MyGraphics.Dispose()
         Afont8.Dispose()
         Afont10.Dispose()
-        Afont12.Dispose()
-        Afont16.Dispose()
-        Afont20.Dispose()
+        Afont10B.Dispose()
+        AfontTitle.Dispose()
+        Afont14.Dispose()
 
         ' The bitmap is shown before saving, so a failed save still leaves the chart on screen.
         Dim oldImage As Image = picFF_Idle.BackgroundImage
@@ -429,7 +419,7 @@ Partial Public Class fclsMain
         If SavePic = True Then
             ' The file goes to ProgramPath under the first 20 characters of the aircraft name, so
             ' aircraft that share those characters write the same file.
-            Dim strFile = ProgramPath & "\" & String.Join("_", stringForCharMeasurement.Split(IO.Path.GetInvalidFileNameChars())) & "_Idle_FFvsMach.jpg"
+            Dim strFile = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_Idle_FFvsMach.jpg"
             myBitMap.Save(strFile, Imaging.ImageFormat.Jpeg)
         End If
 
