@@ -10,51 +10,46 @@ Partial Public Class fclsMain
     ''' columns from 2 on hold the flow for each Mach breakpoint.
     ''' </summary>
     Private Sub DrawFF_Mil(ByVal SavePic As Boolean)
-        Dim Text As String
-        Dim XaMach() As Double
-        Dim YAlt() As Double
+        Dim LabelText As String
+        Dim XMajor() As Double
+        Dim YMajor() As Double
         Dim bmp As Bitmap
-        Dim pX As Integer
-        Dim pY As Integer
-        Dim resX As Object
-        Dim PixRes As Object
-        Dim X As Double
-        Dim oldX As Double
-        Dim Y As Double
-        Dim oldY As Double
+        Dim CentreX As Integer
+        Dim TextX As Integer
+        Dim XLineCount As Object
+        Dim GridStep As Object
         Dim G As Graphics
-        Dim X0 As Integer
-        Dim XpixMach As Integer()
-        Dim YpixAlt As Integer()
-        Dim X_Grad As Integer
-        Dim Y_Grad As Integer
-        Dim X_pixLast As Integer
-        Dim Y_pixLast As Integer
+        Dim StepDivisor As Integer
+        Dim XLines As Integer()
+        Dim YLines As Integer()
+        Dim XStepCount As Integer
+        Dim YStepCount As Integer
+        Dim XMajorIndex As Integer
+        Dim YMajorIndex As Integer
         Dim I As Integer
         Dim J As Integer
-        Dim Xa As Integer
-        Dim Xe As Integer
-        Dim Ya As Integer
-        Dim Ye As Integer
+        Dim PlotLeft As Integer
+        Dim PlotRight As Integer
+        Dim PlotBottom As Integer
         Dim MachA As Double
         Dim MachE As Double
         Dim FlowA As Double
         Dim FlowE As Double
         Dim Strings As String
         Dim Str0 As String
-        Dim Font10 As Font
+        Dim FontTitle As Font
         Dim Font10sans As Font
         Dim Font10bold As Font
         Dim Font14 As Font
         Dim Font8 As Font
-        Dim resY As Object
-        Dim Y0 As Integer
+        Dim YLineCount As Object
+        Dim PlotTop As Integer
 
         Font8 = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
         Font10sans = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
         Font10bold = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        ' Font10 is 14 point; the centring sums below use its Size.
-        Font10 = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        ' FontTitle is 14 point; the centring sums below use its Size.
+        FontTitle = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
         Font14 = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         bmp = New Bitmap(1280, 800, Imaging.PixelFormat.Format32bppPArgb)
@@ -65,167 +60,166 @@ Partial Public Class fclsMain
         ' With no rows, the picture gets the blank white bitmap and nothing is saved, even when
         ' SavePic is True.
         If dgvFuelFlow2.Rows.Count = 0 Then
-            G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : Font10.Dispose() : Font14.Dispose()
+            G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : FontTitle.Dispose() : Font14.Dispose()
             SetFF_MilImage(bmp)
             Exit Sub
         End If
 
-        X0 = 180
-        Y0 = 50
+        StepDivisor = 180
+        PlotTop = 50
 
-        Xa = 200
-        Ya = bmp.Height - 50
-        Xe = bmp.Width - 50
+        PlotLeft = 200
+        PlotBottom = bmp.Height - 50
+        PlotRight = bmp.Width - 50
 
-        resX = 121
-        resY = 103
+        XLineCount = 121
+        YLineCount = 103
 
-        ReDim XpixMach(resX)
-        ReDim YpixAlt(resY)
+        ReDim XLines(XLineCount)
+        ReDim YLines(YLineCount)
 
-        Ye = Ya
-        ' PixRes = (800 * 0.4 - 50) / 180 = 1.5, so each fine grid step is 4 * 1.5 = 6 pixels.
+        ' GridStep = (800 * 0.4 - 50) / 180 = 1.5, so each fine grid step is 4 * 1.5 = 6 pixels.
         ' Every scale below follows from this and the fixed 1280x800 bitmap.
-        PixRes = (bmp.Height * 0.4 - 50) / X0
-        XpixMach(0) = Xa
+        GridStep = (bmp.Height * 0.4 - 50) / StepDivisor
+        XLines(0) = PlotLeft
         I = 1
 
-        Do Until I = resX
+        Do Until I = XLineCount
 
-            ' XpixMach(I) = 200 + 6 * I, so index 120 is x = 920.
-            XpixMach(I) = XpixMach(I - 1) + 4 * PixRes
+            ' XLines(I) = 200 + 6 * I, so index 120 is x = 920.
+            XLines(I) = XLines(I - 1) + 4 * GridStep
             I = I + 1
 
         Loop
 
-        I = Ya
+        I = PlotBottom
         J = 0
-        Do Until J = resY
-            YpixAlt(J) = I
-            ' YpixAlt(J) = 750 - 6 * J, moving up the image.
-            I = I - 4 * PixRes
+        Do Until J = YLineCount
+            YLines(J) = I
+            ' YLines(J) = 750 - 6 * J, moving up the image.
+            I = I - 4 * GridStep
             J = J + 1
         Loop
 
         ' The top of the grid is 750 - 102 * 6 = 138. This replaces the 50 set above before
-        ' anything reads Y0.
-        Y0 = YpixAlt(J - 1)
+        ' anything reads PlotTop.
+        PlotTop = YLines(J - 1)
 
-        ' resX / 5 + 2 is 26.2, stored as upper bound 26, but the grid loop fills only 0 to 24.
-        ' YAlt likewise gets bound 23 with only 0 to 16 used.
-        ReDim XaMach(resX / 5 + 2)
-        ReDim YAlt(resY / 5 + 2)
+        ' XLineCount / 5 + 2 is 26.2, stored as upper bound 26, but the grid loop fills only 0 to 24.
+        ' YMajor likewise gets bound 23 with only 0 to 16 used.
+        ReDim XMajor(XLineCount / 5 + 2)
+        ReDim YMajor(YLineCount / 5 + 2)
 
-        ' X_Grad starts at 5, so fine column 0 (the left axis) is a major line. Majors repeat
-        ' every 5 columns, which is 30 pixels or 0.1 Mach, filling XaMach(0) to XaMach(24).
-        X_Grad = 5
-        X_pixLast = 0
+        ' XStepCount starts at 5, so fine column 0 (the left axis) is a major line. Majors repeat
+        ' every 5 columns, which is 30 pixels or 0.1 Mach, filling XMajor(0) to XMajor(24).
+        XStepCount = 5
+        XMajorIndex = 0
         I = 0
-        Do Until I = resX
-            If X_Grad = 5 Then
-                XaMach(X_pixLast) = XpixMach(I)
-                G.DrawLine(BlackPen, XpixMach(I), Y0, XpixMach(I), Ya)
-                X_pixLast = X_pixLast + 1
-                X_Grad = 0
+        Do Until I = XLineCount
+            If XStepCount = 5 Then
+                XMajor(XMajorIndex) = XLines(I)
+                G.DrawLine(BlackPen, XLines(I), PlotTop, XLines(I), PlotBottom)
+                XMajorIndex = XMajorIndex + 1
+                XStepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    G.DrawLine(GrayPens, XpixMach(I), Y0, XpixMach(I), Ya)
+                    G.DrawLine(GrayPens, XLines(I), PlotTop, XLines(I), PlotBottom)
                 End If
 
             End If
 
-            X_Grad = X_Grad + 1
+            XStepCount = XStepCount + 1
             I = I + 1
         Loop
 
-        ' Xe is narrowed from 1230 to the last fine line, 200 + 120 * 6 = 920. The horizontal
-        ' lines and pxRes both depend on this, so it must stay after the vertical grid loop.
-        Xe = XpixMach(I - 1)
+        ' PlotRight is narrowed from 1230 to the last fine line, 200 + 120 * 6 = 920. The horizontal
+        ' lines and MachPerPixel both depend on this, so it must stay after the vertical grid loop.
+        PlotRight = XLines(I - 1)
 
-        Y_pixLast = 0
-        ' Y_Grad starts at 0, so major lines fall on fine rows 6, 12 ... 102, giving YAlt(0) to
-        ' YAlt(16). Row 0, the bottom edge, never gets a major line, which is why the bottom axis
+        YMajorIndex = 0
+        ' YStepCount starts at 0, so major lines fall on fine rows 6, 12 ... 102, giving YMajor(0) to
+        ' YMajor(16). Row 0, the bottom edge, never gets a major line, which is why the bottom axis
         ' is drawn separately afterwards.
-        Y_Grad = 0
+        YStepCount = 0
         I = 0
-        Do Until I = resY
-            If Y_Grad = 6 Then
-                YAlt(Y_pixLast) = YpixAlt(I)
-                G.DrawLine(BlackPen, Xa, YpixAlt(I), Xe, YpixAlt(I))
-                Y_pixLast = Y_pixLast + 1
-                Y_Grad = 0
+        Do Until I = YLineCount
+            If YStepCount = 6 Then
+                YMajor(YMajorIndex) = YLines(I)
+                G.DrawLine(BlackPen, PlotLeft, YLines(I), PlotRight, YLines(I))
+                YMajorIndex = YMajorIndex + 1
+                YStepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    G.DrawLine(GrayPens, Xa, YpixAlt(I), Xe, YpixAlt(I))
+                    G.DrawLine(GrayPens, PlotLeft, YLines(I), PlotRight, YLines(I))
                 End If
             End If
-            Y_Grad = Y_Grad + 1
+            YStepCount = YStepCount + 1
             I = I + 1
         Loop
 
         ' Bottom axis at y = 750, because the horizontal loop never draws a major line on fine row
         ' 0.
-        G.DrawLine(BlackPen, Xa, Ye, Xe, Ye)
+        G.DrawLine(BlackPen, PlotLeft, PlotBottom, PlotRight, PlotBottom)
 
-        G.DrawString("0", Font10sans, Brushes.Black, Xa - 5, Ya + 5)
+        G.DrawString("0", Font10sans, Brushes.Black, PlotLeft - 5, PlotBottom + 5)
 
-        G.DrawString("0.1", Font10sans, Brushes.Black, XaMach(1) - 5, Ya + 5)
-        G.DrawString("0.2", Font10sans, Brushes.Black, XaMach(2) - 5, Ya + 5)
-        G.DrawString("0.3", Font10sans, Brushes.Black, XaMach(3) - 5, Ya + 5)
-        G.DrawString("0.4", Font10sans, Brushes.Black, XaMach(4) - 5, Ya + 5)
-        G.DrawString("0.5", Font10sans, Brushes.Black, XaMach(5) - 5, Ya + 5)
-        G.DrawString("0.6", Font10sans, Brushes.Black, XaMach(6) - 5, Ya + 5)
-        G.DrawString("0.7", Font10sans, Brushes.Black, XaMach(7) - 5, Ya + 5)
-        G.DrawString("0.8", Font10sans, Brushes.Black, XaMach(8) - 5, Ya + 5)
-        G.DrawString("0.9", Font10sans, Brushes.Black, XaMach(9) - 5, Ya + 5)
-        G.DrawString("1.0", Font10sans, Brushes.Black, XaMach(10) - 5, Ya + 5)
-        G.DrawString("1.1", Font10sans, Brushes.Black, XaMach(11) - 5, Ya + 5)
-        G.DrawString("1.2", Font10sans, Brushes.Black, XaMach(12) - 5, Ya + 5)
-        G.DrawString("1.3", Font10sans, Brushes.Black, XaMach(13) - 5, Ya + 5)
-        G.DrawString("1.4", Font10sans, Brushes.Black, XaMach(14) - 5, Ya + 5)
-        G.DrawString("1.5", Font10sans, Brushes.Black, XaMach(15) - 5, Ya + 5)
-        G.DrawString("1.6", Font10sans, Brushes.Black, XaMach(16) - 5, Ya + 5)
-        G.DrawString("1.7", Font10sans, Brushes.Black, XaMach(17) - 5, Ya + 5)
-        G.DrawString("1.8", Font10sans, Brushes.Black, XaMach(18) - 5, Ya + 5)
-        G.DrawString("1.9", Font10sans, Brushes.Black, XaMach(19) - 5, Ya + 5)
-        G.DrawString("2.0", Font10sans, Brushes.Black, XaMach(20) - 5, Ya + 5)
-        G.DrawString("2.1", Font10sans, Brushes.Black, XaMach(21) - 5, Ya + 5)
-        G.DrawString("2.2", Font10sans, Brushes.Black, XaMach(22) - 5, Ya + 5)
-        G.DrawString("2.3", Font10sans, Brushes.Black, XaMach(23) - 5, Ya + 5)
-        G.DrawString("2.4", Font10sans, Brushes.Black, XaMach(24) - 5, Ya + 5)
+        G.DrawString("0.1", Font10sans, Brushes.Black, XMajor(1) - 5, PlotBottom + 5)
+        G.DrawString("0.2", Font10sans, Brushes.Black, XMajor(2) - 5, PlotBottom + 5)
+        G.DrawString("0.3", Font10sans, Brushes.Black, XMajor(3) - 5, PlotBottom + 5)
+        G.DrawString("0.4", Font10sans, Brushes.Black, XMajor(4) - 5, PlotBottom + 5)
+        G.DrawString("0.5", Font10sans, Brushes.Black, XMajor(5) - 5, PlotBottom + 5)
+        G.DrawString("0.6", Font10sans, Brushes.Black, XMajor(6) - 5, PlotBottom + 5)
+        G.DrawString("0.7", Font10sans, Brushes.Black, XMajor(7) - 5, PlotBottom + 5)
+        G.DrawString("0.8", Font10sans, Brushes.Black, XMajor(8) - 5, PlotBottom + 5)
+        G.DrawString("0.9", Font10sans, Brushes.Black, XMajor(9) - 5, PlotBottom + 5)
+        G.DrawString("1.0", Font10sans, Brushes.Black, XMajor(10) - 5, PlotBottom + 5)
+        G.DrawString("1.1", Font10sans, Brushes.Black, XMajor(11) - 5, PlotBottom + 5)
+        G.DrawString("1.2", Font10sans, Brushes.Black, XMajor(12) - 5, PlotBottom + 5)
+        G.DrawString("1.3", Font10sans, Brushes.Black, XMajor(13) - 5, PlotBottom + 5)
+        G.DrawString("1.4", Font10sans, Brushes.Black, XMajor(14) - 5, PlotBottom + 5)
+        G.DrawString("1.5", Font10sans, Brushes.Black, XMajor(15) - 5, PlotBottom + 5)
+        G.DrawString("1.6", Font10sans, Brushes.Black, XMajor(16) - 5, PlotBottom + 5)
+        G.DrawString("1.7", Font10sans, Brushes.Black, XMajor(17) - 5, PlotBottom + 5)
+        G.DrawString("1.8", Font10sans, Brushes.Black, XMajor(18) - 5, PlotBottom + 5)
+        G.DrawString("1.9", Font10sans, Brushes.Black, XMajor(19) - 5, PlotBottom + 5)
+        G.DrawString("2.0", Font10sans, Brushes.Black, XMajor(20) - 5, PlotBottom + 5)
+        G.DrawString("2.1", Font10sans, Brushes.Black, XMajor(21) - 5, PlotBottom + 5)
+        G.DrawString("2.2", Font10sans, Brushes.Black, XMajor(22) - 5, PlotBottom + 5)
+        G.DrawString("2.3", Font10sans, Brushes.Black, XMajor(23) - 5, PlotBottom + 5)
+        G.DrawString("2.4", Font10sans, Brushes.Black, XMajor(24) - 5, PlotBottom + 5)
 
-        G.DrawString("0", Font10sans, Brushes.Black, Xa - 10, Ya - 5)
+        G.DrawString("0", Font10sans, Brushes.Black, PlotLeft - 10, PlotBottom - 5)
 
         ' The vertical axis is fuel flow in lbs/hour, at 2000 per major line up to 34000 at the
         ' top edge.
-        G.DrawString("2000", Font10sans, Brushes.Black, Xa - 35, YAlt(0) - 5)
-        G.DrawString("4000", Font10sans, Brushes.Black, Xa - 35, YAlt(1) - 5)
-        G.DrawString("6000", Font10sans, Brushes.Black, Xa - 35, YAlt(2) - 5)
-        G.DrawString("8000", Font10sans, Brushes.Black, Xa - 35, YAlt(3) - 5)
-        G.DrawString("10000", Font10sans, Brushes.Black, Xa - 42, YAlt(4) - 5)
-        G.DrawString("12000", Font10sans, Brushes.Black, Xa - 42, YAlt(5) - 5)
-        G.DrawString("14000", Font10sans, Brushes.Black, Xa - 42, YAlt(6) - 5)
-        G.DrawString("16000", Font10sans, Brushes.Black, Xa - 42, YAlt(7) - 5)
-        G.DrawString("18000", Font10sans, Brushes.Black, Xa - 42, YAlt(8) - 5)
-        G.DrawString("20000", Font10sans, Brushes.Black, Xa - 42, YAlt(9) - 5)
-        G.DrawString("22000", Font10sans, Brushes.Black, Xa - 42, YAlt(10) - 5)
-        G.DrawString("24000", Font10sans, Brushes.Black, Xa - 42, YAlt(11) - 5)
-        G.DrawString("26000", Font10sans, Brushes.Black, Xa - 42, YAlt(12) - 5)
-        G.DrawString("28000", Font10sans, Brushes.Black, Xa - 42, YAlt(13) - 5)
-        G.DrawString("30000", Font10sans, Brushes.Black, Xa - 42, YAlt(14) - 5)
-        G.DrawString("32000", Font10sans, Brushes.Black, Xa - 42, YAlt(15) - 5)
-        G.DrawString("34000", Font10sans, Brushes.Black, Xa - 42, YAlt(16) - 5)
+        G.DrawString("2000", Font10sans, Brushes.Black, PlotLeft - 35, YMajor(0) - 5)
+        G.DrawString("4000", Font10sans, Brushes.Black, PlotLeft - 35, YMajor(1) - 5)
+        G.DrawString("6000", Font10sans, Brushes.Black, PlotLeft - 35, YMajor(2) - 5)
+        G.DrawString("8000", Font10sans, Brushes.Black, PlotLeft - 35, YMajor(3) - 5)
+        G.DrawString("10000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(4) - 5)
+        G.DrawString("12000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(5) - 5)
+        G.DrawString("14000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(6) - 5)
+        G.DrawString("16000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(7) - 5)
+        G.DrawString("18000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(8) - 5)
+        G.DrawString("20000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(9) - 5)
+        G.DrawString("22000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(10) - 5)
+        G.DrawString("24000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(11) - 5)
+        G.DrawString("26000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(12) - 5)
+        G.DrawString("28000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(13) - 5)
+        G.DrawString("30000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(14) - 5)
+        G.DrawString("32000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(15) - 5)
+        G.DrawString("34000", Font10sans, Brushes.Black, PlotLeft - 42, YMajor(16) - 5)
 
-        Dim pyResMin As Double
-        Dim pxRes As Double
+        Dim FlowPerPixel As Double
+        Dim MachPerPixel As Double
 
         ' This gives 34000 / 612, about 55.6 lbs/hour per pixel, so one labelled step of 2000 is
         ' 36 pixels and a flow of 17000 plots at y = 750 - 306 = 444. Flows above 34000 or Mach
         ' above 2.4 are not clamped and fall outside the grid.
-        pyResMin = 34000 / (Ye - Y0)
+        FlowPerPixel = 34000 / (PlotBottom - PlotTop)
         ' This is 2.4 / 720, or 300 pixels per Mach, so Mach 0.8 lands at x = 200 + 240 = 440, on
-        ' the 0.8 label at XaMach(8).
-        pxRes = 2.4 / (Xe - Xa)
+        ' the 0.8 label at XMajor(8).
+        MachPerPixel = 2.4 / (PlotRight - PlotLeft)
 
         Dim X_1, Y_1, X_2, Y_2 As Integer
 
@@ -238,23 +232,18 @@ Partial Public Class fclsMain
                 ' plotted.
                 Strings = dgvFuelFlow2.Rows(I).Cells(J + 2).Value
                 ' Cell text that is not a number in the current culture throws here.
-                X = Convert.ToDouble(Strings)
+                FlowA = Convert.ToDouble(Strings)
                 Str0 = dgvFuelFlow2.Rows(I).Cells(J + 3).Value
-                Y = Convert.ToDouble(Str0)
+                FlowE = Convert.ToDouble(Str0)
 
                 MachA = ThrustMach(J)
                 MachE = ThrustMach(J + 1)
 
-                FlowA = X
-                FlowE = Y
-                oldX = MachA
-                oldY = MachE
+                X_1 = PlotLeft + MachA / MachPerPixel
+                Y_1 = PlotBottom - FlowA / FlowPerPixel
 
-                X_1 = Xa + oldX / pxRes
-                Y_1 = Ye - FlowA / pyResMin
-
-                X_2 = Xa + oldY / pxRes
-                Y_2 = Ye - FlowE / pyResMin
+                X_2 = PlotLeft + MachE / MachPerPixel
+                Y_2 = PlotBottom - FlowE / FlowPerPixel
 
                 ' Only rows 0 to 25 have a pen; later rows are read but never drawn.
                 Select Case I
@@ -395,38 +384,38 @@ Partial Public Class fclsMain
         Next
 
         ' Centre of the plot area: (920 - 200) / 2 + 200 = 560.
-        pX = (Xe - Xa) / 2 + Xa
+        CentreX = (PlotRight - PlotLeft) / 2 + PlotLeft
 
-        Text = lblAircraft.Text
-        If Text.Length > 20 Then
-            Text = Mid(Text, 1, 20)
+        LabelText = lblAircraft.Text
+        If LabelText.Length > 20 Then
+            LabelText = Mid(LabelText, 1, 20)
         End If
         ' Strings is reused here. In the plotting loop it held cell text; from now on it holds the
         ' trimmed aircraft name, which is also used as the JPEG file name when the chart is saved.
-        Strings = Text
-        J = Text.Length
-        ' This is rough centring that treats each character as Font10.Size (14) pixels wide, so a
+        Strings = LabelText
+        J = LabelText.Length
+        ' This is rough centring that treats each character as FontTitle.Size (14) pixels wide, so a
         ' 20-character name starts at 560 - 140 = 420.
-        pY = pX - Font10.Size * J / 2
-        G.DrawString(Strings, Font10, Brushes.Black, pY, Y0 - 50)
+        TextX = CentreX - FontTitle.Size * J / 2
+        G.DrawString(Strings, FontTitle, Brushes.Black, TextX, PlotTop - 50)
 
-        Text = "Mil FuelFlow vs Mach"
-        J = Text.Length
-        pY = pX - 80
-        G.DrawString(Text, Font10, Brushes.Black, pY, Y0 - 30)
+        LabelText = "Mil FuelFlow vs Mach"
+        J = LabelText.Length
+        TextX = CentreX - 80
+        G.DrawString(LabelText, FontTitle, Brushes.Black, TextX, PlotTop - 30)
 
-        Text = "Mach"
-        J = Text.Length
-        pY = pX - Font10.Size * J / 2
-        G.DrawString(Text, Font10, Brushes.Black, pY, Ya + 18)
+        LabelText = "Mach"
+        J = LabelText.Length
+        TextX = CentreX - FontTitle.Size * J / 2
+        G.DrawString(LabelText, FontTitle, Brushes.Black, TextX, PlotBottom + 18)
 
 
-        G.DrawString("FuelFlow", Font10, Brushes.Black, Xa - 150, Ya - 20 - ((Ya - Y0) / 2))
-        G.DrawString("lbs/hour", Font10, Brushes.Black, Xa - 150, Ya - ((Ya - Y0) / 2))
+        G.DrawString("FuelFlow", FontTitle, Brushes.Black, PlotLeft - 150, PlotBottom - 20 - ((PlotBottom - PlotTop) / 2))
+        G.DrawString("lbs/hour", FontTitle, Brushes.Black, PlotLeft - 150, PlotBottom - ((PlotBottom - PlotTop) / 2))
 
         '***ALT
 
-        G.DrawString("Alt", Font10, Brushes.Black, 1100, Y0)
+        G.DrawString("Alt", FontTitle, Brushes.Black, 1100, PlotTop)
 
 
         '*** Notes
@@ -436,14 +425,14 @@ Partial Public Class fclsMain
         For I = 0 To ThrustAlt.Length - 1
 
             ' The legend lists every ThrustAlt entry, not just ThrustNrAlt of them, 20 pixels
-            ' apart starting at Y0 + 20. The x positions 1100 to 1200 assume the 1280-pixel width.
-            G.DrawString(CStr(ThrustAlt(I)), Font10, Brushes.Black, 1100, Y0 + 20 + I * 20)
+            ' apart starting at PlotTop + 20. The x positions 1100 to 1200 assume the 1280-pixel width.
+            G.DrawString(CStr(ThrustAlt(I)), FontTitle, Brushes.Black, 1100, PlotTop + 20 + I * 20)
 
             X_1 = 1160
             X_2 = 1200
             ' Each sample line sits 10 pixels below the top of its label and is drawn twice, 2
             ' pixels apart, to give a thicker swatch.
-            Y_1 = Y0 + 30 + I * 20
+            Y_1 = PlotTop + 30 + I * 20
             Y_2 = Y_1
             Select Case I
                 Case 0
@@ -528,15 +517,15 @@ Partial Public Class fclsMain
         Next
 
 
-        G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : Font10.Dispose() : Font14.Dispose()
+        G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : FontTitle.Dispose() : Font14.Dispose()
         SetFF_MilImage(bmp)
 
         If SavePic = True Then
-            Dim Save As String
+            Dim SavePath As String
             ' The file is written as ProgramPath\<name>_Mil_FFvsMach.jpg, with "_" for characters
             ' not allowed in file names.
-            Save = ProgramPath & "\" & String.Join("_", Strings.Split(IO.Path.GetInvalidFileNameChars())) & "_Mil_FFvsMach.jpg"
-            bmp.Save(Save, Imaging.ImageFormat.Jpeg)
+            SavePath = ProgramPath & "\" & String.Join("_", Strings.Split(IO.Path.GetInvalidFileNameChars())) & "_Mil_FFvsMach.jpg"
+            bmp.Save(SavePath, Imaging.ImageFormat.Jpeg)
 
         End If
     End Sub
