@@ -23,78 +23,73 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub DrawFF_AB(ByVal SavePic As Boolean)
         'General purpose drawing
-        Const intX As Integer = 520 'grid height in pixels
+        Const StepDivisor As Integer = 520 'grid height in pixels
         ' Left edge of the grid and the x position of Mach 0.
         Const intStartX As Integer = 140
         Dim intStartY As Integer
-        Dim X1, Y1, X2, Y2 As Integer
+        Dim intLinePos, intEndY, intEndX As Integer
 
         Dim intTickNrX As Object
-        Dim sinTickNrY As Object
+        Dim intTickNrY As Object
         Dim intTickCtX As Integer
         Dim intCtX, intLtX, intCtY As Integer
 
-        Dim aryZX1() As Integer
-        Dim aryZY1() As Integer
+        Dim aryTickX() As Integer
+        Dim aryTickY() As Integer
         Dim aryX() As Double
         Dim aryY() As Double
 
         'Aircraft name, at most 20 characters
         Dim FMLabel As String
 
-        Dim Y As Object 'grid tick spacing
+        Dim TickStep As Object 'grid tick spacing
         Dim YScale As Double 'FuelFlow per pixel
-        Dim X As Double 'Mach per pixel
-        Dim YFF As Double 'FuelFlow at first Mach
-        Dim XFF As Double 'FuelFlow at second Mach
+        Dim XScale As Double 'Mach per pixel
+        Dim FF0 As Double 'FuelFlow at first Mach
+        Dim FF1 As Double 'FuelFlow at second Mach
         Dim MachX0, MachX1 As Double
-        'For calculating the line data
-        Dim BSYFF0 As Double
-        Dim BSXFF0 As Double
-        Dim BSYFF1 As Double
-        Dim BSXFF1 As Double
         'Labelling
         Dim LabelX As Integer
         Dim LabelX1, LabelY1, LabelX2, LabelY2 As Integer
-        Dim LabelXFF As String
-        Dim LabelLengthXFF As Integer
+        Dim LabelText As String
+        Dim LabelLength As Integer
 
 
         'Fonts
-        Dim readFont10 As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
-        Dim readFont12 As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
-        Dim readFont13b As Font = New System.Drawing.Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        Dim readFont18 As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        Dim readFont18b As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim readFont8 As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        Dim readFont10 As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+        Dim readFont10b As Font = New System.Drawing.Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
+        Dim readFontTitle As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim readFontLarge As Font = New System.Drawing.Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         'Create the Drawing surface
-        Dim BSSketch As Bitmap = New Bitmap(800, 1380, Imaging.PixelFormat.Format32bppPArgb) '<- Best quality
-        Dim CLSketchGraph As Graphics = Graphics.FromImage(BSSketch)
+        Dim bmpSketch As Bitmap = New Bitmap(800, 1380, Imaging.PixelFormat.Format32bppPArgb) '<- Best quality
+        Dim grSketch As Graphics = Graphics.FromImage(bmpSketch)
 
         'Quality settings
-        CLSketchGraph.Clear(Color.White)
-        CLSketchGraph.InterpolationMode = InterpolationMode.HighQualityBicubic
+        grSketch.Clear(Color.White)
+        grSketch.InterpolationMode = InterpolationMode.HighQualityBicubic
 
         'Are we 'drawing' an empty grid?
         If dgvFuelFlow3.Rows.Count = 0 Then
             ' An empty table shows a plain white image with no grid. The method returns before the
             ' save, so no file is written even when SavePic is True.
             Dim blankOldImage As Image = picFF_AB.BackgroundImage
-            picFF_AB.BackgroundImage = BSSketch
+            picFF_AB.BackgroundImage = bmpSketch
             If blankOldImage IsNot Nothing AndAlso blankOldImage IsNot objGraphFF3.BackgroundImage Then blankOldImage.Dispose()
-            CLSketchGraph.Dispose()
+            grSketch.Dispose()
+            readFont8.Dispose()
             readFont10.Dispose()
-            readFont12.Dispose()
-            readFont13b.Dispose()
-            readFont18.Dispose()
-            readFont18b.Dispose()
+            readFont10b.Dispose()
+            readFontTitle.Dispose()
+            readFontLarge.Dispose()
             Exit Sub
         End If
 
 #Region "DRAW LABELLED GRID"
-        ' Y1 = 1330 is the bottom of the grid and the zero fuel flow line.
-        Y1 = BSSketch.Height - 50
-        X2 = BSSketch.Width - 50
+        ' intEndY = 1330 is the bottom of the grid and the zero fuel flow line.
+        intEndY = bmpSketch.Height - 50
+        intEndX = bmpSketch.Width - 50
 
 
         '<<< GRID DIMENSIONING >>>'
@@ -102,46 +97,45 @@ Partial Public Class fclsMain
         intTickNrX = 121
         ' 121 vertical and 301 horizontal ticks, 4 px apart, make a grid 480 px wide and 1200 px
         ' tall.
-        sinTickNrY = 301
+        intTickNrY = 301
 
-        ReDim aryZX1(intTickNrX)
-        ReDim aryZY1(sinTickNrY)
+        ReDim aryTickX(intTickNrX)
+        ReDim aryTickY(intTickNrY)
 
         'Compute AxisX grid positions (vertical Mach lines)
-        Y2 = Y1
-        ' Y is 502 / 520, about 0.965, so 4 * Y is about 3.86 px. X1 is an Integer, though, and
+        ' TickStep is 502 / 520, about 0.965, so 4 * TickStep is about 3.86 px. intLinePos is an Integer, though, and
         ' each sum is rounded, so every step lands exactly 4 px further on: 140, 144 ... 620.
         ' Changing the bitmap height changes this step and moves every grid position with it.
-        Y = (BSSketch.Height * 0.4 - 50) / intX
+        TickStep = (bmpSketch.Height * 0.4 - 50) / StepDivisor
 
-        aryZX1(0) = intStartX
+        aryTickX(0) = intStartX
         intTickCtX = 1
-        X1 = intStartX + 4 * Y
+        intLinePos = intStartX + 4 * TickStep
         Do While intTickCtX <> intTickNrX
-            aryZX1(intTickCtX) = X1
-            X1 = X1 + 4 * Y
+            aryTickX(intTickCtX) = intLinePos
+            intLinePos = intLinePos + 4 * TickStep
             intTickCtX = intTickCtX + 1
         Loop
 
         'Compute AxisY grid positions (horizontal FuelFlow lines)
-        X1 = Y1
+        intLinePos = intEndY
 
         intTickCtX = 0
-        Do While intTickCtX <> sinTickNrY
-            aryZY1(intTickCtX) = X1
+        Do While intTickCtX <> intTickNrY
+            aryTickY(intTickCtX) = intLinePos
 
-            X1 = X1 - 4 * Y
+            intLinePos = intLinePos - 4 * TickStep
             intTickCtX = intTickCtX + 1
         Loop
 
         ' This is the top of the grid, 1330 - 300 * 4 = 130, where 100000 lb/h sits.
-        intStartY = aryZY1(intTickCtX - 1)
+        intStartY = aryTickY(intTickCtX - 1)
 
         'Label positions for both axes
         ReDim aryX(intTickNrX / 5 + 2)
         ' 121 / 5 + 2 is 26.2 and 301 / 5 + 2 is 62.2, rounded to 26 and 62. That is enough room
         ' for the 25 Mach and 50 fuel flow major lines.
-        ReDim aryY(sinTickNrY / 5 + 2)
+        ReDim aryY(intTickNrY / 5 + 2)
 
         ' Starting at 5 makes tick 0 (Mach 0) a major line. Every 5th tick (20 px, 0.1 Mach) is
         ' major, 25 of them, from aryX(0) = 140 up to aryX(24) = 620.
@@ -154,15 +148,15 @@ Partial Public Class fclsMain
         Do While intTickCtX <> intTickNrX
 
             If intCtX = 5 Then
-                aryX(intLtX) = aryZX1(intTickCtX)
-                CLSketchGraph.DrawLine(BlackPen, aryZX1(intTickCtX), intStartY, aryZX1(intTickCtX), Y1)
+                aryX(intLtX) = aryTickX(intTickCtX)
+                grSketch.DrawLine(BlackPen, aryTickX(intTickCtX), intStartY, aryTickX(intTickCtX), intEndY)
                 intLtX = intLtX + 1
                 intCtX = 0
             Else
                 If blnCLFineGrid Then
 
                     'Drawing grey grid
-                    CLSketchGraph.DrawLine(GrayPens, aryZX1(intTickCtX), intStartY, aryZX1(intTickCtX), Y1)
+                    grSketch.DrawLine(GrayPens, aryTickX(intTickCtX), intStartY, aryTickX(intTickCtX), intEndY)
                 End If
             End If
 
@@ -170,9 +164,9 @@ Partial Public Class fclsMain
             intTickCtX = intTickCtX + 1
         Loop
 
-        ' X2 becomes 620, the right edge of the grid and the position of Mach 2.4. This replaces
+        ' intEndX becomes 620, the right edge of the grid and the position of Mach 2.4. This replaces
         ' the 750 set above.
-        X2 = aryZX1(intTickCtX - 1)
+        intEndX = aryTickX(intTickCtX - 1)
 
         'Draw AxisY lines
         intLtX = 0
@@ -181,17 +175,17 @@ Partial Public Class fclsMain
         ' The zero line is drawn on its own after the loop.
         intCtX = 0
         intTickCtX = 0
-        Do While intTickCtX <> sinTickNrY
+        Do While intTickCtX <> intTickNrY
 
             If intCtX = 6 Then
-                aryY(intLtX) = aryZY1(intTickCtX)
-                CLSketchGraph.DrawLine(BlackPen, intStartX, aryZY1(intTickCtX), X2, aryZY1(intTickCtX))
+                aryY(intLtX) = aryTickY(intTickCtX)
+                grSketch.DrawLine(BlackPen, intStartX, aryTickY(intTickCtX), intEndX, aryTickY(intTickCtX))
                 intLtX = intLtX + 1
                 intCtX = 0
             Else
                 If blnCLFineGrid Then
                     'Drawing grey grid
-                    CLSketchGraph.DrawLine(GrayPens, intStartX, aryZY1(intTickCtX), X2, aryZY1(intTickCtX))
+                    grSketch.DrawLine(GrayPens, intStartX, aryTickY(intTickCtX), intEndX, aryTickY(intTickCtX))
                 End If
             End If
             intCtX = intCtX + 1
@@ -199,86 +193,86 @@ Partial Public Class fclsMain
         Loop
 
         'Drawing zero axis for AxisY
-        CLSketchGraph.DrawLine(BlackPen, intStartX, Y2, X2, Y2)
+        grSketch.DrawLine(BlackPen, intStartX, intEndY, intEndX, intEndY)
 
         'LABELLING GRAPH
-        CLSketchGraph.DrawString("0.0", readFont12, Brushes.Black, intStartX - 5, Y1 + 5)
+        grSketch.DrawString("0.0", readFont10, Brushes.Black, intStartX - 5, intEndY + 5)
         ' Each label is fixed text placed at every second major line, aryX(2 * k) for Mach 0.2 *
-        ' k. The labels stay correct only while Mach 2.4 spans X2 - intStartX.
-        CLSketchGraph.DrawString("0.2", readFont12, Brushes.Black, aryX(2) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("0.4", readFont12, Brushes.Black, aryX(4) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("0.6", readFont12, Brushes.Black, aryX(6) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("0.8", readFont12, Brushes.Black, aryX(8) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("1.0", readFont12, Brushes.Black, aryX(10) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("1.2", readFont12, Brushes.Black, aryX(12) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("1.4", readFont12, Brushes.Black, aryX(14) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("1.6", readFont12, Brushes.Black, aryX(16) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("1.8", readFont12, Brushes.Black, aryX(18) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("2.0", readFont12, Brushes.Black, aryX(20) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("2.2", readFont12, Brushes.Black, aryX(22) - 5, Y1 + 5)
-        CLSketchGraph.DrawString("2.4", readFont12, Brushes.Black, aryX(24) - 5, Y1 + 5)
+        ' k. The labels stay correct only while Mach 2.4 spans intEndX - intStartX.
+        grSketch.DrawString("0.2", readFont10, Brushes.Black, aryX(2) - 5, intEndY + 5)
+        grSketch.DrawString("0.4", readFont10, Brushes.Black, aryX(4) - 5, intEndY + 5)
+        grSketch.DrawString("0.6", readFont10, Brushes.Black, aryX(6) - 5, intEndY + 5)
+        grSketch.DrawString("0.8", readFont10, Brushes.Black, aryX(8) - 5, intEndY + 5)
+        grSketch.DrawString("1.0", readFont10, Brushes.Black, aryX(10) - 5, intEndY + 5)
+        grSketch.DrawString("1.2", readFont10, Brushes.Black, aryX(12) - 5, intEndY + 5)
+        grSketch.DrawString("1.4", readFont10, Brushes.Black, aryX(14) - 5, intEndY + 5)
+        grSketch.DrawString("1.6", readFont10, Brushes.Black, aryX(16) - 5, intEndY + 5)
+        grSketch.DrawString("1.8", readFont10, Brushes.Black, aryX(18) - 5, intEndY + 5)
+        grSketch.DrawString("2.0", readFont10, Brushes.Black, aryX(20) - 5, intEndY + 5)
+        grSketch.DrawString("2.2", readFont10, Brushes.Black, aryX(22) - 5, intEndY + 5)
+        grSketch.DrawString("2.4", readFont10, Brushes.Black, aryX(24) - 5, intEndY + 5)
 
-        CLSketchGraph.DrawString("0", readFont12, Brushes.Black, intStartX - 10, Y1 - 5)
+        grSketch.DrawString("0", readFont10, Brushes.Black, intStartX - 10, intEndY - 5)
         ' aryY(k) carries the label (k + 1) * 2000. The left offset grows with the digit count so
         ' the numbers end near the axis.
-        CLSketchGraph.DrawString("2000", readFont12, Brushes.Black, intStartX - 35, aryY(0) - 5)
-        CLSketchGraph.DrawString("4000", readFont12, Brushes.Black, intStartX - 35, aryY(1) - 5)
-        CLSketchGraph.DrawString("6000", readFont12, Brushes.Black, intStartX - 35, aryY(2) - 5)
-        CLSketchGraph.DrawString("8000", readFont12, Brushes.Black, intStartX - 35, aryY(3) - 5)
-        CLSketchGraph.DrawString("10000", readFont12, Brushes.Black, intStartX - 42, aryY(4) - 5)
-        CLSketchGraph.DrawString("12000", readFont12, Brushes.Black, intStartX - 42, aryY(5) - 5)
-        CLSketchGraph.DrawString("14000", readFont12, Brushes.Black, intStartX - 42, aryY(6) - 5)
-        CLSketchGraph.DrawString("16000", readFont12, Brushes.Black, intStartX - 42, aryY(7) - 5)
-        CLSketchGraph.DrawString("18000", readFont12, Brushes.Black, intStartX - 42, aryY(8) - 5)
-        CLSketchGraph.DrawString("20000", readFont12, Brushes.Black, intStartX - 42, aryY(9) - 5)
-        CLSketchGraph.DrawString("22000", readFont12, Brushes.Black, intStartX - 42, aryY(10) - 5)
-        CLSketchGraph.DrawString("24000", readFont12, Brushes.Black, intStartX - 42, aryY(11) - 5)
-        CLSketchGraph.DrawString("26000", readFont12, Brushes.Black, intStartX - 42, aryY(12) - 5)
-        CLSketchGraph.DrawString("28000", readFont12, Brushes.Black, intStartX - 42, aryY(13) - 5)
-        CLSketchGraph.DrawString("30000", readFont12, Brushes.Black, intStartX - 42, aryY(14) - 5)
-        CLSketchGraph.DrawString("32000", readFont12, Brushes.Black, intStartX - 42, aryY(15) - 5)
-        CLSketchGraph.DrawString("34000", readFont12, Brushes.Black, intStartX - 42, aryY(16) - 5)
-        CLSketchGraph.DrawString("36000", readFont12, Brushes.Black, intStartX - 42, aryY(17) - 5)
-        CLSketchGraph.DrawString("38000", readFont12, Brushes.Black, intStartX - 42, aryY(18) - 5)
-        CLSketchGraph.DrawString("40000", readFont12, Brushes.Black, intStartX - 42, aryY(19) - 5)
-        CLSketchGraph.DrawString("42000", readFont12, Brushes.Black, intStartX - 42, aryY(20) - 5)
-        CLSketchGraph.DrawString("44000", readFont12, Brushes.Black, intStartX - 42, aryY(21) - 5)
-        CLSketchGraph.DrawString("46000", readFont12, Brushes.Black, intStartX - 42, aryY(22) - 5)
-        CLSketchGraph.DrawString("48000", readFont12, Brushes.Black, intStartX - 42, aryY(23) - 5)
-        CLSketchGraph.DrawString("50000", readFont12, Brushes.Black, intStartX - 42, aryY(24) - 5)
-        CLSketchGraph.DrawString("52000", readFont12, Brushes.Black, intStartX - 42, aryY(25) - 5)
-        CLSketchGraph.DrawString("54000", readFont12, Brushes.Black, intStartX - 42, aryY(26) - 5)
-        CLSketchGraph.DrawString("56000", readFont12, Brushes.Black, intStartX - 42, aryY(27) - 5)
-        CLSketchGraph.DrawString("58000", readFont12, Brushes.Black, intStartX - 42, aryY(28) - 5)
-        CLSketchGraph.DrawString("60000", readFont12, Brushes.Black, intStartX - 42, aryY(29) - 5)
-        CLSketchGraph.DrawString("62000", readFont12, Brushes.Black, intStartX - 42, aryY(30) - 5)
-        CLSketchGraph.DrawString("64000", readFont12, Brushes.Black, intStartX - 42, aryY(31) - 5)
-        CLSketchGraph.DrawString("66000", readFont12, Brushes.Black, intStartX - 42, aryY(32) - 5)
-        CLSketchGraph.DrawString("68000", readFont12, Brushes.Black, intStartX - 42, aryY(33) - 5)
-        CLSketchGraph.DrawString("70000", readFont12, Brushes.Black, intStartX - 42, aryY(34) - 5)
-        CLSketchGraph.DrawString("72000", readFont12, Brushes.Black, intStartX - 42, aryY(35) - 5)
-        CLSketchGraph.DrawString("74000", readFont12, Brushes.Black, intStartX - 42, aryY(36) - 5)
-        CLSketchGraph.DrawString("76000", readFont12, Brushes.Black, intStartX - 42, aryY(37) - 5)
-        CLSketchGraph.DrawString("78000", readFont12, Brushes.Black, intStartX - 42, aryY(38) - 5)
-        CLSketchGraph.DrawString("80000", readFont12, Brushes.Black, intStartX - 42, aryY(39) - 5)
-        CLSketchGraph.DrawString("82000", readFont12, Brushes.Black, intStartX - 42, aryY(40) - 5)
-        CLSketchGraph.DrawString("84000", readFont12, Brushes.Black, intStartX - 42, aryY(41) - 5)
-        CLSketchGraph.DrawString("86000", readFont12, Brushes.Black, intStartX - 42, aryY(42) - 5)
-        CLSketchGraph.DrawString("88000", readFont12, Brushes.Black, intStartX - 42, aryY(43) - 5)
-        CLSketchGraph.DrawString("90000", readFont12, Brushes.Black, intStartX - 42, aryY(44) - 5)
-        CLSketchGraph.DrawString("92000", readFont12, Brushes.Black, intStartX - 42, aryY(45) - 5)
-        CLSketchGraph.DrawString("94000", readFont12, Brushes.Black, intStartX - 42, aryY(46) - 5)
-        CLSketchGraph.DrawString("96000", readFont12, Brushes.Black, intStartX - 42, aryY(47) - 5)
-        CLSketchGraph.DrawString("98000", readFont12, Brushes.Black, intStartX - 42, aryY(48) - 5)
-        CLSketchGraph.DrawString("100000", readFont12, Brushes.Black, intStartX - 47, aryY(49) - 5)
+        grSketch.DrawString("2000", readFont10, Brushes.Black, intStartX - 35, aryY(0) - 5)
+        grSketch.DrawString("4000", readFont10, Brushes.Black, intStartX - 35, aryY(1) - 5)
+        grSketch.DrawString("6000", readFont10, Brushes.Black, intStartX - 35, aryY(2) - 5)
+        grSketch.DrawString("8000", readFont10, Brushes.Black, intStartX - 35, aryY(3) - 5)
+        grSketch.DrawString("10000", readFont10, Brushes.Black, intStartX - 42, aryY(4) - 5)
+        grSketch.DrawString("12000", readFont10, Brushes.Black, intStartX - 42, aryY(5) - 5)
+        grSketch.DrawString("14000", readFont10, Brushes.Black, intStartX - 42, aryY(6) - 5)
+        grSketch.DrawString("16000", readFont10, Brushes.Black, intStartX - 42, aryY(7) - 5)
+        grSketch.DrawString("18000", readFont10, Brushes.Black, intStartX - 42, aryY(8) - 5)
+        grSketch.DrawString("20000", readFont10, Brushes.Black, intStartX - 42, aryY(9) - 5)
+        grSketch.DrawString("22000", readFont10, Brushes.Black, intStartX - 42, aryY(10) - 5)
+        grSketch.DrawString("24000", readFont10, Brushes.Black, intStartX - 42, aryY(11) - 5)
+        grSketch.DrawString("26000", readFont10, Brushes.Black, intStartX - 42, aryY(12) - 5)
+        grSketch.DrawString("28000", readFont10, Brushes.Black, intStartX - 42, aryY(13) - 5)
+        grSketch.DrawString("30000", readFont10, Brushes.Black, intStartX - 42, aryY(14) - 5)
+        grSketch.DrawString("32000", readFont10, Brushes.Black, intStartX - 42, aryY(15) - 5)
+        grSketch.DrawString("34000", readFont10, Brushes.Black, intStartX - 42, aryY(16) - 5)
+        grSketch.DrawString("36000", readFont10, Brushes.Black, intStartX - 42, aryY(17) - 5)
+        grSketch.DrawString("38000", readFont10, Brushes.Black, intStartX - 42, aryY(18) - 5)
+        grSketch.DrawString("40000", readFont10, Brushes.Black, intStartX - 42, aryY(19) - 5)
+        grSketch.DrawString("42000", readFont10, Brushes.Black, intStartX - 42, aryY(20) - 5)
+        grSketch.DrawString("44000", readFont10, Brushes.Black, intStartX - 42, aryY(21) - 5)
+        grSketch.DrawString("46000", readFont10, Brushes.Black, intStartX - 42, aryY(22) - 5)
+        grSketch.DrawString("48000", readFont10, Brushes.Black, intStartX - 42, aryY(23) - 5)
+        grSketch.DrawString("50000", readFont10, Brushes.Black, intStartX - 42, aryY(24) - 5)
+        grSketch.DrawString("52000", readFont10, Brushes.Black, intStartX - 42, aryY(25) - 5)
+        grSketch.DrawString("54000", readFont10, Brushes.Black, intStartX - 42, aryY(26) - 5)
+        grSketch.DrawString("56000", readFont10, Brushes.Black, intStartX - 42, aryY(27) - 5)
+        grSketch.DrawString("58000", readFont10, Brushes.Black, intStartX - 42, aryY(28) - 5)
+        grSketch.DrawString("60000", readFont10, Brushes.Black, intStartX - 42, aryY(29) - 5)
+        grSketch.DrawString("62000", readFont10, Brushes.Black, intStartX - 42, aryY(30) - 5)
+        grSketch.DrawString("64000", readFont10, Brushes.Black, intStartX - 42, aryY(31) - 5)
+        grSketch.DrawString("66000", readFont10, Brushes.Black, intStartX - 42, aryY(32) - 5)
+        grSketch.DrawString("68000", readFont10, Brushes.Black, intStartX - 42, aryY(33) - 5)
+        grSketch.DrawString("70000", readFont10, Brushes.Black, intStartX - 42, aryY(34) - 5)
+        grSketch.DrawString("72000", readFont10, Brushes.Black, intStartX - 42, aryY(35) - 5)
+        grSketch.DrawString("74000", readFont10, Brushes.Black, intStartX - 42, aryY(36) - 5)
+        grSketch.DrawString("76000", readFont10, Brushes.Black, intStartX - 42, aryY(37) - 5)
+        grSketch.DrawString("78000", readFont10, Brushes.Black, intStartX - 42, aryY(38) - 5)
+        grSketch.DrawString("80000", readFont10, Brushes.Black, intStartX - 42, aryY(39) - 5)
+        grSketch.DrawString("82000", readFont10, Brushes.Black, intStartX - 42, aryY(40) - 5)
+        grSketch.DrawString("84000", readFont10, Brushes.Black, intStartX - 42, aryY(41) - 5)
+        grSketch.DrawString("86000", readFont10, Brushes.Black, intStartX - 42, aryY(42) - 5)
+        grSketch.DrawString("88000", readFont10, Brushes.Black, intStartX - 42, aryY(43) - 5)
+        grSketch.DrawString("90000", readFont10, Brushes.Black, intStartX - 42, aryY(44) - 5)
+        grSketch.DrawString("92000", readFont10, Brushes.Black, intStartX - 42, aryY(45) - 5)
+        grSketch.DrawString("94000", readFont10, Brushes.Black, intStartX - 42, aryY(46) - 5)
+        grSketch.DrawString("96000", readFont10, Brushes.Black, intStartX - 42, aryY(47) - 5)
+        grSketch.DrawString("98000", readFont10, Brushes.Black, intStartX - 42, aryY(48) - 5)
+        grSketch.DrawString("100000", readFont10, Brushes.Black, intStartX - 47, aryY(49) - 5)
 
         '<< PLOTTING DATA ON GRID >>' 
         'The unit of measure used is lb per hour per pixel
-        YScale = 100000 / (Y2 - intStartY)
+        YScale = 100000 / (intEndY - intStartY)
         'The unit of measure is mach per pixel
-        X = 2.4 / (X2 - intStartX)
+        XScale = 2.4 / (intEndX - intStartX)
         ' The grid is 1200 px tall and 480 px wide, so YScale is 100000 / 1200, about 83.3 lb/h
-        ' per pixel, and X is 2.4 / 480 = 0.005 Mach per pixel. This matches the fixed axis
+        ' per pixel, and XScale is 2.4 / 480 = 0.005 Mach per pixel. This matches the fixed axis
         ' labels: 24 px per 2000 lb/h and 20 px per 0.1 Mach.
         For intCtY = 0 To ThrustNrAlt - 1
             ' One segment joins each pair of neighbouring Mach points, so a row gives ThrustNrMach
@@ -289,28 +283,22 @@ Partial Public Class fclsMain
                 ' Fuel flow values start at column 2, so the grid needs columns up to ThrustNrMach
                 ' + 1 and at least ThrustNrAlt rows. A cell read as Nothing converts to 0, and
                 ' text that is not a number throws a FormatException.
-                LabelXFF = dgvFuelFlow3.Rows(intCtY).Cells(intCtX + 2).Value
-                BSYFF0 = Convert.ToDouble(LabelXFF)
-                LabelXFF = dgvFuelFlow3.Rows(intCtY).Cells(intCtX + 3).Value
-                BSYFF1 = Convert.ToDouble(LabelXFF)
+                LabelText = dgvFuelFlow3.Rows(intCtY).Cells(intCtX + 2).Value
+                FF0 = Convert.ToDouble(LabelText)
+                LabelText = dgvFuelFlow3.Rows(intCtY).Cells(intCtX + 3).Value
+                FF1 = Convert.ToDouble(LabelText)
 
-                BSXFF0 = ThrustMach(intCtX)
-                BSXFF1 = ThrustMach(intCtX + 1)
-
-                YFF = BSYFF0
-                XFF = BSYFF1
-
-                MachX0 = BSXFF0
-                MachX1 = BSXFF1
+                MachX0 = ThrustMach(intCtX)
+                MachX1 = ThrustMach(intCtX + 1)
 
                 ' For example, Mach 0.9 at 30000 lb/h gives x = 140 + 0.9 / 0.005 = 320 and y =
                 ' 1330 - 30000 / 83.3 = 970. Results are rounded to whole pixels. Nothing clips
                 ' points above Mach 2.4 or 100000 lb/h, so they land outside the grid.
-                LabelX1 = intStartX + (MachX0 / X)
-                LabelY1 = Y2 - (YFF / YScale)
+                LabelX1 = intStartX + (MachX0 / XScale)
+                LabelY1 = intEndY - (FF0 / YScale)
 
-                LabelX2 = intStartX + (MachX1 / X)
-                LabelY2 = Y2 - (XFF / YScale)
+                LabelX2 = intStartX + (MachX1 / XScale)
+                LabelY2 = intEndY - (FF1 / YScale)
 
                 ' Each altitude row has its own pen and is drawn only when column 1 of that row
                 ' holds 1. The indexer takes the column first, then the row. Rows past 25 have no
@@ -318,107 +306,107 @@ Partial Public Class fclsMain
                 Select Case intCtY
                     Case 0
                         If dgvFuelFlow3(1, 0).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_0, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_0, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 1
                         If dgvFuelFlow3(1, 1).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_1, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_1, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 2
                         If dgvFuelFlow3(1, 2).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_2, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_2, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 3
                         If dgvFuelFlow3(1, 3).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_3, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_3, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 4
                         If dgvFuelFlow3(1, 4).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_4, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_4, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 5
                         If dgvFuelFlow3(1, 5).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_5, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_5, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 6
                         If dgvFuelFlow3(1, 6).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_6, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_6, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 7
                         If dgvFuelFlow3(1, 7).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_7, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_7, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 8
                         If dgvFuelFlow3(1, 8).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_8, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_8, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 9
                         If dgvFuelFlow3(1, 9).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_9, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_9, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 10
                         If dgvFuelFlow3(1, 10).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_10, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_10, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 11
                         If dgvFuelFlow3(1, 11).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_11, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_11, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 12
                         If dgvFuelFlow3(1, 12).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_12, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_12, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 13
                         If dgvFuelFlow3(1, 13).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_13, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_13, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 14
                         If dgvFuelFlow3(1, 14).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_14, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_14, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 15
                         If dgvFuelFlow3(1, 15).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_15, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_15, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 16
                         If dgvFuelFlow3(1, 16).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_16, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_16, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 17
                         If dgvFuelFlow3(1, 17).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_17, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_17, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 18
                         If dgvFuelFlow3(1, 18).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_18, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_18, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 19
                         If dgvFuelFlow3(1, 19).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_19, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_19, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 20
                         If dgvFuelFlow3(1, 20).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_20, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_20, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 21
                         If dgvFuelFlow3(1, 21).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_21, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_21, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 22
                         If dgvFuelFlow3(1, 22).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_22, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_22, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 23
                         If dgvFuelFlow3(1, 23).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_23, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_23, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 24
                         If dgvFuelFlow3(1, 24).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_24, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_24, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case 25
                         If dgvFuelFlow3(1, 25).Value = 1 Then
-                            CLSketchGraph.DrawLine(Pen_25, LabelX1, LabelY1, LabelX2, LabelY2)
+                            grSketch.DrawLine(Pen_25, LabelX1, LabelY1, LabelX2, LabelY2)
                         End If
                     Case Else
                 End Select
@@ -426,7 +414,7 @@ Partial Public Class fclsMain
         Next intCtY
 
         'HEADER
-        Dim intHeaderTextX As Integer = ((X2 - intStartX) / 2 + intStartX)
+        Dim intHeaderTextX As Integer = ((intEndX - intStartX) / 2 + intStartX)
 
         'How long should FMLabel be?
         FMLabel = lblAircraft.Text
@@ -435,41 +423,41 @@ Partial Public Class fclsMain
 
         'Start the graph Text
         'Measuring string size
-        LabelXFF = FMLabel
-        LabelLengthXFF = LabelXFF.Length
+        LabelText = FMLabel
+        LabelLength = LabelText.Length
 
         'AIRCRAFT NAME
-        LabelX = intHeaderTextX - (readFont18.Size * LabelLengthXFF / 2)
+        LabelX = intHeaderTextX - (readFontTitle.Size * LabelLength / 2)
         ' Text width is estimated as font size times character count, halved, so a 20 character
         ' name starts 140 px left of 380, the centre of the grid.
-        CLSketchGraph.DrawString(LabelXFF, readFont18, Brushes.Black, LabelX, intStartY - 60)
+        grSketch.DrawString(LabelText, readFontTitle, Brushes.Black, LabelX, intStartY - 60)
 
         'What graph is it
-        LabelXFF = "AB FuelFlow vs Mach"
-        LabelLengthXFF = LabelXFF.Length
+        LabelText = "AB FuelFlow vs Mach"
+        LabelLength = LabelText.Length
 
         ' These offsets are fixed and do not follow the text length, so changing a header string
         ' needs a new offset.
         LabelX = intHeaderTextX - 80
-        CLSketchGraph.DrawString(LabelXFF, readFont18, Brushes.Black, LabelX, intStartY - 30)
+        grSketch.DrawString(LabelText, readFontTitle, Brushes.Black, LabelX, intStartY - 30)
 
         'Mach header
-        LabelXFF = "Mach"
-        LabelLengthXFF = LabelXFF.Length
+        LabelText = "Mach"
+        LabelLength = LabelText.Length
 
         LabelX = intHeaderTextX - 20
-        CLSketchGraph.DrawString(LabelXFF, readFont18, Brushes.Black, LabelX, Y1 + 18)
+        grSketch.DrawString(LabelText, readFontTitle, Brushes.Black, LabelX, intEndY + 18)
 
         'FuelFlow Text
-        CLSketchGraph.DrawString("FuelFlow", readFont18, Brushes.Black, intStartX - 130, Y1 - 20 - (Y1 - intStartY) / 2)
+        grSketch.DrawString("FuelFlow", readFontTitle, Brushes.Black, intStartX - 130, intEndY - 20 - (intEndY - intStartY) / 2)
         ' Both lines sit around the vertical middle of the grid, 1330 - 600 = 730.
-        CLSketchGraph.DrawString("lbs/hour", readFont18, Brushes.Black, intStartX - 130, Y1 - (Y1 - intStartY) / 2)
+        grSketch.DrawString("lbs/hour", readFontTitle, Brushes.Black, intStartX - 130, intEndY - (intEndY - intStartY) / 2)
 
         'Altitude Text
-        CLSketchGraph.DrawString("Alt", readFont18, Brushes.Black, 630, intStartY)
+        grSketch.DrawString("Alt", readFontTitle, Brushes.Black, 630, intStartY)
 
         'Creator
-        CLSketchGraph.DrawString("Created by Flight Model Manager (" & Date.Today & ")", readFont10, Brushes.Black, 5, BSSketch.Height - 20)
+        grSketch.DrawString("Created by Flight Model Manager (" & Date.Today & ")", readFont8, Brushes.Black, 5, bmpSketch.Height - 20)
 
         '----------------------
         'Drawing ruler
@@ -477,7 +465,7 @@ Partial Public Class fclsMain
             ' The legend runs over ThrustAlt.Length entries rather than ThrustNrAlt. Entries are
             ' 20 px apart from y = 150, at x = 630, just right of the grid edge at 620. Entry n
             ' uses the same pen as plotted row n, and entries past 25 get text but no swatch.
-            CLSketchGraph.DrawString(ThrustAlt(intCtY), readFont18, Brushes.Black, 630, intStartY + 20 + (intCtY * 20))
+            grSketch.DrawString(ThrustAlt(intCtY), readFontTitle, Brushes.Black, 630, intStartY + 20 + (intCtY * 20))
 
             LabelX1 = 690
             LabelX2 = 730
@@ -489,90 +477,90 @@ Partial Public Class fclsMain
 
             Select Case intCtY
                 Case 0
-                    CLSketchGraph.DrawLine(Pen_0, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_0, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_0, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_0, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 1
-                    CLSketchGraph.DrawLine(Pen_1, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_1, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_1, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_1, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 2
-                    CLSketchGraph.DrawLine(Pen_2, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_2, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_2, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_2, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 3
-                    CLSketchGraph.DrawLine(Pen_3, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_3, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_3, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_3, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 4
-                    CLSketchGraph.DrawLine(Pen_4, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_4, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_4, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_4, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 5
-                    CLSketchGraph.DrawLine(Pen_5, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_5, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_5, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_5, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 6
-                    CLSketchGraph.DrawLine(Pen_6, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_6, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_6, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_6, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 7
-                    CLSketchGraph.DrawLine(Pen_7, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_7, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_7, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_7, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 8
-                    CLSketchGraph.DrawLine(Pen_8, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_8, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_8, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_8, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 9
-                    CLSketchGraph.DrawLine(Pen_9, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_9, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_9, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_9, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 10
-                    CLSketchGraph.DrawLine(Pen_10, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_10, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_10, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_10, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 11
-                    CLSketchGraph.DrawLine(Pen_11, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_11, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_11, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_11, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 12
-                    CLSketchGraph.DrawLine(Pen_12, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_12, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_12, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_12, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 13
-                    CLSketchGraph.DrawLine(Pen_13, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_13, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_13, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_13, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 14
-                    CLSketchGraph.DrawLine(Pen_14, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_14, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_14, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_14, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 15
-                    CLSketchGraph.DrawLine(Pen_15, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_15, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_15, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_15, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 16
-                    CLSketchGraph.DrawLine(Pen_16, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_16, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_16, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_16, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 17
-                    CLSketchGraph.DrawLine(Pen_17, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_17, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_17, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_17, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 18
-                    CLSketchGraph.DrawLine(Pen_18, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_18, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_18, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_18, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 19
-                    CLSketchGraph.DrawLine(Pen_19, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_19, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_19, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_19, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 20
-                    CLSketchGraph.DrawLine(Pen_20, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_20, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_20, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_20, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 21
-                    CLSketchGraph.DrawLine(Pen_21, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_21, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_21, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_21, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 22
-                    CLSketchGraph.DrawLine(Pen_22, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_22, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_22, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_22, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 23
-                    CLSketchGraph.DrawLine(Pen_23, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_23, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_23, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_23, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 24
-                    CLSketchGraph.DrawLine(Pen_24, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_24, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_24, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_24, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case 25
-                    CLSketchGraph.DrawLine(Pen_25, LabelX1, LabelY1, LabelX2, LabelY2)
-                    CLSketchGraph.DrawLine(Pen_25, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
+                    grSketch.DrawLine(Pen_25, LabelX1, LabelY1, LabelX2, LabelY2)
+                    grSketch.DrawLine(Pen_25, LabelX1, LabelY1 + 2, LabelX2, LabelY2 + 2)
                 Case Else
             End Select
         Next intCtY
 
         ' This is set before the save so the screen shows the same image that is written.
         Dim oldImage As Image = picFF_AB.BackgroundImage
-        picFF_AB.BackgroundImage = BSSketch
+        picFF_AB.BackgroundImage = bmpSketch
         If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFF3.BackgroundImage Then oldImage.Dispose()
 
         'Saving picture
@@ -583,15 +571,15 @@ Partial Public Class fclsMain
             ' replaced.
             savePath = ProgramPath & "\" & String.Join("_", FMLabel.Split(IO.Path.GetInvalidFileNameChars())) & "_AB_FFvsMach.jpg"
 
-            BSSketch.Save(savePath, System.Drawing.Imaging.ImageFormat.Jpeg)
+            bmpSketch.Save(savePath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
 
-        CLSketchGraph.Dispose()
+        grSketch.Dispose()
+        readFont8.Dispose()
         readFont10.Dispose()
-        readFont12.Dispose()
-        readFont13b.Dispose()
-        readFont18.Dispose()
-        readFont18b.Dispose()
+        readFont10b.Dispose()
+        readFontTitle.Dispose()
+        readFontLarge.Dispose()
 #End Region
     End Sub
 
