@@ -11,12 +11,12 @@ Partial Public Class fclsMain
 
         Dim _Path As String
 
-        Dim x1 As Double
-        Dim x2 As Double
-        Dim x1F As Double
-        Dim x2F As Double
-        Dim X1Yokes() As Double
-        Dim Y1Yokes() As Double
+        Dim Aoa1 As Double
+        Dim Aoa2 As Double
+        Dim Roll1 As Double
+        Dim Roll2 As Double
+        Dim XMajor() As Double
+        Dim YMajor() As Double
 
         Dim x As Integer
         Dim y As Integer
@@ -25,14 +25,13 @@ Partial Public Class fclsMain
 
         Dim Picture As Bitmap
         Dim g As Graphics
-        Dim xUp As Integer
-        Dim xSpan As Integer
+        Dim xRight As Integer
+        Dim StepDivisor As Integer
 
         Dim XTicks() As Integer
         Dim yTicks() As Integer
         Dim xT As Integer
         Dim yT As Integer
-        Dim yBase As Integer
         Dim xPos As Integer
         Dim yPos As Integer
 
@@ -43,26 +42,23 @@ Partial Public Class fclsMain
         Dim k As Integer
         Dim y0 As Integer
 
-        Dim xdbl As Double
-        Dim ydbl As Double
+        Dim Shift1 As Double
+        Dim Shift2 As Double
 
         Dim TickScale As Object
-        Dim XScale As Double
-        Dim YScale As Double
+        Dim RollPerPixel As Double
+        Dim AoaPerPixel As Double
 
         Dim Val1 As String
         Dim Val2 As String
 
-        Dim V1F As Double
-        Dim V2F As Double
-
-        Dim Font As Font
+        Dim FontSmall As Font
         Dim FontBig As Font
         Dim FontBigBold As Font
         Dim FontTL As Font
-        Dim FontTLBold As Font
+        Dim FontLarge As Font
 
-        Dim r As Integer
+        Dim TextX As Integer
 
         Dim txt As String
         Dim l As Integer
@@ -71,35 +67,34 @@ Partial Public Class fclsMain
 
         Dim Aircraft As String
 
-        Font = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        FontSmall = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
         FontBig = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
         FontBigBold = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
         FontTL = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        FontTLBold = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        FontLarge = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         Picture = New Bitmap(1280, 800, System.Drawing.Imaging.PixelFormat.Format32bppPArgb)
         g = Graphics.FromImage(Picture)
         g.Clear(Color.White)
         g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
 
-        xSpan = 130
+        StepDivisor = 130
         y0 = 50
 
         xT = 100
         yT = Picture.Height - 400
-        xUp = Picture.Width - 50
+        xRight = Picture.Width - 50
         xi = 121
         yi = 31
 
         ReDim XTicks(xi)
         ReDim yTicks(yi)
 
-        yBase = yT
 
         ' Worked value: (800 * 0.4 - 50) / 130 = 270 / 130 ≈ 2.077, so 4 * TickScale ≈ 8.31 px.
         ' xPos and yPos are Integer, so each step is rounded and the ticks land exactly 8 px
         ' apart: 100, 108, 116, …
-        TickScale = (Picture.Height * 0.4 - 50) / xSpan
+        TickScale = (Picture.Height * 0.4 - 50) / StepDivisor
 
         XTicks(0) = xT
         i = 1
@@ -127,8 +122,8 @@ Partial Public Class fclsMain
 
         ' Integer "/" yields a Double here: 121 / 5 + 2 = 26.2, which ReDim takes as 26, giving 27
         ' slots. 25 of them are filled.
-        ReDim X1Yokes(xi / 5 + 2)
-        ReDim Y1Yokes(yi / 5 + 2)
+        ReDim XMajor(xi / 5 + 2)
+        ReDim YMajor(yi / 5 + 2)
 
         ' Starting i at 5 makes tick 0 a major line. Majors then fall on every 5th tick, 40 px
         ' apart, giving 25 lines, one per 5° of AOA.
@@ -137,7 +132,7 @@ Partial Public Class fclsMain
         k = 0
         Do Until k = xi
             If i = 5 Then
-                X1Yokes(j) = XTicks(k)
+                XMajor(j) = XTicks(k)
                 g.DrawLine(BlackPen, XTicks(k), y0, XTicks(k), yT)
                 j = j + 1
                 i = 0
@@ -152,7 +147,7 @@ Partial Public Class fclsMain
 
         ' Replaces the earlier width-based value with the last tick, 1060, so the horizontal lines
         ' and the curves share the grid's right edge.
-        xUp = XTicks(k - 1)
+        xRight = XTicks(k - 1)
 
         j = 0
         ' Starting i at 0 puts the first major at tick 6. Majors sit at ticks 6, 12, … 30, which
@@ -163,60 +158,60 @@ Partial Public Class fclsMain
 
         Do Until k = yi
             If i = 6 Then
-                Y1Yokes(j) = yTicks(k)
-                g.DrawLine(BlackPen, xT, yTicks(k), xUp, yTicks(k))
+                YMajor(j) = yTicks(k)
+                g.DrawLine(BlackPen, xT, yTicks(k), xRight, yTicks(k))
                 j = j + 1
                 i = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, xT, yTicks(k), xUp, yTicks(k))
+                    g.DrawLine(GrayPens, xT, yTicks(k), xRight, yTicks(k))
                 End If
             End If
             i = i + 1
             k = k + 1
         Loop
 
-        g.DrawLine(BlackPen, xT, yBase, xUp, yBase)
+        g.DrawLine(BlackPen, xT, yT, xRight, yT)
 
         ' These labels assume 25 majors starting at -30 in 5° steps. They must change together
         ' with xi and the +30 offset used when plotting.
         g.DrawString("-30", FontBig, Brushes.Black, xT - 5, yT + 5)
-        g.DrawString("-25", FontBig, Brushes.Black, X1Yokes(1) - 5, yT + 5)
-        g.DrawString("-20", FontBig, Brushes.Black, X1Yokes(2) - 5, yT + 5)
-        g.DrawString("-15", FontBig, Brushes.Black, X1Yokes(3) - 5, yT + 5)
-        g.DrawString("-10", FontBig, Brushes.Black, X1Yokes(4) - 5, yT + 5)
-        g.DrawString("-5", FontBig, Brushes.Black, X1Yokes(5) - 5, yT + 5)
-        g.DrawString("0", FontBig, Brushes.Black, X1Yokes(6) - 5, yT + 5)
-        g.DrawString("5", FontBig, Brushes.Black, X1Yokes(7) - 5, yT + 5)
-        g.DrawString("10", FontBig, Brushes.Black, X1Yokes(8) - 5, yT + 5)
-        g.DrawString("15", FontBig, Brushes.Black, X1Yokes(9) - 5, yT + 5)
-        g.DrawString("20", FontBig, Brushes.Black, X1Yokes(10) - 5, yT + 5)
-        g.DrawString("25", FontBig, Brushes.Black, X1Yokes(11) - 5, yT + 5)
-        g.DrawString("30", FontBig, Brushes.Black, X1Yokes(12) - 5, yT + 5)
-        g.DrawString("35", FontBig, Brushes.Black, X1Yokes(13) - 5, yT + 5)
-        g.DrawString("40", FontBig, Brushes.Black, X1Yokes(14) - 5, yT + 5)
-        g.DrawString("45", FontBig, Brushes.Black, X1Yokes(15) - 5, yT + 5)
-        g.DrawString("50", FontBig, Brushes.Black, X1Yokes(16) - 5, yT + 5)
-        g.DrawString("55", FontBig, Brushes.Black, X1Yokes(17) - 5, yT + 5)
-        g.DrawString("60", FontBig, Brushes.Black, X1Yokes(18) - 5, yT + 5)
-        g.DrawString("65", FontBig, Brushes.Black, X1Yokes(19) - 5, yT + 5)
-        g.DrawString("70", FontBig, Brushes.Black, X1Yokes(20) - 5, yT + 5)
-        g.DrawString("75", FontBig, Brushes.Black, X1Yokes(21) - 5, yT + 5)
-        g.DrawString("80", FontBig, Brushes.Black, X1Yokes(22) - 5, yT + 5)
-        g.DrawString("85", FontBig, Brushes.Black, X1Yokes(23) - 5, yT + 5)
-        g.DrawString("90", FontBig, Brushes.Black, X1Yokes(24) - 5, yT + 5)
+        g.DrawString("-25", FontBig, Brushes.Black, XMajor(1) - 5, yT + 5)
+        g.DrawString("-20", FontBig, Brushes.Black, XMajor(2) - 5, yT + 5)
+        g.DrawString("-15", FontBig, Brushes.Black, XMajor(3) - 5, yT + 5)
+        g.DrawString("-10", FontBig, Brushes.Black, XMajor(4) - 5, yT + 5)
+        g.DrawString("-5", FontBig, Brushes.Black, XMajor(5) - 5, yT + 5)
+        g.DrawString("0", FontBig, Brushes.Black, XMajor(6) - 5, yT + 5)
+        g.DrawString("5", FontBig, Brushes.Black, XMajor(7) - 5, yT + 5)
+        g.DrawString("10", FontBig, Brushes.Black, XMajor(8) - 5, yT + 5)
+        g.DrawString("15", FontBig, Brushes.Black, XMajor(9) - 5, yT + 5)
+        g.DrawString("20", FontBig, Brushes.Black, XMajor(10) - 5, yT + 5)
+        g.DrawString("25", FontBig, Brushes.Black, XMajor(11) - 5, yT + 5)
+        g.DrawString("30", FontBig, Brushes.Black, XMajor(12) - 5, yT + 5)
+        g.DrawString("35", FontBig, Brushes.Black, XMajor(13) - 5, yT + 5)
+        g.DrawString("40", FontBig, Brushes.Black, XMajor(14) - 5, yT + 5)
+        g.DrawString("45", FontBig, Brushes.Black, XMajor(15) - 5, yT + 5)
+        g.DrawString("50", FontBig, Brushes.Black, XMajor(16) - 5, yT + 5)
+        g.DrawString("55", FontBig, Brushes.Black, XMajor(17) - 5, yT + 5)
+        g.DrawString("60", FontBig, Brushes.Black, XMajor(18) - 5, yT + 5)
+        g.DrawString("65", FontBig, Brushes.Black, XMajor(19) - 5, yT + 5)
+        g.DrawString("70", FontBig, Brushes.Black, XMajor(20) - 5, yT + 5)
+        g.DrawString("75", FontBig, Brushes.Black, XMajor(21) - 5, yT + 5)
+        g.DrawString("80", FontBig, Brushes.Black, XMajor(22) - 5, yT + 5)
+        g.DrawString("85", FontBig, Brushes.Black, XMajor(23) - 5, yT + 5)
+        g.DrawString("90", FontBig, Brushes.Black, XMajor(24) - 5, yT + 5)
 
         g.DrawString("0", FontBig, Brushes.Black, xT - 15, yT - 5)
-        g.DrawString("100", FontBig, Brushes.Black, xT - 28, Y1Yokes(0) - 5)
-        g.DrawString("200", FontBig, Brushes.Black, xT - 28, Y1Yokes(1) - 5)
-        g.DrawString("300", FontBig, Brushes.Black, xT - 28, Y1Yokes(2) - 5)
-        g.DrawString("400", FontBig, Brushes.Black, xT - 28, Y1Yokes(3) - 5)
-        g.DrawString("500", FontBig, Brushes.Black, xT - 28, Y1Yokes(4) - 5)
+        g.DrawString("100", FontBig, Brushes.Black, xT - 28, YMajor(0) - 5)
+        g.DrawString("200", FontBig, Brushes.Black, xT - 28, YMajor(1) - 5)
+        g.DrawString("300", FontBig, Brushes.Black, xT - 28, YMajor(2) - 5)
+        g.DrawString("400", FontBig, Brushes.Black, xT - 28, YMajor(3) - 5)
+        g.DrawString("500", FontBig, Brushes.Black, xT - 28, YMajor(4) - 5)
 
-        ' XScale is the vertical scale and YScale the horizontal one. 500 / (400 - 160) ≈ 2.083
+        ' RollPerPixel is the vertical scale and AoaPerPixel the horizontal one. 500 / (400 - 160) ≈ 2.083
         ' º/s per pixel, and 120 / (1060 - 100) = 0.125° per pixel.
-        XScale = 500 / (yBase - y0)
-        YScale = 120 / (xUp - xT)
+        RollPerPixel = 500 / (yT - y0)
+        AoaPerPixel = 120 / (xRight - xT)
 
         ' Only rows 0 to 25 have a pen. The Select has no Case Else, so any later rows are never
         ' drawn.
@@ -229,29 +224,26 @@ Partial Public Class fclsMain
                 ' Roll values are read from the grid cells starting at column 2 and paired with
                 ' RollAlpha by index. Column 1 holds the plot tick.
                 Val1 = Me.dgvRoll.Rows(j).Cells(k + 2).Value
-                V1F = Convert.ToDouble(Val1)
+                Roll1 = Convert.ToDouble(Val1)
 
                 Val2 = Me.dgvRoll.Rows(j).Cells(k + 3).Value
-                V2F = Convert.ToDouble(Val2)
+                Roll2 = Convert.ToDouble(Val2)
 
-                x1 = Me.RollAlpha(k)
-                x2 = Me.RollAlpha(k + 1)
-
-                x1F = V1F
-                x2F = V2F
+                Aoa1 = Me.RollAlpha(k)
+                Aoa2 = Me.RollAlpha(k + 1)
 
                 ' Shifts AOA so that -30 maps to xT. Example: AOA 0 gives 100 + 30 / 0.125 = 340,
                 ' which is the "0" major.
-                xdbl = x1 + 30
-                ydbl = x2 + 30
+                Shift1 = Aoa1 + 30
+                Shift2 = Aoa2 + 30
 
-                x = xT + xdbl / YScale
+                x = xT + Shift1 / AoaPerPixel
                 ' Example: a roll rate of 250 gives 400 - 250 / 2.083 ≈ 280. Values outside 0 to
                 ' 500, or AOA outside -30 to 90, are drawn beyond the grid without clipping.
-                y = yBase - x1F / XScale
+                y = yT - Roll1 / RollPerPixel
 
-                xEnd = xT + ydbl / YScale
-                yEnd = yBase - x2F / XScale
+                xEnd = xT + Shift2 / AoaPerPixel
+                yEnd = yT - Roll2 / RollPerPixel
 
                 ' The tick in column 1 of row j is re-read for every segment.
                 Select Case j
@@ -339,7 +331,7 @@ Partial Public Class fclsMain
             Next k
         Next j
 
-        XCenter = (xUp - xT) / 2 + xT
+        XCenter = (xRight - xT) / 2 + xT
 
         txt = lblAircraft.Text
         ' The title is cut to 20 characters. The same text also names the saved file, so two
@@ -352,25 +344,25 @@ Partial Public Class fclsMain
         l = txt.Length
         ' The centring estimates the text width as the font size (14) per character rather than
         ' measuring it.
-        r = XCenter - FontTL.Size * l / 2
-        g.DrawString(Aircraft, FontTL, Brushes.Black, r, y0 - 60)
+        TextX = XCenter - FontTL.Size * l / 2
+        g.DrawString(Aircraft, FontTL, Brushes.Black, TextX, y0 - 60)
 
         txt = "Roll vs AOA"
         l = txt.Length
-        r = XCenter - FontTL.Size * l / 2
-        g.DrawString(txt, FontTL, Brushes.Black, r, y0 - 30)
+        TextX = XCenter - FontTL.Size * l / 2
+        g.DrawString(txt, FontTL, Brushes.Black, TextX, y0 - 30)
 
         txt = "AOA"
         l = txt.Length
-        r = XCenter - FontTL.Size * l / 2
-        g.DrawString(txt, FontTL, Brushes.Black, r, yT + 18)
+        TextX = XCenter - FontTL.Size * l / 2
+        g.DrawString(txt, FontTL, Brushes.Black, TextX, yT + 18)
 
         g.DrawString("Roll", FontTL, Brushes.Black, xT - 80, yT - 20 - (yT - y0) / 2)
         g.DrawString("º/Sec", FontTL, Brushes.Black, xT - 80, yT - (yT - y0) / 2)
 
         g.DrawString("Qbar", FontTL, Brushes.Black, 1100, y0)
 
-        g.DrawString("Created by Flight Model Manager (" & Date.Today & ")", Font, Brushes.Black, 5, Picture.Height - 20)
+        g.DrawString("Created by Flight Model Manager (" & Date.Today & ")", FontSmall, Brushes.Black, 5, Picture.Height - 20)
 
         ' The legend lists every RollQbar entry whether or not its row is ticked. Only entries 0
         ' to 25 get a colour swatch.
@@ -491,11 +483,11 @@ Partial Public Class fclsMain
         Next
 
         g.Dispose()
-        Font.Dispose()
+        FontSmall.Dispose()
         FontBig.Dispose()
         FontBigBold.Dispose()
         FontTL.Dispose()
-        FontTLBold.Dispose()
+        FontLarge.Dispose()
 
         ' The bitmap stays in use as the picture box background, so the same image is both shown
         ' and saved.
