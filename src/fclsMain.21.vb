@@ -21,7 +21,7 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub DrawAdvCl(ByVal SavePic As Boolean)                         'Display Cl vs Alpha
         Dim AircraftName As String
-        Dim Alpha1 As Double, Alpha2 As Double, xCl1 As Double, xCl2 As Double
+        Dim Alpha1 As Double, Alpha2 As Double, Cl1 As Double, Cl2 As Double
         Dim TickMarkX() As Double, TickMarkY() As Double
         Dim bmp As Bitmap
 
@@ -30,7 +30,7 @@ Partial Public Class fclsMain
 
         Dim PicLeft As Integer   'Leftmargin of picture
         Dim PicTop As Integer    'Top margin of picture
-        Dim ZeroLineY As Integer 'Y-Value of zero-line
+        Dim StepDivisor As Integer 'Divisor of the grid spacing
         Dim xDivision As Object  'Difference of two positions on x-axis
 
         Dim NoValues As Object
@@ -46,15 +46,15 @@ Partial Public Class fclsMain
         Dim TextLength As Integer 'Number of characters of a title
         Dim CValue1 As String, CValue2 As String 'Aerodynamic coefficient as string
         Dim CText As String 'Text that represents the column entry
-        Dim Font4 As Font
-        Dim Font7 As Font
-        Dim Font8 As Font
-        Font4 = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
+        Dim FontCopyright As Font
+        Dim FontValues As Font
+        Dim FontBold As Font
+        FontCopyright = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular)
 
-        Font7 = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
-        Font8 = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
-        Dim Font9 As Font = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
-        Dim Font10 As Font = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        FontValues = New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
+        FontBold = New Font(FontFamily.GenericSerif, 10, FontStyle.Bold)
+        Dim FontTitle As Font = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
+        Dim FontLarge As Font = New Font(FontFamily.GenericSansSerif, 14, FontStyle.Regular)
 
         bmp = New Bitmap(1200, 800, Imaging.PixelFormat.Format32bppPArgb)
         Dim g As Graphics = Graphics.FromImage(bmp)
@@ -62,15 +62,15 @@ Partial Public Class fclsMain
         g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
 
         'Picture boundaries and scaling
-        ZeroLineY = 200
+        StepDivisor = 200
         PicTop = 50
         PicLeft = 100
         PicBottom = bmp.Height - PicTop
         PicRight = bmp.Width - PicTop
 
         ' With the 1200x800 bitmap, (320 - 50) / 200 = 1.35, so 4 * xDivision is a nominal 5.4 px
-        ' step. ZeroLineY only enters this spacing.
-        xDivision = (bmp.Height * 0.4 - PicTop) / ZeroLineY
+        ' step. StepDivisor only enters this spacing.
+        xDivision = (bmp.Height * 0.4 - PicTop) / StepDivisor
 
         ' 121 x positions are 120 steps of 1 degree for -30 to 90. 139 y positions are 138 steps
         ' of 1/30 CL for -1.6 to 3.0.
@@ -91,7 +91,7 @@ Partial Public Class fclsMain
             CoorX(cnt) = PosX
             ' Each step adds 5.4 to an already rounded position, so CInt always drops the .4 and
             ' the real spacing is 5 px. This gives CoorX(n) = 100 + 5n and CoorX(120) = 700, and
-            ' the labels and ScaleMach below depend on that 5 px grid.
+            ' the labels and AlphaPerPixel below depend on that 5 px grid.
             PosX = CInt(PosX + 4 * xDivision)
             cnt = cnt + 1
         Loop
@@ -137,7 +137,7 @@ Partial Public Class fclsMain
             intsx = intsx + 1
             cnt = cnt + 1
         Loop
-        ' PicRight becomes CoorX(120) = 700. The y-axis lines and ScaleMach use this value, so
+        ' PicRight becomes CoorX(120) = 700. The y-axis lines and AlphaPerPixel use this value, so
         ' this loop must run before them.
         PicRight = CoorX(cnt - 1)
         '--y-axis
@@ -167,69 +167,69 @@ Partial Public Class fclsMain
         g.DrawLine(BlackPen, PicLeft, PicBottom, PicRight, PicBottom)
         ' These labels assume exactly 25 x ticks, from -30 to 90 in steps of 5. Changing NoValues
         ' or the tick interval requires editing them to match.
-        g.DrawString("-30", Font7, Brushes.Black, PicLeft - 10, PicBottom + 5)
-        g.DrawString("-25", Font7, Brushes.Black, TickMarkX(1) - 10, PicBottom + 5)
-        g.DrawString("-20", Font7, Brushes.Black, TickMarkX(2) - 10, PicBottom + 5)
-        g.DrawString("-15", Font7, Brushes.Black, TickMarkX(3) - 10, PicBottom + 5)
-        g.DrawString("-10", Font7, Brushes.Black, TickMarkX(4) - 10, PicBottom + 5)
-        g.DrawString("-5", Font7, Brushes.Black, TickMarkX(5) - 10, PicBottom + 5)
-        g.DrawString("0", Font7, Brushes.Black, TickMarkX(6) - 5, PicBottom + 5)
-        g.DrawString("5", Font7, Brushes.Black, TickMarkX(7) - 5, PicBottom + 5)
+        g.DrawString("-30", FontValues, Brushes.Black, PicLeft - 10, PicBottom + 5)
+        g.DrawString("-25", FontValues, Brushes.Black, TickMarkX(1) - 10, PicBottom + 5)
+        g.DrawString("-20", FontValues, Brushes.Black, TickMarkX(2) - 10, PicBottom + 5)
+        g.DrawString("-15", FontValues, Brushes.Black, TickMarkX(3) - 10, PicBottom + 5)
+        g.DrawString("-10", FontValues, Brushes.Black, TickMarkX(4) - 10, PicBottom + 5)
+        g.DrawString("-5", FontValues, Brushes.Black, TickMarkX(5) - 10, PicBottom + 5)
+        g.DrawString("0", FontValues, Brushes.Black, TickMarkX(6) - 5, PicBottom + 5)
+        g.DrawString("5", FontValues, Brushes.Black, TickMarkX(7) - 5, PicBottom + 5)
 
-        g.DrawString("10", Font7, Brushes.Black, TickMarkX(8) - 5, PicBottom + 5)
-        g.DrawString("15", Font7, Brushes.Black, TickMarkX(9) - 5, PicBottom + 5)
-        g.DrawString("20", Font7, Brushes.Black, TickMarkX(10) - 5, PicBottom + 5)
-        g.DrawString("25", Font7, Brushes.Black, TickMarkX(11) - 5, PicBottom + 5)
-        g.DrawString("30", Font7, Brushes.Black, TickMarkX(12) - 5, PicBottom + 5)
-        g.DrawString("35", Font7, Brushes.Black, TickMarkX(13) - 5, PicBottom + 5)
-        g.DrawString("40", Font7, Brushes.Black, TickMarkX(14) - 5, PicBottom + 5)
-        g.DrawString("45", Font7, Brushes.Black, TickMarkX(15) - 5, PicBottom + 5)
-        g.DrawString("50", Font7, Brushes.Black, TickMarkX(16) - 5, PicBottom + 5)
-        g.DrawString("55", Font7, Brushes.Black, TickMarkX(17) - 5, PicBottom + 5)
-        g.DrawString("60", Font7, Brushes.Black, TickMarkX(18) - 5, PicBottom + 5)
-        g.DrawString("65", Font7, Brushes.Black, TickMarkX(19) - 5, PicBottom + 5)
-        g.DrawString("70", Font7, Brushes.Black, TickMarkX(20) - 5, PicBottom + 5)
-        g.DrawString("75", Font7, Brushes.Black, TickMarkX(21) - 5, PicBottom + 5)
-        g.DrawString("80", Font7, Brushes.Black, TickMarkX(22) - 5, PicBottom + 5)
-        g.DrawString("85", Font7, Brushes.Black, TickMarkX(23) - 5, PicBottom + 5)
-        g.DrawString("90", Font7, Brushes.Black, TickMarkX(24) - 5, PicBottom + 5)
+        g.DrawString("10", FontValues, Brushes.Black, TickMarkX(8) - 5, PicBottom + 5)
+        g.DrawString("15", FontValues, Brushes.Black, TickMarkX(9) - 5, PicBottom + 5)
+        g.DrawString("20", FontValues, Brushes.Black, TickMarkX(10) - 5, PicBottom + 5)
+        g.DrawString("25", FontValues, Brushes.Black, TickMarkX(11) - 5, PicBottom + 5)
+        g.DrawString("30", FontValues, Brushes.Black, TickMarkX(12) - 5, PicBottom + 5)
+        g.DrawString("35", FontValues, Brushes.Black, TickMarkX(13) - 5, PicBottom + 5)
+        g.DrawString("40", FontValues, Brushes.Black, TickMarkX(14) - 5, PicBottom + 5)
+        g.DrawString("45", FontValues, Brushes.Black, TickMarkX(15) - 5, PicBottom + 5)
+        g.DrawString("50", FontValues, Brushes.Black, TickMarkX(16) - 5, PicBottom + 5)
+        g.DrawString("55", FontValues, Brushes.Black, TickMarkX(17) - 5, PicBottom + 5)
+        g.DrawString("60", FontValues, Brushes.Black, TickMarkX(18) - 5, PicBottom + 5)
+        g.DrawString("65", FontValues, Brushes.Black, TickMarkX(19) - 5, PicBottom + 5)
+        g.DrawString("70", FontValues, Brushes.Black, TickMarkX(20) - 5, PicBottom + 5)
+        g.DrawString("75", FontValues, Brushes.Black, TickMarkX(21) - 5, PicBottom + 5)
+        g.DrawString("80", FontValues, Brushes.Black, TickMarkX(22) - 5, PicBottom + 5)
+        g.DrawString("85", FontValues, Brushes.Black, TickMarkX(23) - 5, PicBottom + 5)
+        g.DrawString("90", FontValues, Brushes.Black, TickMarkX(24) - 5, PicBottom + 5)
 
         ' -1.6 sits on PicBottom and the rest on TickMarkY(0..22). Like the x labels, they are
         ' tied to the current grid size.
-        g.DrawString("-1.6", Font7, Brushes.Black, PicLeft - 30, PicBottom - 5)
-        g.DrawString("-1.4", Font7, Brushes.Black, PicLeft - 30, TickMarkY(0) - 5)
-        g.DrawString("-1.2", Font7, Brushes.Black, PicLeft - 30, TickMarkY(1) - 5)
-        g.DrawString("-1.0", Font7, Brushes.Black, PicLeft - 30, TickMarkY(2) - 5)
-        g.DrawString("-0.8", Font7, Brushes.Black, PicLeft - 30, TickMarkY(3) - 5)
-        g.DrawString("-0.6", Font7, Brushes.Black, PicLeft - 30, TickMarkY(4) - 5)
-        g.DrawString("-0.4", Font7, Brushes.Black, PicLeft - 30, TickMarkY(5) - 5)
-        g.DrawString("-0.2", Font7, Brushes.Black, PicLeft - 30, TickMarkY(6) - 5)
-        g.DrawString("0.0", Font7, Brushes.Black, PicLeft - 25, TickMarkY(7) - 5)
-        g.DrawString("0.2", Font7, Brushes.Black, PicLeft - 25, TickMarkY(8) - 5)
-        g.DrawString("0.4", Font7, Brushes.Black, PicLeft - 25, TickMarkY(9) - 5)
-        g.DrawString("0.6", Font7, Brushes.Black, PicLeft - 25, TickMarkY(10) - 5)
-        g.DrawString("0.8", Font7, Brushes.Black, PicLeft - 25, TickMarkY(11) - 5)
-        g.DrawString("1.0", Font7, Brushes.Black, PicLeft - 25, TickMarkY(12) - 5)
-        g.DrawString("1.2", Font7, Brushes.Black, PicLeft - 25, TickMarkY(13) - 5)
-        g.DrawString("1.4", Font7, Brushes.Black, PicLeft - 25, TickMarkY(14) - 5)
-        g.DrawString("1.6", Font7, Brushes.Black, PicLeft - 25, TickMarkY(15) - 5)
-        g.DrawString("1.8", Font7, Brushes.Black, PicLeft - 25, TickMarkY(16) - 5)
-        g.DrawString("2.0", Font7, Brushes.Black, PicLeft - 25, TickMarkY(17) - 5)
-        g.DrawString("2.2", Font7, Brushes.Black, PicLeft - 25, TickMarkY(18) - 5)
-        g.DrawString("2.4", Font7, Brushes.Black, PicLeft - 25, TickMarkY(19) - 5)
-        g.DrawString("2.6", Font7, Brushes.Black, PicLeft - 25, TickMarkY(20) - 5)
-        g.DrawString("2.8", Font7, Brushes.Black, PicLeft - 25, TickMarkY(21) - 5)
-        g.DrawString("3.0", Font7, Brushes.Black, PicLeft - 25, TickMarkY(22) - 5)
+        g.DrawString("-1.6", FontValues, Brushes.Black, PicLeft - 30, PicBottom - 5)
+        g.DrawString("-1.4", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(0) - 5)
+        g.DrawString("-1.2", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(1) - 5)
+        g.DrawString("-1.0", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(2) - 5)
+        g.DrawString("-0.8", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(3) - 5)
+        g.DrawString("-0.6", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(4) - 5)
+        g.DrawString("-0.4", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(5) - 5)
+        g.DrawString("-0.2", FontValues, Brushes.Black, PicLeft - 30, TickMarkY(6) - 5)
+        g.DrawString("0.0", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(7) - 5)
+        g.DrawString("0.2", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(8) - 5)
+        g.DrawString("0.4", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(9) - 5)
+        g.DrawString("0.6", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(10) - 5)
+        g.DrawString("0.8", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(11) - 5)
+        g.DrawString("1.0", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(12) - 5)
+        g.DrawString("1.2", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(13) - 5)
+        g.DrawString("1.4", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(14) - 5)
+        g.DrawString("1.6", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(15) - 5)
+        g.DrawString("1.8", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(16) - 5)
+        g.DrawString("2.0", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(17) - 5)
+        g.DrawString("2.2", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(18) - 5)
+        g.DrawString("2.4", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(19) - 5)
+        g.DrawString("2.6", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(20) - 5)
+        g.DrawString("2.8", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(21) - 5)
+        g.DrawString("3.0", FontValues, Brushes.Black, PicLeft - 25, TickMarkY(22) - 5)
 
 
         'Plot lines
-        Dim ScaleCx As Double, ScaleMach As Double
+        Dim ClPerPixel As Double, AlphaPerPixel As Double
         ' 4.6 CL over 690 px is 1/150 CL per pixel. Example: CL 1.0 maps to 750 - 2.6 * 150 = 360,
         ' which is TickMarkY(12), labelled "1.0".
-        ScaleCx = 4.6 / (PicBottom - PicTop)
+        ClPerPixel = 4.6 / (PicBottom - PicTop)
         ' 120 degrees over 600 px is 0.2 degree per pixel. Example: AoA 10 maps to 100 + 40 / 0.2
         ' = 300, which is TickMarkX(8), labelled "10".
-        ScaleMach = 120 / (PicRight - PicLeft)
+        AlphaPerPixel = 120 / (PicRight - PicLeft)
 
         For i = 0 To AdvWingNrMach - 1
             ' Each pass draws one segment between neighbouring AoA values, so fewer than two AoA
@@ -241,23 +241,23 @@ Partial Public Class fclsMain
                 CValue1 = dgvAdvWingCl.Rows(i).Cells(k + 2).Value
                 ' Cell k+2 of a row holds the CL at AdvWingAlpha(k). A cell with no value reads as
                 ' 0, and text is parsed with the current culture's number format.
-                xCl1 = Convert.ToDouble(CValue1)
+                Cl1 = Convert.ToDouble(CValue1)
                 CValue2 = dgvAdvWingCl.Rows(i).Cells(k + 3).Value
-                xCl2 = Convert.ToDouble(CValue2)
+                Cl2 = Convert.ToDouble(CValue2)
                 Alpha1 = AdvWingAlpha(k)
                 Alpha2 = AdvWingAlpha(k + 1)
                 ' Shifting by 1.6 puts CL -1.6 on PicBottom, matching the lowest label.
-                yCl1 = xCl1 + 1.6
-                yCl2 = xCl2 + 1.6
+                yCl1 = Cl1 + 1.6
+                yCl2 = Cl2 + 1.6
                 'Change to picture units
                 Alpha1 = Alpha1 + 30
                 Alpha2 = Alpha2 + 30
 
                 'Change to pixels
-                PosX = CInt(PicLeft + Alpha1 / ScaleMach)
-                PosY = CInt(PicBottom - yCl1 / ScaleCx)
-                intsx = CInt(PicLeft + Alpha2 / ScaleMach)
-                intsy = CInt(PicBottom - yCl2 / ScaleCx)
+                PosX = CInt(PicLeft + Alpha1 / AlphaPerPixel)
+                PosY = CInt(PicBottom - yCl1 / ClPerPixel)
+                intsx = CInt(PicLeft + Alpha2 / AlphaPerPixel)
+                intsy = CInt(PicBottom - yCl2 / ClPerPixel)
 
                 'Create individual color for each c-Value
                 Select Case i
@@ -376,35 +376,35 @@ Partial Public Class fclsMain
         'Display header(name of aircraft)
         PicMiddle = CInt((PicRight - PicLeft) / 2 + PicLeft)
 
-        Dim AircraftText As String
-        AircraftText = lblAircraft.Text
+        Dim LabelText As String
+        LabelText = lblAircraft.Text
         ' Only the first 20 characters are kept. The shortened name is used both in the title and
         ' in the saved file name.
-        If AircraftText.Length > 20 Then
-            AircraftText = Mid(AircraftText, 1, 20)
+        If LabelText.Length > 20 Then
+            LabelText = Mid(LabelText, 1, 20)
         End If
-        AircraftName = AircraftText
-        TextLength = AircraftText.Length
-        ' Width is estimated at Font9.Size (14 px) per character. Example: "AFM CL vs AOA" has 13
+        AircraftName = LabelText
+        TextLength = LabelText.Length
+        ' Width is estimated at FontTitle.Size (14 px) per character. Example: "AFM CL vs AOA" has 13
         ' characters and starts 91 px left of PicMiddle (400).
-        PosX = CInt(PicMiddle - Font9.Size * TextLength / 2)
-        g.DrawString(AircraftName, Font9, Brushes.Black, PosX, PicTop - 50)
+        PosX = CInt(PicMiddle - FontTitle.Size * TextLength / 2)
+        g.DrawString(AircraftName, FontTitle, Brushes.Black, PosX, PicTop - 50)
 
-        AircraftText = "AFM CL vs AOA"
-        TextLength = AircraftText.Length
-        PosX = CInt(PicMiddle - Font9.Size * TextLength / 2)
-        g.DrawString(AircraftText, Font9, Brushes.Black, PosX, PicTop - 30)
+        LabelText = "AFM CL vs AOA"
+        TextLength = LabelText.Length
+        PosX = CInt(PicMiddle - FontTitle.Size * TextLength / 2)
+        g.DrawString(LabelText, FontTitle, Brushes.Black, PosX, PicTop - 30)
 
-        AircraftText = "AOA"
-        TextLength = AircraftText.Length
-        PosX = CInt(PicMiddle - Font9.Size * TextLength / 2)
-        g.DrawString(AircraftText, Font9, Brushes.Black, PosX, PicBottom + 18)
+        LabelText = "AOA"
+        TextLength = LabelText.Length
+        PosX = CInt(PicMiddle - FontTitle.Size * TextLength / 2)
+        g.DrawString(LabelText, FontTitle, Brushes.Black, PosX, PicBottom + 18)
 
         ' Vertical middle of the CL range, less 20 px: 750 - 20 - 345 = 385.
-        g.DrawString("CL", Font9, Brushes.Black, PicLeft - 60, PicBottom - 20 - (PicBottom - PicTop) / 2)
-        g.DrawString("Mach", Font9, Brushes.Black, PicRight + 20, PicTop)
+        g.DrawString("CL", FontTitle, Brushes.Black, PicLeft - 60, PicBottom - 20 - (PicBottom - PicTop) / 2)
+        g.DrawString("Mach", FontTitle, Brushes.Black, PicRight + 20, PicTop)
 
-        g.DrawString("Created by Flight Model Manager (" & Date.Today & ")", Font4,
+        g.DrawString("Created by Flight Model Manager (" & Date.Today & ")", FontCopyright,
                      Brushes.Black, 5, bmp.Height - 20)
 
         'Draw legend
@@ -413,7 +413,7 @@ Partial Public Class fclsMain
             CText = Format(AdvWingMach(i), "0.0")
             ' Legend rows are 20 px apart, starting 20 px below the "Mach" header. Each swatch
             ' sits 10 px lower than its label and runs from PicRight + 60 to PicRight + 100.
-            g.DrawString(CText, Font9, Brushes.Black, PicRight + 20, PicTop + 20 + i * 20)
+            g.DrawString(CText, FontTitle, Brushes.Black, PicRight + 20, PicTop + 20 + i * 20)
             PosX = PicRight + 60
             intsx = PicRight + 100
             PosY = PicTop + 30 + i * 20
@@ -505,11 +505,11 @@ Partial Public Class fclsMain
         Next
 
         g.Dispose()
-        Font4.Dispose()
-        Font7.Dispose()
-        Font8.Dispose()
-        Font9.Dispose()
-        Font10.Dispose()
+        FontCopyright.Dispose()
+        FontValues.Dispose()
+        FontBold.Dispose()
+        FontTitle.Dispose()
+        FontLarge.Dispose()
 
         'Display Cl vs Alpha
         Dim OldImage As Image = picAdvCl.BackgroundImage
@@ -517,9 +517,9 @@ Partial Public Class fclsMain
         If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphCL.BackgroundImage Then OldImage.Dispose()
         ' The same bitmap shown on the form is written as "<name>_AFM_CLvsAOA.jpg" in ProgramPath.
         If SavePic = True Then
-            Dim KL As String
-            KL = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CLvsAOA.jpg"
-            bmp.Save(KL, Imaging.ImageFormat.Jpeg)
+            Dim SavePath As String
+            SavePath = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CLvsAOA.jpg"
+            bmp.Save(SavePath, Imaging.ImageFormat.Jpeg)
         End If
 
     End Sub
