@@ -115,7 +115,7 @@ Partial Public Class fclsMain
                 MajorGridCounter = 0
             Else
                 If blnCLFineGrid = True Then
-                    Gr.DrawLine(GrayPens, XGridLines(GridLineCounter), PlotTop, XGridLines(GridLineCounter), PlotBottom)
+                    Gr.DrawLine(GrayPen, XGridLines(GridLineCounter), PlotTop, XGridLines(GridLineCounter), PlotBottom)
                 End If
             End If
 
@@ -141,7 +141,7 @@ Partial Public Class fclsMain
                 MajorGridCounter = 0
             Else
                 If blnCLFineGrid = True Then
-                    Gr.DrawLine(GrayPens, PlotLeft, YGridLines(GridLineCounter), PlotRight, YGridLines(GridLineCounter))
+                    Gr.DrawLine(GrayPen, PlotLeft, YGridLines(GridLineCounter), PlotRight, YGridLines(GridLineCounter))
                 End If
             End If
             MajorGridCounter = MajorGridCounter + 1

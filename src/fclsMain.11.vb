@@ -84,7 +84,7 @@ Partial Public Class fclsMain
             Else
                 If blnCLFineGrid Then
                     'set a grey line
-                    gfx.DrawLine(GrayPens, AoaLines(i), PlotTop, AoaLines(i), PlotBottom)
+                    gfx.DrawLine(GrayPen, AoaLines(i), PlotTop, AoaLines(i), PlotBottom)
                 End If
             End If
             iSteps += 1
@@ -113,7 +113,7 @@ Partial Public Class fclsMain
             Else
                 If blnCLFineGrid Then
                     'set a grey line
-                    gfx.DrawLine(GrayPens, PlotLeft, CyLines(i), PlotRight, CyLines(i))
+                    gfx.DrawLine(GrayPen, PlotLeft, CyLines(i), PlotRight, CyLines(i))
                 End If
             End If
             iSteps += 1

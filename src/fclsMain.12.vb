@@ -87,7 +87,7 @@ Partial Public Class fclsMain
                 ipt = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, xPos(i), minY, xPos(i), maxY)
+                    g.DrawLine(GrayPen, xPos(i), minY, xPos(i), maxY)
                 End If
             End If
             ipt = ipt + 1
@@ -108,7 +108,7 @@ Partial Public Class fclsMain
                 ipt = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, zeroX, yPos(i), maxX, yPos(i))
+                    g.DrawLine(GrayPen, zeroX, yPos(i), maxX, yPos(i))
                 End If
             End If
             ipt = ipt + 1

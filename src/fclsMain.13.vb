@@ -123,7 +123,7 @@ Partial Public Class fclsMain
                 orig = 0
             Else
                 If blnCLFineGrid = True Then
-                    g.DrawLine(GrayPens, AlphaLines(j), y0, AlphaLines(j), Ymax)
+                    g.DrawLine(GrayPen, AlphaLines(j), y0, AlphaLines(j), Ymax)
                     'draw the line
                 End If
             End If
@@ -146,7 +146,7 @@ Partial Public Class fclsMain
                 orig = 0
             Else
                 If blnCLFineGrid = True Then
-                    g.DrawLine(GrayPens, Xmin, ClLines(j), Xmax, ClLines(j))
+                    g.DrawLine(GrayPen, Xmin, ClLines(j), Xmax, ClLines(j))
                 End If
             End If
             orig = orig + 1

@@ -131,7 +131,7 @@ Partial Public Class fclsMain
             Else
                 ' Minor lines are drawn only when blnCLFineGrid is set. Majors are always drawn.
                 If blnCLFineGrid = True Then
-                    graphFlapCd.DrawLine(GrayPens, XGridX(I), PlotTop, XGridX(I), PlotBottom)
+                    graphFlapCd.DrawLine(GrayPen, XGridX(I), PlotTop, XGridX(I), PlotBottom)
                 Else
                 End If
             End If
@@ -157,7 +157,7 @@ Partial Public Class fclsMain
                 StepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    graphFlapCd.DrawLine(GrayPens, PlotLeft, YGridY(I), PlotRight, YGridY(I))
+                    graphFlapCd.DrawLine(GrayPen, PlotLeft, YGridY(I), PlotRight, YGridY(I))
                 Else
                 End If
             End If

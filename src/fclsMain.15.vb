@@ -181,7 +181,7 @@ Partial Public Class fclsMain
 				StepCount = 0
 			Else
 				If blnThrFineGrid Then
-					GrT.DrawLine(GrayPens, XTicks(TickNr), PlotTop, XTicks(TickNr), PlotBottom) 'Minor Tics
+					GrT.DrawLine(GrayPen, XTicks(TickNr), PlotTop, XTicks(TickNr), PlotBottom) 'Minor Tics
 				End If
 			End If
 
@@ -207,7 +207,7 @@ Partial Public Class fclsMain
 				StepCount = 0
 			Else
 				If blnThrFineGrid Then
-					GrT.DrawLine(GrayPens, PlotLeft, YTicks(TickNr), PlotRight, YTicks(TickNr)) 'Minor Tics
+					GrT.DrawLine(GrayPen, PlotLeft, YTicks(TickNr), PlotRight, YTicks(TickNr)) 'Minor Tics
 				End If
 			End If
 

@@ -156,7 +156,7 @@ Partial Public Class fclsMain
                 counter = 0
             ElseIf blnThrFineGrid = True Then
                 If ThrustMaxValue < 40000 Then
-                    g.DrawLine(GrayPens, GridVert(j), BorderSpace_Top, GridVert(j), BorderSpace_Bottom)
+                    g.DrawLine(GrayPen, GridVert(j), BorderSpace_Top, GridVert(j), BorderSpace_Bottom)
 
                 End If
 
@@ -183,7 +183,7 @@ Partial Public Class fclsMain
                 counter = 0
             ElseIf blnThrFineGrid = True Then
                 If ThrustMaxValue < 40000 Then
-                    g.DrawLine(GrayPens, BorderSpace_Left, GridHor(j), BorderSpace_Right, GridHor(j))
+                    g.DrawLine(GrayPen, BorderSpace_Left, GridHor(j), BorderSpace_Right, GridHor(j))
 
                 End If
 

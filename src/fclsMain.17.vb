@@ -121,7 +121,7 @@ Partial Public Class fclsMain
                 k = k + 1
                 j = 0
             Else
-                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, xArray(i), PicTop, xArray(i), PicBottom)
+                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPen, xArray(i), PicTop, xArray(i), PicBottom)
             End If
             j = j + 1
             i = i + 1
@@ -141,7 +141,7 @@ Partial Public Class fclsMain
                 k = k + 1
                 j = 0
             Else
-                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPens, PicLeft, yArray(i), PicRight, yArray(i))
+                If blnCLFineGrid = True Then MyGraphics.DrawLine(GrayPen, PicLeft, yArray(i), PicRight, yArray(i))
             End If
             j = j + 1
             i = i + 1

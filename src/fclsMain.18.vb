@@ -123,7 +123,7 @@ Partial Public Class fclsMain
                 XStepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    G.DrawLine(GrayPens, XLines(I), PlotTop, XLines(I), PlotBottom)
+                    G.DrawLine(GrayPen, XLines(I), PlotTop, XLines(I), PlotBottom)
                 End If
 
             End If
@@ -150,7 +150,7 @@ Partial Public Class fclsMain
                 YStepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    G.DrawLine(GrayPens, PlotLeft, YLines(I), PlotRight, YLines(I))
+                    G.DrawLine(GrayPen, PlotLeft, YLines(I), PlotRight, YLines(I))
                 End If
             End If
             YStepCount = YStepCount + 1

@@ -156,7 +156,7 @@ Partial Public Class fclsMain
                 If blnCLFineGrid Then
 
                     'Drawing grey grid
-                    grSketch.DrawLine(GrayPens, aryTickX(intTickCtX), intStartY, aryTickX(intTickCtX), intEndY)
+                    grSketch.DrawLine(GrayPen, aryTickX(intTickCtX), intStartY, aryTickX(intTickCtX), intEndY)
                 End If
             End If
 
@@ -185,7 +185,7 @@ Partial Public Class fclsMain
             Else
                 If blnCLFineGrid Then
                     'Drawing grey grid
-                    grSketch.DrawLine(GrayPens, intStartX, aryTickY(intTickCtX), intEndX, aryTickY(intTickCtX))
+                    grSketch.DrawLine(GrayPen, intStartX, aryTickY(intTickCtX), intEndX, aryTickY(intTickCtX))
                 End If
             End If
             intCtX = intCtX + 1

@@ -138,7 +138,7 @@ Partial Public Class fclsMain
                 i = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, XTicks(k), y0, XTicks(k), yT)
+                    g.DrawLine(GrayPen, XTicks(k), y0, XTicks(k), yT)
                 End If
             End If
             i = i + 1
@@ -164,7 +164,7 @@ Partial Public Class fclsMain
                 i = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, xT, yTicks(k), xRight, yTicks(k))
+                    g.DrawLine(GrayPen, xT, yTicks(k), xRight, yTicks(k))
                 End If
             End If
             i = i + 1

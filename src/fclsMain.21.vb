@@ -131,7 +131,7 @@ Partial Public Class fclsMain
                 intsx = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, CoorX(cnt), PicTop, CoorX(cnt), PicBottom)
+                    g.DrawLine(GrayPen, CoorX(cnt), PicTop, CoorX(cnt), PicBottom)
                 End If
             End If
             intsx = intsx + 1
@@ -155,7 +155,7 @@ Partial Public Class fclsMain
                 intsx = 0
             Else
                 If blnCLFineGrid Then
-                    g.DrawLine(GrayPens, PicLeft, CoorY(cnt), PicRight, CoorY(cnt))
+                    g.DrawLine(GrayPen, PicLeft, CoorY(cnt), PicRight, CoorY(cnt))
                 End If
             End If
             intsx = intsx + 1

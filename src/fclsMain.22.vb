@@ -166,7 +166,7 @@ Partial Public Class fclsMain
                 MajorIndex = MajorIndex + 1
                 gridcounter = 0
             ElseIf blnCLFineGrid = True Then
-                G.DrawLine(GrayPens, ArrayX(counter), GridYMax, ArrayX(counter), GridYMin)
+                G.DrawLine(GrayPen, ArrayX(counter), GridYMax, ArrayX(counter), GridYMin)
             End If
             gridcounter = gridcounter + 1
             counter = counter + 1
@@ -187,7 +187,7 @@ Partial Public Class fclsMain
                 MajorIndex = MajorIndex + 1
                 gridcounter = 0
             ElseIf blnCLFineGrid = True Then
-                G.DrawLine(GrayPens, GridXMin, ArrayY(counter), GridXMax, ArrayY(counter))
+                G.DrawLine(GrayPen, GridXMin, ArrayY(counter), GridXMax, ArrayY(counter))
             End If
             gridcounter = gridcounter + 1
             counter = counter + 1

@@ -100,7 +100,7 @@ Partial Public Class fclsMain
             Else
                 ' Minor lines are drawn only when blnCLFineGrid is set.
                 If blnCLFineGrid Then
-                    Gr.DrawLine(GrayPens, XPos(CntCD), YPosUpper, XPos(CntCD), YPosLower)
+                    Gr.DrawLine(GrayPen, XPos(CntCD), YPosUpper, XPos(CntCD), YPosLower)
                 End If
             End If
             StepCount = StepCount + 1
@@ -125,7 +125,7 @@ Partial Public Class fclsMain
                 StepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    Gr.DrawLine(GrayPens, XPosLeftMin, YPos(CntCD), XPosRight, YPos(CntCD))
+                    Gr.DrawLine(GrayPen, XPosLeftMin, YPos(CntCD), XPosRight, YPos(CntCD))
                 End If
             End If
             StepCount = StepCount + 1

@@ -83,7 +83,7 @@ Partial Public Class fclsMain
                 MapIndex = MapIndex + 1
                 StepCount = 0
             Else
-                If blnCLFineGrid Then gr.DrawLine(GrayPens, AlphaLines(i), PlotTop, AlphaLines(i), PlotBottom)
+                If blnCLFineGrid Then gr.DrawLine(GrayPen, AlphaLines(i), PlotTop, AlphaLines(i), PlotBottom)
             End If
             StepCount = StepCount + 1
             i = i + 1
@@ -104,7 +104,7 @@ Partial Public Class fclsMain
                 MapIndex = MapIndex + 1
                 StepCount = 0
             Else
-                If blnCLFineGrid Then gr.DrawLine(GrayPens, PlotLeft, ClLines(i), PlotRight, ClLines(i))
+                If blnCLFineGrid Then gr.DrawLine(GrayPen, PlotLeft, ClLines(i), PlotRight, ClLines(i))
             End If
             StepCount = StepCount + 1
             i = i + 1

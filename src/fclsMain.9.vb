@@ -153,7 +153,7 @@ Partial Public Class fclsMain
                 StepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    creator.DrawLine(GrayPens, GridX(LineNr), PlotTop, GridX(LineNr), PlotBottom)
+                    creator.DrawLine(GrayPen, GridX(LineNr), PlotTop, GridX(LineNr), PlotBottom)
                 End If
             End If
 
@@ -177,7 +177,7 @@ Partial Public Class fclsMain
                 StepCount = 0
             Else
                 If blnCLFineGrid = True Then
-                    creator.DrawLine(GrayPens, PlotLeft, GridY(LineNr), PlotRight, GridY(LineNr))
+                    creator.DrawLine(GrayPen, PlotLeft, GridY(LineNr), PlotRight, GridY(LineNr))
                 End If
             End If
 

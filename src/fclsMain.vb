@@ -358,7 +358,7 @@ Partial Public Class fclsMain
     Private Pen_24 As New Pen(Color.SteelBlue, 2)
     Private Pen_25 As New Pen(Color.YellowGreen, 2)
     Private BlackPen As New Pen(Color.Black)
-    Private GrayPens As New Pen(Color.Gray) With {.DashStyle = Drawing2D.DashStyle.Dot}
+    Private GrayPen As New Pen(Color.Gray) With {.DashStyle = Drawing2D.DashStyle.Dot}
     ''' <summary>
     ''' Both fine-grid flags start as False.
     ''' </summary>
