@@ -20,14 +20,14 @@ Partial Public Class fclsMain
 
         Dim start As Integer = Current
         Dim found As Boolean = False
-        Dim AB As Object
+        Dim strLine As String
         ' The search starts one line after Current, so the line at Current is never tested. The
         ' match is a case-insensitive substring test.
         For index = 1 To 10
             Current = start + index
-            AB = arrLines(Current)
-            AB = LCase(AB)
-            If InStr(CStr(AB), "maxabrpm chart") <> 0 Then found = True
+            strLine = arrLines(Current)
+            strLine = LCase(strLine)
+            If InStr(strLine, "maxabrpm chart") <> 0 Then found = True
             If found Then Exit For
         Next
 
@@ -37,8 +37,7 @@ Partial Public Class fclsMain
             Return (False)
         End If
 
-        Dim i As Object
-        Dim wordcount As Object
+        Dim i As Integer
         Dim j, k As Integer
 
         Current = NextLine(Current + 1)
@@ -51,9 +50,9 @@ Partial Public Class fclsMain
         ReDim Preserve ABThrMach(ABThrNrMach - 1)
 
         Current = NextLine(Current + 1)
-        AB = arrLines(Current)
-        AB = Replace(CStr(AB), vbTab, " ")
-        AB = Trim(AB)
+        strLine = arrLines(Current)
+        strLine = Replace(strLine, vbTab, " ")
+        strLine = Trim(strLine)
         i = 0
 
         ' A list may wrap over several lines. i counts the values filled so far, and each new line
@@ -62,20 +61,19 @@ Partial Public Class fclsMain
         Do
             For j = i To ABThrMach.Length - 1
                 i = i + 1
-                ABThrMach(j) = FirstWord(AB)
-                wordcount = CountWords(AB)
-                AB = CutFirstWord(AB)
+                ABThrMach(j) = FirstWord(strLine)
+                strLine = CutFirstWord(strLine)
                 ' Words left on a line once the list is full are ignored, and the next read starts
                 ' on a fresh line.
-                If AB.Length < 1 Then Exit For
+                If strLine.Length < 1 Then Exit For
             Next j
 
             If i >= ABThrMach.Length Then Exit Do
 
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ")
-            AB = Trim(AB)
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ")
+            strLine = Trim(strLine)
         Loop
 
         dgvABThrMachBreakpoints.Rows.Clear()
@@ -88,25 +86,25 @@ Partial Public Class fclsMain
         ReDim Preserve ABThrAlt(ABThrNrAlt - 1)
 
         Current = NextLine(Current + 1)
-        AB = arrLines(Current)
-        AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-        AB = Trim(AB) 'workaround for FA's moronic first character control
+        strLine = arrLines(Current)
+        strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+        strLine = Trim(strLine) 'workaround for FA's moronic first character control
         i = 0
 
         Do
             For j = i To ABThrAlt.Length - 1
                 i = i + 1
-                ABThrAlt(j) = FirstWord(AB)
-                AB = CutFirstWord(AB)
-                If AB.Length < 1 Then Exit For
+                ABThrAlt(j) = FirstWord(strLine)
+                strLine = CutFirstWord(strLine)
+                If strLine.Length < 1 Then Exit For
             Next j
 
             If i >= ABThrAlt.Length Then Exit Do
 
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-            AB = Trim(AB) 'workaround for FA's moronic first character control
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+            strLine = Trim(strLine) 'workaround for FA's moronic first character control
         Loop
 
         dgvABThrAltBreakpoints.Rows.Clear()
@@ -121,25 +119,25 @@ Partial Public Class fclsMain
         ' Each altitude row begins on a new line and may wrap like the breakpoint lists.
         For k = 0 To ABThrAlt.Length - 1
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-            AB = Trim(AB) 'workaround for FA's moronic first character control
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+            strLine = Trim(strLine) 'workaround for FA's moronic first character control
             i = 0
 
             Do
                 For j = i To ABThrMach.Length - 1
                     i = i + 1
-                    ABThr(k, j) = FirstWord(AB)
-                    AB = CutFirstWord(AB)
-                    If AB.Length < 1 Then Exit For
+                    ABThr(k, j) = FirstWord(strLine)
+                    strLine = CutFirstWord(strLine)
+                    If strLine.Length < 1 Then Exit For
                 Next j
 
                 If i >= ABThrMach.Length Then Exit Do
 
                 Current = NextLine(Current + 1)
-                AB = arrLines(Current)
-                AB = Replace(CStr(AB), vbTab, " ")
-                AB = Trim(AB)
+                strLine = arrLines(Current)
+                strLine = Replace(strLine, vbTab, " ")
+                strLine = Trim(strLine)
             Loop
         Next k
 
@@ -158,12 +156,12 @@ Partial Public Class fclsMain
 
         Dim start As Integer = Current
         Dim found As Boolean = False
-        Dim AB As Object
+        Dim strLine As String
         For index = 1 To 10
             Current = start + index
-            AB = arrLines(Current)
-            AB = LCase(AB)
-            If InStr(CStr(AB), "nozzle") <> 0 Then found = True
+            strLine = arrLines(Current)
+            strLine = LCase(strLine)
+            If InStr(strLine, "nozzle") <> 0 Then found = True
             If found Then Exit For
         Next
 
@@ -173,8 +171,7 @@ Partial Public Class fclsMain
             Return (False)
         End If
 
-        Dim i As Object
-        Dim wordcount As Object
+        Dim i As Integer
         Dim j, k As Integer
 
         Current = NextLine(Current + 1)
@@ -184,26 +181,25 @@ Partial Public Class fclsMain
         ReDim Preserve NozzleMach(NozzleNrMach - 1)
 
         Current = NextLine(Current + 1)
-        AB = arrLines(Current)
-        AB = Replace(CStr(AB), vbTab, " ")
-        AB = Trim(AB)
+        strLine = arrLines(Current)
+        strLine = Replace(strLine, vbTab, " ")
+        strLine = Trim(strLine)
         i = 0
 
         Do
             For j = i To NozzleMach.Length - 1
                 i = i + 1
-                NozzleMach(j) = FirstWord(AB)
-                wordcount = CountWords(AB)
-                AB = CutFirstWord(AB)
-                If AB.Length < 1 Then Exit For
+                NozzleMach(j) = FirstWord(strLine)
+                strLine = CutFirstWord(strLine)
+                If strLine.Length < 1 Then Exit For
             Next j
 
             If i >= NozzleMach.Length Then Exit Do
 
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ")
-            AB = Trim(AB)
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ")
+            strLine = Trim(strLine)
         Loop
 
         dgvNozzleMachBreakpoints.Rows.Clear()
@@ -216,25 +212,25 @@ Partial Public Class fclsMain
         ReDim Preserve NozzleAlt(NozzleNrAlt - 1)
 
         Current = NextLine(Current + 1)
-        AB = arrLines(Current)
-        AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-        AB = Trim(AB) 'workaround for FA's moronic first character control
+        strLine = arrLines(Current)
+        strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+        strLine = Trim(strLine) 'workaround for FA's moronic first character control
         i = 0
 
         Do
             For j = i To NozzleAlt.Length - 1
                 i = i + 1
-                NozzleAlt(j) = FirstWord(AB)
-                AB = CutFirstWord(AB)
-                If AB.Length < 1 Then Exit For
+                NozzleAlt(j) = FirstWord(strLine)
+                strLine = CutFirstWord(strLine)
+                If strLine.Length < 1 Then Exit For
             Next j
 
             If i >= NozzleAlt.Length Then Exit Do
 
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-            AB = Trim(AB) 'workaround for FA's moronic first character control
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+            strLine = Trim(strLine) 'workaround for FA's moronic first character control
         Loop
 
         dgvNozzleAltBreakpoints.Rows.Clear()
@@ -247,25 +243,25 @@ Partial Public Class fclsMain
 
         For k = 0 To NozzleAlt.Length - 1
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-            AB = Trim(AB) 'workaround for FA's moronic first character control
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+            strLine = Trim(strLine) 'workaround for FA's moronic first character control
             i = 0
 
             Do
                 For j = i To NozzleMach.Length - 1
                     i = i + 1
-                    Nozzle(k, j) = FirstWord(AB)
-                    AB = CutFirstWord(AB)
-                    If AB.Length < 1 Then Exit For
+                    Nozzle(k, j) = FirstWord(strLine)
+                    strLine = CutFirstWord(strLine)
+                    If strLine.Length < 1 Then Exit For
                 Next j
 
                 If i >= NozzleMach.Length Then Exit Do
 
                 Current = NextLine(Current + 1)
-                AB = arrLines(Current)
-                AB = Replace(CStr(AB), vbTab, " ")
-                AB = Trim(AB)
+                strLine = arrLines(Current)
+                strLine = Replace(strLine, vbTab, " ")
+                strLine = Trim(strLine)
             Loop
         Next k
 
@@ -284,13 +280,13 @@ Partial Public Class fclsMain
 
         Dim start As Integer = Current
         Dim found As Boolean = False
-        Dim AB As Object
+        Dim strLine As String
         For index = 1 To 10
             Current = start + index
-            AB = arrLines(Current)
-            AB = LCase(AB)
+            strLine = arrLines(Current)
+            strLine = LCase(strLine)
             ' The first line in the window containing "rate" anywhere is taken as the header.
-            If InStr(CStr(AB), "rate") <> 0 Then found = True
+            If InStr(strLine, "rate") <> 0 Then found = True
             If found Then Exit For
         Next
 
@@ -300,7 +296,7 @@ Partial Public Class fclsMain
             Return (False)
         End If
 
-        Dim i As Object
+        Dim i As Integer
         Dim j, k As Integer
 
         Current = NextLine(Current + 1)
@@ -310,40 +306,40 @@ Partial Public Class fclsMain
         ReDim Preserve RateAlt(RateNrAlt - 1)
 
         Current = NextLine(Current + 1)
-        AB = arrLines(Current)
-        AB = Replace(CStr(AB), vbTab, " ")
-        AB = Trim(AB)
+        strLine = arrLines(Current)
+        strLine = Replace(strLine, vbTab, " ")
+        strLine = Trim(strLine)
         i = 0
 
         Do
             For j = i To RateAlt.Length - 1
                 i = i + 1
-                RateAlt(j) = FirstWord(AB)
-                AB = CutFirstWord(AB)
-                If AB.Length < 1 Then Exit For
+                RateAlt(j) = FirstWord(strLine)
+                strLine = CutFirstWord(strLine)
+                If strLine.Length < 1 Then Exit For
             Next j
 
             If i >= RateAlt.Length Then Exit Do
 
             Current = NextLine(Current + 1)
-            AB = arrLines(Current)
-            AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-            AB = Trim(AB)
+            strLine = arrLines(Current)
+            strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+            strLine = Trim(strLine)
         Loop
 
         Current = NextLine(Current + 1)
-        AB = arrLines(Current)
-        AB = Replace(CStr(AB), vbTab, " ") 'workaround for FA's moronic use of tabs
-        AB = Trim(AB)
+        strLine = arrLines(Current)
+        strLine = Replace(strLine, vbTab, " ") 'workaround for FA's moronic use of tabs
+        strLine = Trim(strLine)
 
         ' This allocates one spare element. Unlike the breakpoints, all rate values must sit on
         ' one line. If that line holds fewer than RateAlt.Length words, the rest stay zero.
         ReDim Rate(RateAlt.Length)
         For j = 0 To RateAlt.Length - 1
             i = i + 1
-            Rate(j) = FirstWord(AB)
-            AB = CutFirstWord(AB)
-            If AB.Length < 1 Then Exit For
+            Rate(j) = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            If strLine.Length < 1 Then Exit For
         Next j
 
         dgvRateAltBreakpoints.Rows.Clear()
