@@ -11,24 +11,24 @@ Partial Public Class fclsMain
     ''' be filled, because their lengths set each chart's row and column counts.
     ''' </summary>
     Private Function ReadFuelFlow(ByVal Current As Integer) As Boolean
-        Dim Trovato As Boolean
-        Dim f As Object, ln As Object
-        Dim PreviousLine As Integer = Current
+        Dim Found As Boolean
+        Dim f As Integer, ln As String
+        Dim StartLine As Integer = Current
         Dim k As Integer, a As Integer, t As Integer
 
-        Trovato = False
+        Found = False
         ' The header is looked for only in the 10 lines after the starting line, matched
         ' case-insensitively on "fuel". A header further away returns False.
         For k = 1 To 10
-            Current = PreviousLine + k
+            Current = StartLine + k
             ln = arrLines(Current)
             ln = LCase(ln)
             If InStr(ln, "fuel") <> 0 Then
-                Trovato = True
+                Found = True
                 Exit For
             End If
         Next
-        If Trovato = True Then
+        If Found = True Then
             idxFF1(0) = Current
             ReDim FuelFlow1(0 To ThrustAlt.Length, 0 To ThrustMach.Length)
             For a = 0 To ThrustAlt.Length - 1
@@ -120,21 +120,21 @@ Partial Public Class fclsMain
     ''' Mach breakpoint. Returns False if "idlethrottle chart" is not within 10 lines.
     ''' </summary>
     Private Function ReadIdleThr(ByVal Current As Integer) As Boolean
-        Dim PreviousLine As Integer = Current
-        Dim Trovato As Boolean = False
-        Dim i As Object, ln As Object, value As Object
+        Dim StartLine As Integer = Current
+        Dim Found As Boolean = False
+        Dim i As Integer, ln As String
         Dim k As Integer, a As Integer, t As Integer
 
         For k = 1 To 10
-            Current = PreviousLine + k
+            Current = StartLine + k
             ln = arrLines(Current)
             ln = LCase(ln)
             If InStr(ln, "idlethrottle chart") <> 0 Then
-                Trovato = True
+                Found = True
                 Exit For
             End If
         Next
-        If Trovato = True Then
+        If Found = True Then
             'read first nr of Mach values
             'read table
             Current = NextLine(Current + 1)   'skip to next uncommented line
@@ -153,7 +153,6 @@ Partial Public Class fclsMain
                 For a = i To IdleThrMach.Length - 1
                     i = i + 1
                     IdleThrMach(a) = FirstWord(ln)
-                    value = CountWords(ln)
                     ln = CutFirstWord(ln)
                     If ln.Length < 1 Then Exit For
                 Next
@@ -226,8 +225,8 @@ Partial Public Class fclsMain
         Else
             ' Both ends are set to the starting line, so callers see an empty range rather than
             ' stale indices.
-            idxIdleThr(0) = PreviousLine    'timesaver
-            idxIdleThr(1) = PreviousLine    'timesaver
+            idxIdleThr(0) = StartLine    'timesaver
+            idxIdleThr(1) = StartLine    'timesaver
             Return False
         End If
 
@@ -239,21 +238,21 @@ Partial Public Class fclsMain
     ''' chart" and the results kept in the MilThr fields.
     ''' </summary>
     Private Function ReadMilRpm(ByVal Current As Integer) As Boolean
-        Dim PreviousLine As Integer = Current
-        Dim Trovato As Boolean = False
-        Dim i As Object, ln As Object, value As Object
+        Dim StartLine As Integer = Current
+        Dim Found As Boolean = False
+        Dim i As Integer, ln As String
         Dim k As Integer, a As Integer, t As Integer
 
         For k = 1 To 10
-            Current = PreviousLine + k
+            Current = StartLine + k
             ln = arrLines(Current)
             ln = LCase(ln)
             If InStr(ln, "milrpm chart") <> 0 Then
-                Trovato = True
+                Found = True
                 Exit For
             End If
         Next
-        If Trovato = True Then
+        If Found = True Then
             'read first nr of Mach values
             'read table
             Current = NextLine(Current + 1)   'skip to next uncommented line
@@ -271,7 +270,6 @@ Partial Public Class fclsMain
                 For a = i To MilThrMach.Length - 1
                     i = i + 1
                     MilThrMach(a) = FirstWord(ln)
-                    value = CountWords(ln)
                     ln = CutFirstWord(ln)
                     If ln.Length < 1 Then Exit For
                 Next
@@ -342,8 +340,8 @@ Partial Public Class fclsMain
             idxMilRpm(1) = Current    'timesaver
         Else
             ' This is an empty range at the starting line, as in ReadIdleThr.
-            idxMilRpm(0) = PreviousLine
-            idxMilRpm(1) = PreviousLine
+            idxMilRpm(0) = StartLine
+            idxMilRpm(1) = StartLine
             Return False
         End If
 
