@@ -26,7 +26,7 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub ReadAeroDataPropulsion()
         '---------first Propulsion---------
-        Dim CurrentLine As Object
+        Dim CurrentLine As Integer
         CurrentLine = idxPropulsion(0) '<- Propulsion section header
         ' The option group stays disabled unless at least one engine option below is true.
         grpEngOpt.Enabled = False
@@ -252,7 +252,7 @@ Partial Public Class fclsMain
     Private Sub ReadAeroDataRoll()
 
 
-        Dim CurrentLine As Object
+        Dim CurrentLine As Integer
         CurrentLine = idxPropulsion(1)
 
         If ReadRollBreakpoints(CurrentLine) Then
@@ -313,9 +313,9 @@ Partial Public Class fclsMain
         ReDim Preserve WingMach(WingNrMach - 1)
 
         Current = NextLine(Current + 1)
-        Dim tempstr As Object
+        Dim tempstr As String
         tempstr = arrLines(Current)
-        tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+        tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
         tempstr = Trim(tempstr)
         Dim idx As Integer
         ' idx counts the values stored so far. The For loop resumes at idx, so a list may wrap
@@ -337,7 +337,7 @@ Partial Public Class fclsMain
             If idx >= WingMach.Length Then Exit Do
             Current = NextLine(Current + 1)
             tempstr = arrLines(Current)
-            tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+            tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
             tempstr = Trim(tempstr)
         Loop
 
@@ -351,7 +351,7 @@ Partial Public Class fclsMain
 
         Current = NextLine(Current + 1)
         tempstr = arrLines(Current)
-        tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+        tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
         tempstr = Trim(tempstr)
         idx = 0
         Do
@@ -364,7 +364,7 @@ Partial Public Class fclsMain
             If idx >= WingAlpha.Length Then Exit Do
             Current = NextLine(Current + 1)
             tempstr = arrLines(Current)
-            tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+            tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
             tempstr = Trim(tempstr)
         Loop
 
@@ -385,7 +385,7 @@ Partial Public Class fclsMain
             ' several lines.
             Current = NextLine(Current + 1)
             tempstr = arrLines(Current)
-            tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+            tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
             tempstr = Trim(tempstr)
             idx = 0
             Do
@@ -400,7 +400,7 @@ Partial Public Class fclsMain
                 If idx >= WingNrAlpha Then Exit Do
                 Current = NextLine(Current + 1)
                 tempstr = arrLines(Current)
-                tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+                tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
                 tempstr = Trim(tempstr)
             Loop
         Next
@@ -422,7 +422,7 @@ Partial Public Class fclsMain
             Current = NextLine(Current + 1)
 
             tempstr = arrLines(Current)
-            tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+            tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
             tempstr = Trim(tempstr)
             idx = 0
             Do
@@ -435,7 +435,7 @@ Partial Public Class fclsMain
                 If idx >= WingNrAlpha Then Exit Do
                 Current = NextLine(Current + 1)
                 tempstr = arrLines(Current)
-                tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+                tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
                 tempstr = Trim(tempstr)
             Loop
         Next
@@ -455,7 +455,7 @@ Partial Public Class fclsMain
             Current = NextLine(Current + 1)
 
             tempstr = arrLines(Current)
-            tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+            tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
             tempstr = Trim(tempstr)
             idx = 0
             Do
@@ -469,7 +469,7 @@ Partial Public Class fclsMain
                 Current = NextLine(Current + 1)
 
                 tempstr = arrLines(Current)
-                tempstr = Replace(tempstr, Chr(9), " ") 'clean "tabs" with "spaces"
+                tempstr = Replace(tempstr, vbTab, " ") 'clean "tabs" with "spaces"
                 tempstr = Trim(tempstr)
             Loop
         Next
