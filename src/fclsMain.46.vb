@@ -28,7 +28,7 @@ Partial Public Class fclsMain
         Current = NextLine(Current + 1)
         Dim strBuf = arrLines(Current)
         'Clean it
-        strBuf = Replace(strBuf, Chr(9), " ")
+        strBuf = Replace(strBuf, vbTab, " ")
         strBuf = Trim(strBuf)
 
         Dim j As Integer = 0
@@ -54,7 +54,7 @@ Partial Public Class fclsMain
             Current = NextLine(Current + 1)
             strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
         Loop
 
@@ -71,7 +71,7 @@ Partial Public Class fclsMain
         'Flap angle break points
         Current = NextLine(Current + 1)
         strBuf = arrLines(Current)
-        strBuf = Replace(strBuf, Chr(9), " ")
+        strBuf = Replace(strBuf, vbTab, " ")
         strBuf = Trim(strBuf)
 
         j = 0
@@ -92,7 +92,7 @@ Partial Public Class fclsMain
             Current = NextLine(Current + 1)
             strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
         Loop
 
@@ -116,7 +116,7 @@ Partial Public Class fclsMain
             Current = NextLine(Current + 1)
             strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
 
             'From Alpha entries
@@ -138,7 +138,7 @@ Partial Public Class fclsMain
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
             Loop
         Next
@@ -159,7 +159,7 @@ Partial Public Class fclsMain
             Current = NextLine(Current + 1)
             strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
             'From Alpha entries
             'Read until all entries are collected
@@ -180,7 +180,7 @@ Partial Public Class fclsMain
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
             Loop
 
@@ -285,16 +285,15 @@ beginEngOpt:
         Current = NextLine(Current + 1)
         Dim strBuf = arrLines(Current)
         'Clean it
-        strBuf = Replace(strBuf, Chr(9), " ")
+        strBuf = Replace(strBuf, vbTab, " ")
         strBuf = Trim(strBuf)
 
-        Dim nr, j
+        Dim nr As Integer
         nr = 0
         Do
             For i As Integer = nr To ThrustMach.Length - 1
                 nr += 1
                 ThrustMach(i) = CSng(FirstWord(strBuf))
-                j = CountWords(strBuf)
 
                 strBuf = CutFirstWord(strBuf)
                 If strBuf.Length < 1 Then Exit For
@@ -307,7 +306,7 @@ beginEngOpt:
             Current = NextLine(Current + 1)
             strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
         Loop
 
@@ -326,7 +325,7 @@ beginEngOpt:
         Current = NextLine(Current + 1)
         strBuf = arrLines(Current)
         'Clean it
-        strBuf = Replace(strBuf, Chr(9), " ")
+        strBuf = Replace(strBuf, vbTab, " ")
         strBuf = Trim(strBuf)
 
         nr = 0
@@ -346,7 +345,7 @@ beginEngOpt:
             Current = NextLine(Current + 1)
             strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
         Loop
 
@@ -364,10 +363,10 @@ beginEngOpt:
         idxThrA(0) = Current
 
         'Number of entries (left top "thrustalpha")
-        Dim buf As Integer = GetValueFromLine(arrLines(Current))
+        Dim NrAlpha As Integer = GetValueFromLine(arrLines(Current))
 
-        If buf > 0 Then
-            ThrustNrAlpha = buf
+        If NrAlpha > 0 Then
+            ThrustNrAlpha = NrAlpha
             'dimension array thrust alpha
             ReDim Preserve ThrustAlpha(ThrustNrAlpha - 1)
 
@@ -375,10 +374,10 @@ beginEngOpt:
             Current = NextLine(Current + 1)
             Dim strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
 
-            Dim nr
+            Dim nr As Integer
 
             nr = 0
             Do
@@ -397,7 +396,7 @@ beginEngOpt:
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
             Loop
 
@@ -413,7 +412,7 @@ beginEngOpt:
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
 
                 nr = 0
@@ -433,7 +432,7 @@ beginEngOpt:
                     Current = NextLine(Current + 1)
                     strBuf = arrLines(Current)
                     'Clean it
-                    strBuf = Replace(strBuf, Chr(9), " ")
+                    strBuf = Replace(strBuf, vbTab, " ")
                     strBuf = Trim(strBuf)
                 Loop
 
@@ -459,14 +458,14 @@ beginEngOpt:
         ' flap tables, the start index is the line passed in and the first row is read after it.
         ReDim Thrust1(ThrustAlt.Length, ThrustMach.Length)
 
-        Dim nr
+        Dim nr As Integer
         ' One row per altitude, each holding one value per Mach breakpoint. With 4 altitudes and 6
         ' Mach values at 3 per line, a table spans 8 lines.
         For i = 0 To ThrustAlt.Length - 1
             Current = NextLine(Current + 1)
             Dim strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
 
             nr = 0
@@ -486,7 +485,7 @@ beginEngOpt:
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
             Loop
         Next
@@ -501,7 +500,7 @@ beginEngOpt:
             Current = NextLine(Current + 1)
             Dim strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
 
             nr = 0
@@ -521,7 +520,7 @@ beginEngOpt:
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
             Loop
 
@@ -538,7 +537,7 @@ beginEngOpt:
             Current = NextLine(Current + 1)
             Dim strBuf = arrLines(Current)
             'Clean it
-            strBuf = Replace(strBuf, Chr(9), " ")
+            strBuf = Replace(strBuf, vbTab, " ")
             strBuf = Trim(strBuf)
 
             nr = 0
@@ -558,7 +557,7 @@ beginEngOpt:
                 Current = NextLine(Current + 1)
                 strBuf = arrLines(Current)
                 'Clean it
-                strBuf = Replace(strBuf, Chr(9), " ")
+                strBuf = Replace(strBuf, vbTab, " ")
                 strBuf = Trim(strBuf)
             Loop
 
