@@ -12,8 +12,8 @@ Partial Public Class fclsMain
 
         Dim StartLine As Integer
         Dim i, x As Integer
-        Dim cnt As Object
-        Dim tmp As Object
+        Dim cnt As Integer
+        Dim tmp As String
         Dim FoundFunc66 As Boolean
 
         StartLine = Current
@@ -49,8 +49,8 @@ Partial Public Class fclsMain
                 ' at index 4.
                 For x = cnt To P23Alt.Length - 1
                     cnt = cnt + 1
-                    P23Alt(x) = CSng(FirstWord(CStr(tmp)))
-                    tmp = CutFirstWord(CStr(tmp))
+                    P23Alt(x) = CSng(FirstWord(tmp))
+                    tmp = CutFirstWord(tmp)
                     If tmp.Length < 1 Then Exit For
                 Next x
                 If cnt >= P23Alt.Length Then Exit Do
@@ -73,8 +73,8 @@ Partial Public Class fclsMain
             ' last word keep zero.
             For x = 0 To P23Alt.Length - 1
                 cnt = cnt + 1
-                P23(x) = CSng(FirstWord(CStr(tmp)))
-                tmp = CutFirstWord(CStr(tmp))
+                P23(x) = CSng(FirstWord(tmp))
+                tmp = CutFirstWord(tmp)
                 If tmp.Length < 1 Then Exit For
             Next x
 
@@ -104,8 +104,8 @@ Partial Public Class fclsMain
     Private Function ReadRollBreakpoints(ByVal Current As Integer) As Boolean
 
         Dim x, y As Integer
-        Dim i As Object
-        Dim tmp As Object
+        Dim i As Integer
+        Dim tmp As String
 
         'number of total items in RollAlpha
         Current = NextLine(Current + 1)
@@ -122,8 +122,8 @@ Partial Public Class fclsMain
         Do
             For x = i To RollAlpha.Length - 1
                 i = i + 1
-                RollAlpha(x) = CSng(FirstWord(CStr(tmp)))
-                tmp = CutFirstWord(CStr(tmp))
+                RollAlpha(x) = CSng(FirstWord(tmp))
+                tmp = CutFirstWord(tmp)
                 If tmp.Length < 1 Then Exit For
             Next x
             If i >= RollAlpha.Length Then Exit Do
@@ -147,8 +147,8 @@ Partial Public Class fclsMain
         Do
             For y = i To RollQbar.Length - 1
                 i = i + 1
-                RollQbar(y) = CSng(FirstWord(CStr(tmp)))
-                tmp = CutFirstWord(CStr(tmp))
+                RollQbar(y) = CSng(FirstWord(tmp))
+                tmp = CutFirstWord(tmp)
                 If tmp.Length < 1 Then Exit For
             Next y
             If i >= RollQbar.Length Then Exit Do
@@ -172,8 +172,8 @@ Partial Public Class fclsMain
     Private Function ReadRollRate(ByVal Current As Integer) As Boolean
 
         Dim x, y As Integer
-        Dim i As Object
-        Dim tmp As Object
+        Dim i As Integer
+        Dim tmp As String
 
         'RollRate
         Current = NextLine(Current + 1)
@@ -181,7 +181,7 @@ Partial Public Class fclsMain
         tmp = arrLines(Current)
         tmp = Replace(tmp, vbTab, " ")
         tmp = Trim(tmp)
-        RollRateMultiplier = CSng(FirstWord(CStr(tmp)))
+        RollRateMultiplier = CSng(FirstWord(tmp))
 
         ' Both bounds are counts, so Roll has one spare row and column beyond the breakpoints.
         ReDim Roll(RollNrAlpha, RollNrQbar)
@@ -195,8 +195,8 @@ Partial Public Class fclsMain
             Do
                 For y = i To RollQbar.Length - 1
                     i = i + 1
-                    Roll(x, y) = CSng(FirstWord(CStr(tmp)))
-                    tmp = CutFirstWord(CStr(tmp))
+                    Roll(x, y) = CSng(FirstWord(tmp))
+                    tmp = CutFirstWord(tmp)
                     If tmp.Length < 1 Then Exit For
                 Next y
                 ' RollNrQbar equals RollQbar.Length only after ReadRollBreakpoints has run.
@@ -223,11 +223,11 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub ReadLimiters()
 
-        Dim tmp As Object
+        Dim tmp As String
         Dim Label As String
         Dim j, k As Integer
 
-        Dim Current As Object = idxRollRate(1)
+        Dim Current As Integer = idxRollRate(1)
         Current = NextLine(Current + 1)
         idxLimiters(0) = Current
 
@@ -235,7 +235,7 @@ Partial Public Class fclsMain
         tmp = arrLines(Current)
         tmp = Replace(tmp, vbTab, " ")
         tmp = Trim(tmp)
-        LimiterNr = CInt(FirstWord(CStr(tmp)))
+        LimiterNr = CInt(FirstWord(tmp))
         Me.cntLimiters.txtLimiters.Text = CStr(LimiterNr)
 
         'labels of limiters
@@ -246,39 +246,39 @@ Partial Public Class fclsMain
             tmp = Replace(tmp, vbTab, " ")
             tmp = Trim(tmp)
 
-            Label = FirstWord(CStr(tmp))
-            tmp = CutFirstWord(CStr(tmp))
+            Label = FirstWord(tmp)
+            tmp = CutFirstWord(tmp)
 
             ' The row comes from the number in the file, not from j, so limiters may appear in any
             ' order. A line whose second word is not numeric is skipped but still counts toward
             ' LimiterNr.
-            If IsNumeric(FirstWord(CStr(tmp))) Then
-                k = CInt(FirstWord(CStr(tmp)))
+            If IsNumeric(FirstWord(tmp)) Then
+                k = CInt(FirstWord(tmp))
                 Limiters(k, 0) = Label
                 Limiters(k, 1) = CStr(k)
-                tmp = CutFirstWord(CStr(tmp))
-                Limiters(k, 2) = FirstWord(CStr(tmp))
-                tmp = CutFirstWord(CStr(tmp))
+                tmp = CutFirstWord(tmp)
+                Limiters(k, 2) = FirstWord(tmp)
+                tmp = CutFirstWord(tmp)
                 ' Trailing fields are optional. Reading stops at the first missing one, and those
                 ' columns keep whatever Limiters already held.
                 If tmp = "" Then Continue For
-                Limiters(k, 3) = FirstWord(CStr(tmp))
-                tmp = CutFirstWord(CStr(tmp))
+                Limiters(k, 3) = FirstWord(tmp)
+                tmp = CutFirstWord(tmp)
                 If tmp = "" Then Continue For
-                Limiters(k, 4) = FirstWord(CStr(tmp))
-                tmp = CutFirstWord(CStr(tmp))
+                Limiters(k, 4) = FirstWord(tmp)
+                tmp = CutFirstWord(tmp)
                 If tmp = "" Then Continue For
-                Limiters(k, 5) = FirstWord(CStr(tmp))
-                tmp = CutFirstWord(CStr(tmp))
+                Limiters(k, 5) = FirstWord(tmp)
+                tmp = CutFirstWord(tmp)
                 If tmp = "" Then Continue For
-                Limiters(k, 6) = FirstWord(CStr(tmp))
-                tmp = CutFirstWord(CStr(tmp))
+                Limiters(k, 6) = FirstWord(tmp)
+                tmp = CutFirstWord(tmp)
                 If tmp = "" Then Continue For
-                Limiters(k, 7) = FirstWord(CStr(tmp))
+                Limiters(k, 7) = FirstWord(tmp)
             End If
         Next j
 
-        idxLimiters(1) = CInt(Current)
+        idxLimiters(1) = Current
 
         ' idxAdditional is provisional here. ReadVapor moves it past the vapour block.
         idxAero(1) = Current
@@ -299,7 +299,7 @@ Partial Public Class fclsMain
     Private Sub ReadVapor()
 
         Dim tmp As String
-        Dim Current As Object = idxLimiters(1)
+        Dim Current As Integer = idxLimiters(1)
 
         Current = NextLine(Current + 1)
         idxVapor(0) = Current
@@ -307,7 +307,7 @@ Partial Public Class fclsMain
         tmp = arrLines(Current)
         tmp = Replace(tmp, vbTab, " ")
         tmp = Trim(tmp)
-        Dim NrVapor As String = FirstWord(CStr(tmp))
+        Dim NrVapor As String = FirstWord(tmp)
         If IsNumeric(NrVapor) Then
             cntVapor.numNrVapor.Value = CDec(NrVapor)
         Else
@@ -330,32 +330,32 @@ Partial Public Class fclsMain
                 ' nineteen fields in order.
                 tmp = arrLines(Current)
 
-                Dim stX As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim stY As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim stZ As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim stX As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim stY As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim stZ As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim edX As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim edY As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim edZ As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim edX As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim edY As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim edZ As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim init As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim growth As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim randPos As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim init As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim growth As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim randPos As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim t1 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim a1 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim t1 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim a1 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim t2 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim a2 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim t2 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim a2 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim t3 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim a3 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim t3 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim a3 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim t4 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim a4 As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
+                Dim t4 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim a4 As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
 
-                Dim level As String = FirstWord(CStr(tmp)) : tmp = CutFirstWord(CStr(tmp))
-                Dim psid As String = FirstWord(CStr(tmp))
+                Dim level As String = FirstWord(tmp) : tmp = CutFirstWord(tmp)
+                Dim psid As String = FirstWord(tmp)
                 'Core
                 cntVapor.tblVapor(j).StartX = stX
                 cntVapor.tblVapor(j).StartY = stY
