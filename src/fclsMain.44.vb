@@ -16,44 +16,44 @@ Partial Public Class fclsMain
         Dim Current As Integer = 0
         Current = NextLine(Current)
         Dim Comment As String = ""
-        Dim wrd As String = ""
-        Dim wrdLCase As String = ""
+        Dim strLine As String = ""
+        Dim strLineLCase As String = ""
         Dim i As Integer
 
         For i = 0 To Current - 1
             ' Drops the first character of the line. Mid is 1-based and stops at the end of the
             ' string, so the over-long length is harmless.
-            wrd = Mid(arrLines(i), 2, arrLines(i).Length)
-            wrdLCase = LCase(wrd)
+            strLine = Mid(arrLines(i), 2, arrLines(i).Length)
+            strLineLCase = LCase(strLine)
 
-            If InStr(wrdLCase, "title") > 0 Then
-                wrd = wrd.Replace("Title:", "")
-                wrd = Trim(wrd)
-                txtTitle.Text = wrd
-            ElseIf InStr(wrdLCase, "authors") > 0 Then
-                wrd = wrd.Replace("Authors:", "")
-                wrd = Trim(wrd)
-                txtAuthor.Text = wrd
-            ElseIf InStr(wrdLCase, "author") > 0 Then
-                wrd = wrd.Replace("Author:", "")
-                wrd = Trim(wrd)
-                txtAuthor.Text = wrd
-            ElseIf InStr(wrdLCase, "revision") > 0 Then
-                wrd = wrd.Replace("Revision:", "")
-                wrd = Trim(wrd)
-                txtRevision.Text = wrd
-                If InStr(wrd, "Flight Model Manager ver:") > 0 Then
+            If InStr(strLineLCase, "title") > 0 Then
+                strLine = strLine.Replace("Title:", "")
+                strLine = Trim(strLine)
+                txtTitle.Text = strLine
+            ElseIf InStr(strLineLCase, "authors") > 0 Then
+                strLine = strLine.Replace("Authors:", "")
+                strLine = Trim(strLine)
+                txtAuthor.Text = strLine
+            ElseIf InStr(strLineLCase, "author") > 0 Then
+                strLine = strLine.Replace("Author:", "")
+                strLine = Trim(strLine)
+                txtAuthor.Text = strLine
+            ElseIf InStr(strLineLCase, "revision") > 0 Then
+                strLine = strLine.Replace("Revision:", "")
+                strLine = Trim(strLine)
+                txtRevision.Text = strLine
+                If InStr(strLine, "Flight Model Manager ver:") > 0 Then
                     'Check version of FMM that last saved the file
                     Dim FileMajor As Integer = 0
                     Dim FileMinor As Integer = 0
                     Dim FileBuild As Integer = 0
                     Dim FileRevision As Integer = 0
-                    wrd = wrd.Replace("Flight Model Manager ver:", "")
-                    Dim loc As Integer = wrd.IndexOf(" ")
+                    strLine = strLine.Replace("Flight Model Manager ver:", "")
+                    Dim loc As Integer = strLine.IndexOf(" ")
                     ' The version must follow "ver:" directly and end at a space. A space right
                     ' after "ver:" gives loc 0, and all four parts then stay 0.
                     If loc > 1 Then
-                        Dim vFile As String = Mid(wrd, 1, loc)
+                        Dim vFile As String = Mid(strLine, 1, loc)
                         loc = vFile.IndexOf(".")
                         If loc >= 1 Then
                             FileMajor = Mid(vFile, 1, loc)
@@ -114,11 +114,11 @@ Partial Public Class fclsMain
                         MessageBox.Show("The file has been saved with version: " & CStr(FileMajor) & "." & CStr(FileMinor) & "." & CStr(FileBuild) & "." & CStr(FileRevision) & " of FMM." & vbNewLine & "You are using version: " & CStr(AppMajor) & "." & CStr(AppMinor) & "." & CStr(AppBuild) & "." & CStr(AppRevision) & " of FMM." & vbNewLine & "Get the latest version before you continue.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
                 End If
-            ElseIf InStr(wrd, "----------------------------------------") > 0 Then
-            ElseIf InStr(wrd, "Comments") > 0 Then
-            ElseIf IsRealComment(wrd) Then
+            ElseIf InStr(strLine, "----------------------------------------") > 0 Then
+            ElseIf InStr(strLine, "Comments") > 0 Then
+            ElseIf IsRealComment(strLine) Then
                 ' Each kept line ends with a newline, so the text ends with one too.
-                Comment = Comment + wrd + vbNewLine
+                Comment = Comment + strLine + vbNewLine
             End If
         Next
 
@@ -133,20 +133,19 @@ Partial Public Class fclsMain
     Private Sub ReadComments()
 
         Dim CommentLine As String = ""
-        Dim wrd As String = ""
+        Dim strLine As String = ""
         Dim i As Integer
 
         Dim j As Integer
 
         CommentLine = ""
         For i = idxAdditional To arrLines.Length - 1
-            wrd = (arrLines(i))
-            j = InStr(wrd, "#")
+            strLine = arrLines(i)
+            j = InStr(strLine, "#")
             ' InStr is 1-based, so only a '#' in the first column counts. Indented '#' lines are
             ' skipped.
             If j = 1 Then  'comment
-                Dim blnComment As Boolean = True
-                CommentLine = Mid(wrd, 1, wrd.Length)
+                CommentLine = Mid(strLine, 1, strLine.Length)
                 CommentLine = Trim(CommentLine)
                 If IsRealComment(CommentLine) Then
                     ' The leading '#' is removed only after IsRealComment has seen the full line.
@@ -154,7 +153,6 @@ Partial Public Class fclsMain
                     CommentLine = Trim(CommentLine)
                     txtFirstComment.Text = txtFirstComment.Text & vbNewLine & CommentLine
                 End If
-                wrd = CutFirstWord(wrd)
                 ' arrCheck is a String array, so this stores "1" for each comment line.
                 arrCheck(i) = 1
             End If
@@ -174,12 +172,12 @@ Partial Public Class fclsMain
         idxMassGeo(0) = linenr
 
         'EmptyWeight
-        Dim dblTotWeight As Double = GetValueFromLine(arrLines(linenr))
+        Dim dblEmptyWeight As Double = GetValueFromLine(arrLines(linenr))
         ' Negative weights become 0, and weights of 600000 or more are held at 600000.
-        If dblTotWeight < 0 Then
+        If dblEmptyWeight < 0 Then
             cntAircraft.numEmptyWeight.Value = 0
-        ElseIf dblTotWeight >= 0 And dblTotWeight < 600000 Then
-            cntAircraft.numEmptyWeight.Value = CDec(dblTotWeight)
+        ElseIf dblEmptyWeight >= 0 And dblEmptyWeight < 600000 Then
+            cntAircraft.numEmptyWeight.Value = CDec(dblEmptyWeight)
         Else
             cntAircraft.numEmptyWeight.Value = 600000
         End If
