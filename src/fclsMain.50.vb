@@ -12,33 +12,25 @@ Partial Public Class fclsMain
     ''' strTypeAC needs at least two.
     ''' </summary>
     Private Sub ReadAircraft()
-        Dim strFileName As String = ""
-        Dim v_strValue As String = ""
+        Dim v_strComment As String = ""
         Dim v_blnIsCommented As Boolean = False
         For i As Integer = 0 To arrLines.Length - 1
             'Temp variables 
             Dim v_strLine As String
 
-            Dim v_strVar, v_strCommand As String
+            Dim v_strFirstChar, v_strCommand As String
             Dim v_X, v_Y, v_Z As String
             Dim v_fltX, v_fltY, v_fltZ As Single
             Dim v_fltTipX, v_fltTipY, v_fltTipZ As Single
 
-            'locations
-            Dim x_Loc As String
-            Dim y_Loc As String
-            Dim z_Loc As String
-            Dim v_strRest1 As String
-            Dim v_strRest2 As String
-
             ' The comment text is only set when a '#' is found, so it is cleared here to keep one
             ' line's comment from carrying into the next.
-            v_strValue = ""
+            v_strComment = ""
             v_strLine = arrLines(i)
 
             'Check Commented line
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
                 v_blnIsCommented = True
             Else
                 v_blnIsCommented = False
@@ -53,11 +45,11 @@ Partial Public Class fclsMain
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
             ' This check runs after every word is cut, so a comment is found after any number of
             ' values, up to eight.
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
                 v_strLine = ""
             End If
 
@@ -66,9 +58,9 @@ Partial Public Class fclsMain
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
                 v_strLine = ""
             End If
 
@@ -77,55 +69,50 @@ Partial Public Class fclsMain
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
             End If
 
             ' The extra words are read only so that a comment after them is still found.
-            x_Loc = FirstWord(v_strLine)
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
             End If
 
-            y_Loc = FirstWord(v_strLine)
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
             End If
 
-            z_Loc = FirstWord(v_strLine)
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
             End If
 
-            v_strRest1 = FirstWord(v_strLine)
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
             End If
 
-            v_strRest2 = FirstWord(v_strLine)
             v_strLine = CutFirstWord(v_strLine)
 
             'If value is a comment
-            v_strVar = Mid(v_strLine, 1, 1)
-            If v_strVar = "#" Then
-                v_strValue = Mid(v_strLine, 2, v_strLine.Length)
+            v_strFirstChar = Mid(v_strLine, 1, 1)
+            If v_strFirstChar = "#" Then
+                v_strComment = Mid(v_strLine, 2, v_strLine.Length)
             End If
 
             ' Only X is required, so missing Y and Z become "0" and CSng below still gets a
@@ -136,7 +123,7 @@ Partial Public Class fclsMain
             ' Keys match regardless of case.
             v_strCommand = LCase(v_strCommand)
 
-            v_strValue = Trim(v_strValue)
+            v_strComment = Trim(v_strComment)
 
             Select Case v_strCommand
                 Case "iscomplex"
@@ -148,18 +135,18 @@ Partial Public Class fclsMain
                         Else
                             cntAircraft.chbIsComplex.Checked = False
                         End If
-                        cntAircraft.txtIsComplex.Text = v_strValue
+                        cntAircraft.txtIsComplex.Text = v_strComment
                     End If
                     arrCheck(i) = 1
                 Case "typeac"
                     If IsNumeric(v_X) Then
                         strTypeAC(0) = v_X
-                        strTypeAC(1) = v_strValue
+                        strTypeAC(1) = v_strComment
                         cntAircraft.chbTypeAC.Checked = True
                         ' The value is used as an item index and must be within the combo's item
                         ' range.
                         cntAircraft.cboTypeAC.SelectedIndex = v_X
-                        cntAircraft.txtTypeAC.Text = v_strValue
+                        cntAircraft.txtTypeAC.Text = v_strComment
                     End If
                     arrCheck(i) = 1
 
@@ -173,13 +160,13 @@ Partial Public Class fclsMain
                 Case "canopymaxangle"
                     If IsNumeric(v_X) Then
                         cntAircraft.numCanopyMaxAngle.Value = CDec(v_X)
-                        cntAircraft.txtCanopyMaxAngle.Text = v_strValue
+                        cntAircraft.txtCanopyMaxAngle.Text = v_strComment
                     End If
                     arrCheck(i) = 1
                 Case "canopymaxspeed"
                     If IsNumeric(v_X) Then
                         cntAircraft.numCanopyMaxSpeed.Value = CDec(v_X)
-                        cntAircraft.txtCanopyMaxSpeed.Text = v_strValue
+                        cntAircraft.txtCanopyMaxSpeed.Text = v_strComment
                     End If
 
                     arrCheck(i) = 1
@@ -191,19 +178,19 @@ Partial Public Class fclsMain
                         If cntAircraft.numCanopyOpenRate.Value = 0 Then cntAircraft.numCanopyOpenRate.Value = CDbl(v_X) * 10
                         If cntAircraft.numCanopyCloseRate.Value = 0 Then cntAircraft.numCanopyCloseRate.Value = CDbl(v_X) * 10
                         ' Only the open-rate comment box gets the shared rate's comment.
-                        cntAircraft.txtCanopyOpenRate.Text = v_strValue
+                        cntAircraft.txtCanopyOpenRate.Text = v_strComment
                     End If
                     arrCheck(i) = 1
                 Case "canopyopenrate"
                     If IsNumeric(v_X) Then
                         cntAircraft.numCanopyOpenRate.Value = CDbl(v_X) * 10
-                        cntAircraft.txtCanopyOpenRate.Text = v_strValue
+                        cntAircraft.txtCanopyOpenRate.Text = v_strComment
                     End If
                     arrCheck(i) = 1
                 Case "canopycloserate"
                     If IsNumeric(v_X) Then
                         cntAircraft.numCanopyCloseRate.Value = CDbl(v_X) * 10
-                        cntAircraft.txtCanopyCloseRate.Text = v_strValue
+                        cntAircraft.txtCanopyCloseRate.Text = v_strComment
                     End If
                     arrCheck(i) = 1
 
@@ -215,7 +202,7 @@ Partial Public Class fclsMain
                         cntAircraft.lblPilotEyePosXVal.Text = Format(v_fltX, "#0.00")
                         cntAircraft.lblPilotEyePosYVal.Text = Format(v_fltY, "#0.00")
                         cntAircraft.lblPilotEyePosZVal.Text = Format(v_fltZ, "#0.00")
-                        cntAircraft.txtPilotEyePos.Text = v_strValue
+                        cntAircraft.txtPilotEyePos.Text = v_strComment
                     End If
                     arrCheck(i) = 1
                 Case "wingtiplocation"
@@ -231,7 +218,7 @@ Partial Public Class fclsMain
                         cntAircraft.lblWingTipLocationXVal.Text = Format(v_fltTipX, "#0.00")
                         cntAircraft.lblWingTipLocationYVal.Text = Format(v_fltTipY, "#0.00")
                         cntAircraft.lblWingTipLocationZVal.Text = Format(v_fltTipZ, "#0.00")
-                        cntAircraft.txtWingTipLocation.Text = v_strValue
+                        cntAircraft.txtWingTipLocation.Text = v_strComment
                     End If
                     arrCheck(i) = 1
             End Select
