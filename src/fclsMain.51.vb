@@ -14,9 +14,9 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub ReadEngine()
         Dim Comment As Boolean
-        Dim by As String
-        Dim CommThis As String
-        Dim rtbText As String
+        Dim FirstChar As String
+        Dim CommentText As String
+        Dim strLine As String
         Dim wd As String
         Dim wd1 As String
         Dim wd2 As String
@@ -44,8 +44,7 @@ Partial Public Class fclsMain
         Dim y4 As Single
         Dim z4 As Single
 
-        Dim strComm As String = ""
-        CommThis = ""
+        CommentText = ""
         Comment = False
 
         Dim i As Integer
@@ -53,14 +52,14 @@ Partial Public Class fclsMain
 
         For i = 0 To arrLines.Length - 1
 
-            ' CommThis is cleared for each line, so a comment never carries over to the next
+            ' CommentText is cleared for each line, so a comment never carries over to the next
             ' keyword.
-            CommThis = ""
-            rtbText = arrLines(i)
-            by = Mid(rtbText, 1, 1)
+            CommentText = ""
+            strLine = arrLines(i)
+            FirstChar = Mid(strLine, 1, 1)
 
 
-            If by = "#" Then
+            If FirstChar = "#" Then
                 Comment = True
             Else
                 Comment = False
@@ -68,97 +67,97 @@ Partial Public Class fclsMain
 
             ' The first word is the keyword and the second is its first value. wd2 to wd8 hold any
             ' further values.
-            wd = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            wd1 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd1 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            by = Mid(rtbText, 1, 1)
+            FirstChar = Mid(strLine, 1, 1)
 
 
             ' A "#" is only recognised at the start of what is left after the keyword and at least
             ' one value have been cut. A later match in the same line replaces an earlier one.
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
 
             End If
 
-            wd2 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd2 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            by = Mid(rtbText, 1, 1)
-
-
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
-
-            End If
-
-            wd3 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
-
-            by = Mid(rtbText, 1, 1)
+            FirstChar = Mid(strLine, 1, 1)
 
 
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
 
             End If
 
-            wd4 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd3 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            by = Mid(rtbText, 1, 1)
-
-
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
-
-            End If
-
-            wd5 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
-
-            by = Mid(rtbText, 1, 1)
+            FirstChar = Mid(strLine, 1, 1)
 
 
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
 
             End If
 
-            wd6 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd4 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            by = Mid(rtbText, 1, 1)
+            FirstChar = Mid(strLine, 1, 1)
 
 
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
+
+            End If
+
+            wd5 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+
+            FirstChar = Mid(strLine, 1, 1)
+
+
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
+
+            End If
+
+            wd6 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+
+            FirstChar = Mid(strLine, 1, 1)
+
+
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
 
             End If
 
 
-            wd7 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd7 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            by = Mid(rtbText, 1, 1)
+            FirstChar = Mid(strLine, 1, 1)
 
 
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
 
             End If
 
-            wd8 = FirstWord(rtbText)
-            rtbText = CutFirstWord(rtbText)
+            wd8 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            by = Mid(rtbText, 1, 1)
+            FirstChar = Mid(strLine, 1, 1)
 
 
-            If by = "#" Then
-                CommThis = Mid(rtbText, 2, rtbText.Length)
+            If FirstChar = "#" Then
+                CommentText = Mid(strLine, 2, strLine.Length)
 
             End If
 
@@ -176,7 +175,7 @@ Partial Public Class fclsMain
             wd = LCase(wd)
             ' The text after "#" keeps any leading space, so "# idle" gives " idle" before
             ' trimming.
-            CommThis = Trim(CommThis)
+            CommentText = Trim(CommentText)
 
 
             Select Case wd
@@ -191,7 +190,7 @@ Partial Public Class fclsMain
                         ' cboEngineType.
                         cntEngine.cboEngineType.SelectedIndex = wd1
 
-                        cntEngine.txtEngineType.Text = CommThis
+                        cntEngine.txtEngineType.Text = CommentText
 
                     End If
                     ' This is set whether or not the value was numeric, so the line counts as
@@ -214,7 +213,7 @@ Partial Public Class fclsMain
                             cntEngine.numNrEng.Value = wd1
                         End If
 
-                        cntEngine.txtNrEng.Text = CommThis
+                        cntEngine.txtNrEng.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -230,7 +229,7 @@ Partial Public Class fclsMain
                         cntEngine.lblEngine1LocationXVal.Text = Format(x, "#0.00")
                         cntEngine.lblEngine1LocationYVal.Text = Format(y, "#0.00")
                         cntEngine.lblEngine1LocationZVal.Text = Format(z, "#0.00")
-                        cntEngine.txtEngine1Location.Text = CommThis
+                        cntEngine.txtEngine1Location.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -244,7 +243,7 @@ Partial Public Class fclsMain
                         cntEngine.lblEngine2LocationXVal.Text = Format(x2, "#0.00")
                         cntEngine.lblEngine2LocationYVal.Text = Format(y2, "#0.00")
                         cntEngine.lblEngine2LocationZVal.Text = Format(z2, "#0.00")
-                        cntEngine.txtEngine2Location.Text = CommThis
+                        cntEngine.txtEngine2Location.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -258,7 +257,7 @@ Partial Public Class fclsMain
                         cntEngine.lblEngine3LocationXVal.Text = Format(x3, "#0.00")
                         cntEngine.lblEngine3LocationYVal.Text = Format(y3, "#0.00")
                         cntEngine.lblEngine3LocationZVal.Text = Format(z3, "#0.00")
-                        cntEngine.txtEngine3Location.Text = CommThis
+                        cntEngine.txtEngine3Location.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -274,7 +273,7 @@ Partial Public Class fclsMain
                         cntEngine.lblEngine4LocationYVal.Text = Format(y4, "#0.00")
                         cntEngine.lblEngine4LocationZVal.Text = Format(z4, "#0.00")
 
-                        cntEngine.txtEngine4Location.Text = CommThis
+                        cntEngine.txtEngine4Location.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -295,7 +294,7 @@ Partial Public Class fclsMain
                         End If
 
                         cntEngine.chbSmokeType.Checked = True
-                        cntEngine.txtSmokeType.Text = CommThis
+                        cntEngine.txtSmokeType.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -308,7 +307,7 @@ Partial Public Class fclsMain
                         cntEngine.numNormSpoolRate.Value = wd1 * 10
                         cntSoundEngExt.NormalSpool = wd1
                         cntSoundEngInt.NormalSpool = wd1
-                        cntEngine.txtNormSpoolRate.Text = CommThis
+                        cntEngine.txtNormSpoolRate.Text = CommentText
 
 
                     End If
@@ -317,7 +316,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numABSpoolRate.Value = wd1 * 10
-                        cntEngine.txtABSpoolRate.Text = CommThis
+                        cntEngine.txtABSpoolRate.Text = CommentText
 
 
                     End If
@@ -328,7 +327,7 @@ Partial Public Class fclsMain
                         ' FTIT values are shown times 100, so 7.5 becomes 750. Every other field
                         ' using * 100 is scaled the same way.
                         cntEngine.numFTITStart.Value = wd1 * 100
-                        cntEngine.txtFTITStart.Text = CommThis
+                        cntEngine.txtFTITStart.Text = CommentText
 
 
                     End If
@@ -337,7 +336,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numFTITIdle.Value = wd1 * 100
-                        cntEngine.txtFTITIdle.Text = CommThis
+                        cntEngine.txtFTITIdle.Text = CommentText
 
 
                     End If
@@ -346,7 +345,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numFTITMax.Value = wd1 * 100
-                        cntEngine.txtFTITMax.Text = CommThis
+                        cntEngine.txtFTITMax.Text = CommentText
 
 
                     End If
@@ -355,7 +354,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numFTITAB.Value = wd1 * 100
-                        cntEngine.txtFTITAB.Text = CommThis
+                        cntEngine.txtFTITAB.Text = CommentText
 
 
                     End If
@@ -365,7 +364,7 @@ Partial Public Class fclsMain
                     If IsNumeric(wd1) Then
                         ' Times are taken as written, with no scaling.
                         cntEngine.numJfsStartUpTime.Value = wd1
-                        cntEngine.txtJfsStartUpTime.Text = CommThis
+                        cntEngine.txtJfsStartUpTime.Text = CommentText
 
 
                     End If
@@ -378,7 +377,7 @@ Partial Public Class fclsMain
                         cntEngine.numJfsSpoolUpRate.Value = wd1 * 10
                         cntSoundEngExt.JsfSpoolUp = wd1
                         cntSoundEngInt.JsfSpoolUp = wd1
-                        cntEngine.txtJfsSpoolUpRate.Text = CommThis
+                        cntEngine.txtJfsSpoolUpRate.Text = CommentText
 
 
                     End If
@@ -387,7 +386,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numJfsSpoolUpLimit.Value = wd1 * 100
-                        cntEngine.txtJfsSpoolUpLimit.Text = CommThis
+                        cntEngine.txtJfsSpoolUpLimit.Text = CommentText
 
 
                     End If
@@ -398,7 +397,7 @@ Partial Public Class fclsMain
                         cntEngine.numLightupSpoolRate.Value = wd1 * 10
                         cntSoundEngExt.LightupSpool = wd1
                         cntSoundEngInt.LightupSpool = wd1
-                        cntEngine.txtLightupSpoolRate.Text = CommThis
+                        cntEngine.txtLightupSpoolRate.Text = CommentText
 
 
                     End If
@@ -409,7 +408,7 @@ Partial Public Class fclsMain
                         cntEngine.numFlameoutSpoolRate.Value = wd1 * 10
                         cntSoundEngExt.FlameoutSpool = wd1
                         cntSoundEngInt.FlameoutSpool = wd1
-                        cntEngine.txtFlameoutSpoolRate.Text = CommThis
+                        cntEngine.txtFlameoutSpoolRate.Text = CommentText
 
 
                     End If
@@ -418,7 +417,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numJfsRechargeTime.Value = wd1
-                        cntEngine.txtJfsRechargeTime.Text = CommThis
+                        cntEngine.txtJfsRechargeTime.Text = CommentText
 
 
                     End If
@@ -427,7 +426,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numJfsMinRechargeRpm.Value = wd1 * 100
-                        cntEngine.txtJfsMinRechargeRpm.Text = CommThis
+                        cntEngine.txtJfsMinRechargeRpm.Text = CommentText
 
 
                     End If
@@ -436,7 +435,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numJfsSpinTime.Value = wd1
-                        cntEngine.txtJfsSpinTime.Text = CommThis
+                        cntEngine.txtJfsSpinTime.Text = CommentText
 
 
                     End If
@@ -445,7 +444,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numMainGenRpm.Value = wd1 * 100
-                        cntEngine.txtMainGenRpm.Text = CommThis
+                        cntEngine.txtMainGenRpm.Text = CommentText
 
 
                     End If
@@ -454,7 +453,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numStbyGenRpm.Value = wd1 * 100
-                        cntEngine.txtStbyGenRpm.Text = CommThis
+                        cntEngine.txtStbyGenRpm.Text = CommentText
 
 
                     End If
@@ -463,7 +462,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numEpuBurnTime.Value = wd1
-                        cntEngine.txtEpuBurnTime.Text = CommThis
+                        cntEngine.txtEpuBurnTime.Text = CommentText
 
 
                     End If
@@ -476,7 +475,7 @@ Partial Public Class fclsMain
                         Else
                             cntEngine.chbDeepStallEngineStall.Checked = False
                         End If
-                        cntEngine.txtDeepStallEngineStall.Text = CommThis
+                        cntEngine.txtDeepStallEngineStall.Text = CommentText
 
 
                     End If
@@ -485,7 +484,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numEngineDamageStopThreshold.Value = wd1
-                        cntEngine.txtEngineDamageStopThreshold.Text = CommThis
+                        cntEngine.txtEngineDamageStopThreshold.Text = CommentText
 
 
                     End If
@@ -494,7 +493,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numEngineDamageNoRestartThreshold.Value = wd1
-                        cntEngine.txtEngineDamageNoRestartThreshold.Text = CommThis
+                        cntEngine.txtEngineDamageNoRestartThreshold.Text = CommentText
 
 
                     End If
@@ -503,7 +502,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numEngineDamageHitThreshold.Value = wd1
-                        cntEngine.txtEngineDamageHitThreshold.Text = CommThis
+                        cntEngine.txtEngineDamageHitThreshold.Text = CommentText
 
 
                     End If
@@ -517,7 +516,7 @@ Partial Public Class fclsMain
                             cntEngine.chbLGIdle.Checked = False
                         End If
 
-                        cntEngine.txtLGIdle.Text = CommThis
+                        cntEngine.txtLGIdle.Text = CommentText
 
 
                     End If
@@ -526,7 +525,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numPropEngineSwitchStates.Value = wd1
-                        cntEngine.txtPropEngineSwitchStates.Text = CommThis
+                        cntEngine.txtPropEngineSwitchStates.Text = CommentText
 
 
                     End If
@@ -536,7 +535,7 @@ Partial Public Class fclsMain
                     If IsNumeric(wd1) Then
                         ' The file value is divided by 100, so 250 in the file shows as 2.5.
                         cntEngine.numAnimEngineRPMMult.Value = wd1 / 100
-                        cntEngine.txtAnimEngineRPMMult.Text = CommThis
+                        cntEngine.txtAnimEngineRPMMult.Text = CommentText
 
 
                     End If
@@ -545,7 +544,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numHeatBlurShift.Value = wd1
-                        cntEngine.txtHeatBlurShift.Text = CommThis
+                        cntEngine.txtHeatBlurShift.Text = CommentText
 
 
                     End If
@@ -559,7 +558,7 @@ Partial Public Class fclsMain
                         Else
                             cntEngine.chbhasReverseThrust.Checked = False
                         End If
-                        cntEngine.txthasReverseThrust.Text = CommThis
+                        cntEngine.txthasReverseThrust.Text = CommentText
 
                     End If
                     arrCheck(i) = 1
@@ -567,7 +566,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numReverseThrustFactor.Value = wd1 * 10
-                        cntEngine.txtReverseThrustFactor.Text = CommThis
+                        cntEngine.txtReverseThrustFactor.Text = CommentText
 
 
 
@@ -577,7 +576,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numMinReverseThrustSpeed.Value = wd1
-                        cntEngine.txtminReverseThrustSpeed.Text = CommThis
+                        cntEngine.txtminReverseThrustSpeed.Text = CommentText
 
 
                     End If
@@ -586,7 +585,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numAnimReverseAngle.Value = wd1
-                        cntEngine.txtAnimReverseAngle.Text = CommThis
+                        cntEngine.txtAnimReverseAngle.Text = CommentText
 
 
                     End If
@@ -595,7 +594,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numAnimReverseRate.Value = wd1
-                        cntEngine.txtAnimReverseRate.Text = CommThis
+                        cntEngine.txtAnimReverseRate.Text = CommentText
 
 
                     End If
@@ -604,7 +603,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numWakefactor.Value = wd1 * 10
-                        cntEngine.txtWakefactor.Text = CommThis
+                        cntEngine.txtWakefactor.Text = CommentText
 
 
                     End If
@@ -613,7 +612,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numWakeAngle.Value = wd1 * 100
-                        cntEngine.txtWakeAngle.Text = CommThis
+                        cntEngine.txtWakeAngle.Text = CommentText
 
 
                     End If
@@ -622,7 +621,7 @@ Partial Public Class fclsMain
 
                     If IsNumeric(wd1) Then
                         cntEngine.numWakeDistance.Value = wd1
-                        cntEngine.txtWakeDistance.Text = CommThis
+                        cntEngine.txtWakeDistance.Text = CommentText
 
 
                     End If
