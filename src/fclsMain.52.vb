@@ -10,53 +10,53 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub ReadAuxNozzle()
         Dim ComNozzle As Boolean, strCom As String
-        Dim tmpStr, strLength, strLine, strOption As String
+        Dim tmpStr, strLength, strComment, strFirstChar As String
         Dim lngRow As Integer '*line read
         Dim strValue, strValue2, strValue3, strValue4 As String, strValue5, strValue6, strValue7 As String
 
         tmpStr = ""
-        strLine = ""
+        strComment = ""
         ComNozzle = False
         For lngRow = 0 To arrLines.Length - 1
-            strLine = ""
+            strComment = ""
             tmpStr = arrLines(lngRow)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then ComNozzle = True Else ComNozzle = False
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then ComNozzle = True Else ComNozzle = False
             '* Read first word.
             strCom = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
             strValue = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
+            strFirstChar = Mid(tmpStr, 1, 1)
             ' Whenever the rest of the line starts with "#", the text after it becomes the
-            ' comment. Each later check can overwrite strLine, so the last such point wins.
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            ' comment. Each later check can overwrite strComment, so the last such point wins.
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strLength = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strValue2 = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strValue3 = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strValue4 = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strValue5 = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strValue6 = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
             strValue7 = FirstWord(tmpStr) : tmpStr = CutFirstWord(tmpStr)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then strLine = Mid(tmpStr, 2, tmpStr.Length)
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then strComment = Mid(tmpStr, 2, tmpStr.Length)
 
             If strLength = "" Then strLength = 0
             If strValue2 = "" Then strValue2 = 0
 
             ' Keywords are lowercased so the match ignores the case used in the file.
             strCom = LCase(strCom)
-            strLine = Trim(strLine)
+            strComment = Trim(strComment)
             Select Case strCom
                 '* ComplexNozzle
                 Case "complexnozzle"
@@ -68,7 +68,7 @@ Partial Public Class fclsMain
                         Else
                             cntNozzle.chbComplexnozzle.Checked = False
                         End If
-                        cntNozzle.txtComplexnozzle.Text = strLine
+                        cntNozzle.txtComplexnozzle.Text = strComment
                     End If
                     ' The line is marked as handled even when its value is not numeric, so a bad
                     ' value still counts as recognised.
@@ -78,44 +78,44 @@ Partial Public Class fclsMain
                     If IsNumeric(strValue) Then
                         ' The control holds the value times 100, so 0.85 in the file shows as 85.
                         cntNozzle.numNozzleMil.Value = CDbl(strValue) * 100
-                        cntNozzle.txtNozzleMil.Text = strLine
+                        cntNozzle.txtNozzleMil.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animexhnozidle"
                     If IsNumeric(strValue) Then
                         ' The animation values are held times 10, so 0.5 in the file shows as 5.
                         cntNozzle.numAnimExhNozIdle.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimExhNozIdle.Text = strLine
+                        cntNozzle.txtAnimExhNozIdle.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animexhnozmil"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimExhNozMil.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimExhNozMil.Text = strLine
+                        cntNozzle.txtAnimExhNozMil.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animexhnozmax"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimExhNozMax.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimExhNozMax.Text = strLine
+                        cntNozzle.txtAnimExhNozMax.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animexhnozab"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimExhNozAB.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimExhNozAB.Text = strLine
+                        cntNozzle.txtAnimExhNozAB.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animexhnozabmax"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimExhNozABMax.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimExhNozABMax.Text = strLine
+                        cntNozzle.txtAnimExhNozABMax.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animexhnozrate"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimExhNozRate.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimExhNozRate.Text = strLine
+                        cntNozzle.txtAnimExhNozRate.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 ' VTOL
@@ -127,20 +127,20 @@ Partial Public Class fclsMain
                         Else
                             cntNozzle.chbIsVtol.Checked = False
                         End If
-                        cntNozzle.txtIsVtol.Text = strLine
+                        cntNozzle.txtIsVtol.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "afmvtolmaxexhaustangle"
                     If IsNumeric(strValue) Then
                         ' The angle is taken unscaled, unlike the other VTOL and nozzle values.
                         cntNozzle.numAFMVtolmaxExhaustangle.Value = strValue
-                        cntNozzle.txtAFMVtolmaxExhaustangle.Text = strLine
+                        cntNozzle.txtAFMVtolmaxExhaustangle.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "afmvtolexhaustrate"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAFMVtolExhaustrate.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAFMVtolExhaustrate.Text = strLine
+                        cntNozzle.txtAFMVtolExhaustrate.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
             End Select
@@ -152,22 +152,22 @@ Partial Public Class fclsMain
     ''' lines are read.
     ''' </summary>
     Private Sub ReadIntakeRamp()
-        Dim ComIntakeRamp As Boolean, strComma, tmpComma As String
-        Dim tmpStr, strCom, strLine, sma, strOption As String
+        Dim ComIntakeRamp As Boolean, strAoaList, strRow As String
+        Dim tmpStr, strCom, strComment, strMachList, strFirstChar As String
         Dim lngRow As Integer '*line read
-        Dim sid As Integer
+        Dim lngAoa As Integer
         Dim lngBRead As Integer '*character read
         Dim lngBreakpoint As Integer '*breakpoint number read
         Dim strValue As String
 
         tmpStr = ""
-        strLine = ""
+        strComment = ""
         ComIntakeRamp = False
         For lngRow = 0 To arrLines.Length - 1
-            strLine = ""
+            strComment = ""
             tmpStr = arrLines(lngRow)
-            strOption = Mid(tmpStr, 1, 1)
-            If strOption = "#" Then ComIntakeRamp = True Else ComIntakeRamp = False
+            strFirstChar = Mid(tmpStr, 1, 1)
+            If strFirstChar = "#" Then ComIntakeRamp = True Else ComIntakeRamp = False
             '* Read first word.
             strCom = FirstWord(tmpStr) : strCom = LCase(strCom) : tmpStr = CutFirstWord(tmpStr)
             ' Commas are stripped so a count written as "5," reads as 5.
@@ -178,7 +178,7 @@ Partial Public Class fclsMain
             ' For "3, 1 2 3 # ramp" the "#" is at index 9, and Mid from position 9 begins at the
             ' space before it, which Trim drops. Every "#" is then removed from the comment, and a
             ' "#" at index 0 or 1 is not taken as a comment.
-            If lngBRead > 1 Then strLine = Trim(Mid(tmpStr, lngBRead, tmpStr.Length)) : strLine = Trim(Replace(strLine, "#", ""))
+            If lngBRead > 1 Then strComment = Trim(Mid(tmpStr, lngBRead, tmpStr.Length)) : strComment = Trim(Replace(strComment, "#", ""))
             '* Parse as a function of the inputs
             Select Case strCom
                 ' The table layout is: AoA count, AoA breakpoints up to a comma, Mach count, Mach
@@ -197,11 +197,11 @@ Partial Public Class fclsMain
                         ' Drops the count word, leaving the AoA breakpoint list at the front.
                         tmpStr = CutFirstWord(tmpStr)
                         lngBRead = FirstComma(tmpStr)
-                        strComma = Mid(tmpStr, 1, lngBRead - 1)
+                        strAoaList = Mid(tmpStr, 1, lngBRead - 1)
                         tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                         For lngBreakpoint = 0 To cntNozzle.numIntake1AoaBreakpoints.Value - 1
-                            cntNozzle.Intake1AoaBreakPoints(lngBreakpoint) = FirstWord(strComma)
-                            strComma = CutFirstWord(strComma)
+                            cntNozzle.Intake1AoaBreakPoints(lngBreakpoint) = FirstWord(strAoaList)
+                            strAoaList = CutFirstWord(strAoaList)
                         Next lngBreakpoint
                         ' The Mach count must be set before the Mach array is sized from it.
                         cntNozzle.numIntake1MachBreakpoints.Value = FirstWord(tmpStr)
@@ -209,29 +209,29 @@ Partial Public Class fclsMain
                         Array.Clear(cntNozzle.Intake1MachBreakPoints, 0, CInt(cntNozzle.numIntake1MachBreakpoints.Value))
                         tmpStr = CutFirstWord(tmpStr)
                         lngBRead = FirstComma(tmpStr)
-                        sma = Mid(tmpStr, 1, lngBRead - 1)
+                        strMachList = Mid(tmpStr, 1, lngBRead - 1)
                         tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                         For lngBreakpoint = 0 To cntNozzle.numIntake1MachBreakpoints.Value - 1
-                            cntNozzle.Intake1MachBreakPoints(lngBreakpoint) = FirstWord(sma)
-                            sma = CutFirstWord(sma)
+                            cntNozzle.Intake1MachBreakPoints(lngBreakpoint) = FirstWord(strMachList)
+                            strMachList = CutFirstWord(strMachList)
                         Next lngBreakpoint
                         ReDim cntNozzle.Intake1(cntNozzle.numIntake1AoaBreakpoints.Value, cntNozzle.numIntake1MachBreakpoints.Value)
                         ' Each pass takes one comma-delimited row for one AoA breakpoint and reads
                         ' Mach-count words from it. Extra words in the row, such as a trailing
                         ' comment, are not read.
-                        For sid = 0 To cntNozzle.numIntake1AoaBreakpoints.Value - 1
+                        For lngAoa = 0 To cntNozzle.numIntake1AoaBreakpoints.Value - 1
                             lngBRead = FirstComma(tmpStr)
-                            tmpComma = Mid(tmpStr, 1, lngBRead - 1)
+                            strRow = Mid(tmpStr, 1, lngBRead - 1)
                             tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                             For lngBreakpoint = 0 To cntNozzle.numIntake1MachBreakpoints.Value - 1
-                                cntNozzle.Intake1(sid, lngBreakpoint) = FirstWord(tmpComma)
-                                tmpComma = CutFirstWord(tmpComma)
+                                cntNozzle.Intake1(lngAoa, lngBreakpoint) = FirstWord(strRow)
+                                strRow = CutFirstWord(strRow)
                             Next lngBreakpoint
-                        Next sid
+                        Next lngAoa
                         ' This box is only ever set here, never cleared, so an intake with no
                         ' table line keeps its previous state.
                         cntNozzle.chbUseMovingIntake1.Checked = True
-                        cntNozzle.txtIntake1.Text = strLine
+                        cntNozzle.txtIntake1.Text = strComment
                         ' Unlike the rate lines, a table line is marked only when its count is
                         ' numeric.
                         arrCheck(lngRow) = 1
@@ -244,35 +244,35 @@ Partial Public Class fclsMain
                         tmpStr += ","
                         tmpStr = CutFirstWord(tmpStr)
                         lngBRead = FirstComma(tmpStr)
-                        strComma = Mid(tmpStr, 1, lngBRead - 1)
+                        strAoaList = Mid(tmpStr, 1, lngBRead - 1)
                         tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                         For lngBreakpoint = 0 To cntNozzle.numIntake2AoaBreakpoints.Value - 1
-                            cntNozzle.Intake2AoaBreakPoints(lngBreakpoint) = FirstWord(strComma)
-                            strComma = CutFirstWord(strComma)
+                            cntNozzle.Intake2AoaBreakPoints(lngBreakpoint) = FirstWord(strAoaList)
+                            strAoaList = CutFirstWord(strAoaList)
                         Next lngBreakpoint
                         cntNozzle.numIntake2MachBreakpoints.Value = FirstWord(tmpStr)
                         Array.Resize(cntNozzle.Intake2MachBreakPoints, CInt(cntNozzle.numIntake2MachBreakpoints.Value))
                         Array.Clear(cntNozzle.Intake2MachBreakPoints, 0, CInt(cntNozzle.numIntake2MachBreakpoints.Value))
                         tmpStr = CutFirstWord(tmpStr)
                         lngBRead = FirstComma(tmpStr)
-                        sma = Mid(tmpStr, 1, lngBRead - 1)
+                        strMachList = Mid(tmpStr, 1, lngBRead - 1)
                         tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                         For lngBreakpoint = 0 To cntNozzle.numIntake2MachBreakpoints.Value - 1
-                            cntNozzle.Intake2MachBreakPoints(lngBreakpoint) = FirstWord(sma)
-                            sma = CutFirstWord(sma)
+                            cntNozzle.Intake2MachBreakPoints(lngBreakpoint) = FirstWord(strMachList)
+                            strMachList = CutFirstWord(strMachList)
                         Next lngBreakpoint
                         ReDim cntNozzle.Intake2(cntNozzle.numIntake2AoaBreakpoints.Value, cntNozzle.numIntake2MachBreakpoints.Value)
-                        For sid = 0 To cntNozzle.numIntake2AoaBreakpoints.Value - 1
+                        For lngAoa = 0 To cntNozzle.numIntake2AoaBreakpoints.Value - 1
                             lngBRead = FirstComma(tmpStr)
-                            tmpComma = Mid(tmpStr, 1, lngBRead - 1)
+                            strRow = Mid(tmpStr, 1, lngBRead - 1)
                             tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                             For lngBreakpoint = 0 To cntNozzle.numIntake2MachBreakpoints.Value - 1
-                                cntNozzle.Intake2(sid, lngBreakpoint) = FirstWord(tmpComma)
-                                tmpComma = CutFirstWord(tmpComma)
+                                cntNozzle.Intake2(lngAoa, lngBreakpoint) = FirstWord(strRow)
+                                strRow = CutFirstWord(strRow)
                             Next lngBreakpoint
-                        Next sid
+                        Next lngAoa
                         cntNozzle.chbUseMovingIntake2.Checked = True
-                        cntNozzle.txtIntake2.Text = strLine
+                        cntNozzle.txtIntake2.Text = strComment
                         arrCheck(lngRow) = 1
                     End If
                 Case "animintakeramp3table"
@@ -283,54 +283,54 @@ Partial Public Class fclsMain
                         tmpStr += ","
                         tmpStr = CutFirstWord(tmpStr)
                         lngBRead = FirstComma(tmpStr)
-                        strComma = Mid(tmpStr, 1, lngBRead - 1)
+                        strAoaList = Mid(tmpStr, 1, lngBRead - 1)
                         tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                         For lngBreakpoint = 0 To cntNozzle.numIntake3AoaBreakpoints.Value - 1
-                            cntNozzle.Intake3AoaBreakPoints(lngBreakpoint) = FirstWord(strComma)
-                            strComma = CutFirstWord(strComma)
+                            cntNozzle.Intake3AoaBreakPoints(lngBreakpoint) = FirstWord(strAoaList)
+                            strAoaList = CutFirstWord(strAoaList)
                         Next lngBreakpoint
                         cntNozzle.numIntake3MachBreakpoints.Value = FirstWord(tmpStr)
                         Array.Resize(cntNozzle.Intake3MachBreakPoints, CInt(cntNozzle.numIntake3MachBreakpoints.Value))
                         Array.Clear(cntNozzle.Intake3MachBreakPoints, 0, CInt(cntNozzle.numIntake3MachBreakpoints.Value))
                         tmpStr = CutFirstWord(tmpStr)
                         lngBRead = FirstComma(tmpStr)
-                        sma = Mid(tmpStr, 1, lngBRead - 1)
+                        strMachList = Mid(tmpStr, 1, lngBRead - 1)
                         tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                         For lngBreakpoint = 0 To cntNozzle.numIntake3MachBreakpoints.Value - 1
-                            cntNozzle.Intake3MachBreakPoints(lngBreakpoint) = FirstWord(sma)
-                            sma = CutFirstWord(sma)
+                            cntNozzle.Intake3MachBreakPoints(lngBreakpoint) = FirstWord(strMachList)
+                            strMachList = CutFirstWord(strMachList)
                         Next lngBreakpoint
                         ReDim cntNozzle.Intake3(cntNozzle.numIntake3AoaBreakpoints.Value, cntNozzle.numIntake3MachBreakpoints.Value)
-                        For sid = 0 To cntNozzle.numIntake3AoaBreakpoints.Value - 1
+                        For lngAoa = 0 To cntNozzle.numIntake3AoaBreakpoints.Value - 1
                             lngBRead = FirstComma(tmpStr)
-                            tmpComma = Mid(tmpStr, 1, lngBRead - 1)
+                            strRow = Mid(tmpStr, 1, lngBRead - 1)
                             tmpStr = Trim(Mid(tmpStr, lngBRead + 1, tmpStr.Length))
                             For lngBreakpoint = 0 To cntNozzle.numIntake3MachBreakpoints.Value - 1
-                                cntNozzle.Intake3(sid, lngBreakpoint) = FirstWord(tmpComma)
-                                tmpComma = CutFirstWord(tmpComma)
+                                cntNozzle.Intake3(lngAoa, lngBreakpoint) = FirstWord(strRow)
+                                strRow = CutFirstWord(strRow)
                             Next lngBreakpoint
-                        Next sid
+                        Next lngAoa
                         cntNozzle.chbUseMovingIntake3.Checked = True
-                        cntNozzle.txtIntake3.Text = strLine
+                        cntNozzle.txtIntake3.Text = strComment
                         arrCheck(lngRow) = 1
                     End If
                 Case "animintakeramp1rate"
                     If IsNumeric(strValue) Then
                         ' The rate is held times 10, so 0.2 in the file shows as 2.
                         cntNozzle.numAnimIntakeRamp1Rate.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimIntakeRamp1Rate.Text = strLine
+                        cntNozzle.txtAnimIntakeRamp1Rate.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animintakeramp2rate"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimIntakeRamp2Rate.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimIntakeRamp2Rate.Text = strLine
+                        cntNozzle.txtAnimIntakeRamp2Rate.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
                 Case "animintakeramp3rate"
                     If IsNumeric(strValue) Then
                         cntNozzle.numAnimIntakeRamp3Rate.Value = CDbl(strValue) * 10
-                        cntNozzle.txtAnimIntakeRamp3Rate.Text = strLine
+                        cntNozzle.txtAnimIntakeRamp3Rate.Text = strComment
                     End If
                     arrCheck(lngRow) = 1
             End Select
