@@ -15,20 +15,18 @@ Partial Public Class fclsMain
     ''' as long. An empty arrLines leaves every control unchanged.
     ''' </summary>
     Private Sub ReadFlightDynamics()
-        Dim strReadText As String
-        Dim strSearchString As String
-        Dim strComment As String = ""
-        Dim strTrim As String
+        Dim strFirstChar As String
+        Dim strComment As String
         Dim blnCheck As Boolean
         Dim intCount As Integer
 
-        strTrim = ""
+        strComment = ""
         blnCheck = False
         ' Every line is visited, including comment lines that start with "#". Such a line matches
         ' no key and stays unmarked.
         For intCount = 0 To arrLines.Length - 1
             Dim strTemp As String
-            Dim strKey As String
+            Dim strEighth As String
             Dim strFirst As String
             Dim strSecond As String
             Dim strThird As String
@@ -36,78 +34,78 @@ Partial Public Class fclsMain
             Dim strFifth As String
             Dim strSixth As String
             Dim strSeventh As String
-            Dim strEighth As String
+            Dim strKey As String
 
             ' Reset on every line so a comment from an earlier line never carries over. A line
             ' without a "#" therefore clears the matching comment box.
-            strTrim = ""
+            strComment = ""
             strTemp = arrLines(intCount)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
                 blnCheck = True
             Else
                 blnCheck = False
             End If
-            strEighth = FirstWord(strTemp)
+            strKey = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
 
             strFirst = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
                 ' Mid accepts a length that runs past the end, so this takes everything after the
                 ' "#". Each later position that also starts with "#" overwrites the earlier
                 ' comment, so the last such match wins.
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             strSecond = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             strThird = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             strFourth = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             strFifth = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             strSixth = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             strSeventh = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
-            strKey = FirstWord(strTemp)
+            strEighth = FirstWord(strTemp)
             strTemp = CutFirstWord(strTemp)
-            strSearchString = Mid(strTemp, 1, 1)
-            If strSearchString = "#" Then
-                strTrim = Mid(strTemp, 2, strTemp.Length)
+            strFirstChar = Mid(strTemp, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strTemp, 2, strTemp.Length)
             End If
 
             ' With Option Strict Off the integer 0 is stored as the string "0". Of the cases
@@ -124,12 +122,12 @@ Partial Public Class fclsMain
 
             ' Lower-cased so keys match whatever their case in the file. Every Case label below
             ' must therefore be written in lower case.
-            strEighth = LCase(strEighth)
+            strKey = LCase(strKey)
             ' Spaces between the "#" and the comment text, and any trailing spaces, are dropped
             ' before the comment is shown.
-            strTrim = Trim(strTrim)
+            strComment = Trim(strComment)
 
-            Select Case strEighth
+            Select Case strKey
                 Case "rollmomentum"
                     If IsNumeric(strFirst) = True Then
                         ' The control holds the file value times 100, so 0.35 shows as 35. Setting
@@ -137,7 +135,7 @@ Partial Public Class fclsMain
                         ' ArgumentOutOfRangeException. That exception leaves this method, and the
                         ' remaining lines are not read.
                         cntFlightDynamics.numRollMomentum.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtRollMomentum.Text = strTrim
+                        cntFlightDynamics.txtRollMomentum.Text = strComment
                     End If
                     ' The line is marked as handled even when its value is not numeric. The
                     ' control then keeps whatever it held before, and only lines with an
@@ -146,43 +144,43 @@ Partial Public Class fclsMain
                 Case "pitchmomentum"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numPitchMomentum.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtPitchMomentum.Text = strTrim
+                        cntFlightDynamics.txtPitchMomentum.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "yawmomentum"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numYawMomentum.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtYawMomentum.Text = strTrim
+                        cntFlightDynamics.txtYawMomentum.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "pitchelasticity"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numPitchElasticity.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtPitchElasticity.Text = strTrim
+                        cntFlightDynamics.txtPitchElasticity.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "gearpitchfactor"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numGearPitchFactor.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtGearPitchFactor.Text = strTrim
+                        cntFlightDynamics.txtGearPitchFactor.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "rollgeargain"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numRollGearGain.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtRollGearGain.Text = strTrim
+                        cntFlightDynamics.txtRollGearGain.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "yawgeargain"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numYawGearGain.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtYawGearGain.Text = strTrim
+                        cntFlightDynamics.txtYawGearGain.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "pitchgeargain"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numPitchGearGain.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtPitchGearGain.Text = strTrim
+                        cntFlightDynamics.txtPitchGearGain.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "afmcriticalaoa"
@@ -193,32 +191,32 @@ Partial Public Class fclsMain
                         cntFlightDynamics.chbAFMcriticalAOA.Checked = True
                         ' Stored in tenths: 15.5 becomes 155.
                         cntFlightDynamics.numAFMcriticalAOA.Value = CDec(CDbl(strFirst) * 10)
-                        cntFlightDynamics.txtAFMcriticalAOA.Text = strTrim
+                        cntFlightDynamics.txtAFMcriticalAOA.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 ' The maximum control surface angles are stored in tenths: 25 becomes 250.
                 Case "ruddermaxangle"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numRudderMaxAngle.Value = CDec(CDbl(strFirst) * 10)
-                        cntFlightDynamics.txtRudderMaxAngle.Text = strTrim
+                        cntFlightDynamics.txtRudderMaxAngle.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "aileronmaxangle"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAileronMaxAngle.Value = CDec(CDbl(strFirst) * 10)
-                        cntFlightDynamics.txtAileronMaxAngle.Text = strTrim
+                        cntFlightDynamics.txtAileronMaxAngle.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "elevonmaxangle"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numElevonMaxAngle.Value = CDec(CDbl(strFirst) * 10)
-                        cntFlightDynamics.txtElevonMaxAngle.Text = strTrim
+                        cntFlightDynamics.txtElevonMaxAngle.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "rollcouple"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numRollCouple.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtRollCouple.Text = strTrim
+                        cntFlightDynamics.txtRollCouple.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "elevatorroll"
@@ -228,7 +226,7 @@ Partial Public Class fclsMain
                         Else
                             cntFlightDynamics.chbElevatorRoll.Checked = False
                         End If
-                        cntFlightDynamics.txtElevatorRoll.Text = strTrim
+                        cntFlightDynamics.txtElevatorRoll.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animaileronrate"
@@ -236,44 +234,44 @@ Partial Public Class fclsMain
                         ' Used unscaled, unlike the scaled values around it. A value of 2.5 is
                         ' passed in as 2.5, so the control's decimal places decide what is shown.
                         cntFlightDynamics.numAnimAileronRate.Value = CDec(strFirst)
-                        cntFlightDynamics.txtAnimAileronRate.Text = strTrim
+                        cntFlightDynamics.txtAnimAileronRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "elevrate"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numElevRate.Value = CDec(strFirst)
-                        cntFlightDynamics.txtElevRate.Text = strTrim
+                        cntFlightDynamics.txtElevRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "rudderrate"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numRudderRate.Value = CDec(strFirst)
-                        cntFlightDynamics.txtRudderRate.Text = strTrim
+                        cntFlightDynamics.txtRudderRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "pitchelevatortrimrate"
                     If IsNumeric(strFirst) = True Then
                         ' The trim rates and dead zone are stored in hundredths: 0.05 becomes 5.
                         cntFlightDynamics.numPitchElevatorTrimRate.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtPitchElevatorTrimRate.Text = strTrim
+                        cntFlightDynamics.txtPitchElevatorTrimRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "pitchailerontrimrate"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numPitchAileronTrimRate.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtPitchAileronTrimRate.Text = strTrim
+                        cntFlightDynamics.txtPitchAileronTrimRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "pitchruddertrimrate"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numPitchRudderTrimRate.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtPitchRudderTrimRate.Text = strTrim
+                        cntFlightDynamics.txtPitchRudderTrimRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "trimdeadzonepercentage"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numTrimDeadZonePercentage.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtTrimDeadZonePercentage.Text = strTrim
+                        cntFlightDynamics.txtTrimDeadZonePercentage.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler1max"
@@ -281,19 +279,19 @@ Partial Public Class fclsMain
                         ' The maximum is used unscaled, while the spoiler rate and wing sweep
                         ' values below are stored in tenths (0.8 becomes 8).
                         cntBrakes.numAnimSpoiler1Max.Value = CDec(strFirst)
-                        cntBrakes.txtAnimSpoiler1Max.Text = strTrim
+                        cntBrakes.txtAnimSpoiler1Max.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler1rate"
                     If IsNumeric(strFirst) = True Then
                         cntBrakes.numAnimSpoiler1Rate.Value = CDec(CDbl(strFirst) * 10)
-                        cntBrakes.txtAnimSpoiler1Rate.Text = strTrim
+                        cntBrakes.txtAnimSpoiler1Rate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler1offatwingsweep"
                     If IsNumeric(strFirst) = True Then
                         cntBrakes.numAnimSpoiler1OffAtWingSweep.Value = CDec(CDbl(strFirst) * 10)
-                        cntBrakes.txtAnimSpoiler1OffAtWingSweep.Text = strTrim
+                        cntBrakes.txtAnimSpoiler1OffAtWingSweep.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler1airbrake"
@@ -306,25 +304,25 @@ Partial Public Class fclsMain
                         Else
                             cntBrakes.chbAnimSpoiler1AirBrake.Checked = False
                         End If
-                        cntBrakes.txtAnimSpoiler1AirBrake.Text = strTrim
+                        cntBrakes.txtAnimSpoiler1AirBrake.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler2max"
                     If IsNumeric(strFirst) = True Then
                         cntBrakes.numAnimSpoiler2Max.Value = CDec(strFirst)
-                        cntBrakes.txtAnimSpoiler2Max.Text = strTrim
+                        cntBrakes.txtAnimSpoiler2Max.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler2rate"
                     If IsNumeric(strFirst) = True Then
                         cntBrakes.numAnimSpoiler2Rate.Value = CDec(CDbl(strFirst) * 10)
-                        cntBrakes.txtAnimSpoiler2Rate.Text = strTrim
+                        cntBrakes.txtAnimSpoiler2Rate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler2offatwingsweep"
                     If IsNumeric(strFirst) = True Then
                         cntBrakes.numAnimSpoiler2OffAtWingSweep.Value = CDec(CDbl(strFirst) * 10)
-                        cntBrakes.txtAnimSpoiler2OffAtWingSweep.Text = strTrim
+                        cntBrakes.txtAnimSpoiler2OffAtWingSweep.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animspoiler2airbrake"
@@ -334,7 +332,7 @@ Partial Public Class fclsMain
                         Else
                             cntBrakes.chbAnimSpoiler2AirBrake.Checked = False
                         End If
-                        cntBrakes.txtAnimSpoiler2AirBrake.Text = strTrim
+                        cntBrakes.txtAnimSpoiler2AirBrake.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 ' This key has no comment box, so any text after "#" on the line is not kept.
@@ -352,7 +350,7 @@ Partial Public Class fclsMain
                 Case "animswingwingstages"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingStages.Value = CDec(strFirst)
-                        cntFlightDynamics.txtAnimSwingWingStages.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingStages.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "swingwinghinge"
@@ -378,75 +376,75 @@ Partial Public Class fclsMain
                         cntFlightDynamics.lblSwingWingHingeXVal.Text = Format(sngX, "#0.00")
                         cntFlightDynamics.lblSwingWingHingeYVal.Text = Format(sngY, "#0.00")
                         cntFlightDynamics.lblSwingWingHingeZVal.Text = Format(sngZ, "#0.00")
-                        cntFlightDynamics.txtSwingWingHinge.Text = strTrim
+                        cntFlightDynamics.txtSwingWingHinge.Text = strComment
                     End If
 
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingrate"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingRate.Value = CDec(CDbl(strFirst) * 10)
-                        cntFlightDynamics.txtAnimSwingWingRate.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 ' The ten Mach breakpoints are stored in hundredths: 0.85 becomes 85.
                 Case "animswingwingmach1"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach1.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach1.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach1.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach2"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach2.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach2.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach2.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach3"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach3.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach3.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach3.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach4"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach4.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach4.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach4.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach5"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach5.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach5.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach5.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach6"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach6.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach6.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach6.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach7"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach7.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach7.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach7.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach8"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach8.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach8.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach8.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach9"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach9.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach9.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach9.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animswingwingmach10"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimSwingWingMach10.Value = CDec(CDbl(strFirst) * 100)
-                        cntFlightDynamics.txtAnimSwingWingMach10.Text = strTrim
+                        cntFlightDynamics.txtAnimSwingWingMach10.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 ' The ten swing wing angles are stored in tenths (22.5 becomes 225). They have no
@@ -505,13 +503,13 @@ Partial Public Class fclsMain
                 Case "animwingfoldangle"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimWingFoldAngle.Value = CDec(strFirst)
-                        cntFlightDynamics.txtAnimWingFoldAngle.Text = strTrim
+                        cntFlightDynamics.txtAnimWingFoldAngle.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
                 Case "animwingfoldrate"
                     If IsNumeric(strFirst) = True Then
                         cntFlightDynamics.numAnimWingFoldRate.Value = CDec(CDbl(strFirst) * 10)
-                        cntFlightDynamics.txtAnimWingFoldRate.Text = strTrim
+                        cntFlightDynamics.txtAnimWingFoldRate.Text = strComment
                     End If
                     arrCheck(intCount) = CStr(1)
             End Select
