@@ -17,61 +17,61 @@ Partial Public Class fclsMain
             ' Reset for every line so one line's comment never carries over to the next.
             strComment = ""
 
-            Dim Linea As String = arrLines(I)
+            Dim strLine As String = arrLines(I)
 
-            strFirstchar = Mid(Linea, 1, 1)
+            strFirstchar = Mid(strLine, 1, 1)
             If strFirstchar = "#" Then blnComment = True Else blnComment = False
 
-            Dim strLinea As String
-            strLinea = FirstWord(Linea)
+            Dim strKey As String
+            strKey = FirstWord(strLine)
             Dim strValue As String
             Dim strArg1, strArg2, strArg3, strArg4, strArg5, strArg6, strArg7 As String
-            Linea = CutFirstWord(Linea)
-            strValue = FirstWord(Linea)
-            Linea = CutFirstWord(Linea)
+            strLine = CutFirstWord(strLine)
+            strValue = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
             ' After each word is cut, a remainder that starts with "#" is taken as the comment,
             ' without the "#". A later match overwrites an earlier one. A "#" that is never at the
             ' front of a remainder within these steps is never seen as a comment.
-            strArg1 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            ' Mid with a length past the end returns the rest of the string, so Linea.Length only
+            strArg1 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            ' Mid with a length past the end returns the rest of the string, so strLine.Length only
             ' needs to be large enough.
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strArg2 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strArg2 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strArg3 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strArg3 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strArg4 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strArg4 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strArg5 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strArg5 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strArg6 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strArg6 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strArg7 = FirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strArg7 = FirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
-            Linea = CutFirstWord(Linea)
-            strFirstchar = Mid(Linea, 1, 1)
-            If strFirstchar = "#" Then strComment = Mid(Linea, 2, Linea.Length)
+            strLine = CutFirstWord(strLine)
+            strFirstchar = Mid(strLine, 1, 1)
+            If strFirstchar = "#" Then strComment = Mid(strLine, 2, strLine.Length)
 
             ' Empty arguments become "0" through implicit conversion. None of the keywords below
             ' read them.
@@ -80,10 +80,10 @@ Partial Public Class fclsMain
 
             ' Lowercasing makes the keyword match case-insensitive. Every Case label must
             ' therefore be written in lower case.
-            strLinea = LCase(strLinea)
+            strKey = LCase(strKey)
             strComment = Trim(strComment)
 
-            Select Case strLinea
+            Select Case strKey
                 Case "cdldgfactor"
                     ' A non-numeric value leaves the control as it was. The line is still marked
                     ' as handled below.
