@@ -13,7 +13,7 @@ Partial Public Class fclsMain
 
         Dim i As Integer
         Dim Line As String
-        Dim Selection As String
+        Dim Val1 As String
         Dim Comment As String
         Dim CheckIfComment As String
         Dim FirstItem As String
@@ -38,7 +38,7 @@ Partial Public Class fclsMain
             FirstItem = FirstWord(Line)
             Line = CutFirstWord(Line)
 
-            Selection = FirstWord(Line)
+            Val1 = FirstWord(Line)
             Line = CutFirstWord(Line)
 
             ' The values after the key vary in number, so a "#" is looked for after every token;
@@ -119,9 +119,9 @@ Partial Public Class fclsMain
             Select Case FirstItem
 
                 Case "cdspdbfactor"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
                         ' The control holds thousandths. Example: 0.025 becomes 25.
-                        cntBrakes.numCDSPDB.Value = Selection * 1000
+                        cntBrakes.numCDSPDB.Value = Val1 * 1000
                         cntBrakes.txtCDSPDB.Text = Comment
                     End If
 
@@ -130,24 +130,24 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "airbrakemaxangle"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' Passed as read, so it has to lie within the control's range.
-                        cntBrakes.numAirbrakeMaxAngle.Value = Selection
+                        cntBrakes.numAirbrakeMaxAngle.Value = Val1
                         cntBrakes.txtAirbrakeMaxAngle.Text = Comment
                     End If
 
                     arrCheck(i) = 1
 
                 Case "airbrakeoutratefactor"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' Only factors from 0 to 2 are converted; anything else shows the warning
                         ' and stores 20.
-                        If Selection < 0 Or Selection > 2 Then
+                        If Val1 < 0 Or Val1 > 2 Then
                             MessageBox.Show("Airbrake Out Rate Factor was not a good value, reverted to default.", "Warning", System.Windows.Forms.MessageBoxButtons.OK)
                             cntBrakes.numAirbrakeOutRateFactor.Value = 20
-                        ElseIf Selection = 0 Then
+                        ElseIf Val1 = 0 Then
                             ' A factor of 0 never moves the airbrake: the longest time the control holds.
                             cntBrakes.numAirbrakeOutRateFactor.Value = cntBrakes.numAirbrakeOutRateFactor.Maximum
                         Else
@@ -155,7 +155,7 @@ Partial Public Class fclsMain
                             ' airbrakemaxangle line earlier in the file changes the result.
                             ' Example: max angle 60 and factor 0.5 give 60 / 30 = 2.0, stored as
                             ' 20.
-                            cntBrakes.numAirbrakeOutRateFactor.Value = Math.Round(Convert.ToDouble(cntBrakes.numAirbrakeMaxAngle.Value) / (Selection * 60), 1) * 10
+                            cntBrakes.numAirbrakeOutRateFactor.Value = Math.Round(Convert.ToDouble(cntBrakes.numAirbrakeMaxAngle.Value) / (Val1 * 60), 1) * 10
                         End If
 
                         cntBrakes.txtAirbrakeOutRateFactor.Text = Comment
@@ -164,20 +164,20 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "airbrakeinratefactor"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' Only factors from 0 to 2 are converted; anything else shows the warning
                         ' and stores 50.
-                        If Selection < 0 Or Selection > 2 Then
+                        If Val1 < 0 Or Val1 > 2 Then
                             MessageBox.Show("Airbrake In Rate Factor was not a good value, reverted to default.", "Warning", System.Windows.Forms.MessageBoxButtons.OK)
                             cntBrakes.numAirbrakeInRateFactor.Value = 50
-                        ElseIf Selection = 0 Then
+                        ElseIf Val1 = 0 Then
                             ' A factor of 0 never moves the airbrake: the longest time the control holds.
                             cntBrakes.numAirbrakeInRateFactor.Value = cntBrakes.numAirbrakeInRateFactor.Maximum
                         Else
                             ' Same conversion as the out rate. Example: max angle 60 and factor
                             ' 0.2 give 60 / 12 = 5.0, stored as 50.
-                            cntBrakes.numAirbrakeInRateFactor.Value = Math.Round(Convert.ToDouble(cntBrakes.numAirbrakeMaxAngle.Value) / (Selection * 60), 1) * 10
+                            cntBrakes.numAirbrakeInRateFactor.Value = Math.Round(Convert.ToDouble(cntBrakes.numAirbrakeMaxAngle.Value) / (Val1 * 60), 1) * 10
                         End If
 
                         cntBrakes.txtAirbrakeInRateFactor.Text = Comment
@@ -186,34 +186,34 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "airbrakeapproachangle"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
-                        cntBrakes.numAirbrakeApproachAngle.Value = Selection
+                        cntBrakes.numAirbrakeApproachAngle.Value = Val1
                         cntBrakes.txtAirbrakeApproachAngle.Text = Comment
                     End If
 
                     arrCheck(i) = 1
 
                 Case "dragchutecd"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' The control holds hundredths. Example: 0.75 becomes 75.
-                        cntBrakes.numDragChuteCd.Value = Selection * 100
+                        cntBrakes.numDragChuteCd.Value = Val1 * 100
                         cntBrakes.txtDragChuteCd.Text = Comment
                     End If
 
                     arrCheck(i) = 1
 
                 Case "dragchutemaxspeed"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' Clamped to 0 through 200 instead of rejected.
-                        If Selection > 200 Then
+                        If Val1 > 200 Then
                             cntBrakes.numDragChuteMaxSpeed.Value = 200
-                        ElseIf Selection < 0 Then
+                        ElseIf Val1 < 0 Then
                             cntBrakes.numDragChuteMaxSpeed.Value = 0
                         Else
-                            cntBrakes.numDragChuteMaxSpeed.Value = Selection
+                            cntBrakes.numDragChuteMaxSpeed.Value = Val1
                         End If
 
                         cntBrakes.txtDragChuteMaxSpeed.Text = Comment
@@ -222,11 +222,11 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "dragchutedelay"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' Both bounds are exclusive, so 0 or 20 also fall back to 2.
-                        If Selection > 0 And Selection < 20 Then
-                            cntBrakes.numDragChuteDelay.Value = Selection
+                        If Val1 > 0 And Val1 < 20 Then
+                            cntBrakes.numDragChuteDelay.Value = Val1
                         Else
                             cntBrakes.numDragChuteDelay.Value = 2
                         End If
@@ -237,28 +237,28 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "dragchuteminrunwaylength"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' The control holds hundreds. Example: 4000 becomes 40.
-                        cntBrakes.numDragChuteMinRunwayLength.Value = Selection / 100
+                        cntBrakes.numDragChuteMinRunwayLength.Value = Val1 / 100
                         cntBrakes.txtDragChuteMinRunwayLength.Text = Comment
                     End If
 
                     arrCheck(i) = 1
 
                 Case "dragchutedropspeed"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
-                        cntBrakes.numDragChuteDropSpeed.Value = Selection
+                        cntBrakes.numDragChuteDropSpeed.Value = Val1
                         cntBrakes.txtDragChuteDropSpeed.Text = Comment
                     End If
 
                     arrCheck(i) = 1
 
                 Case "hooktiplocation"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
                         Dim valx, valy, valz As Single
-                        valx = CSng(Selection)
+                        valx = CSng(Val1)
                         valy = CSng(Val2)
                         valz = CSng(Val3)
 
@@ -273,11 +273,11 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "animhookangle"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' The control holds tenths. Example: 1.5 becomes 15. Checking the box
                         ' records that the file had this entry.
-                        cntBrakes.numAnimHookAngle.Value = Selection * 10
+                        cntBrakes.numAnimHookAngle.Value = Val1 * 10
                         cntBrakes.chbAnimHookAngle.Checked = True
                         cntBrakes.txtAnimHookAngle.Text = Comment
                     End If
@@ -285,11 +285,11 @@ Partial Public Class fclsMain
                     arrCheck(i) = 1
 
                 Case "animhookrate"
-                    If IsNumeric(Selection) Then
+                    If IsNumeric(Val1) Then
 
                         ' The control holds tenths. Example: 0.8 becomes 8. Checking the box
                         ' records that the file had this entry.
-                        cntBrakes.numAnimHookRate.Value = Selection * 10
+                        cntBrakes.numAnimHookRate.Value = Val1 * 10
                         cntBrakes.chbAnimHookRate.Checked = True
                         cntBrakes.txtAnimHookRate.Text = Comment
                     End If
