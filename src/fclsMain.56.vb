@@ -18,7 +18,6 @@ Partial Public Class fclsMain
         ' unmarked.
         Dim blCommentedLine As Boolean
         Dim szCurrentLine As String
-        Dim szLine As String
         Dim szKey As String
         Dim szParam1 As String
         Dim szParam2 As String
@@ -34,7 +33,6 @@ Partial Public Class fclsMain
         Dim fYCm As Single
         Dim fZCm As Single
 
-        szLine = ""
         szComment = ""
         blCommentedLine = False
 
@@ -129,11 +127,11 @@ Partial Public Class fclsMain
             ' when a '#' comment follows. For example, "refuellocation 1.5" shows 1.50, 0.00, 0.00.
             ' Values from the fourth onward get no default.
             If szParam2 = "" Or Mid(szParam2, 1, 1) = "#" Then
-                szParam2 = CStr(0)
+                szParam2 = "0"
                 szParam3 = ""
             End If
             If szParam3 = "" Or Mid(szParam3, 1, 1) = "#" Then
-                szParam3 = CStr(0)
+                szParam3 = "0"
             End If
 
             ' Lowercasing makes matching case-insensitive, so "FuelFwd1" and "fuelfwd1" both hit
@@ -154,7 +152,7 @@ Partial Public Class fclsMain
                     End If
                     ' The line counts as handled even when the value is not numeric and nothing
                     ' was loaded.
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelflowfactornormal"
                     If IsNumeric(szParam1) Then
@@ -163,70 +161,70 @@ Partial Public Class fclsMain
                         cntFuel.numFuelFlowFactorNormal.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelFlowFactorNormal.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelflowfactorab"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelFlowFactorAb.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelFlowFactorAb.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "minfuelflow"
                     If IsNumeric(szParam1) Then
                         cntFuel.numMinFuelFlow.Value = CDec(szParam1)
                         cntFuel.txtMinFuelFlow.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelfwdres"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelFwdRes.Value = CDec(szParam1)
                         cntFuel.txtFuelFwdRes.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelaftres"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelAftRes.Value = CDec(szParam1)
                         cntFuel.txtFuelAftRes.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelfwd1"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelFwd1.Value = CDec(szParam1)
                         cntFuel.txtFuelFwd1.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelfwd2"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelFwd2.Value = CDec(szParam1)
                         cntFuel.txtFuelFwd2.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelaft1"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelAft1.Value = CDec(szParam1)
                         cntFuel.txtFuelAft1.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelwingal"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelWingAl.Value = CDec(szParam1)
                         cntFuel.txtFuelWingAl.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelwingfr"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelWingFr.Value = CDec(szParam1)
                         cntFuel.txtFuelWingFr.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelfwdresrate"
                     If IsNumeric(szParam1) Then
@@ -234,77 +232,77 @@ Partial Public Class fclsMain
                         cntFuel.numFuelFwdResRate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelFwdResRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelaftresrate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelAftResRate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelAftResRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelfwd1rate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelFwd1Rate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelFwd1Rate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelfwd2rate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelFwd2Rate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelFwd2Rate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelaft1rate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelAft1Rate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelAft1Rate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelwingalrate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelWingAlRate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelWingAlRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelwingfrrate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelWingFrRate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelWingFrRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelclinerate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelClineRate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelClineRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelwingextrate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelWingExtRate.Value = CDec(szParam1 * 1000)
                         cntFuel.txtFuelWingExtRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelminfwd"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelMinFwd.Value = CDec(szParam1)
                         cntFuel.txtFuelMinFwd.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "fuelminaft"
                     If IsNumeric(szParam1) Then
                         cntFuel.numFuelMinAft.Value = CDec(szParam1)
                         cntFuel.txtFuelMinAft.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "refuellocation"
                     If IsNumeric(szParam1) Then
@@ -320,14 +318,14 @@ Partial Public Class fclsMain
                         cntFuel.lblRefuelLocationZVal.Text = Format(fZCm, "#0.00")
                         cntFuel.txtRefuelLocation.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "refuelspeed"
                     If IsNumeric(szParam1) Then
                         cntFuel.numRefuelSpeed.Value = CDec(szParam1)
                         cntFuel.txtRefuelSpeed.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "refuelaltitude"
                     If IsNumeric(szParam1) Then
@@ -335,21 +333,21 @@ Partial Public Class fclsMain
                         cntFuel.numRefuelAltitude.Value = CDec(szParam1 / 100)
                         cntFuel.txtRefuelAltitude.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "refuelrate"
                     If IsNumeric(szParam1) Then
                         cntFuel.numRefuelRate.Value = CDec(szParam1)
                         cntFuel.txtRefuelRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "aiboomdistance"
                     If IsNumeric(szParam1) Then
                         cntFuel.numAIBoomDistance.Value = CDec(szParam1)
                         cntFuel.txtAIBoomDistance.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "nbooms"
                     If IsNumeric(szParam1) Then
@@ -367,7 +365,7 @@ Partial Public Class fclsMain
                     End If
                     ' Marked handled even after the message box, so an out-of-range line is not
                     ' reported again as unrecognised.
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "boomrfpos"
                     If IsNumeric(szParam1) Then
@@ -379,7 +377,7 @@ Partial Public Class fclsMain
                         cntFuel.lblBoomRFPosZVal.Text = Format(fZCm, "#0.00")
                         cntFuel.txtBoomRFPos.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "boomstoredangle"
                     If IsNumeric(szParam1) Then
@@ -392,7 +390,7 @@ Partial Public Class fclsMain
                             MessageBox.Show("Check: Tanker Boom stored angle!")
                         End If
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "ndrogues"
                     If IsNumeric(szParam1) Then
@@ -403,7 +401,7 @@ Partial Public Class fclsMain
                             MessageBox.Show("Check: Tanker Nr of Drogues!")
                         End If
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "droguerfpos"
                     If IsNumeric(szParam1) Then
@@ -415,7 +413,7 @@ Partial Public Class fclsMain
                         cntFuel.lblDrogueRFPosZVal.Text = Format(fZCm, "#0.00")
                         cntFuel.txtDrogueRFPos.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "drogueext"
                     If IsNumeric(szParam1) Then
@@ -426,7 +424,7 @@ Partial Public Class fclsMain
                             MessageBox.Show("Check: Tanker Drogue Ext!")
                         End If
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "activedrogue"
                     If IsNumeric(szParam1) Then
@@ -437,7 +435,7 @@ Partial Public Class fclsMain
                             MessageBox.Show("Check: Tanker Active Drogue!")
                         End If
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "refuelfmrollratefactor"
                     If IsNumeric(szParam1) Then
@@ -453,7 +451,7 @@ Partial Public Class fclsMain
                             MessageBox.Show("Check: Tanker roll rate factor!")
                         End If
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "deceldistance"
                     If IsNumeric(szParam1) Then
@@ -462,7 +460,7 @@ Partial Public Class fclsMain
                         cntFuel.numDecelDistance.Value = CDec(szParam1 / 100)
                         cntFuel.txtDecelDistance.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "desiredclosurefactor"
                     If IsNumeric(szParam1) Then
@@ -470,21 +468,21 @@ Partial Public Class fclsMain
                         cntFuel.numDesiredClosureFactor.Value = CDec(szParam1 * 100)
                         cntFuel.txtDesiredClosureFactor.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "longleg"
                     If IsNumeric(szParam1) Then
                         cntFuel.numLongLeg.Value = CDec(szParam1)
                         cntFuel.txtLongLeg.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "shortleg"
                     If IsNumeric(szParam1) Then
                         cntFuel.numShortLeg.Value = CDec(szParam1)
                         cntFuel.txtShortLeg.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "il78factor"
                     If IsNumeric(szParam1) Then
@@ -494,7 +492,7 @@ Partial Public Class fclsMain
                         cntFuel.numIL78Factor.Value = CDec(szParam1)
                         cntFuel.txtIL78Factor.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "tankerrefuelservicetype"
                     If IsNumeric(szParam1) Then
@@ -505,7 +503,7 @@ Partial Public Class fclsMain
                         cntFuel.chbTankerRefuelServiceType.Checked = True
                         cntFuel.txtTankerRefuelServiceType.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "receiverrefuelservicetype"
                     If IsNumeric(szParam1) Then
@@ -515,7 +513,7 @@ Partial Public Class fclsMain
                         cntFuel.chbReceiverRefuelServiceType.Checked = True
                         cntFuel.txtReceiverRefuelServiceType.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "animrefuelangle"
                     If IsNumeric(szParam1) Then
@@ -525,7 +523,7 @@ Partial Public Class fclsMain
                         cntFuel.chbAnimRefuelAngle.Checked = True
                         cntFuel.txtAnimRefuelAngle.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
                 Case "animrefuelrate"
                     If IsNumeric(szParam1) Then
@@ -533,7 +531,7 @@ Partial Public Class fclsMain
                         cntFuel.chbAnimRefuelRate.Checked = True
                         cntFuel.txtAnimRefuelRate.Text = szComment
                     End If
-                    arrCheck(i) = CStr(1)
+                    arrCheck(i) = "1"
 
             End Select
         Next
