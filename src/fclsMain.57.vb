@@ -17,35 +17,33 @@ Partial Public Class fclsMain
     ''' a key appears on several lines, the last of them wins.
     ''' </summary>
     Private Sub ReadAvionics()
-        Dim AvionicsID As Boolean
+        Dim IsComment As Boolean
         Dim sComment As String
-        Dim sLine, sDivider As String
         sComment = ""
-        sLine = ""
-        AvionicsID = False
+        IsComment = False
 
         ' Index i is shared by arrLines and arrCheck, so the two arrays must stay aligned line for
         ' line.
         For i As Integer = 0 To arrLines.Length - 1
             ' Reset on every line so that a comment from an earlier line never lands on a line
             ' without one.
-            sDivider = ""
-            Dim arrChecker As String = arrLines(i)
-            Dim TestChar As String = Mid(arrChecker, 1, 1)
+            sComment = ""
+            Dim sLine As String = arrLines(i)
+            Dim TestChar As String = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                AvionicsID = True
+                IsComment = True
             Else
-                AvionicsID = False
+                IsComment = False
             End If
 
             'read line by line with each word of the line, starting with the first word
-            Dim Word0 As String = FirstWord(arrChecker)
-            ' arrChecker is consumed word by word, and after each cut its first character is
+            Dim Word0 As String = FirstWord(sLine)
+            ' sLine is consumed word by word, and after each cut its first character is
             ' tested for the start of a comment.
-            arrChecker = CutFirstWord(arrChecker)
-            Dim Word1 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            sLine = CutFirstWord(sLine)
+            Dim Word1 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             ' Each of these checks runs after one more word has been cut, so a comment is found
             ' only if it starts within the first eight words after the key. When several checks
             ' match, the last one wins, so a word inside a comment that begins with '#' replaces
@@ -53,49 +51,49 @@ Partial Public Class fclsMain
             If TestChar = "#" Then
                 ' Mid with a length past the end returns the rest of the string, so this takes
                 ' everything after the '#'.
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word2 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word2 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word3 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word3 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word4 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word4 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word5 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word5 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word6 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word6 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word7 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word7 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
-            Dim Word8 As String = FirstWord(arrChecker)
-            arrChecker = CutFirstWord(arrChecker)
-            TestChar = Mid(arrChecker, 1, 1)
+            Dim Word8 As String = FirstWord(sLine)
+            sLine = CutFirstWord(sLine)
+            TestChar = Mid(sLine, 1, 1)
             If TestChar = "#" Then
-                sDivider = Mid(arrChecker, 2, arrChecker.Length)
+                sComment = Mid(sLine, 2, sLine.Length)
             End If
 
             If Word2 = "" Then
@@ -111,7 +109,7 @@ Partial Public Class fclsMain
             ' passed over.
             Word0 = LCase(Word0)
             ' Trimmed so that the comment box shows no leading or trailing spaces.
-            sDivider = Trim(sDivider)
+            sComment = Trim(sComment)
             ' When adding a key, set arrCheck(i) in its branch as the others do. Lines that reach
             ' no branch stay unmarked.
             Select Case Word0
@@ -126,7 +124,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsCanUseSpice.Checked = False
                         End If
-                        cntAvionics.txtAvionicsCanUseSpice.Text = sDivider
+                        cntAvionics.txtAvionicsCanUseSpice.Text = sComment
                     End If
                     ' This sits outside the IsNumeric test, so a known key with a non-numeric
                     ' value still counts as recognised even though its checkbox and comment box
@@ -139,7 +137,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsJDAMAvionicsType.Checked = False
                         End If
-                        cntAvionics.txtAvionicsJDAMAvionicsType.Text = sDivider
+                        cntAvionics.txtAvionicsJDAMAvionicsType.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsdifficpstyle"
@@ -149,7 +147,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsDiffICPStyle.Checked = False
                         End If
-                        cntAvionics.txtAvionicsDiffICPStyle.Text = sDivider
+                        cntAvionics.txtAvionicsDiffICPStyle.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudladdertapetype"
@@ -164,7 +162,7 @@ Partial Public Class fclsMain
                             ' type drop-downs fall back to index 0 instead.
                             cntAvionics.cboAvionicsHudLadderTapeType.SelectedIndex = 1
                         End If
-                        cntAvionics.txtAvionicsHudLadderTapeType.Text = sDivider
+                        cntAvionics.txtAvionicsHudLadderTapeType.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudvahtapetype"
@@ -174,7 +172,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.cboAvionicsHudVAHTapeType.SelectedIndex = 1
                         End If
-                        cntAvionics.txtAvionicsHudVAHTapeType.Text = sDivider
+                        cntAvionics.txtAvionicsHudVAHTapeType.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshuddgftdefaultmode"
@@ -184,7 +182,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.cboAvionicsHudDGFTDefaultMode.SelectedIndex = 1
                         End If
-                        cntAvionics.txtAvionicsHudDGFTDefaultMode.Text = sDivider
+                        cntAvionics.txtAvionicsHudDGFTDefaultMode.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsdgftmastermodelabelonhud"
@@ -194,7 +192,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsDGFTMasterModeLabelOnHud.Checked = False
                         End If
-                        cntAvionics.txtAvionicsDGFTMasterModeLabelOnHud.Text = sDivider
+                        cntAvionics.txtAvionicsDGFTMasterModeLabelOnHud.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsdgftattitudeawareness"
@@ -204,7 +202,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsDGFTAttitudeAwareness.Checked = False
                         End If
-                        cntAvionics.txtAvionicsDGFTAttitudeAwareness.Text = sDivider
+                        cntAvionics.txtAvionicsDGFTAttitudeAwareness.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsmlum2taonhud"
@@ -214,7 +212,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsMLUM2TAOnHUD.Checked = False
                         End If
-                        cntAvionics.txtAvionicsMLUM2TAOnHUD.Text = sDivider
+                        cntAvionics.txtAvionicsMLUM2TAOnHUD.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudaatargetaspectangle"
@@ -224,7 +222,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsHudAATargetAspectAngle.Checked = False
                         End If
-                        cntAvionics.txtAvionicsHudAATargetAspectAngle.Text = sDivider
+                        cntAvionics.txtAvionicsHudAATargetAspectAngle.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudoldermastermodewindow"
@@ -234,7 +232,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsHudOlderMasterModeWindow.Checked = False
                         End If
-                        cntAvionics.txtAvionicsHudOlderMasterModeWindow.Text = sDivider
+                        cntAvionics.txtAvionicsHudOlderMasterModeWindow.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsnewamraamdlz"
@@ -244,7 +242,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsNewAMRAAMdlz.Checked = False
                         End If
-                        cntAvionics.txtAvionicsNewAMRAAMdlz.Text = sDivider
+                        cntAvionics.txtAvionicsNewAMRAAMdlz.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsbullseyeonhud"
@@ -254,7 +252,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsBullseyeOnHud.Checked = False
                         End If
-                        cntAvionics.txtAvionicsBullseyeOnHud.Text = sDivider
+                        cntAvionics.txtAvionicsBullseyeOnHud.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsdedhudrepeaterblanksondgft"
@@ -264,7 +262,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsDEDHudRepeaterBlanksOnDGFT.Checked = False
                         End If
-                        cntAvionics.txtAvionicsDEDHudRepeaterBlanksOnDGFT.Text = sDivider
+                        cntAvionics.txtAvionicsDEDHudRepeaterBlanksOnDGFT.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudnavdeclutterenabled"
@@ -274,7 +272,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsHudNavDeclutterEnabled.Checked = False
                         End If
-                        cntAvionics.txtAvionicsHudNavDeclutterEnabled.Text = sDivider
+                        cntAvionics.txtAvionicsHudNavDeclutterEnabled.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudnavspdalttapeslag"
@@ -284,7 +282,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsHudNavSpdAltTapesLag.Checked = False
                         End If
-                        cntAvionics.txtAvionicsHudNavSpdAltTapesLag.Text = sDivider
+                        cntAvionics.txtAvionicsHudNavSpdAltTapesLag.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicszenithnadironhud"
@@ -294,7 +292,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsZenithNadirOnHud.Checked = False
                         End If
-                        cntAvionics.txtAvionicsZenithNadirOnHud.Text = sDivider
+                        cntAvionics.txtAvionicsZenithNadirOnHud.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsghosthorizonawareness"
@@ -304,7 +302,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsGhostHorizonAwareness.Checked = False
                         End If
-                        cntAvionics.txtAvionicsGhostHorizonAwareness.Text = sDivider
+                        cntAvionics.txtAvionicsGhostHorizonAwareness.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsepafradarcues"
@@ -314,7 +312,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsEPAFRadarCues.Checked = False
                         End If
-                        cntAvionics.txtAvionicsEPAFRadarCues.Text = sDivider
+                        cntAvionics.txtAvionicsEPAFRadarCues.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsradarjamchevrons"
@@ -324,7 +322,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsRadarJamChevrons.Checked = False
                         End If
-                        cntAvionics.txtAvionicsRadarJamChevrons.Text = sDivider
+                        cntAvionics.txtAvionicsRadarJamChevrons.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicscolormfd"
@@ -334,7 +332,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsColorMfd.Checked = False
                         End If
-                        cntAvionics.txtAvionicsColorMfd.Text = sDivider
+                        cntAvionics.txtAvionicsColorMfd.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsgrayscalegm"
@@ -344,7 +342,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsGrayScaleGM.Checked = False
                         End If
-                        cntAvionics.txtavionicsGrayScaleGM.Text = sDivider
+                        cntAvionics.txtavionicsGrayScaleGM.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsactivatemfdboot"
@@ -356,7 +354,7 @@ Partial Public Class fclsMain
                             ' 1.
                             cntAvionics.cboAvionicsActivateMFDBoot.SelectedIndex = 0
                         End If
-                        cntAvionics.txtAvionicsActivateMFDBoot.Text = sDivider
+                        cntAvionics.txtAvionicsActivateMFDBoot.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsalternativecolormfdboot"
@@ -366,7 +364,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsAlternativeColorMFDBoot.Checked = False
                         End If
-                        cntAvionics.txtAvionicsAlternativeColorMFDBoot.Text = sDivider
+                        cntAvionics.txtAvionicsAlternativeColorMFDBoot.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsmmcupgrade"
@@ -376,7 +374,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsMMCUpgrade.Checked = False
                         End If
-                        cntAvionics.txtAvionicsMMCUpgrade.Text = sDivider
+                        cntAvionics.txtAvionicsMMCUpgrade.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsegiupgrade"
@@ -386,7 +384,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsEGIUpgrade.Checked = False
                         End If
-                        cntAvionics.txtAvionicsEGIUpgrade.Text = sDivider
+                        cntAvionics.txtAvionicsEGIUpgrade.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsdigitalflcs"
@@ -396,7 +394,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsDigitalFLCS.Checked = False
                         End If
-                        cntAvionics.txtAvionicsDigitalFLCS.Text = sDivider
+                        cntAvionics.txtAvionicsDigitalFLCS.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsrwrtype"
@@ -407,7 +405,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.cboAvionicsRWRType.SelectedIndex = 0
                         End If
-                        cntAvionics.txtAvionicsRWRType.Text = sDivider
+                        cntAvionics.txtAvionicsRWRType.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsguneegsmode"
@@ -417,7 +415,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsGunEEGSMode.Checked = False
                         End If
-                        cntAvionics.txtAvionicsGunEEGSMode.Text = sDivider
+                        cntAvionics.txtAvionicsGunEEGSMode.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsgunsslcmode"
@@ -427,7 +425,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsGunSSLCMode.Checked = False
                         End If
-                        cntAvionics.txtAvionicsGunSSLCMode.Text = sDivider
+                        cntAvionics.txtAvionicsGunSSLCMode.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsgunlcosmode"
@@ -437,7 +435,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsGunLCOSMode.Checked = False
                         End If
-                        cntAvionics.txtAvionicsGunLCOSMode.Text = sDivider
+                        cntAvionics.txtAvionicsGunLCOSMode.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsgunsnapmode"
@@ -447,7 +445,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsGunSNAPMode.Checked = False
                         End If
-                        cntAvionics.txtAvionicsGunSNAPMode.Text = sDivider
+                        cntAvionics.txtAvionicsGunSNAPMode.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsenginetype"
@@ -457,7 +455,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.cboAvionicsEngineType.SelectedIndex = 0
                         End If
-                        cntAvionics.txtAvionicsEngineType.Text = sDivider
+                        cntAvionics.txtAvionicsEngineType.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsmfdcatasymbolaim120"
@@ -467,7 +465,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsMfdCataSymbolAim120.Checked = False
                         End If
-                        cntAvionics.txtAvionicsMfdCataSymbolAim120.Text = sDivider
+                        cntAvionics.txtAvionicsMfdCataSymbolAim120.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicshudoldbaitype"
@@ -477,7 +475,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsHudOldBAIType.Checked = False
                         End If
-                        cntAvionics.txtAvionicsHudOldBAIType.Text = sDivider
+                        cntAvionics.txtAvionicsHudOldBAIType.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicscursorenableastoggle"
@@ -487,7 +485,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsCursorEnableAsToggle.Checked = False
                         End If
-                        cntAvionics.txtAvionicsCursorEnableAsToggle.Text = sDivider
+                        cntAvionics.txtAvionicsCursorEnableAsToggle.Text = sComment
                     End If
                     arrCheck(i) = 1
                 Case "avionicsmaverickhandoffcapeable"
@@ -497,7 +495,7 @@ Partial Public Class fclsMain
                         Else
                             cntAvionics.chbAvionicsMaverickHandoffCapeable.Checked = False
                         End If
-                        cntAvionics.txtAvionicsMaverickHandoffCapeable.Text = sDivider
+                        cntAvionics.txtAvionicsMaverickHandoffCapeable.Text = sComment
                     End If
                     arrCheck(i) = 1
 
