@@ -8,24 +8,23 @@ Partial Public Class fclsMain
     ''' many entries as arrLines, since both are indexed with the same i.
     ''' </summary>
     Private Sub ReadCounter()
-        Dim Com As Boolean
-        Dim temp As String
-        Dim tempComm As String
-        temp = ""
-        tempComm = ""
-        Com = False
+        Dim IsComment As Boolean
+        Dim FirstChar As String
+        Dim Comment As String
+        FirstChar = ""
+        Comment = ""
+        IsComment = False
 
-        Dim begin As Integer = 0
-        For i As Integer = begin To arrLines.Length - 1
+        For i As Integer = 0 To arrLines.Length - 1
             ' Reset for each line so a comment from an earlier line never carries over to one that
             ' has none.
-            tempComm = ""
+            Comment = ""
             Dim Line As String = arrLines(i)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                Com = True
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                IsComment = True
             Else
-                Com = False
+                IsComment = False
             End If
             Dim Word1 As String = FirstWord(Line)
             Line = CutFirstWord(Line)
@@ -35,56 +34,56 @@ Partial Public Class fclsMain
             ' to eight values. The first test comes only after X1, so a '#' directly after the
             ' keyword is not taken as a comment. If more than one test matches, the last match
             ' wins.
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
                 ' Mid is 1-based, so start 2 drops the '#'. A length past the end just returns the
                 ' rest. Example: "# outer pod" gives " outer pod", which is trimmed below to
                 ' "outer pod".
-                tempComm = Mid(Line, 2, Line.Length)
+                Comment = Mid(Line, 2, Line.Length)
             End If
             Dim Y1 As String = FirstWord(Line) 'var for Y
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
             Dim Z1 As String = FirstWord(Line) 'var for Z
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
             ' Each further cut moves Line on by one value, so the '#' test after it can still
             ' reach a comment placed behind up to eight values.
             Dim W1 As String = FirstWord(Line)
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
             Dim X2 As String = FirstWord(Line)
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
             Dim Y2 As String = FirstWord(Line)
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
             Dim Z2 As String = FirstWord(Line)
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
             Dim W2 As String = FirstWord(Line)
             Line = CutFirstWord(Line)
-            temp = Mid(Line, 1, 1)
-            If temp = "#" Then
-                tempComm = Mid(Line, 2, Line.Length)
+            FirstChar = Mid(Line, 1, 1)
+            If FirstChar = "#" Then
+                Comment = Mid(Line, 2, Line.Length)
             End If
 
             ' A missing Y or Z becomes "0", because the 0 is converted to String. A pos or vec
@@ -101,7 +100,7 @@ Partial Public Class fclsMain
             ' case.
             Word1 = LCase(Word1)
             ' Removes the spaces left between the '#' and the comment text, and any trailing ones.
-            tempComm = Trim(tempComm)
+            Comment = Trim(Comment)
             ' A keyword that appears more than once is applied each time. The last occurrence
             ' decides the value, and each out-of-range occurrence shows its own warning.
             Select Case Word1
@@ -114,7 +113,7 @@ Partial Public Class fclsMain
                         Else
                             cntCounter.chbhasEWS.Checked = False
                         End If
-                        cntCounter.txthasEWS.Text = tempComm
+                        cntCounter.txthasEWS.Text = Comment
                     End If
                     ' Set for every recognised keyword even when X1 is not numeric and nothing was
                     ' loaded, so such a line still counts as handled. Lines with other keywords
@@ -137,7 +136,7 @@ Partial Public Class fclsMain
                         Else
                             cntCounter.numNChaff.Value = CDec(X1)
                         End If
-                        cntCounter.txtnChaff.Text = tempComm
+                        cntCounter.txtnChaff.Text = Comment
                     End If
                     arrCheck(i) = 1
                 Case "nflare"
@@ -154,7 +153,7 @@ Partial Public Class fclsMain
                         Else
                             cntCounter.numNFlare.Value = CDec(X1)
                         End If
-                        cntCounter.txtnFlare.Text = tempComm
+                        cntCounter.txtnFlare.Text = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flaredispensers"
@@ -162,7 +161,7 @@ Partial Public Class fclsMain
                         ' Unlike the chaff and flare amounts, the value is held to the number
                         ' box's own limits without a warning.
                         cntCounter.numFlareDispensers.Value = Math.Min(Math.Max(CDec(X1), cntCounter.numFlareDispensers.Minimum), cntCounter.numFlareDispensers.Maximum)
-                        cntCounter.txtFlareDispensers.Text = tempComm
+                        cntCounter.txtFlareDispensers.Text = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flareseq"
@@ -179,7 +178,7 @@ Partial Public Class fclsMain
                                             "Changed to 0 - alternating", "Warning", MessageBoxButtons.OK)
                             cntCounter.cboFlareSeq.SelectedIndex = 0
                         End If
-                        cntCounter.txtFlareSeq.Text = tempComm
+                        cntCounter.txtFlareSeq.Text = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos1"
@@ -191,7 +190,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(1).PosX = X1
                         cntCounter.arrFlares(1).PosY = Y1
                         cntCounter.arrFlares(1).PosZ = Z1
-                        cntCounter.arrFlares(1).PosComm = tempComm
+                        cntCounter.arrFlares(1).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos2"
@@ -199,7 +198,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(2).PosX = X1
                         cntCounter.arrFlares(2).PosY = Y1
                         cntCounter.arrFlares(2).PosZ = Z1
-                        cntCounter.arrFlares(2).PosComm = tempComm
+                        cntCounter.arrFlares(2).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos3"
@@ -207,7 +206,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(3).PosX = X1
                         cntCounter.arrFlares(3).PosY = Y1
                         cntCounter.arrFlares(3).PosZ = Z1
-                        cntCounter.arrFlares(3).PosComm = tempComm
+                        cntCounter.arrFlares(3).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos4"
@@ -215,7 +214,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(4).PosX = X1
                         cntCounter.arrFlares(4).PosY = Y1
                         cntCounter.arrFlares(4).PosZ = Z1
-                        cntCounter.arrFlares(4).PosComm = tempComm
+                        cntCounter.arrFlares(4).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos5"
@@ -223,7 +222,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(5).PosX = X1
                         cntCounter.arrFlares(5).PosY = Y1
                         cntCounter.arrFlares(5).PosZ = Z1
-                        cntCounter.arrFlares(5).PosComm = tempComm
+                        cntCounter.arrFlares(5).PosComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -232,7 +231,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(6).PosX = X1
                         cntCounter.arrFlares(6).PosY = Y1
                         cntCounter.arrFlares(6).PosZ = Z1
-                        cntCounter.arrFlares(6).PosComm = tempComm
+                        cntCounter.arrFlares(6).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos7"
@@ -240,7 +239,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(7).PosX = X1
                         cntCounter.arrFlares(7).PosY = Y1
                         cntCounter.arrFlares(7).PosZ = Z1
-                        cntCounter.arrFlares(7).PosComm = tempComm
+                        cntCounter.arrFlares(7).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos8"
@@ -248,7 +247,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(8).PosX = X1
                         cntCounter.arrFlares(8).PosY = Y1
                         cntCounter.arrFlares(8).PosZ = Z1
-                        cntCounter.arrFlares(8).PosComm = tempComm
+                        cntCounter.arrFlares(8).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos9"
@@ -256,7 +255,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(9).PosX = X1
                         cntCounter.arrFlares(9).PosY = Y1
                         cntCounter.arrFlares(9).PosZ = Z1
-                        cntCounter.arrFlares(9).PosComm = tempComm
+                        cntCounter.arrFlares(9).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarepos10"
@@ -264,7 +263,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(10).PosX = X1
                         cntCounter.arrFlares(10).PosY = Y1
                         cntCounter.arrFlares(10).PosZ = Z1
-                        cntCounter.arrFlares(10).PosComm = tempComm
+                        cntCounter.arrFlares(10).PosComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -275,7 +274,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(1).VecX = X1
                         cntCounter.arrFlares(1).VecY = Y1
                         cntCounter.arrFlares(1).VecZ = Z1
-                        cntCounter.arrFlares(1).VecComm = tempComm
+                        cntCounter.arrFlares(1).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec2"
@@ -283,7 +282,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(2).VecX = X1
                         cntCounter.arrFlares(2).VecY = Y1
                         cntCounter.arrFlares(2).VecZ = Z1
-                        cntCounter.arrFlares(2).VecComm = tempComm
+                        cntCounter.arrFlares(2).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec3"
@@ -291,7 +290,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(3).VecX = X1
                         cntCounter.arrFlares(3).VecY = Y1
                         cntCounter.arrFlares(3).VecZ = Z1
-                        cntCounter.arrFlares(3).VecComm = tempComm
+                        cntCounter.arrFlares(3).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec4"
@@ -299,7 +298,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(4).VecX = X1
                         cntCounter.arrFlares(4).VecY = Y1
                         cntCounter.arrFlares(4).VecZ = Z1
-                        cntCounter.arrFlares(4).VecComm = tempComm
+                        cntCounter.arrFlares(4).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec5"
@@ -307,7 +306,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(5).VecX = X1
                         cntCounter.arrFlares(5).VecY = Y1
                         cntCounter.arrFlares(5).VecZ = Z1
-                        cntCounter.arrFlares(5).VecComm = tempComm
+                        cntCounter.arrFlares(5).VecComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -316,7 +315,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(6).VecX = X1
                         cntCounter.arrFlares(6).VecY = Y1
                         cntCounter.arrFlares(6).VecZ = Z1
-                        cntCounter.arrFlares(6).VecComm = tempComm
+                        cntCounter.arrFlares(6).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec7"
@@ -324,7 +323,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(7).VecX = X1
                         cntCounter.arrFlares(7).VecY = Y1
                         cntCounter.arrFlares(7).VecZ = Z1
-                        cntCounter.arrFlares(7).VecComm = tempComm
+                        cntCounter.arrFlares(7).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec8"
@@ -332,7 +331,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(8).VecX = X1
                         cntCounter.arrFlares(8).VecY = Y1
                         cntCounter.arrFlares(8).VecZ = Z1
-                        cntCounter.arrFlares(8).VecComm = tempComm
+                        cntCounter.arrFlares(8).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec9"
@@ -340,7 +339,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(9).VecX = X1
                         cntCounter.arrFlares(9).VecY = Y1
                         cntCounter.arrFlares(9).VecZ = Z1
-                        cntCounter.arrFlares(9).VecComm = tempComm
+                        cntCounter.arrFlares(9).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarevec10"
@@ -348,7 +347,7 @@ Partial Public Class fclsMain
                         cntCounter.arrFlares(10).VecX = X1
                         cntCounter.arrFlares(10).VecY = Y1
                         cntCounter.arrFlares(10).VecZ = Z1
-                        cntCounter.arrFlares(10).VecComm = tempComm
+                        cntCounter.arrFlares(10).VecComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -357,62 +356,62 @@ Partial Public Class fclsMain
                         ' Count lines use only X1 and the comment. Any further values on the line
                         ' are ignored.
                         cntCounter.arrFlares(1).Count = X1
-                        cntCounter.arrFlares(1).CountComm = tempComm
+                        cntCounter.arrFlares(1).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount2"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(2).Count = X1
-                        cntCounter.arrFlares(2).CountComm = tempComm
+                        cntCounter.arrFlares(2).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount3"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(3).Count = X1
-                        cntCounter.arrFlares(3).CountComm = tempComm
+                        cntCounter.arrFlares(3).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount4"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(4).Count = X1
-                        cntCounter.arrFlares(4).CountComm = tempComm
+                        cntCounter.arrFlares(4).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount5"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(5).Count = X1
-                        cntCounter.arrFlares(5).CountComm = tempComm
+                        cntCounter.arrFlares(5).CountComm = Comment
                     End If
                     arrCheck(i) = 1
 
                 Case "flarecount6"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(6).Count = X1
-                        cntCounter.arrFlares(6).CountComm = tempComm
+                        cntCounter.arrFlares(6).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount7"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(7).Count = X1
-                        cntCounter.arrFlares(7).CountComm = tempComm
+                        cntCounter.arrFlares(7).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount8"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(8).Count = X1
-                        cntCounter.arrFlares(8).CountComm = tempComm
+                        cntCounter.arrFlares(8).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount9"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(9).Count = X1
-                        cntCounter.arrFlares(9).CountComm = tempComm
+                        cntCounter.arrFlares(9).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "flarecount10"
                     If IsNumeric(X1) Then
                         cntCounter.arrFlares(10).Count = X1
-                        cntCounter.arrFlares(10).CountComm = tempComm
+                        cntCounter.arrFlares(10).CountComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -420,7 +419,7 @@ Partial Public Class fclsMain
                     If IsNumeric(X1) Then
                         ' Held to the number box's limits, the same as for the flare dispensers.
                         cntCounter.numChaffDispensers.Value = Math.Min(Math.Max(CDec(X1), cntCounter.numChaffDispensers.Minimum), cntCounter.numChaffDispensers.Maximum)
-                        cntCounter.txtChaffDispensers.Text = tempComm
+                        cntCounter.txtChaffDispensers.Text = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffseq"
@@ -433,7 +432,7 @@ Partial Public Class fclsMain
                                             "Changed to 0 - alternating", "Warning", MessageBoxButtons.OK)
                             cntCounter.cboChaffSeq.SelectedIndex = 0
                         End If
-                        cntCounter.txtChaffSeq.Text = tempComm
+                        cntCounter.txtChaffSeq.Text = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos1"
@@ -443,7 +442,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(1).PosX = X1
                         cntCounter.arrChaffs(1).PosY = Y1
                         cntCounter.arrChaffs(1).PosZ = Z1
-                        cntCounter.arrChaffs(1).PosComm = tempComm
+                        cntCounter.arrChaffs(1).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos2"
@@ -451,7 +450,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(2).PosX = X1
                         cntCounter.arrChaffs(2).PosY = Y1
                         cntCounter.arrChaffs(2).PosZ = Z1
-                        cntCounter.arrChaffs(2).PosComm = tempComm
+                        cntCounter.arrChaffs(2).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos3"
@@ -459,7 +458,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(3).PosX = X1
                         cntCounter.arrChaffs(3).PosY = Y1
                         cntCounter.arrChaffs(3).PosZ = Z1
-                        cntCounter.arrChaffs(3).PosComm = tempComm
+                        cntCounter.arrChaffs(3).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos4"
@@ -467,7 +466,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(4).PosX = X1
                         cntCounter.arrChaffs(4).PosY = Y1
                         cntCounter.arrChaffs(4).PosZ = Z1
-                        cntCounter.arrChaffs(4).PosComm = tempComm
+                        cntCounter.arrChaffs(4).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos5"
@@ -475,7 +474,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(5).PosX = X1
                         cntCounter.arrChaffs(5).PosY = Y1
                         cntCounter.arrChaffs(5).PosZ = Z1
-                        cntCounter.arrChaffs(5).PosComm = tempComm
+                        cntCounter.arrChaffs(5).PosComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -484,7 +483,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(6).PosX = X1
                         cntCounter.arrChaffs(6).PosY = Y1
                         cntCounter.arrChaffs(6).PosZ = Z1
-                        cntCounter.arrChaffs(6).PosComm = tempComm
+                        cntCounter.arrChaffs(6).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos7"
@@ -492,7 +491,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(7).PosX = X1
                         cntCounter.arrChaffs(7).PosY = Y1
                         cntCounter.arrChaffs(7).PosZ = Z1
-                        cntCounter.arrChaffs(7).PosComm = tempComm
+                        cntCounter.arrChaffs(7).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos8"
@@ -500,7 +499,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(8).PosX = X1
                         cntCounter.arrChaffs(8).PosY = Y1
                         cntCounter.arrChaffs(8).PosZ = Z1
-                        cntCounter.arrChaffs(8).PosComm = tempComm
+                        cntCounter.arrChaffs(8).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos9"
@@ -508,7 +507,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(9).PosX = X1
                         cntCounter.arrChaffs(9).PosY = Y1
                         cntCounter.arrChaffs(9).PosZ = Z1
-                        cntCounter.arrChaffs(9).PosComm = tempComm
+                        cntCounter.arrChaffs(9).PosComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffpos10"
@@ -516,7 +515,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(10).PosX = X1
                         cntCounter.arrChaffs(10).PosY = Y1
                         cntCounter.arrChaffs(10).PosZ = Z1
-                        cntCounter.arrChaffs(10).PosComm = tempComm
+                        cntCounter.arrChaffs(10).PosComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -525,7 +524,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(1).VecX = X1
                         cntCounter.arrChaffs(1).VecY = Y1
                         cntCounter.arrChaffs(1).VecZ = Z1
-                        cntCounter.arrChaffs(1).VecComm = tempComm
+                        cntCounter.arrChaffs(1).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec2"
@@ -533,7 +532,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(2).VecX = X1
                         cntCounter.arrChaffs(2).VecY = Y1
                         cntCounter.arrChaffs(2).VecZ = Z1
-                        cntCounter.arrChaffs(2).VecComm = tempComm
+                        cntCounter.arrChaffs(2).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec3"
@@ -541,7 +540,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(3).VecX = X1
                         cntCounter.arrChaffs(3).VecY = Y1
                         cntCounter.arrChaffs(3).VecZ = Z1
-                        cntCounter.arrChaffs(3).VecComm = tempComm
+                        cntCounter.arrChaffs(3).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec4"
@@ -549,7 +548,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(4).VecX = X1
                         cntCounter.arrChaffs(4).VecY = Y1
                         cntCounter.arrChaffs(4).VecZ = Z1
-                        cntCounter.arrChaffs(4).VecComm = tempComm
+                        cntCounter.arrChaffs(4).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec5"
@@ -557,7 +556,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(5).VecX = X1
                         cntCounter.arrChaffs(5).VecY = Y1
                         cntCounter.arrChaffs(5).VecZ = Z1
-                        cntCounter.arrChaffs(5).VecComm = tempComm
+                        cntCounter.arrChaffs(5).VecComm = Comment
                     End If
                     arrCheck(i) = 1
 
@@ -566,7 +565,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(6).VecX = X1
                         cntCounter.arrChaffs(6).VecY = Y1
                         cntCounter.arrChaffs(6).VecZ = Z1
-                        cntCounter.arrChaffs(6).VecComm = tempComm
+                        cntCounter.arrChaffs(6).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec7"
@@ -574,7 +573,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(7).VecX = X1
                         cntCounter.arrChaffs(7).VecY = Y1
                         cntCounter.arrChaffs(7).VecZ = Z1
-                        cntCounter.arrChaffs(7).VecComm = tempComm
+                        cntCounter.arrChaffs(7).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec8"
@@ -582,7 +581,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(8).VecX = X1
                         cntCounter.arrChaffs(8).VecY = Y1
                         cntCounter.arrChaffs(8).VecZ = Z1
-                        cntCounter.arrChaffs(8).VecComm = tempComm
+                        cntCounter.arrChaffs(8).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec9"
@@ -590,7 +589,7 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(9).VecX = X1
                         cntCounter.arrChaffs(9).VecY = Y1
                         cntCounter.arrChaffs(9).VecZ = Z1
-                        cntCounter.arrChaffs(9).VecComm = tempComm
+                        cntCounter.arrChaffs(9).VecComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffvec10"
@@ -598,69 +597,69 @@ Partial Public Class fclsMain
                         cntCounter.arrChaffs(10).VecX = X1
                         cntCounter.arrChaffs(10).VecY = Y1
                         cntCounter.arrChaffs(10).VecZ = Z1
-                        cntCounter.arrChaffs(10).VecComm = tempComm
+                        cntCounter.arrChaffs(10).VecComm = Comment
                     End If
                     arrCheck(i) = 1
 
                 Case "chaffcount1"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(1).Count = X1
-                        cntCounter.arrChaffs(1).CountComm = tempComm
+                        cntCounter.arrChaffs(1).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount2"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(2).Count = X1
-                        cntCounter.arrChaffs(2).CountComm = tempComm
+                        cntCounter.arrChaffs(2).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount3"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(3).Count = X1
-                        cntCounter.arrChaffs(3).CountComm = tempComm
+                        cntCounter.arrChaffs(3).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount4"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(4).Count = X1
-                        cntCounter.arrChaffs(4).CountComm = tempComm
+                        cntCounter.arrChaffs(4).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount5"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(5).Count = X1
-                        cntCounter.arrChaffs(5).CountComm = tempComm
+                        cntCounter.arrChaffs(5).CountComm = Comment
                     End If
                     arrCheck(i) = 1
 
                 Case "chaffcount6"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(6).Count = X1
-                        cntCounter.arrChaffs(6).CountComm = tempComm
+                        cntCounter.arrChaffs(6).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount7"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(7).Count = X1
-                        cntCounter.arrChaffs(7).CountComm = tempComm
+                        cntCounter.arrChaffs(7).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount8"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(8).Count = X1
-                        cntCounter.arrChaffs(8).CountComm = tempComm
+                        cntCounter.arrChaffs(8).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount9"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(9).Count = X1
-                        cntCounter.arrChaffs(9).CountComm = tempComm
+                        cntCounter.arrChaffs(9).CountComm = Comment
                     End If
                     arrCheck(i) = 1
                 Case "chaffcount10"
                     If IsNumeric(X1) Then
                         cntCounter.arrChaffs(10).Count = X1
-                        cntCounter.arrChaffs(10).CountComm = tempComm
+                        cntCounter.arrChaffs(10).CountComm = Comment
                     End If
                     arrCheck(i) = 1
             End Select
