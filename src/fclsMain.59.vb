@@ -13,8 +13,7 @@ Partial Public Class fclsMain
     Private Sub ReadWeapons()
 
         Dim blnHasPoundSign As Boolean
-        Dim strSubParts As String
-        Dim strSubDesc As String = ""
+        Dim strFirstChar As String
         Dim strCode As String
         Dim strTitle As String
         Dim strValue As String
@@ -28,16 +27,15 @@ Partial Public Class fclsMain
 
         strDescription = ""
         blnHasPoundSign = False
-        Dim intStart As Integer = 0
         Dim i As Integer
-        For i = intStart To arrLines.Length - 1
+        For i = 0 To arrLines.Length - 1
             ' Cleared for every line so that a comment from one line is never attached to the
             ' next.
             strDescription = ""
             Dim strLine As String = arrLines(i)
             'Check for PoundSign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 blnHasPoundSign = True
             Else
                 blnHasPoundSign = False
@@ -48,11 +46,11 @@ Partial Public Class fclsMain
             strTitle = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             strCode = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
+            strFirstChar = Mid$(strLine, 1, 1)
             ' Each check looks at the text left after the last cut, and a later match replaces an
             ' earlier one, so the description comes from the last place a '#' starts the
             ' remainder.
-            If strSubParts = "#" Then
+            If strFirstChar = "#" Then
                 ' Everything after the '#' is taken; asking Mid for more characters than remain
                 ' just returns the rest.
                 strDescription = Mid(strLine, 2, strLine.Length)
@@ -60,50 +58,50 @@ Partial Public Class fclsMain
 
             strValue = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
             strValue2 = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
             strValue3 = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
             strValue4 = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
             strValue5 = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
             strValue6 = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
             strValue7 = FirstWord(strLine) : strLine = CutFirstWord(strLine)
             'Check for Poundsign
-            strSubParts = Mid$(strLine, 1, 1)
-            If strSubParts = "#" Then
+            strFirstChar = Mid$(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 strDescription = Mid(strLine, 2, strLine.Length)
             End If
 
@@ -174,14 +172,14 @@ Partial Public Class fclsMain
                     ' Only the first value is tested as numeric; Y and Z are converted without a
                     ' check.
                     If IsNumeric(strCode) Then
-                        Dim strX As Single = CSng(strCode)
-                        Dim strY As Single = CSng(strValue)
-                        Dim strZ As Single = CSng(strValue2)
+                        Dim sngX As Single = CSng(strCode)
+                        Dim sngY As Single = CSng(strValue)
+                        Dim sngZ As Single = CSng(strValue2)
                         ' Format "#0.00" always shows two decimals, e.g. 1.5 becomes "1.50" and
                         ' 0.123 becomes "0.12".
-                        cntWeapons.lblGunLocationXVal.Text = Format(strX, "#0.00")
-                        cntWeapons.lblGunLocationYVal.Text = Format(strY, "#0.00")
-                        cntWeapons.lblGunLocationZVal.Text = Format(strZ, "#0.00")
+                        cntWeapons.lblGunLocationXVal.Text = Format(sngX, "#0.00")
+                        cntWeapons.lblGunLocationYVal.Text = Format(sngY, "#0.00")
+                        cntWeapons.lblGunLocationZVal.Text = Format(sngZ, "#0.00")
                         cntWeapons.txtGunLocation.Text = strDescription
                     End If
                     ' The line is marked as handled even when its value is not numeric, so it is
