@@ -8,7 +8,7 @@ Partial Public Class fclsMain
     Private Sub ReadSensors()
         Dim blnIsLineComment As Boolean
         Dim strCommentSymbol, strFirstWord, secondWord, thirdWord, fourthWord, fifthWord, sixthWord, seventhWord, eighthWord, ninthWord, strLine, strComment As String
-        Dim decValueX, decValueY, decValueZ As Single
+        Dim sngValueX, sngValueY, sngValueZ As Single
         Dim intLoopCounter As Integer
         strLine = ""
         strComment = ""
@@ -312,8 +312,8 @@ Partial Public Class fclsMain
                     If IsNumeric(secondWord) Then
                         ' The text is converted to Single here. Format "#0.00" then shows two
                         ' decimals, e.g. 1.5 becomes "1.50".
-                        decValueX = secondWord
-                        cntSensors.lblTGP_PodPosValX.Text = Format(decValueX, "#0.00")
+                        sngValueX = secondWord
+                        cntSensors.lblTGP_PodPosValX.Text = Format(sngValueX, "#0.00")
                         cntSensors.txtTGP_PodPosX.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
@@ -321,14 +321,14 @@ Partial Public Class fclsMain
                     If IsNumeric(secondWord) Then
                         ' The Y and Z position lines fill only the value label. A comment on these
                         ' lines is not shown anywhere.
-                        decValueY = secondWord
-                        cntSensors.lblTGP_PodPosValY.Text = Format(decValueY, "#0.00")
+                        sngValueY = secondWord
+                        cntSensors.lblTGP_PodPosValY.Text = Format(sngValueY, "#0.00")
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "tgp_podposz"
                     If IsNumeric(secondWord) Then
-                        decValueZ = secondWord
-                        cntSensors.lblTGP_PodPosValZ.Text = Format(decValueZ, "#0.00")
+                        sngValueZ = secondWord
+                        cntSensors.lblTGP_PodPosValZ.Text = Format(sngValueZ, "#0.00")
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "has_hts"
@@ -381,43 +381,43 @@ Partial Public Class fclsMain
                     arrCheck(intLoopCounter) = 1
                 Case "hts_podposx"
                     If IsNumeric(secondWord) Then
-                        decValueX = secondWord
-                        cntSensors.lblHTS_PodPosValX.Text = Format(decValueX, "#0.00")
+                        sngValueX = secondWord
+                        cntSensors.lblHTS_PodPosValX.Text = Format(sngValueX, "#0.00")
                         cntSensors.txtHTS_PodPosX.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "hts_podposy"
                     If IsNumeric(secondWord) Then
-                        decValueY = secondWord
-                        cntSensors.lblHTS_PodPosValY.Text = Format(decValueY, "#0.00")
+                        sngValueY = secondWord
+                        cntSensors.lblHTS_PodPosValY.Text = Format(sngValueY, "#0.00")
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "hts_podposz"
                     If IsNumeric(secondWord) Then
-                        decValueZ = secondWord
-                        cntSensors.lblHTS_PodPosValZ.Text = Format(decValueZ, "#0.00")
+                        sngValueZ = secondWord
+                        cntSensors.lblHTS_PodPosValZ.Text = Format(sngValueZ, "#0.00")
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "lantirncamerax"
                     If IsNumeric(secondWord) Then
-                        ' decValueX, decValueY and decValueZ are reused by every position keyword.
+                        ' sngValueX, sngValueY and sngValueZ are reused by every position keyword.
                         ' Each one only holds the value of the line being read.
-                        decValueX = secondWord
-                        cntSensors.lblLantirnCameraValX.Text = Format(decValueX, "#0.00")
+                        sngValueX = secondWord
+                        cntSensors.lblLantirnCameraValX.Text = Format(sngValueX, "#0.00")
                         cntSensors.txtLantirnCameraX.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "lantirncameray"
                     If IsNumeric(secondWord) Then
-                        decValueY = secondWord
-                        cntSensors.lblLantirnCameraValY.Text = Format(decValueY, "#0.00")
+                        sngValueY = secondWord
+                        cntSensors.lblLantirnCameraValY.Text = Format(sngValueY, "#0.00")
                         cntSensors.txtLantirnCameraY.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
                 Case "lantirncameraz"
                     If IsNumeric(secondWord) Then
-                        decValueZ = secondWord
-                        cntSensors.lblLantirnCameraValZ.Text = Format(decValueZ, "#0.00")
+                        sngValueZ = secondWord
+                        cntSensors.lblLantirnCameraValZ.Text = Format(sngValueZ, "#0.00")
                         cntSensors.txtLantirnCameraZ.Text = strComment
                     End If
                     arrCheck(intLoopCounter) = 1
