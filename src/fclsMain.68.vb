@@ -99,7 +99,7 @@ ImportOnly:
     ''' so index 0 is never parsed.
     ''' </summary>
     Private Function ImportClCdCy(ByVal Current As Integer) As Boolean
-        Dim TempStr As Object
+        Dim TempStr As String
         Dim NewLine As Integer, NewCol As Integer
 
         'wingcl:
@@ -352,7 +352,7 @@ ImportOnly:
     ''' may wrap across lines just as in the aero file.
     ''' </summary>
     Private Function ImportRollBreakpoints(ByVal Current As Integer) As Integer
-        Dim TempStr As Object
+        Dim nr As Integer
 
 
         'Alpha breakpoint
@@ -362,29 +362,29 @@ ImportOnly:
 
         'Alpha numbers
         Current = NextImpRollLine(Current + 1)
-        Dim TempStr2 As Object = arrImpRoll(Current)
-        TempStr2 = Replace(TempStr2, vbTab, " ")
-        TempStr2 = Trim(TempStr2)
-        ' TempStr counts the breakpoints stored so far. The Do loop reads further lines only while
+        Dim TempStr As String = arrImpRoll(Current)
+        TempStr = Replace(TempStr, vbTab, " ")
+        TempStr = Trim(TempStr)
+        ' nr counts the breakpoints stored so far. The Do loop reads further lines only while
         ' it is below the count.
-        TempStr = 0
+        nr = 0
         For i As Integer = 0 To RollAlpha.Length - 1
-            TempStr += 1
-            RollAlpha(i) = FirstWord(TempStr2)
-            TempStr2 = CutFirstWord(TempStr2)
-            If TempStr2.Length < 1 Then Exit For
+            nr += 1
+            RollAlpha(i) = FirstWord(TempStr)
+            TempStr = CutFirstWord(TempStr)
+            If TempStr.Length < 1 Then Exit For
         Next
         ' This is skipped when the first line already held all the values.
-        Do While TempStr < RollAlpha.Length
+        Do While nr < RollAlpha.Length
             Current = NextImpRollLine(Current + 1)
-            TempStr2 = arrImpRoll(Current)
-            TempStr2 = Replace(TempStr2, vbTab, " ")
-            TempStr2 = Trim(TempStr2)
-            For i As Integer = TempStr To RollAlpha.Length - 1
-                TempStr += 1
-                RollAlpha(i) = FirstWord(TempStr2)
-                TempStr2 = CutFirstWord(TempStr2)
-                If TempStr2.Length < 1 Then Exit For
+            TempStr = arrImpRoll(Current)
+            TempStr = Replace(TempStr, vbTab, " ")
+            TempStr = Trim(TempStr)
+            For i As Integer = nr To RollAlpha.Length - 1
+                nr += 1
+                RollAlpha(i) = FirstWord(TempStr)
+                TempStr = CutFirstWord(TempStr)
+                If TempStr.Length < 1 Then Exit For
             Next
 
         Loop
@@ -396,26 +396,26 @@ ImportOnly:
 
         'Qbar numbers
         Current = NextImpRollLine(Current + 1)
-        TempStr2 = arrImpRoll(Current)
-        TempStr2 = Replace(TempStr2, vbTab, " ")
-        TempStr2 = Trim(TempStr2)
-        TempStr = 0
+        TempStr = arrImpRoll(Current)
+        TempStr = Replace(TempStr, vbTab, " ")
+        TempStr = Trim(TempStr)
+        nr = 0
         For i As Integer = 0 To RollQbar.Length - 1
-            TempStr += 1
-            RollQbar(i) = FirstWord(TempStr2)
-            TempStr2 = CutFirstWord(TempStr2)
-            If TempStr2.Length < 1 Then Exit For
+            nr += 1
+            RollQbar(i) = FirstWord(TempStr)
+            TempStr = CutFirstWord(TempStr)
+            If TempStr.Length < 1 Then Exit For
         Next
-        Do While TempStr < RollQbar.Length
+        Do While nr < RollQbar.Length
             Current = NextImpRollLine(Current + 1)
-            TempStr2 = arrImpRoll(Current)
-            TempStr2 = Replace(TempStr2, vbTab, " ")
-            TempStr2 = Trim(TempStr2)
-            For i As Integer = TempStr To RollQbar.Length - 1
-                TempStr += 1
-                RollQbar(i) = FirstWord(TempStr2)
-                TempStr2 = CutFirstWord(TempStr2)
-                If TempStr2.Length < 1 Then Exit For
+            TempStr = arrImpRoll(Current)
+            TempStr = Replace(TempStr, vbTab, " ")
+            TempStr = Trim(TempStr)
+            For i As Integer = nr To RollQbar.Length - 1
+                nr += 1
+                RollQbar(i) = FirstWord(TempStr)
+                TempStr = CutFirstWord(TempStr)
+                If TempStr.Length < 1 Then Exit For
             Next
         Loop
 
@@ -427,38 +427,38 @@ ImportOnly:
     ''' indexed Roll(alpha, qbar).
     ''' </summary>
     Private Function ImportRollRate(ByVal Current As Integer) As Boolean
-        Dim TempStr, Str2 As Object, NewLine As Integer
+        Dim nr As Integer, TempStr As String, NewLine As Integer
         'roll
         Current = NextImpRollLine(Current + 1)
-        Str2 = arrImpRoll(Current)
-        Str2 = Replace(Str2, vbTab, " ")
-        Str2 = Trim(Str2)
+        TempStr = arrImpRoll(Current)
+        TempStr = Replace(TempStr, vbTab, " ")
+        TempStr = Trim(TempStr)
         ' Only the first word of the multiplier line is used. The aero multipliers go through
         ' GetValueFromLine instead.
-        RollRateMultiplier = FirstWord(Str2)
+        RollRateMultiplier = FirstWord(TempStr)
 
         ' As with the aero tables, this is one larger than the counts in each dimension, and the
         ' last row and column stay 0.
         ReDim Roll(RollNrAlpha, RollNrQbar)
         For i As Integer = 0 To RollAlpha.Length - 1
             Current = NextImpRollLine(Current + 1)
-            Str2 = arrImpRoll(Current)
-            Str2 = Replace(Str2, vbTab, " ")
-            Str2 = Trim(Str2)
+            TempStr = arrImpRoll(Current)
+            TempStr = Replace(TempStr, vbTab, " ")
+            TempStr = Trim(TempStr)
 
-            TempStr = 0
-            Do While TempStr < RollNrQbar
-                For NewLine = TempStr To RollQbar.Length - 1
-                    TempStr += 1
-                    Roll(i, NewLine) = FirstWord(Str2)
-                    Str2 = CutFirstWord(Str2)
-                    If Str2.Length < 1 Then Exit For
+            nr = 0
+            Do While nr < RollNrQbar
+                For NewLine = nr To RollQbar.Length - 1
+                    nr += 1
+                    Roll(i, NewLine) = FirstWord(TempStr)
+                    TempStr = CutFirstWord(TempStr)
+                    If TempStr.Length < 1 Then Exit For
                 Next
-                If Not TempStr < RollNrQbar Then Exit Do
+                If Not nr < RollNrQbar Then Exit Do
                 Current = NextImpRollLine(Current + 1)
-                Str2 = arrImpRoll(Current)
-                Str2 = Replace(Str2, vbTab, " ")
-                Str2 = Trim(Str2)
+                TempStr = arrImpRoll(Current)
+                TempStr = Replace(TempStr, vbTab, " ")
+                TempStr = Trim(TempStr)
             Loop
         Next
         Return True
