@@ -14,7 +14,7 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Function ReadAdvClCd(ByVal Current As Integer) As Boolean
         Dim a As Integer
-        Dim line As Object
+        Dim line As String
 
         Dim MachCount As Integer
         Dim AlphaCount As Integer
@@ -174,148 +174,148 @@ Partial Public Class fclsMain
     ''' comments. The match is on the whole line after trimming spaces.
     ''' </summary>
     Private Function IsRealComment(ByVal Line As String) As Boolean
-        Dim TRUEcomment As Boolean = True
+        Dim RealComment As Boolean = True
         Line = Trim(Line)
         Select Case Line
             Case "#"
-                TRUEcomment = False
+                RealComment = False
             Case "#----------------------------------------"
-                TRUEcomment = False
+                RealComment = False
             Case "#-----------------------------------------------------"
-                TRUEcomment = False
+                RealComment = False
             Case "#------------------------------------------------------"
-                TRUEcomment = False
+                RealComment = False
             ' These two headers have no leading #, unlike the others.
             Case "SIMULATION INPUT PANEL"
-                TRUEcomment = False
+                RealComment = False
             Case "INPUT MASS AND GEOMETRIC PROPERTIES"
-                TRUEcomment = False
+                RealComment = False
             Case "# ANGLE OF ATTACK AND SIDESLIP LIMITS"
-                TRUEcomment = False
+                RealComment = False
             Case "# Physical data"
-                TRUEcomment = False
+                RealComment = False
             Case "# End of Airframe data"
-                TRUEcomment = False
+                RealComment = False
             Case "#     BASIC AERODYNAMIC COEFFICIENTS"
-                TRUEcomment = False
+                RealComment = False
             Case "#     MACH BREAKPOINTS"
-                TRUEcomment = False
+                RealComment = False
             Case "#     ALPHA BREAKPOINTS"
-                TRUEcomment = False
+                RealComment = False
             Case "#     LIFT COEFFICIENT  CL"
-                TRUEcomment = False
+                RealComment = False
             Case "#     DRAG COEFFICIENT  CD"
-                TRUEcomment = False
+                RealComment = False
             Case "# LIMITERS"
-                TRUEcomment = False
+                RealComment = False
             Case "# Type Key Values"
-                TRUEcomment = False
+                RealComment = False
             Case "#End Of Limiters"
-                TRUEcomment = False
+                RealComment = False
             Case "# Vapor data"
-                TRUEcomment = False
+                RealComment = False
             ' Trim leaves tabs, so the trailing vbTab must be part of the text for this header to
             ' match.
             Case "#" & vbTab & vbTab & "              POSITION" & vbTab & vbTab & vbTab & vbTab & "  SIZE" & vbTab & vbTab & vbTab & vbTab & vbTab & "   TIME/ALPHA" & vbTab & vbTab & vbTab & vbTab & "   OTHER" & vbTab
-                TRUEcomment = False
+                RealComment = False
             Case "#" & vbTab & "startX  startY  startZ  endX" & vbTab & "endY" & vbTab & "endZ" & vbTab & "Init" & vbTab & "Growth" & vbTab & "RandPos t1" & vbTab & "a1" & vbTab & "t2" & vbTab & "a2" & vbTab & "t3" & vbTab & "a3" & vbTab & "t4" & vbTab & "a4" & vbTab & "LEVEL" & vbTab & "PSID"
-                TRUEcomment = False
+                RealComment = False
             Case "# ADDITIONAL DATA"
-                TRUEcomment = False
+                RealComment = False
             Case "#ADDITIONAL DATA"
-                TRUEcomment = False
+                RealComment = False
             Case "# Aircraft"
-                TRUEcomment = False
+                RealComment = False
             Case "# Swing Wing"
-                TRUEcomment = False
+                RealComment = False
             Case "# Engine"
-                TRUEcomment = False
+                RealComment = False
             Case "# JetBlast data"
-                TRUEcomment = False
+                RealComment = False
             Case "# VTOL"
-                TRUEcomment = False
+                RealComment = False
             Case "# IntakeRamp"
-                TRUEcomment = False
+                RealComment = False
             Case "# Flight Dynamics"
-                TRUEcomment = False
+                RealComment = False
             Case "# Flaps"
-                TRUEcomment = False
+                RealComment = False
             Case "# Lef (Slats)"
-                TRUEcomment = False
+                RealComment = False
             Case "# Tef (Flaps)"
-                TRUEcomment = False
+                RealComment = False
             Case "# Air-Brakes"
-                TRUEcomment = False
+                RealComment = False
             Case "# Drag Chute"
-                TRUEcomment = False
+                RealComment = False
             Case "# Wing fold"
-                TRUEcomment = False
+                RealComment = False
             Case "# Gear and NWS"
-                TRUEcomment = False
+                RealComment = False
             Case "# Catapult"
-                TRUEcomment = False
+                RealComment = False
             Case "# Hook"
-                TRUEcomment = False
+                RealComment = False
             Case "# Controls"
-                TRUEcomment = False
+                RealComment = False
             Case "# Trim"
-                TRUEcomment = False
+                RealComment = False
             Case "# Canopy"
-                TRUEcomment = False
+                RealComment = False
             Case "# Fuel"
-                TRUEcomment = False
+                RealComment = False
             Case "# Air-Air Refuel"
-                TRUEcomment = False
+                RealComment = False
             Case "# Counter measure"
-                TRUEcomment = False
+                RealComment = False
             Case "# Avionics"
-                TRUEcomment = False
+                RealComment = False
             Case "# Locations"
-                TRUEcomment = False
+                RealComment = False
             Case "# Hardpoint data"
-                TRUEcomment = False
+                RealComment = False
             Case "# Sounds"
-                TRUEcomment = False
+                RealComment = False
             Case "# Sounds Aero"
-                TRUEcomment = False
+                RealComment = False
             Case "# Sounds Engine"
-                TRUEcomment = False
+                RealComment = False
             Case "# Sounds Engine Int"
-                TRUEcomment = False
+                RealComment = False
             Case "# Sounds Engine Ext"
-                TRUEcomment = False
+                RealComment = False
             Case "# AI behaviour"
-                TRUEcomment = False
+                RealComment = False
             Case "# TFR"
-                TRUEcomment = False
+                RealComment = False
             Case "# TGP"
-                TRUEcomment = False
+                RealComment = False
             Case "# HTS"
-                TRUEcomment = False
+                RealComment = False
             Case "#Switch: 0 - none, 1 - left, 2 - right"
-                TRUEcomment = False
+                RealComment = False
             Case "# Lantirn"
-                TRUEcomment = False
+                RealComment = False
             Case "# Gun"
-                TRUEcomment = False
+                RealComment = False
             Case "# Weapons"
-                TRUEcomment = False
+                RealComment = False
             Case "# Rockets"
-                TRUEcomment = False
+                RealComment = False
             Case "# Camera View TopGun"
-                TRUEcomment = False
+                RealComment = False
             Case "# Lights"
-                TRUEcomment = False
+                RealComment = False
             Case "# Spot Lights"
-                TRUEcomment = False
+                RealComment = False
             Case "#Animation"
-                TRUEcomment = False
+                RealComment = False
             Case "# End of Additional"
-                TRUEcomment = False
+                RealComment = False
             Case "# Additionals that are not included in FMM."
-                TRUEcomment = False
+                RealComment = False
         End Select
-        Return TRUEcomment
+        Return RealComment
     End Function
     ''' <summary>
     ''' Exact Single comparison. Only these five triples get a name, and any other mix returns
