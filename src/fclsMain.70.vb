@@ -5,7 +5,7 @@ Partial Public Class fclsMain
 
     Private Function ImportThrust(ByVal Current As Integer) As Integer
         ReDim Thrust1(ThrustAlt.Length, ThrustMach.Length)
-        Dim tmpStr, l
+        Dim tmpStr As String, l As Integer
         Dim h, a, b, c As Integer
         For h = 0 To ThrustAlt.Length - 1
             ' Reads three thrust tables in sequence (Thrust1, Thrust2, Thrust3), one row per
