@@ -11,158 +11,154 @@ Partial Public Class fclsMain
         ' ID and up to twelve value fields. The keyword picks which controls are filled. If a
         ' keyword appears twice, the later line overwrites what the earlier one set. Lines whose
         ' keyword is not one of the sixteen below keep their arrCheck entry unchanged.
-        Dim [rem] As Boolean
-        Dim objComment As Object
-        Dim strLine As String
+        Dim blnIsComment As Boolean
         Dim strComment As String
-        Dim strLoop As String
+        Dim strFirstChar As String
         Dim intLoop As Integer
 
         strComment = ""
-        strLine = ""
-        [rem] = False
+        blnIsComment = False
 
         ' With an empty arrLines the body never runs and no control changes.
         For intLoop = 0 To arrLines.Length - 1
             ' Reset per line so a note from one line never carries into the next.
-            strLine = ""
-            Dim strWork As String = arrLines(intLoop)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                [rem] = True
+            strComment = ""
+            Dim strLine As String = arrLines(intLoop)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                blnIsComment = True
             Else
-                [rem] = False
-                objComment = False
+                blnIsComment = False
             End If
             ' The keyword is taken before any note check, so a note placed directly after the
             ' keyword is not picked up.
-            Dim strCheck As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
+            Dim strCheck As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
             ' Every field below is followed by the same check. If what remains starts with "#",
             ' the rest becomes the note. Later matches replace earlier ones, so the last
             ' assignment wins.
-            Dim strSoundID As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
+            Dim strSoundID As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
                 ' Mid with a length of the whole remainder returns everything after the "#". It
                 ' does not run past the end of the string.
-                strLine = Mid(strWork, 2, strWork.Length)
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
             ' Fields are named by position only. The same token order feeds the AOA, speed and G
             ' charts alike.
-            Dim strSndAeroOutMaxVolumeAOA As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strSndAeroOutMaxVolumeAOA As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
-            Dim strSoundOutMaxVolumeNEW As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strSoundOutMaxVolumeNEW As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
-            Dim strSndAeroOutScale As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strSndAeroOutScale As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
-            Dim strSndAeroOutStandAOA As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strSndAeroOutStandAOA As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
-            Dim strSndAeroOutStandMaxVolumeAOA As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
-            Else
-
-            End If
-
-
-            Dim strFreqScaleMin As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
-            Else
-
-            End If
-
-            Dim strFreqScaleMax As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
-            Else
-
-            End If
-
-            Dim strVolumeScaleMin As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
-            Else
-
-            End If
-
-            Dim strVolumeScaleMax As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strSndAeroOutStandMaxVolumeAOA As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
 
-            Dim strAOAVolumeNEW As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strFreqScaleMin As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
+            Else
+
+            End If
+
+            Dim strFreqScaleMax As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
+            Else
+
+            End If
+
+            Dim strVolumeScaleMin As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
+            Else
+
+            End If
+
+            Dim strVolumeScaleMax As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
 
-            Dim strAOAFreqNEW As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strAOAVolumeNEW As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
 
 
-            Dim strNEW As String = FirstWord(strWork)
-            strWork = CutFirstWord(strWork)
-            strLoop = Mid(strWork, 1, 1)
-            If strLoop = "#" Then
-                strLine = Mid(strWork, 2, strWork.Length)
+            Dim strAOAFreqNEW As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
+            Else
+
+            End If
+
+
+            Dim strNEW As String = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             Else
 
             End If
@@ -178,7 +174,7 @@ Partial Public Class fclsMain
             ' "sndaero1".
             strCheck = LCase(strCheck)
             ' A note written as "#  text" is stored as "text".
-            strLine = Trim(strLine)
+            strComment = Trim(strComment)
 
 
             Select Case strCheck
@@ -197,7 +193,7 @@ Partial Public Class fclsMain
                         End If
                         ' The note is kept only for the four sound lines. Chart lines parse a note
                         ' but drop it.
-                        Me.cntSoundAero.txtSndAero1.Text = strLine
+                        Me.cntSoundAero.txtSndAero1.Text = strComment
                     Else
                     End If
                     ' Set whether or not the ID was numeric. The String array stores it as "1".
@@ -291,7 +287,7 @@ Partial Public Class fclsMain
                         Else
                             Me.cntSoundAero.cboSndAero2.Text = strSoundID
                         End If
-                        Me.cntSoundAero.txtSndAero2.Text = strLine
+                        Me.cntSoundAero.txtSndAero2.Text = strComment
                     Else
                     End If
                     arrCheck(intLoop) = 1
@@ -370,7 +366,7 @@ Partial Public Class fclsMain
                         Else
                             Me.cntSoundAero.cboSndAero3.Text = strSoundID
                         End If
-                        Me.cntSoundAero.txtSndAero3.Text = strLine
+                        Me.cntSoundAero.txtSndAero3.Text = strComment
                     Else
                     End If
                     arrCheck(intLoop) = 1
@@ -449,7 +445,7 @@ Partial Public Class fclsMain
                         Else
                             Me.cntSoundAero.cboSndAero4.Text = strSoundID
                         End If
-                        Me.cntSoundAero.txtSndAero4.Text = strLine
+                        Me.cntSoundAero.txtSndAero4.Text = strComment
                     Else
                     End If
                     arrCheck(intLoop) = 1
