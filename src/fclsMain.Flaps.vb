@@ -10,82 +10,81 @@ Partial Public Class fclsMain
     ''' least as many entries as arrLines, and each strtef/strhasTef array needs indexes 0 and 1.
     ''' </summary>
     Private Sub ReadFlaps()
-        Dim strSearch, strSec, strParam, strVal As String
+        Dim strFirstChar, strLine, strParam, strVal As String
         Dim strComment As String = ""
-        Dim blnNone As Object, blnNone2 As Boolean
+        Dim blnIsCommented As Boolean
         strComment = ""
         Dim i As Integer
         For i = 0 To arrLines.Length - 1
             ' Reset for every line so a comment never carries over from the previous line.
             strComment = ""
-            strSec = arrLines(i)
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                blnNone2 = True
+            strLine = arrLines(i)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                blnIsCommented = True
                 'Is commented line
             Else
-                blnNone2 = False
-                blnNone = False
+                blnIsCommented = False
             End If
-            strParam = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
-            strVal = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
-            strSearch = Mid(strSec, 1, 1)
+            strParam = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strVal = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
+            strFirstChar = Mid(strLine, 1, 1)
             ' After each word is cut off, a leading '#' starts the comment. Every later check
             ' overwrites strComment, so a '#' further along the line replaces an earlier comment.
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
             Dim strUnit1, strUnit2, strMin1, strMin2, strMax1, strMax2, strDefault As String
-            strUnit1 = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strUnit1 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
-            strUnit2 = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strUnit2 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
-            strMin1 = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strMin1 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
-            strMin2 = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strMin2 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
-            strMax1 = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strMax1 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
-            strMax2 = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strMax2 = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
-            strDefault = FirstWord(strSec)
-            strSec = CutFirstWord(strSec)
+            strDefault = FirstWord(strLine)
+            strLine = CutFirstWord(strLine)
 
-            strSearch = Mid(strSec, 1, 1)
-            If strSearch = "#" Then
-                strComment = Mid(strSec, 2, strSec.Length)
+            strFirstChar = Mid(strLine, 1, 1)
+            If strFirstChar = "#" Then
+                strComment = Mid(strLine, 2, strLine.Length)
             End If
             ' Assigning 0 to a String stores "0", so a missing unit word reads as "0".
             If strUnit1 = "" Then strUnit1 = 0
