@@ -21,11 +21,10 @@ Partial Public Class fclsMain
 
         Dim line As String
 
-        Dim result As String
         Dim tmp_id As String = ""
         Dim tmp_idcom As String = ""
         Dim commented As Boolean = False
-        Dim sep As String = ""
+        Dim first_char As String = ""
 
 
         Dim tmp_value As String
@@ -45,8 +44,8 @@ Partial Public Class fclsMain
 
             line = arrLines(j)
 
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 commented = True
             Else
                 commented = False
@@ -61,8 +60,8 @@ Partial Public Class fclsMain
             ' many fields, so the comment is found however many fields come before it. A later
             ' match overwrites an earlier one. A line with no "#" keeps the empty comment set at
             ' the top of the loop.
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 ' Mid takes everything after the "#". line.Length asks for one character too many,
                 ' but Mid stops at the end of the string.
                 tmp_idcom = Mid(line, 2, line.Length)
@@ -70,50 +69,50 @@ Partial Public Class fclsMain
 
             tmp_min = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
             tmp_max = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
             tmp_unit = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
             tmp_type = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
             tmp_category = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
             tmp_cpt = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
             tmp_com = FirstWord(line)
             line = CutFirstWord(line)
-            sep = Mid(line, 1, 1)
-            If sep = "#" Then
+            first_char = Mid(line, 1, 1)
+            If first_char = "#" Then
                 tmp_idcom = Mid(line, 2, line.Length)
             End If
 
