@@ -15,7 +15,7 @@ Partial Public Class fclsMain
     ''' </summary>
     Private Sub ReadSoundEngine()
 
-        Dim stCses, strCommand, strTemp As String
+        Dim strKey, strFirstChar, strTemp As String
         Dim foundCmt As Boolean
         Dim varLine As String
         Dim VarNr As Integer
@@ -44,7 +44,7 @@ Partial Public Class fclsMain
         Dim DataSndLampMax As String 'sndlamp
         Dim DataSndAbExtF As String 'SndAbExtChart SndAbExtPitchChart
         Dim DataSndAbExtAr As String 'SndAbExtChart SndAbExtPitchChart
-        strCommand = ""
+        strFirstChar = ""
         strTemp = ""
         foundCmt = False
         'für die Suche der Steuerbefehle, nur bis Steuerbefehle
@@ -54,8 +54,8 @@ Partial Public Class fclsMain
             ' would land in the text box of a later line that has none.
             strTemp = ""
             varLine = arrLines(VarNr)
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 'Stringteil ist Kommentar
                 foundCmt = True
             Else
@@ -65,159 +65,159 @@ Partial Public Class fclsMain
             ' Every line is split into the keyword, the id and up to twenty values, whether or not
             ' its keyword is handled below. Nothing is written to the controls or to arrCheck
             ' before the Select Case, so an unrelated line only costs parsing time.
-            stCses = FirstWord(varLine) 'Cases Data.
+            strKey = FirstWord(varLine) 'Cases Data.
             varLine = CutFirstWord(varLine)
             DataSndId = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
+            strFirstChar = Mid(varLine, 1, 1)
             ' Before each token, the remaining text is tested for a leading "#". On a hit,
             ' everything after the "#" becomes the line's comment text. A later hit overwrites
             ' strTemp, so the comment kept is the one found at the last token boundary that starts
             ' with "#". Mid clips its too-long length argument, so a remainder of "#Idle run"
             ' gives "Idle run".
-            If strCommand = "#" Then
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrvRpm = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrvOutput = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndRev = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndDisCh = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndDisRev = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndBr = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndDisVol = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndDisPitch = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndLinVol = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndLinPitch = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrvDisVol = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrvDisPitch = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrv = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrvInput = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndLampId = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndLampMin = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndLampMax = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndAbExtF = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataSndAbExtAr = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
-            If strCommand = "#" Then
+            strFirstChar = Mid(varLine, 1, 1)
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
             DataChrvVolume = FirstWord(varLine)
             varLine = CutFirstWord(varLine)
             'Comment/Commandtest
-            strCommand = Mid(varLine, 1, 1)
+            strFirstChar = Mid(varLine, 1, 1)
             ' This last check also catches a comment that follows the twentieth value.
-            If strCommand = "#" Then
+            If strFirstChar = "#" Then
                 strTemp = Mid(varLine, 2, varLine.Length)
             End If
 
@@ -230,7 +230,7 @@ Partial Public Class fclsMain
             If DataChrvOutput = "" Then DataChrvOutput = 0
             ' Lower-casing makes keyword matching case-insensitive: "SndExtChart" and
             ' "SNDEXTCHART" both match "sndextchart".
-            stCses = LCase(stCses)
+            strKey = LCase(strKey)
             ' Mid leaves any blanks that followed the "#". Trim removes them and trailing blanks:
             ' "#  idle " ends as "idle".
             strTemp = Trim(strTemp)
@@ -238,7 +238,7 @@ Partial Public Class fclsMain
             ' "sndextchart" into "sndext". A first word not listed here leaves arrCheck for that
             ' line unchanged. The ext keywords fill cntSoundEngExt and the int keywords fill
             ' cntSoundEngInt.
-            Select Case stCses
+            Select Case strKey
                 ' The id must pass IsNumeric. With blnSoundTable on and the id no larger than the
                 ' item count, the combo box gets the item GetSoundName returns for CInt(id);
                 ' otherwise it shows the raw id. And evaluates both sides, but CDbl is reached
