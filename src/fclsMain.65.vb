@@ -11,7 +11,7 @@ Partial Public Class fclsMain
     ''' Lines of other types are left unmarked.
     ''' </summary>
     Private Sub ReadViews()
-        Dim tmpTabIndex, tmpLine, tmpString, tmpComment As String
+        Dim tmpFirstChar, tmpLine, tmpString, tmpComment As String
         Dim bolFR As Boolean
 
         tmpString = ""
@@ -25,8 +25,8 @@ Partial Public Class fclsMain
             tmpComment = ""
 
             tmpLine = arrLines(i)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then
                 bolFR = True
             Else
                 bolFR = False
@@ -38,43 +38,43 @@ Partial Public Class fclsMain
             tmpLine = CutFirstWord(tmpLine)
             ' After each field, a remainder that starts with "#" is kept as the comment. Each
             ' check re-reads what is left, so the last "#" remainder found wins.
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim X As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim Y As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim Z As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim RotX As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim RotY As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim RotZ As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             Dim FOV As String = FirstWord(tmpLine)
             tmpLine = CutFirstWord(tmpLine)
-            tmpTabIndex = Mid$(tmpLine, 1, 1)
-            If tmpTabIndex = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
+            tmpFirstChar = Mid$(tmpLine, 1, 1)
+            If tmpFirstChar = "#" Then tmpComment = Mid$(tmpLine, 2, tmpLine.Length)
 
             ' Only X and Y fall back to 0. An empty Z, rotation or FOV reaches CSng or CDbl below
             ' and throws.
