@@ -1,4 +1,0 @@
-Partial Class cntFlightDynamics
-    Inherits System.Windows.Forms.UserControl
-
-End Class

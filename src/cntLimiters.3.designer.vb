@@ -1,4 +1,0 @@
-Partial Class cntLimiters
-    Inherits System.Windows.Forms.UserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class cntSensors
-    Inherits System.Windows.Forms.UserControl
-
-End Class

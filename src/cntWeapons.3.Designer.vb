@@ -1,4 +1,0 @@
-Partial Class cntWeapons
-    Inherits System.Windows.Forms.UserControl
-
-End Class
