@@ -19,7 +19,7 @@ Public Class cntPropulsion
 
         ' The suggested file is the title plus "_Thrust.txt" in the program folder; a title of F16
         ' gives ProgramPath\F16_Thrust.txt.
-        ofd.FileName = fclsMain.ProgramPath & "\" & String.Join("_", fclsMain.txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Thrust.txt"
+        ofd.FileName = fclsMain.ProgramFile(fclsMain.txtTitle.Text, "_Thrust.txt")
 
         ' Cancelling the dialog imports nothing.
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then

@@ -224,11 +224,11 @@ Partial Public Class fclsMain
             ' CreateText replaces any existing file of the same name. A backslash is added here,
             ' so ProgramPath is expected without a trailing one. Characters of the title not
             ' allowed in file names become "_", as in the chart pictures' names.
-            writer = File.CreateText(ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Aero.txt")
+            writer = File.CreateText(ProgramFile(txtTitle.Text, "_Aero.txt"))
             writer.Write(addtext)
             writer.Flush()
             writer.Close()
-            MessageBox.Show("Aero data saved to: " & ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Aero.txt")
+            MessageBox.Show("Aero data saved to: " & ProgramFile(txtTitle.Text, "_Aero.txt"))
 
         Catch ex As Exception
             If writer IsNot Nothing Then writer.Dispose()

@@ -445,7 +445,7 @@ Partial Public Class fclsMain
         If SavePic = True Then
             Dim FileName As String
             ' The file goes next to ProgramPath and is named after the shortened aircraft name.
-            FileName = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CLvsCD.jpg"
+            FileName = ProgramFile(AircraftName, "_AFM_CLvsCD.jpg")
             ChartBitmap.Save(FileName, ImageFormat.Jpeg)
         End If
     End Sub

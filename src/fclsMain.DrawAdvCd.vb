@@ -554,7 +554,7 @@ Partial Public Class fclsMain
 
         If SavePic = True Then
             ' The file goes into ProgramPath with the truncated aircraft name and a fixed suffix.
-            PicPath = ProgramPath & "\" & String.Join("_", AcName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CDvsAOA.jpg"
+            PicPath = ProgramFile(AcName, "_AFM_CDvsAOA.jpg")
             CdBitmap.Save(PicPath, Imaging.ImageFormat.Jpeg)
         End If
 

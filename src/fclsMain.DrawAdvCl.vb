@@ -518,7 +518,7 @@ Partial Public Class fclsMain
         ' The same bitmap shown on the form is written as "<name>_AFM_CLvsAOA.jpg" in ProgramPath.
         If SavePic = True Then
             Dim SavePath As String
-            SavePath = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_AFM_CLvsAOA.jpg"
+            SavePath = ProgramFile(AircraftName, "_AFM_CLvsAOA.jpg")
             bmp.Save(SavePath, Imaging.ImageFormat.Jpeg)
         End If
 

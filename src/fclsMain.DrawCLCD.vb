@@ -450,7 +450,7 @@ Partial Public Class fclsMain
 
             ' The file name is the truncated label plus "_CLvsCD.jpg", placed directly in
             ' ProgramPath.
-            FileName = ProgramPath + "\" + String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) + "_CLvsCD.jpg"
+            FileName = ProgramFile(AircraftName, "_CLvsCD.jpg")
             bmp.Save(FileName, Imaging.ImageFormat.Jpeg)
         End If
 

@@ -631,7 +631,7 @@ Partial Public Class fclsMain
         If SavePic = True Then
             ' The file name depends only on the truncated aircraft name, so saving the same
             ' aircraft again writes to the same path.
-            PicPath = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_CDvsAOA.jpg"
+            PicPath = ProgramFile(AircraftName, "_CDvsAOA.jpg")
             CdBitmap.Save(PicPath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
 

@@ -382,7 +382,7 @@ Partial Public Class fclsMain
         If OldClImage IsNot Nothing AndAlso OldClImage IsNot objGraphCL.BackgroundImage Then OldClImage.Dispose()
         If SavePic Then
             ' The file goes into ProgramPath, named after the cut aircraft name, in JPEG format.
-            FlightModelPath = ProgramPath & "\" & String.Join("_", FlightModel.Split(IO.Path.GetInvalidFileNameChars())) & "_CLvsAOA.jpg"
+            FlightModelPath = ProgramFile(FlightModel, "_CLvsAOA.jpg")
             ClBitmap.Save(FlightModelPath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
     End Sub

@@ -449,7 +449,7 @@ Partial Public Class fclsMain
         If SavePic = True Then
             ' The file name comes from the cut title s, so two aircraft whose names match in their
             ' first 20 characters write to the same file.
-            Dim filename As String = ProgramPath & "\" & String.Join("_", s.Split(IO.Path.GetInvalidFileNameChars())) & "_CYvsAOA" & ".jpg"
+            Dim filename As String = ProgramFile(s, "_CYvsAOA" & ".jpg")
             bmp.Save(filename, Drawing.Imaging.ImageFormat.Jpeg)
         End If
 

@@ -569,7 +569,7 @@ Partial Public Class fclsMain
             Dim savePath As String
             ' The file goes to ProgramPath\<name>_AB_FFvsMach.jpg, and a file of the same name is
             ' replaced.
-            savePath = ProgramPath & "\" & String.Join("_", FMLabel.Split(IO.Path.GetInvalidFileNameChars())) & "_AB_FFvsMach.jpg"
+            savePath = ProgramFile(FMLabel, "_AB_FFvsMach.jpg")
 
             bmpSketch.Save(savePath, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If

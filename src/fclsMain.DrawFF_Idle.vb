@@ -419,7 +419,7 @@ Partial Public Class fclsMain
         If SavePic = True Then
             ' The file goes to ProgramPath under the first 20 characters of the aircraft name, so
             ' aircraft that share those characters write the same file.
-            Dim strFile = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_Idle_FFvsMach.jpg"
+            Dim strFile = ProgramFile(AircraftName, "_Idle_FFvsMach.jpg")
             myBitMap.Save(strFile, Imaging.ImageFormat.Jpeg)
         End If
 

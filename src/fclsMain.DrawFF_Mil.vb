@@ -524,7 +524,7 @@ Partial Public Class fclsMain
             Dim SavePath As String
             ' The file is written as ProgramPath\<name>_Mil_FFvsMach.jpg, with "_" for characters
             ' not allowed in file names.
-            SavePath = ProgramPath & "\" & String.Join("_", Strings.Split(IO.Path.GetInvalidFileNameChars())) & "_Mil_FFvsMach.jpg"
+            SavePath = ProgramFile(Strings, "_Mil_FFvsMach.jpg")
             bmp.Save(SavePath, Imaging.ImageFormat.Jpeg)
 
         End If

@@ -592,7 +592,7 @@ Partial Public Class fclsMain
         ' screen.
         If SavePic = True Then
 
-            strPicFile = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & "_Flap_CDvsAOA.jpg"
+            strPicFile = ProgramFile(AircraftName, "_Flap_CDvsAOA.jpg")
             FlapCdBitmap.Save(strPicFile, Imaging.ImageFormat.Jpeg)
 
         End If

@@ -491,7 +491,7 @@ Partial Public Class fclsMain
         If SavePic = True Then
             ' The shortened aircraft name becomes part of the path, with "_" for characters that
             ' are not allowed in file names.
-            FileN = (ProgramPath & "\" & String.Join("_", FileN.Split(IO.Path.GetInvalidFileNameChars())) & "_Flap_CLvsAOA" & ".jpg")
+            FileN = (ProgramFile(FileN, "_Flap_CLvsAOA" & ".jpg"))
             bmp.Save(FileN, Imaging.ImageFormat.Jpeg)
         End If
     End Sub

@@ -418,7 +418,7 @@ Partial Public Class fclsMain
         If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphLift.BackgroundImage Then oldImage.Dispose()
         ' The file goes to ProgramPath and is named from the truncated aircraft text. Characters
         ' not allowed in file names are replaced with underscores.
-        If SavePic Then bmpLift.Save(ProgramPath & "\" & String.Join("_", s.Split(IO.Path.GetInvalidFileNameChars())) & "_Lift.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        If SavePic Then bmpLift.Save(ProgramFile(s, "_Lift.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
     End Sub
 
 End Class

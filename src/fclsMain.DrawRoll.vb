@@ -496,7 +496,7 @@ Partial Public Class fclsMain
         If OldPicture IsNot Nothing AndAlso OldPicture IsNot objGraphRoll.BackgroundImage Then OldPicture.Dispose()
 
         If SavePic = True Then
-            _Path = Me.ProgramPath & "\" & String.Join("_", Aircraft.Split(IO.Path.GetInvalidFileNameChars())) & "_RollvsAOA.jpg"
+            _Path = ProgramFile(Aircraft, "_RollvsAOA.jpg")
             Picture.Save(_Path, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
     End Sub

@@ -676,7 +676,7 @@ Partial Public Class fclsMain
 
             ' The same aircraft name always maps to the same file name. Characters not allowed in a
             ' file name become "_".
-            FileName = ProgramPath & "\" & String.Join("_", PlaneName.Split(IO.Path.GetInvalidFileNameChars())) & "_Thrust2_AB" & ".jpg" 'This is the name of the image to be stored
+            FileName = ProgramFile(PlaneName, "_Thrust2_AB" & ".jpg") 'This is the name of the image to be stored
             ThrustPic.Save(FileName, Imaging.ImageFormat.Jpeg)
 
         End If

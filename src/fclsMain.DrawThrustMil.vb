@@ -602,7 +602,7 @@ Partial Public Class fclsMain
 		If SavePic Then
 			' The file is written under ProgramPath with the title as its name. Characters not
 			' allowed in file names become "_".
-			Dim FL As String = ProgramPath & "\" & String.Join("_", AircraftName.Split(IO.Path.GetInvalidFileNameChars())) & FileEnd
+			Dim FL As String = ProgramFile(AircraftName, FileEnd)
 			BmpT.Save(FL, Imaging.ImageFormat.Jpeg)
 		End If
 	End Sub

@@ -18,12 +18,12 @@ Partial Public Class fclsMain
 
             ' The file name comes from the title box and is written to ProgramPath.
             ' File.CreateText replaces any file of the same name.
-            FileWriter = System.IO.File.CreateText(ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_" & Name & ".txt")
+            FileWriter = System.IO.File.CreateText(ProgramFile(txtTitle.Text, "_" & Name & ".txt"))
 
             FileWriter.Write(ExportString)
             FileWriter.Flush()
             FileWriter.Close()
-            MessageBox.Show(Name & " data saved to: " & ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_" & Name & ".txt")
+            MessageBox.Show(Name & " data saved to: " & ProgramFile(txtTitle.Text, "_" & Name & ".txt"))
         Catch e As Exception
             If FileWriter IsNot Nothing Then FileWriter.Dispose()
             MsgBox("File could not be created or written to." & vbCrLf & _

@@ -213,6 +213,14 @@ Partial Public Class fclsMain
 
     End Function
 
+    ''' <summary>
+    ''' The path in ProgramPath of the file named after Name plus Suffix. Characters of Name not
+    ''' allowed in a file name, such as "/", become "_".
+    ''' </summary>
+    Friend Function ProgramFile(ByVal Name As String, ByVal Suffix As String) As String
+        Return ProgramPath & "\" & String.Join("_", Name.Split(IO.Path.GetInvalidFileNameChars())) & Suffix
+    End Function
+
     Public Function FirstWord(ByVal Line As String) As String
 
         Dim strTemp As String
@@ -461,7 +469,7 @@ Partial Public Class fclsMain
 
         ' The dialog proposes <program directory>\<title>_Aero.txt. Nothing is imported unless OK
         ' is pressed.
-        strTemp = ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Aero.txt"
+        strTemp = ProgramFile(txtTitle.Text, "_Aero.txt")
         oFile.FileName = strTemp
         If oFile.ShowDialog = DialogResult.OK Then
             ImportAero(oFile.FileName)
@@ -476,7 +484,7 @@ Partial Public Class fclsMain
         Dim strTemp As String
 
         ' The dialog proposes <program directory>\<title>_Roll.txt.
-        strTemp = ProgramPath & "\" & String.Join("_", txtTitle.Text.Split(IO.Path.GetInvalidFileNameChars())) & "_Roll.txt"
+        strTemp = ProgramFile(txtTitle.Text, "_Roll.txt")
         oFile.FileName = strTemp
         If oFile.ShowDialog = DialogResult.OK Then
             ImportRoll(oFile.FileName)
