@@ -439,9 +439,7 @@ Partial Public Class fclsMain
         FontLarge.Dispose()
         ' The picture box is updated before the file is saved, so the chart still shows on screen
         ' if the save throws.
-        Dim OldImage As Image = picAdvClCd.BackgroundImage
-        picAdvClCd.BackgroundImage = ChartBitmap
-        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphClCd.BackgroundImage Then OldImage.Dispose()
+        SetChartImage(picAdvClCd, ChartBitmap, objGraphClCd)
         If SavePic = True Then
             Dim FileName As String
             ' The file goes next to ProgramPath and is named after the shortened aircraft name.

@@ -548,9 +548,7 @@ Partial Public Class fclsMain
 
         ' The picture box keeps this bitmap as its background, and the same bitmap is the one
         ' saved below.
-        Dim OldImage As Image = picAdvCd.BackgroundImage
-        picAdvCd.BackgroundImage = CdBitmap
-        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphCd.BackgroundImage Then OldImage.Dispose()
+        SetChartImage(picAdvCd, CdBitmap, objGraphCd)
 
         If SavePic = True Then
             ' The file goes into ProgramPath with the truncated aircraft name and a fixed suffix.

@@ -512,9 +512,7 @@ Partial Public Class fclsMain
         FontLarge.Dispose()
 
         'Display Cl vs Alpha
-        Dim OldImage As Image = picAdvCl.BackgroundImage
-        picAdvCl.BackgroundImage = bmp
-        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphCL.BackgroundImage Then OldImage.Dispose()
+        SetChartImage(picAdvCl, bmp, objGraphCL)
         ' The same bitmap shown on the form is written as "<name>_AFM_CLvsAOA.jpg" in ProgramPath.
         If SavePic = True Then
             Dim SavePath As String

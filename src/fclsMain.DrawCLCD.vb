@@ -441,9 +441,7 @@ Partial Public Class fclsMain
         LargeFont.Dispose()
 
         'put image in picturebox and save image
-        Dim OldImage As Image = picClCd.BackgroundImage
-        picClCd.BackgroundImage = bmp
-        If OldImage IsNot Nothing AndAlso OldImage IsNot objGraphClCd.BackgroundImage Then OldImage.Dispose()
+        SetChartImage(picClCd, bmp, objGraphClCd)
 
         If SavePic = True Then
             Dim FileName As String

@@ -623,9 +623,7 @@ Partial Public Class fclsMain
         Next LegendNr
 
         ' The control keeps showing this bitmap, and the same bitmap is then used for saving.
-        Dim oldPic As Image = picCd.BackgroundImage
-        picCd.BackgroundImage = CdBitmap
-        If oldPic IsNot Nothing AndAlso oldPic IsNot objGraphCd.BackgroundImage Then oldPic.Dispose()
+        SetChartImage(picCd, CdBitmap, objGraphCd)
 
 
         If SavePic = True Then

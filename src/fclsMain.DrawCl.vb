@@ -377,9 +377,7 @@ Partial Public Class fclsMain
         FontMach.Dispose()
         ' picCl keeps showing this bitmap after the method returns, so it must not be disposed
         ' here.
-        Dim OldClImage As Image = picCl.BackgroundImage
-        picCl.BackgroundImage = ClBitmap
-        If OldClImage IsNot Nothing AndAlso OldClImage IsNot objGraphCL.BackgroundImage Then OldClImage.Dispose()
+        SetChartImage(picCl, ClBitmap, objGraphCL)
         If SavePic Then
             ' The file goes into ProgramPath, named after the cut aircraft name, in JPEG format.
             FlightModelPath = ProgramFile(FlightModel, "_CLvsAOA.jpg")

@@ -443,9 +443,7 @@ Partial Public Class fclsMain
         fntLarge.Dispose()
 
         ' The picture box shows this bitmap, and it is also what gets saved below.
-        Dim oldImage As Image = picCy.BackgroundImage
-        picCy.BackgroundImage = bmp
-        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphCy.BackgroundImage Then oldImage.Dispose()
+        SetChartImage(picCy, bmp, objGraphCy)
         If SavePic = True Then
             ' The file name comes from the cut title s, so two aircraft whose names match in their
             ' first 20 characters write to the same file.

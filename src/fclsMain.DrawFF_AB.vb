@@ -74,9 +74,7 @@ Partial Public Class fclsMain
         If dgvFuelFlow3.Rows.Count = 0 Then
             ' An empty table shows a plain white image with no grid. The method returns before the
             ' save, so no file is written even when SavePic is True.
-            Dim blankOldImage As Image = picFF_AB.BackgroundImage
-            picFF_AB.BackgroundImage = bmpSketch
-            If blankOldImage IsNot Nothing AndAlso blankOldImage IsNot objGraphFF3.BackgroundImage Then blankOldImage.Dispose()
+            SetChartImage(picFF_AB, bmpSketch, objGraphFF3)
             grSketch.Dispose()
             readFont8.Dispose()
             readFont10.Dispose()
@@ -559,9 +557,7 @@ Partial Public Class fclsMain
         Next intCtY
 
         ' This is set before the save so the screen shows the same image that is written.
-        Dim oldImage As Image = picFF_AB.BackgroundImage
-        picFF_AB.BackgroundImage = bmpSketch
-        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFF3.BackgroundImage Then oldImage.Dispose()
+        SetChartImage(picFF_AB, bmpSketch, objGraphFF3)
 
         'Saving picture
         '************

@@ -66,9 +66,7 @@ Partial Public Class fclsMain
             Afont10B.Dispose()
             AfontTitle.Dispose()
             Afont14.Dispose()
-            Dim blankOldImage As Image = picFF_Idle.BackgroundImage
-            picFF_Idle.BackgroundImage = myBitMap
-            If blankOldImage IsNot Nothing AndAlso blankOldImage IsNot objGraphFF1.BackgroundImage Then blankOldImage.Dispose()
+            SetChartImage(picFF_Idle, myBitMap, objGraphFF1)
             Exit Sub
         End If
 
@@ -412,9 +410,7 @@ Partial Public Class fclsMain
         Afont14.Dispose()
 
         ' The bitmap is shown before saving, so a failed save still leaves the chart on screen.
-        Dim oldImage As Image = picFF_Idle.BackgroundImage
-        picFF_Idle.BackgroundImage = myBitMap
-        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFF1.BackgroundImage Then oldImage.Dispose()
+        SetChartImage(picFF_Idle, myBitMap, objGraphFF1)
 
         If SavePic = True Then
             ' The file goes to ProgramPath under the first 20 characters of the aircraft name, so

@@ -61,7 +61,7 @@ Partial Public Class fclsMain
         ' SavePic is True.
         If dgvFuelFlow2.Rows.Count = 0 Then
             G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : FontTitle.Dispose() : Font14.Dispose()
-            SetFF_MilImage(bmp)
+            SetChartImage(picFF_Mil, bmp, objGraphFF2)
             Exit Sub
         End If
 
@@ -518,7 +518,7 @@ Partial Public Class fclsMain
 
 
         G.Dispose() : Font8.Dispose() : Font10sans.Dispose() : Font10bold.Dispose() : FontTitle.Dispose() : Font14.Dispose()
-        SetFF_MilImage(bmp)
+        SetChartImage(picFF_Mil, bmp, objGraphFF2)
 
         If SavePic = True Then
             Dim SavePath As String
@@ -530,9 +530,4 @@ Partial Public Class fclsMain
         End If
     End Sub
 
-    Private Sub SetFF_MilImage(ByVal img As Image)
-        Dim old As Image = picFF_Mil.BackgroundImage
-        picFF_Mil.BackgroundImage = img
-        If old IsNot Nothing AndAlso old IsNot objGraphFF2.BackgroundImage Then old.Dispose()
-    End Sub
 End Class

@@ -574,9 +574,7 @@ Partial Public Class fclsMain
         Next k1
 
         'Call everything together
-        Dim oldImage As Image = picFlapCd.BackgroundImage
-        picFlapCd.BackgroundImage = FlapCdBitmap
-        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFlapCd.BackgroundImage Then oldImage.Dispose()
+        SetChartImage(picFlapCd, FlapCdBitmap, objGraphFlapCd)
         graphFlapCd.Dispose()
         copyrightFont.Dispose()
         valueFont.Dispose()

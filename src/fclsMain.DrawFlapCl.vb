@@ -485,9 +485,7 @@ Partial Public Class fclsMain
         fntTitle.Dispose()
         fntLarge.Dispose()
         ' The chart is shown in both modes. Saving only adds the file.
-        Dim oldImage As Image = picFlapCl.BackgroundImage
-        picFlapCl.BackgroundImage = bmp
-        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphFlapCL.BackgroundImage Then oldImage.Dispose()
+        SetChartImage(picFlapCl, bmp, objGraphFlapCL)
         If SavePic = True Then
             ' The shortened aircraft name becomes part of the path, with "_" for characters that
             ' are not allowed in file names.

@@ -413,9 +413,7 @@ Partial Public Class fclsMain
         titleFont.Dispose()
         largeFont.Dispose()
 
-        Dim oldImage As Image = picLift.BackgroundImage
-        picLift.BackgroundImage = bmpLift
-        If oldImage IsNot Nothing AndAlso oldImage IsNot objGraphLift.BackgroundImage Then oldImage.Dispose()
+        SetChartImage(picLift, bmpLift, objGraphLift)
         ' The file goes to ProgramPath and is named from the truncated aircraft text. Characters
         ' not allowed in file names are replaced with underscores.
         If SavePic Then bmpLift.Save(ProgramFile(s, "_Lift.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)

@@ -491,9 +491,7 @@ Partial Public Class fclsMain
 
         ' The bitmap stays in use as the picture box background, so the same image is both shown
         ' and saved.
-        Dim OldPicture As Image = Me.picRoll.BackgroundImage
-        Me.picRoll.BackgroundImage = Picture
-        If OldPicture IsNot Nothing AndAlso OldPicture IsNot objGraphRoll.BackgroundImage Then OldPicture.Dispose()
+        SetChartImage(Me.picRoll, Picture, objGraphRoll)
 
         If SavePic = True Then
             _Path = ProgramFile(Aircraft, "_RollvsAOA.jpg")

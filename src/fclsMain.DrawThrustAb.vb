@@ -666,9 +666,7 @@ Partial Public Class fclsMain
         LargeFont.Dispose()
 
         ' Each call replaces the image shown in the panel.
-        Dim OldPic As Image = cntPropulsion.picAb.BackgroundImage
-        cntPropulsion.picAb.BackgroundImage = ThrustPic
-        If OldPic IsNot Nothing AndAlso OldPic IsNot objGraphThr3.BackgroundImage Then OldPic.Dispose()
+        SetChartImage(cntPropulsion.picAb, ThrustPic, objGraphThr3)
 
         If SavePic Then
 

@@ -595,9 +595,7 @@ Partial Public Class fclsMain
 
 		' The chart is put on the panel before the save, so it stays shown even if the save
 		' throws.
-		Dim OldPic As Image = Pic.BackgroundImage
-		Pic.BackgroundImage = BmpT
-		If OldPic IsNot Nothing AndAlso OldPic IsNot objGraphThr1.BackgroundImage AndAlso OldPic IsNot objGraphThr2.BackgroundImage Then OldPic.Dispose()
+		SetChartImage(Pic, BmpT, objGraphThr1, objGraphThr2)
 
 		If SavePic Then
 			' The file is written under ProgramPath with the title as its name. Characters not

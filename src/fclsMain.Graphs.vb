@@ -2,6 +2,15 @@ Partial Public Class fclsMain
 	Inherits Form
 
 	''' <summary>
+	''' Shows Img in Pic and disposes the image Pic showed before, unless one of the enlarged graph
+	''' Windows still shows that one.
+	''' </summary>
+	Private Sub SetChartImage(ByVal Pic As PictureBox, ByVal Img As Image, ByVal ParamArray Windows() As fclsGraph)
+		Dim OldImage As Image = Pic.BackgroundImage
+		Pic.BackgroundImage = Img
+		If OldImage IsNot Nothing AndAlso Not Windows.Any(Function(w) w.BackgroundImage Is OldImage) Then OldImage.Dispose()
+	End Sub
+	''' <summary>
 	''' Draws the idle thrust chart (Thrust1, curves chosen by the Graph column of dgvThrust1)
 	''' through DrawThrust, as DrawThrustMil draws the military one, and shows it in
 	''' cntPropulsion.picIdle. When SavePic is True, it also writes the chart as a JPEG.
