@@ -256,6 +256,7 @@ Partial Public Class fclsMain
             ' This is stored in tenths like the G values, so 15.5 becomes 155. It is subject to
             ' the numeric box's own limits.
             cntLimiters.numCat3AOA.Value = Val(Limiters(6, 2)) * 10
+            cntLimiters.txtCat3Aoa_1.Text = Format(cntLimiters.numCat3AOA.Value / 10, "#0.0")
             cntLimiters.cboLimType7.Enabled = False
             cntLimiters.txtCat3Aoa_1.Enabled = True
             limNum += 1

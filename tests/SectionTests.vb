@@ -306,6 +306,19 @@ Public Class SectionTests
     End Sub
 
     <Fact>
+    Public Sub LimiterValuesOfTheFileAreShownAndKeptOnApply()
+        TestApp.Run(Sub()
+                        Dim f = TestApp.Main
+                        ' A Cat III AOA limit of 0 leaves the spinner at the 0 the new file's reset set.
+                        OpenSample(f, "1 6     15", "1 6     0")
+                        Dim l = f.cntLimiters
+                        Assert.Equal("0.0", l.txtCat3Aoa_1.Text)
+                        Raise(l.btnApply, "OnClick", EventArgs.Empty)
+                        Assert.Contains("1 6     0.0", CStr(TestApp.CallPrivate(f, "CreateLimiters")))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LimiterUntickedAppliedAndTickedAgainShowsEmptyValues()
         TestApp.Run(Sub()
                         Dim f = TestApp.Main
