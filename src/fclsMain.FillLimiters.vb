@@ -482,6 +482,8 @@ Partial Public Class fclsMain
         '16______Low Speed Pitch Down _________________________________________________________________
         If Limiters(15, 1) = "15" Then
             cntLimiters.chbLowSpeedPitchDown.Checked = True
+            cntLimiters.cboLimType16.SelectedIndex = Limiters(15, 0)
+            cntLimiters.txtLowSpeedPitchDown_1.Text = Limiters(15, 2)
             cntLimiters.cboLimType16.Enabled = False
             cntLimiters.txtLowSpeedPitchDown_1.Enabled = True
             limNum += 1

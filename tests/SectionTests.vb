@@ -315,6 +315,11 @@ Public Class SectionTests
                         Assert.Equal("0.0", l.txtCat3Aoa_1.Text)
                         Raise(l.btnApply, "OnClick", EventArgs.Empty)
                         Assert.Contains("1 6     0.0", CStr(TestApp.CallPrivate(f, "CreateLimiters")))
+                        ' A low speed pitch down limiter in place of the roll rate limiter.
+                        OpenSample(f, "0 2     0     180     0.5     300", "2 15     0.7")
+                        Assert.Equal({"Percent", "0.7"}, {l.cboLimType16.Text, l.txtLowSpeedPitchDown_1.Text})
+                        Raise(l.btnApply, "OnClick", EventArgs.Empty)
+                        Assert.Contains("2 15     0.7", CStr(TestApp.CallPrivate(f, "CreateLimiters")))
                     End Sub)
     End Sub
 
