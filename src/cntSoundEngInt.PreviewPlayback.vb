@@ -664,7 +664,7 @@ Partial Public Class cntSoundEngInt
             lowValue = Chart(4, 1)
             highValue = Chart(5, 1)
 
-        ElseIf RPM > Chart(5, 0) Then
+        ElseIf RPM > Chart(5, 0) And Chart(6, 0) = 0 Then
 
             GetPitch = Chart(5, 1)
             Exit Function
@@ -676,7 +676,7 @@ Partial Public Class cntSoundEngInt
             lowValue = Chart(5, 1)
             highValue = Chart(6, 1)
 
-        ElseIf RPM > Chart(6, 0) Then
+        ElseIf RPM > Chart(6, 0) And Chart(7, 0) = 0 Then
 
             GetPitch = Chart(6, 1)
             Exit Function
@@ -688,7 +688,7 @@ Partial Public Class cntSoundEngInt
             lowValue = Chart(6, 1)
             highValue = Chart(7, 1)
 
-        ElseIf RPM > Chart(7, 0) Then
+        ElseIf RPM > Chart(7, 0) And Chart(8, 0) = 0 Then
 
             GetPitch = Chart(7, 1)
             Exit Function
@@ -700,7 +700,7 @@ Partial Public Class cntSoundEngInt
             lowValue = Chart(7, 1)
             highValue = Chart(8, 1)
 
-        ElseIf RPM > Chart(8, 0) Then
+        ElseIf RPM > Chart(8, 0) And Chart(9, 0) = 0 Then
 
             GetPitch = Chart(8, 1)
             Exit Function
@@ -712,7 +712,7 @@ Partial Public Class cntSoundEngInt
             lowValue = Chart(8, 1)
             highValue = Chart(9, 1)
 
-        ElseIf RPM > Chart(9, 0) Then
+        ElseIf RPM > Chart(9, 0) And Chart(10, 0) = 0 Then
 
             GetPitch = Chart(9, 1)
             Exit Function

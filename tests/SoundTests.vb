@@ -271,6 +271,31 @@ Public Class SoundTests
     End Sub
 
     <Fact>
+    Public Sub AboveTheSixthPitchPointTheInternalPreviewFollowsTheLaterPoints()
+        Dim dir = TestApp.TempDir()
+        Dim name = WriteWav(dir, "loop.wav", 0.2)
+        TestApp.Run(Sub() WithSoundDir(dir, Sub()
+                                                 Dim int = TestApp.Main.cntSoundEngInt
+                                                 int.NormalSpool = 0 : int.LightupSpool = 0 : int.FlameoutSpool = 0 : int.JsfSpoolUp = 0
+                                                 int.cboSndInt.Text = name
+                                                 int.numSndIntPitchChart.Value = 8
+                                                 ' Points 0.1 to 0.8 with pitch 0.5 to 1.2; 80% lies on the eighth.
+                                                 For i = 0 To 7
+                                                     int.dgvSndIntPitchChart.Item(2 * i, 0).Value = (i + 1) / 10
+                                                     int.dgvSndIntPitchChart.Item(2 * i + 1, 0).Value = 0.5 + i / 10
+                                                 Next
+                                                 int.trbRpm.Value = 80
+                                                 PumpUntil(Function() int.lblRpmVal.Text = "80.0%")
+                                                 TestApp.CallPrivate(int, "btnSndInt_Click", int.btnSndInt, EventArgs.Empty)
+                                                 Dim freq As Single
+                                                 Bass.BASS_ChannelGetAttribute(int.stream, BASSAttribute.BASS_ATTRIB_FREQ, freq)
+                                                 Assert.Equal("Pitch: 1.2", int.lblPitchValue.Text)
+                                                 Assert.Equal(9600, Math.Round(freq))
+                                                 int.trbRpm.Value = 70 ' where the tab starts
+                                             End Sub))
+    End Sub
+
+    <Fact>
     Public Sub EnginePreviewWithoutPitchPointsPlaysAtTheFilesOwnPitch()
         Dim dir = TestApp.TempDir()
         Dim name = WriteWav(dir, "loop.wav", 0.2)
