@@ -15,6 +15,7 @@ Partial Public Class cntSoundEngExt
     Dim CommRpm As Single
 
     Private trd As Thread
+    Private ReadOnly SpoolLock As New Object
     Private Sleep As Single
 
     ''' <summary>
@@ -574,8 +575,8 @@ Partial Public Class cntSoundEngExt
     End Sub
 
     Private Sub SetRpm()
-        ' Each trackbar change starts another spool thread, and every such thread steps the shared
-        ' RPM field.
+        ' Each trackbar change starts another spool thread, and these threads step the shared RPM
+        ' field one at a time.
         trd = New Thread(New ThreadStart(AddressOf ThreadTask))
         ' A background thread does not keep the process alive after the form closes.
         trd.IsBackground = True
@@ -623,76 +624,80 @@ Partial Public Class cntSoundEngExt
     End Sub
 
     Private Sub ThreadTask()
-        Dim Diff As Single
-        Diff = 1
-        ' Moves RPM toward CommRpm in steps of 0.1. It stops once the gap measured on the last
-        ' pass is below 0.05.
-        Do Until Diff < 0.05
-            Diff = Math.Abs(RPM - CommRpm)
-            ' The step delay depends on direction and band. Falling below 70 uses FlameoutSpool.
-            ' Rising uses JsfSpoolUp below 25, LightupSpool from 25 to 70, and NormalSpool above
-            ' that.
-            If RPM > CommRpm Then
-                RPM -= 0.1
-                If RPM < 70 Then
-                    Sleep = FlameoutSpool
+        ' One spool thread at a time steps the shared RPM and Sleep; a thread started by a later
+        ' slider change waits here, then moves on from where the last one stopped.
+        SyncLock SpoolLock
+            Dim Diff As Single
+            Diff = 1
+            ' Moves RPM toward CommRpm in steps of 0.1. It stops once the gap measured on the last
+            ' pass is below 0.05.
+            Do Until Diff < 0.05
+                Diff = Math.Abs(RPM - CommRpm)
+                ' The step delay depends on direction and band. Falling below 70 uses FlameoutSpool.
+                ' Rising uses JsfSpoolUp below 25, LightupSpool from 25 to 70, and NormalSpool above
+                ' that.
+                If RPM > CommRpm Then
+                    RPM -= 0.1
+                    If RPM < 70 Then
+                        Sleep = FlameoutSpool
+                    Else
+                        Sleep = NormalSpool
+                    End If
                 Else
-                    Sleep = NormalSpool
+                    RPM += 0.1
+                    If RPM < 25 Then
+                        Sleep = JsfSpoolUp
+                    ElseIf RPM < 70 Then
+                        Sleep = LightupSpool
+                    Else
+                        Sleep = NormalSpool
+                    End If
                 End If
-            Else
-                RPM += 0.1
-                If RPM < 25 Then
-                    Sleep = JsfSpoolUp
-                ElseIf RPM < 70 Then
-                    Sleep = LightupSpool
+                SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
+                Dim NewVolume, NewPitch As Single
+                ' numVol and numPitch are the chart counts captured when playback started. Zero means
+                ' there is no chart, so the stream keeps its current setting and the label is left
+                ' unchanged.
+                If numVol = 0 Then
+                    NewVolume = 1
                 Else
-                    Sleep = NormalSpool
+                    NewVolume = GetVolume(RPM)
+                    SetLabel(lblVolumeVal, "Volume: " & Math.Round((NewVolume * 100), 0) & "%")
+                    setVolume(NewVolume)
                 End If
-            End If
+                If numPitch = 0 Then
+                    NewPitch = 1
+                Else
+                    NewPitch = GetPitch(RPM)
+                    SetLabel(lblPitchValue, "Pitch: " & Math.Round(NewPitch, 2))
+                    SetFreq(NewPitch)
+                End If
+                ' The spool fields are scaled by 10 to give the milliseconds per 0.1 step. For
+                ' example, a value of 2 gives 20 ms per step, so going from 50 to 100 takes 500 steps,
+                ' about 10 s.
+                Sleep *= 10
+                Thread.Sleep(CInt(Sleep))
+            Loop
+            ' The 0.1 steps can leave RPM just off the target, so it is snapped to CommRpm and volume
+            ' and pitch are recomputed once more to match it exactly.
+            RPM = CommRpm
             SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
-            Dim NewVolume, NewPitch As Single
-            ' numVol and numPitch are the chart counts captured when playback started. Zero means
-            ' there is no chart, so the stream keeps its current setting and the label is left
-            ' unchanged.
+            Dim NewVolume2, NewPitch2 As Single
             If numVol = 0 Then
-                NewVolume = 1
+                NewVolume2 = 1
             Else
-                NewVolume = GetVolume(RPM)
-                SetLabel(lblVolumeVal, "Volume: " & Math.Round((NewVolume * 100), 0) & "%")
-                setVolume(NewVolume)
+                NewVolume2 = GetVolume(RPM)
+                SetLabel(lblVolumeVal, "Volume: " & Math.Round((NewVolume2 * 100), 0) & "%")
+                setVolume(NewVolume2)
             End If
             If numPitch = 0 Then
-                NewPitch = 1
+                NewPitch2 = 1
             Else
-                NewPitch = GetPitch(RPM)
-                SetLabel(lblPitchValue, "Pitch: " & Math.Round(NewPitch, 2))
-                SetFreq(NewPitch)
+                NewPitch2 = GetPitch(RPM)
+                SetLabel(lblPitchValue, "Pitch: " & Math.Round(NewPitch2, 2))
+                SetFreq(NewPitch2)
             End If
-            ' The spool fields are scaled by 10 to give the milliseconds per 0.1 step. For
-            ' example, a value of 2 gives 20 ms per step, so going from 50 to 100 takes 500 steps,
-            ' about 10 s.
-            Sleep *= 10
-            Thread.Sleep(CInt(Sleep))
-        Loop
-        ' The 0.1 steps can leave RPM just off the target, so it is snapped to CommRpm and volume
-        ' and pitch are recomputed once more to match it exactly.
-        RPM = CommRpm
-        SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
-        Dim NewVolume2, NewPitch2 As Single
-        If numVol = 0 Then
-            NewVolume2 = 1
-        Else
-            NewVolume2 = GetVolume(RPM)
-            SetLabel(lblVolumeVal, "Volume: " & Math.Round((NewVolume2 * 100), 0) & "%")
-            setVolume(NewVolume2)
-        End If
-        If numPitch = 0 Then
-            NewPitch2 = 1
-        Else
-            NewPitch2 = GetPitch(RPM)
-            SetLabel(lblPitchValue, "Pitch: " & Math.Round(NewPitch2, 2))
-            SetFreq(NewPitch2)
-        End If
+        End SyncLock
     End Sub
 
 #End Region

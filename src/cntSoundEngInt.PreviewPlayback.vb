@@ -15,6 +15,7 @@ Partial Public Class cntSoundEngInt
     Private CommRpm As Single
 
     Private trd As Thread
+    Private ReadOnly SpoolLock As New Object
     Private Sleep As Single
 
     ''' <summary>
@@ -841,59 +842,103 @@ Partial Public Class cntSoundEngInt
 
     Private Sub ThreadTask()
 
-        Dim RpmDiff As Single
-        Dim volume As Single
-        Dim PitchCalc As Single
+        ' One spool thread at a time steps the shared RPM and Sleep; a thread started by a later
+        ' slider change waits here, then moves on from where the last one stopped.
+        SyncLock SpoolLock
 
-        RpmDiff = 1
+            Dim RpmDiff As Single
+            Dim volume As Single
+            Dim PitchCalc As Single
 
-        ' Steps RPM by 0.1% per pass until it is within 0.05% of the target. RpmDiff is measured
-        ' before the step, so the last pass still moves RPM by 0.1.
-        Do While RpmDiff >= 0.05
+            RpmDiff = 1
 
-            RpmDiff = Math.Abs(RPM - CommRpm)
+            ' Steps RPM by 0.1% per pass until it is within 0.05% of the target. RpmDiff is measured
+            ' before the step, so the last pass still moves RPM by 0.1.
+            Do While RpmDiff >= 0.05
 
-            ' The spool rate depends on direction and band. Winding down below 70% uses
-            ' FlameoutSpool. Winding up uses JsfSpoolUp below 25% and LightupSpool below 70%.
-            ' NormalSpool covers the rest.
-            If RPM > CommRpm Then
+                RpmDiff = Math.Abs(RPM - CommRpm)
 
-                RPM = RPM - 0.1
+                ' The spool rate depends on direction and band. Winding down below 70% uses
+                ' FlameoutSpool. Winding up uses JsfSpoolUp below 25% and LightupSpool below 70%.
+                ' NormalSpool covers the rest.
+                If RPM > CommRpm Then
 
-                If RPM < 70 Then
+                    RPM = RPM - 0.1
 
-                    Sleep = FlameoutSpool
+                    If RPM < 70 Then
 
-                Else
+                        Sleep = FlameoutSpool
 
-                    Sleep = NormalSpool
+                    Else
 
-                End If
+                        Sleep = NormalSpool
 
-            Else
-
-                RPM = RPM + 0.1
-
-                If RPM < 25 Then
-
-                    Sleep = JsfSpoolUp
-
-                ElseIf RPM < 70 Then
-
-                    Sleep = LightupSpool
+                    End If
 
                 Else
 
-                    Sleep = NormalSpool
+                    RPM = RPM + 0.1
+
+                    If RPM < 25 Then
+
+                        Sleep = JsfSpoolUp
+
+                    ElseIf RPM < 70 Then
+
+                        Sleep = LightupSpool
+
+                    Else
+
+                        Sleep = NormalSpool
+
+                    End If
 
                 End If
 
-            End If
+                SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
 
+                ' numVol and numPitch come from the last button click, so the thread follows the
+                ' charts of the sound last started.
+                If numVol = 0 Then
+
+                    volume = 1
+
+                Else
+
+                    volume = GetVolume(RPM)
+                    SetLabel(lblVolumeVal, "Volume: " & Math.Round(volume * 100, 0) & "%")
+                    setVolume(volume)
+
+                End If
+
+                If numPitch = 0 Then
+
+                    PitchCalc = 1
+
+                Else
+
+                    PitchCalc = GetPitch(RPM)
+                    SetLabel(lblPitchValue, "Pitch: " & Math.Round(PitchCalc, 2))
+                    SetFreq(PitchCalc)
+
+                End If
+
+                ' Spool values are in units of 10 ms per step. NormalSpool 2 sleeps 20 ms per 0.1%
+                ' step, about 200 ms per 1%. Thread.Sleep takes whole milliseconds, so the Single is
+                ' converted.
+                Sleep = Sleep * 10
+
+                Thread.Sleep(Sleep)
+
+            Loop
+
+
+            'now just set the final value
+            RPM = CommRpm
+            ' The loop stops close to the target but not on it, so RPM is snapped to CommRpm before
+            ' this last update.
             SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
 
-            ' numVol and numPitch come from the last button click, so the thread follows the
-            ' charts of the sound last started.
             If numVol = 0 Then
 
                 volume = 1
@@ -918,45 +963,7 @@ Partial Public Class cntSoundEngInt
 
             End If
 
-            ' Spool values are in units of 10 ms per step. NormalSpool 2 sleeps 20 ms per 0.1%
-            ' step, about 200 ms per 1%. Thread.Sleep takes whole milliseconds, so the Single is
-            ' converted.
-            Sleep = Sleep * 10
-
-            Thread.Sleep(Sleep)
-
-        Loop
-
-
-        'now just set the final value
-        RPM = CommRpm
-        ' The loop stops close to the target but not on it, so RPM is snapped to CommRpm before
-        ' this last update.
-        SetLabel(lblRpmVal, Format(RPM, "#0.0") & "%")
-
-        If numVol = 0 Then
-
-            volume = 1
-
-        Else
-
-            volume = GetVolume(RPM)
-            SetLabel(lblVolumeVal, "Volume: " & Math.Round(volume * 100, 0) & "%")
-            setVolume(volume)
-
-        End If
-
-        If numPitch = 0 Then
-
-            PitchCalc = 1
-
-        Else
-
-            PitchCalc = GetPitch(RPM)
-            SetLabel(lblPitchValue, "Pitch: " & Math.Round(PitchCalc, 2))
-            SetFreq(PitchCalc)
-
-        End If
+        End SyncLock
 
     End Sub
 

@@ -242,6 +242,28 @@ Public Class SoundTests
     End Sub
 
     <Fact>
+    Public Sub DraggingTheRpmSliderSpoolsAtTheEnginesRate()
+        TestApp.Run(Sub()
+                        Dim ext = TestApp.Main.cntSoundEngExt, int = TestApp.Main.cntSoundEngInt
+                        ext.NormalSpool = 0 : ext.LightupSpool = 0 : ext.FlameoutSpool = 0 : ext.JsfSpoolUp = 0
+                        int.NormalSpool = 0 : int.LightupSpool = 0 : int.FlameoutSpool = 0 : int.JsfSpoolUp = 0
+                        ext.trbRpm.Value = 70 : int.trbRpm.Value = 70
+                        PumpUntil(Function() ext.lblRpmVal.Text = "70.0%" AndAlso int.lblRpmVal.Text = "70.0%")
+                        ' 10 ms per 0.1 step: from 70 to 80 takes at least a second however fast the slider moves.
+                        ext.NormalSpool = 1 : int.NormalSpool = 1
+                        Dim watch = Diagnostics.Stopwatch.StartNew()
+                        For rpm = 71 To 80
+                            ext.trbRpm.Value = rpm : int.trbRpm.Value = rpm
+                        Next
+                        PumpUntil(Function() ext.lblRpmVal.Text = "80.0%" AndAlso int.lblRpmVal.Text = "80.0%")
+                        Assert.Equal("80.0%", ext.lblRpmVal.Text)
+                        Assert.Equal("80.0%", int.lblRpmVal.Text)
+                        Assert.InRange(watch.ElapsedMilliseconds, 900, 5000)
+                        ext.NormalSpool = 0 : int.NormalSpool = 0
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub BelowTheFirstPitchPointThePreviewPlaysAtThatPointsPitch()
         Dim dir = TestApp.TempDir()
         Dim name = WriteWav(dir, "loop.wav", 0.2)
