@@ -102,11 +102,11 @@ Partial Public Class fclsMain
         ' labels and the CD-to-pixel scale below, so all three sets of branches must change
         ' together.
         If CDMax <= 1 Then
-            RowCount = 45 + 1
+            RowCount = 51
         ElseIf CDMax > 1 And CDMax <= 2 Then
-            RowCount = 45 + 51
+            RowCount = 101
         Else
-            RowCount = 45 + 96
+            RowCount = 146
         End If
 
         ReDim ArrayX(ColumnCount)
@@ -147,7 +147,7 @@ Partial Public Class fclsMain
         '################ Line GridYMax Pixel #####################
         GridYMax = ArrayY(counter - 1)
 
-        ' 121 columns give 25 major lines, and 46, 96 or 141 rows give 9, 19 or 28. The sizes here
+        ' 121 columns give 25 major lines, and 51, 101 or 146 rows give 10, 20 or 29. The sizes here
         ' leave room for these counts.
         ReDim AlphaPxlAxis(((ColumnCount / 5) + 2))
         ReDim CDPxlAxis(((RowCount / 5) + 2))
@@ -229,8 +229,8 @@ Partial Public Class fclsMain
         '##########################################################
 
         If CDMax <= 1 Then
-            ' Each branch writes one label per stored major row. CDPxlAxis(8), (18) and (27) are
-            ' the last entries filled for 46, 96 and 141 rows.
+            ' Each branch writes one label per stored major row. CDPxlAxis(9), (19) and (28) are
+            ' the last entries filled for 51, 101 and 146 rows.
             G.DrawString("0.0", fntValues, Brushes.Black, GridXMin - 25, GridYMin - 5)
             G.DrawString("0.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(0) - 5)
             G.DrawString("0.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(1) - 5)
@@ -240,7 +240,8 @@ Partial Public Class fclsMain
             G.DrawString("0.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(5) - 5)
             G.DrawString("0.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(6) - 5)
             G.DrawString("0.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(7) - 5)
-            G.DrawString("1.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(8) - 5)
+            G.DrawString("0.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(8) - 5)
+            G.DrawString("1.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(9) - 5)
 
         ElseIf CDMax > 1 And CDMax <= 2 Then
             G.DrawString("0.0", fntValues, Brushes.Black, GridXMin - 25, GridYMin - 5)
@@ -252,17 +253,18 @@ Partial Public Class fclsMain
             G.DrawString("0.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(5) - 5)
             G.DrawString("0.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(6) - 5)
             G.DrawString("0.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(7) - 5)
-            G.DrawString("1.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(8) - 5)
-            G.DrawString("1.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(9) - 5)
-            G.DrawString("1.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(10) - 5)
-            G.DrawString("1.3", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(11) - 5)
-            G.DrawString("1.4", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(12) - 5)
-            G.DrawString("1.5", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(13) - 5)
-            G.DrawString("1.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(14) - 5)
-            G.DrawString("1.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(15) - 5)
-            G.DrawString("1.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(16) - 5)
-            G.DrawString("1.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(17) - 5)
-            G.DrawString("2.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(18) - 5)
+            G.DrawString("0.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(8) - 5)
+            G.DrawString("1.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(9) - 5)
+            G.DrawString("1.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(10) - 5)
+            G.DrawString("1.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(11) - 5)
+            G.DrawString("1.3", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(12) - 5)
+            G.DrawString("1.4", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(13) - 5)
+            G.DrawString("1.5", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(14) - 5)
+            G.DrawString("1.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(15) - 5)
+            G.DrawString("1.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(16) - 5)
+            G.DrawString("1.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(17) - 5)
+            G.DrawString("1.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(18) - 5)
+            G.DrawString("2.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(19) - 5)
 
         Else
             G.DrawString("0.0", fntValues, Brushes.Black, GridXMin - 25, GridYMin - 5)
@@ -274,26 +276,27 @@ Partial Public Class fclsMain
             G.DrawString("0.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(5) - 5)
             G.DrawString("0.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(6) - 5)
             G.DrawString("0.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(7) - 5)
-            G.DrawString("1.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(8) - 5)
-            G.DrawString("1.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(9) - 5)
-            G.DrawString("1.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(10) - 5)
-            G.DrawString("1.3", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(11) - 5)
-            G.DrawString("1.4", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(12) - 5)
-            G.DrawString("1.5", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(13) - 5)
-            G.DrawString("1.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(14) - 5)
-            G.DrawString("1.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(15) - 5)
-            G.DrawString("1.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(16) - 5)
-            G.DrawString("1.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(17) - 5)
-            G.DrawString("2.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(18) - 5)
-            G.DrawString("2.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(19) - 5)
-            G.DrawString("2.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(20) - 5)
-            G.DrawString("2.3", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(21) - 5)
-            G.DrawString("2.4", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(22) - 5)
-            G.DrawString("2.5", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(23) - 5)
-            G.DrawString("2.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(24) - 5)
-            G.DrawString("2.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(25) - 5)
-            G.DrawString("2.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(26) - 5)
-            G.DrawString("2.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(27) - 5)
+            G.DrawString("0.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(8) - 5)
+            G.DrawString("1.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(9) - 5)
+            G.DrawString("1.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(10) - 5)
+            G.DrawString("1.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(11) - 5)
+            G.DrawString("1.3", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(12) - 5)
+            G.DrawString("1.4", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(13) - 5)
+            G.DrawString("1.5", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(14) - 5)
+            G.DrawString("1.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(15) - 5)
+            G.DrawString("1.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(16) - 5)
+            G.DrawString("1.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(17) - 5)
+            G.DrawString("1.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(18) - 5)
+            G.DrawString("2.0", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(19) - 5)
+            G.DrawString("2.1", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(20) - 5)
+            G.DrawString("2.2", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(21) - 5)
+            G.DrawString("2.3", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(22) - 5)
+            G.DrawString("2.4", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(23) - 5)
+            G.DrawString("2.5", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(24) - 5)
+            G.DrawString("2.6", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(25) - 5)
+            G.DrawString("2.7", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(26) - 5)
+            G.DrawString("2.8", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(27) - 5)
+            G.DrawString("2.9", fntValues, Brushes.Black, GridXMin - 25, CDPxlAxis(28) - 5)
         End If
 
         '########################################################################
@@ -301,9 +304,8 @@ Partial Public Class fclsMain
         '########################################################################
 
         If CDMax <= 1 Then
-            ' The top row, GridYMax, stands for the largest CD on the scale. With 46 rows it is
-            ' 750 - 45 * 7 = 435, so CD 0.5 maps to 750 - 0.5 * 315 = 592.5, stored as 592 in the
-            ' Integer.
+            ' The top row, GridYMax, stands for the largest CD on the scale. With 51 rows it is
+            ' 750 - 50 * 7 = 400, so CD 0.5 maps to 750 - 0.5 * 350 = 575, the line labelled 0.5.
             CDPerPixel = 1 / (GridYMin - GridYMax)
         ElseIf CDMax > 1 And CDMax <= 2 Then
             CDPerPixel = 2 / (GridYMin - GridYMax)
