@@ -115,7 +115,8 @@ Public Class GraphTests
                        ' 40000 lbs of mil and AB thrust at sea level: the curve lies on the top line, labelled 40, at y = 150.
                        Dim dat = Path.Combine(dir, "sample.dat")
                        File.WriteAllText(dat, File.ReadAllText(dat).Replace("+16000.000000 +15000.000000 +15500.000000 +17000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000").Replace("+25000.000000 +24000.000000 +26000.000000 +29000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000"))
-                       ' An AFM CD of 0.5 lies on the AFM CD chart's line labelled 0.5, at y = 575.
+                       ' An AFM CD of 0.5 lies on the AFM CD chart's line labelled 0.5, at y = 575, and on the AFM CL vs CD
+                       ' chart's line labelled 0.5, at x = 225.
                        Dim afm = Path.Combine(dir, "sample_afm.dat")
                        File.WriteAllText(afm, File.ReadAllText(afm).Replace("0.080 0.020 0.090", "0.5 0.5 0.5"))
                        TestApp.CallPrivate(f, "OpenFile", dat)
@@ -123,6 +124,7 @@ Public Class GraphTests
                            Assert.True(CurveIn(p, 0, New Rectangle(151, 149, 448, 3)) > 100, p.Name)
                        Next
                        Assert.True(CurveIn(f.picAdvCd, 0, New Rectangle(81, 574, 838, 3)) > 100, f.picAdvCd.Name)
+                       Assert.True(CurveIn(f.picAdvClCd, 0, New Rectangle(224, 60, 3, 690)) > 10, f.picAdvClCd.Name)
                    End Sub)
     End Sub
 
