@@ -137,6 +137,9 @@ Partial Public Class fclsMain
         '###################  Y-Axis Left -Right###################
         '##########################################################
 
+        ' Above a CD of 2, 145 rows of 7 px would run past the top of the bitmap. A step of
+        ' 800 * 0.4 / 320 = 1 puts the rows 4 px apart, so the top row lands at 750 - 145 * 4 = 170.
+        If CDMax > 2 Then LineDist = (CdBitmap.Height * 0.4) / 320
         YPos = GridYMin
         counter = 0
         Do While counter <> RowCount

@@ -125,6 +125,9 @@ Partial Public Class fclsMain
         End While
 
         'New Y values
+        ' Above a CD of 2, 145 rows of 7 px would run past the top of the bitmap. A step of
+        ' 800 * 0.4 / 320 = 1 puts the rows 4 px apart, so the top row lands at 750 - 145 * 4 = 170.
+        If MaxCd > 2 Then GridStep = CdBitmap.Height * 0.4 / 320
         LineY = PlotBottom
         LineNr = 0
         While LineNr <> CdSteps

@@ -99,6 +99,9 @@ Partial Public Class fclsMain
             I = I + 1
         Loop
 
+        ' Above a CD of 2, 145 rows of 7 px would run past the top of the bitmap. A step of
+        ' 800 * 0.4 / 320 = 1 puts the rows 4 px apart, so the top row lands at 750 - 145 * 4 = 170.
+        If YMaxValue > 2 Then GridStep = FlapCdBitmap.Height * 0.4 / 320
         Dim tempYGrid As Integer = PlotBottom
         I = 0
         Do While I <> YLineCount

@@ -129,6 +129,21 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub DragAboveTwoIsDrawnInsideTheCdCharts()
+        WithSample(Sub(f, dir)
+                       ' A CD of 2.5 lies on the line labelled 2.5, 25 major steps of 20 px above y = 750.
+                       Dim dat = Path.Combine(dir, "sample.dat")
+                       Dim afm = Path.Combine(dir, "sample_afm.dat")
+                       File.WriteAllText(dat, File.ReadAllText(dat).Replace("+0.080000  +0.020000  +0.090000  +0.300000  +0.600000", "+2.500000  +2.500000  +2.500000  +2.500000  +2.500000").Replace("+0.020000  +0.030000  +0.040000", "+2.500000  +2.500000  +2.500000"))
+                       File.WriteAllText(afm, File.ReadAllText(afm).Replace("0.080 0.020 0.090", "2.5 2.5 2.5"))
+                       TestApp.CallPrivate(f, "OpenFile", dat)
+                       For Each p In {f.picCd, f.picFlapCd, f.picAdvCd}
+                           Assert.True(CurveIn(p, 0, New Rectangle(81, 249, 838, 3)) > 100, p.Name)
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GraphColumnClickTogglesThatCurve()
         WithSample(Sub(f, dir)
                        Dim p = f.cntPropulsion
