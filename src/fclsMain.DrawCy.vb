@@ -310,13 +310,15 @@ Partial Public Class fclsMain
 
         Dim s As String = sTitle
         TextLength = sTitle.Length
-        ' Centring is approximate: it allows half the font size per character, so 14 * 9 / 2 = 63
-        ' px for "Cy vs AOA".
-        XPos = XLoc - (fntTitle.Size * TextLength / 2)
-        gfx.DrawString(s, fntTitle, Brushes.Black, XPos, PlotTop - 50)
+        ' The grid top at 30 leaves room for one title line above the grid, so the name heads the
+        ' Mach legend to the right of the grid instead.
+        XPos = PlotRight + 20
+        gfx.DrawString(s, fntTitle, Brushes.Black, XPos, PlotTop - 30)
 
         sTitle = "Cy vs AOA"
         TextLength = sTitle.Length
+        ' Centring is approximate: it allows half the font size per character, so 14 * 9 / 2 = 63
+        ' px for "Cy vs AOA".
         XPos = XLoc - (fntTitle.Size * TextLength / 2)
         gfx.DrawString(sTitle, fntTitle, Brushes.Black, XPos, PlotTop - 30)
 

@@ -113,8 +113,10 @@ Public Class GraphTests
                        Next
                        Assert.True(CurveIn(f.picClCd, 0, New Rectangle(224, 60, 3, 690)) > 10, f.picClCd.Name)
                        ' 40000 lbs of mil and AB thrust at sea level: the curve lies on the top line, labelled 40, at y = 150.
+                       ' The Cy chart shows the whole aircraft name, so two more words in the title change it.
+                       Dim cyInk = Ink(f.picCy)
                        Dim dat = Path.Combine(dir, "sample.dat")
-                       File.WriteAllText(dat, File.ReadAllText(dat).Replace("+16000.000000 +15000.000000 +15500.000000 +17000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000").Replace("+25000.000000 +24000.000000 +26000.000000 +29000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000"))
+                       File.WriteAllText(dat, File.ReadAllText(dat).Replace("# Title: FMM Sample Jet", "# Title: FMM Sample Jet Two Seat").Replace("+16000.000000 +15000.000000 +15500.000000 +17000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000").Replace("+25000.000000 +24000.000000 +26000.000000 +29000.000000", "+40000.000000 +40000.000000 +40000.000000 +40000.000000"))
                        ' An AFM CD of 0.5 lies on the AFM CD chart's line labelled 0.5, at y = 575, and on the AFM CL vs CD
                        ' chart's line labelled 0.5, at x = 225.
                        Dim afm = Path.Combine(dir, "sample_afm.dat")
@@ -125,6 +127,7 @@ Public Class GraphTests
                        Next
                        Assert.True(CurveIn(f.picAdvCd, 0, New Rectangle(81, 574, 838, 3)) > 100, f.picAdvCd.Name)
                        Assert.True(CurveIn(f.picAdvClCd, 0, New Rectangle(224, 60, 3, 690)) > 10, f.picAdvClCd.Name)
+                       Assert.NotEqual(cyInk, Ink(f.picCy))
                    End Sub)
     End Sub
 
