@@ -94,7 +94,8 @@ Public Class cntVapor
                 rowInstance = dgvVapor.CurrentCell.RowIndex
 
                 ' Column 0 holds the 1-based Nr. If any read in this block throws, for example
-                ' when there is no current cell, slctInstance stays -1 and no dialog opens.
+                ' when there is no current cell or a stored value is not a number, slctInstance
+                ' is -1 and no dialog opens.
                 dgvVapor.CurrentCell = dgvVapor.Item(0, rowInstance)
                 slctInstance = dgvVapor.CurrentCell.Value
                 nr = dgvVapor.Item(0, rowInstance).Value
@@ -121,7 +122,7 @@ Public Class cntVapor
                 PSID = CSng(dgvVapor.Item(19, rowInstance).Value)
 
             Catch ex As Exception
-
+                slctInstance = -1
             End Try
 
             'Wenn mindestens ein Eintrag getroffen ist und wenn ...

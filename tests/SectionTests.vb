@@ -255,6 +255,13 @@ Public Class SectionTests
                             g.CurrentCell = g(1, r)
                             Assert.Equal(1, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f.cntVapor, "dgvVapor_DoubleClick", g, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
                         Next
+                        ' A chain with a stored value that is no number (a typo in the file) opens no
+                        ' dialog, which would show zeros for it and the values after it.
+                        f.cntVapor.tblVapor(0).StartY = "-1O.0"
+                        f.cntVapor.FillVaporData()
+                        g.CurrentCell = g(1, 0)
+                        Assert.Equal(0, TestApp.ModalsShown(Sub() TestApp.CallPrivate(f.cntVapor, "dgvVapor_DoubleClick", g, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))))
+                        Assert.Equal("-14.0", g(5, 0).Value)
                         ' A chain numbered above the spinner's default maximum of 100 opens as well.
                         Dim d As New fclsVapor With {.Nr = 101, .Maximum = 101}
                         Assert.Equal(1, TestApp.ModalsShown(Sub() d.ShowDialog()))
